@@ -1,0 +1,3 @@
+Partial Public Class FrmImportaDati
+	Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmImportaDati
+    Inherits System.Windows.Forms.Form
+
+End Class

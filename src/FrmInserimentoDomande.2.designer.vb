@@ -1,0 +1,66 @@
+Partial Class FrmInserimentoDomande
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents dtpGiorno7 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents editTotaleOre8 As C1.Win.C1Input.C1TextBox
+    Friend WithEvents editAlleOre8 As C1.Win.C1Input.C1TextBox
+    Friend WithEvents editDalleOre8 As C1.Win.C1Input.C1TextBox
+    Friend WithEvents lblRep8 As System.Windows.Forms.Label
+    Friend WithEvents dtpGiorno8 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblTotale2 As System.Windows.Forms.Label
+    Friend WithEvents lblAlle2 As System.Windows.Forms.Label
+    Friend WithEvents lblDalle2 As System.Windows.Forms.Label
+    Friend WithEvents lblGiorno2 As System.Windows.Forms.Label
+    Friend WithEvents editIDDipendente As System.Windows.Forms.TextBox
+    Friend WithEvents editDatiDipendente As System.Windows.Forms.TextBox
+    Friend WithEvents btnSelezionaDipendente As System.Windows.Forms.Button
+    Friend WithEvents chkAssenza1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAssenza2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAssenza3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAssenza4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRep1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRep2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRep3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRep4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRep5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRep6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRep7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRep8 As System.Windows.Forms.CheckBox
+    Friend WithEvents dsD_FiltraggioOrario As OverTime.NET.dsD_FiltraggioOrario
+    Friend WithEvents daD_FiltraggioOrario As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents dsD_Cartellino As OverTime.NET.dsD_Cartellino
+    Friend WithEvents daD_Cartellino As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbDeleteCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daD_Timbratura As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents dsD_Timbratura As OverTime.NET.dsD_Timbratura
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents daD_Straordinario As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents dsD_Straordinario As OverTime.NET.dsD_Straordinario
+    Friend WithEvents btnRegistra As System.Windows.Forms.Button
+    Friend WithEvents btnCartellino As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabAutocertificazione As System.Windows.Forms.TabPage
+    Friend WithEvents lblAutocerticazione1 As System.Windows.Forms.Label
+    Friend WithEvents dtpMeseAnno1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents nudTotOreAutocertificate1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkAutocertificazione1 As System.Windows.Forms.CheckBox
+    Friend WithEvents daD_Straordinario1 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents TabFirmeDimenticate As System.Windows.Forms.TabPage
+    Friend WithEvents chkFD_8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFD_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFD_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFD_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFD_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFD_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFD_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFD_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblVerso2_FD As System.Windows.Forms.Label
+    Friend WithEvents lblOrario2_FD As System.Windows.Forms.Label
+    Friend WithEvents lblGiorno2_FD As System.Windows.Forms.Label
+    Friend WithEvents dtpGiornoFD_8 As System.Windows.Forms.DateTimePicker
+
+End Class

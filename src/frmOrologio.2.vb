@@ -1,0 +1,10 @@
+Imports System.Data.OleDb
+Partial Public Class FrmOrologio
+    Inherits System.Windows.Forms.Form
+
+#Region " Metodi  Windows Form Designer generated code "
+
+
+#End Region
+
+End Class
