@@ -48,7 +48,7 @@ Partial Public Class FrmAcquisisciTimbrature
         For i = 0 To Me.dsP_Orologio.P_Orologio.Rows.Count - 1
             ' The ID goes in the first column because the double-click handler reads it back as an
             ' Integer.
-            oListViewItem = New ListViewItem(Me.dsP_Orologio.P_Orologio.Rows(i).Item("ID"))
+            oListViewItem = New ListViewItem(CStr(Me.dsP_Orologio.P_Orologio.Rows(i).Item("ID")))
             oListViewItem.Checked = Me.dsP_Orologio.P_Orologio.Rows(i).Item("Attivo")
             lvTerminali.Items.Add(oListViewItem)
             oListViewItem.SubItems.Add(Me.dsP_Orologio.P_Orologio.Rows(i).Item("Descrizione"))

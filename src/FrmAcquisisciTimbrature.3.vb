@@ -113,17 +113,17 @@ Partial Public Class FrmAcquisisciTimbrature
 
 				'Progetto automatico conversione file scarico orologio Cotini tipo Statistica se necessario
 				If dsP_Orologio.P_Orologio.Rows(iRow).Item("Descrizione") = "Cotini" Then
-					ConvertiFileScarico_CotiniStatistica(dsP_Orologio.P_Orologio.Rows(iRow))
+					ConvertiFileScarico_DorravioStatistica(dsP_Orologio.P_Orologio.Rows(iRow))
 				End If
 
 				'Progetto automatico conversione file scarico orologio Cotini tipo Elettrica se necessario
 				If dsP_Orologio.P_Orologio.Rows(iRow).Item("Descrizione") = "Cotini-Sfera" Then
-					ConvertiFileScarico_CotiniElettrica(dsP_Orologio.P_Orologio.Rows(iRow))
+					ConvertiFileScarico_DorravioElettrica(dsP_Orologio.P_Orologio.Rows(iRow))
 				End If
 
 				'Progetto automatico conversione file scarico orologio Cotini-Connect se necessario
 				If dsP_Orologio.P_Orologio.Rows(iRow).Item("Descrizione") = "Cotini-Connect" Then
-					ConvertiFileScarico_CotiniConnect(dsP_Orologio.P_Orologio.Rows(iRow))
+					ConvertiFileScarico_DorravioConnect(dsP_Orologio.P_Orologio.Rows(iRow))
 				End If
 
 				'Progetto automatico conversione file scarico orologio Selesta se necessario

@@ -54,13 +54,13 @@ Public Class FrmDipComunicazioneDettaglio
             ' There is no Case Else, so any other value keeps the label and group texts set in the
             ' designer.
             Select Case iModalita
-                Case TIPOCOMUNICAZIONERICEVUTACASELLA.Vuota
+                Case Comunicazione_ModalitaConsegna.NonDefinita
                     lblModalitaConsegna_Dettaglio.Text = ""
                     gbEMail.Text = ""
-                Case TIPOCOMUNICAZIONERICEVUTACASELLA.CartaceoStampato
+                Case Comunicazione_ModalitaConsegna.Stampa
                     lblModalitaConsegna_Dettaglio.Text = "Comunicazione stampata e consegnata il " & dDataConsegna.ToString
                     gbEMail.Text = "Dettaglio stampa"
-                Case TIPOCOMUNICAZIONERICEVUTACASELLA.VirtualeEmail
+                Case Comunicazione_ModalitaConsegna.EMail
                     lblModalitaConsegna_Dettaglio.Text = "Comunicazione invita con e-mail il " & dDataConsegna.ToString
                     gbEMail.Text = "Dettaglio E-Mail"
             End Select
@@ -118,7 +118,7 @@ Public Class FrmDipComunicazioneDettaglio
 
                             ' Each record gets its own Now, so with many recipients the delivery
                             ' times differ by the time each send took.
-                            Comunicazione_Insert(oSQLConnection, aIDDipendente.Item(iCnt), iIDTipoComunicazione, TIPOCOMUNICAZIONERICEVUTACASELLA.VirtualeEmail, Now, bAutoGenerata, sEMail_Dest, _
+                            Comunicazione_Insert(oSQLConnection, aIDDipendente.Item(iCnt), iIDTipoComunicazione, Comunicazione_ModalitaConsegna.EMail, Now, bAutoGenerata, sEMail_Dest, _
                                                   "", editEMail_Subject.Text, editEMail_Body.Text)
                             oFrmStato.Show("Attendere prego", "E-mail inviata con successo.", sNominativoDest)
                         Else
@@ -216,7 +216,7 @@ Public Class FrmDipComunicazioneDettaglio
                         bAutoGenerata = (editEMail_Body.Text = sEMail_Body)
 
                         Comunicazione_Insert(oSQLConnection, aIDDipendente.Item(iCnt), iIDTipoComunicazione, _
-                                              TIPOCOMUNICAZIONERICEVUTACASELLA.CartaceoStampato, _
+                                              Comunicazione_ModalitaConsegna.Stampa, _
                                               Now, bAutoGenerata, "", "", _
                                               editEMail_Subject.Text, _
                                               editEMail_Body.Text)

@@ -18,9 +18,20 @@ Public Class FrmStampa
     End Sub
 
     Private Sub crViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles crViewer.Load
+        Try
+            crViewer.ReportSource = CaricaReport(sCRReportName, aParametriDiscreti, aSortFields)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Attenzione")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Loads a report from CRReports and applies log-on, parameters and sort fields; FrmCentroStampa
+    ''' prints through it too.
+    ''' </summary>
+    Public Shared Function CaricaReport(ByVal sCRReportName As String, ByVal aParametriDiscreti As ArrayList, ByVal aSortFields() As String) As ReportDocument
         Dim crReport As New ReportDocument
         Dim iCont As Byte
-        Try
             crReport.Load(sDriveLocale & sPathLocale & "\CRReports\" & sCRReportName)
             'setto login
             For Each tables As CrystalDecisions.CrystalReports.Engine.Table In crReport.Database.Tables
@@ -58,11 +69,8 @@ Public Class FrmStampa
                 End If
             Next iCont
 
-            crViewer.ReportSource = crReport
-        Catch ex As Exception
-            MessageBox.Show(ex.Message, "Attenzione")
-        End Try
-    End Sub
+            Return crReport
+    End Function
 
     ''' <summary>
     ''' Positions inside each aParametriDiscreti entry: name first, value second.

@@ -177,7 +177,7 @@ Public Class FrmWebPubblicazioneFTP
 #End Region
 
 #Region " Ftp1_Progress "
-    Private Sub Ftp1_Progress(ByVal sender As System.Object, ByVal e As Dart.PowerTCP.Ftp.FtpProgressEventArgs)
+    Private Sub Ftp1_Progress(ByVal sender As System.Object, ByVal e As Dart.PowerTCP.Ftp.FtpProgressEventArgs) Handles Ftp1.Progress
 
         Try
 
@@ -204,7 +204,7 @@ Public Class FrmWebPubblicazioneFTP
 #End Region
 
 #Region " Ftp1_ConnectedChanged "
-    Private Sub Ftp1_ConnectedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Ftp1_ConnectedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ftp1.ConnectedChanged
         Me.Text = APP_NAME
         If Ftp1.Connected Then
             Me.Text += " [ Connesso a "
@@ -217,7 +217,7 @@ Public Class FrmWebPubblicazioneFTP
 #End Region
 
 #Region " Ftp1_Trace "
-    Private Sub Ftp1_Trace(ByVal sender As System.Object, ByVal e As Dart.PowerTCP.Ftp.SegmentEventArgs)
+    Private Sub Ftp1_Trace(ByVal sender As System.Object, ByVal e As Dart.PowerTCP.Ftp.SegmentEventArgs) Handles Ftp1.Trace
         Dim sLog As String
         Dim sSegment As String = e.Segment.ToString
         ' Masks the password command so the plain password never reaches PubFTP.log.
@@ -255,7 +255,7 @@ Public Class FrmWebPubblicazioneFTP
 #End Region
 
 #Region " Ftp1_BusyChanged "
-    Private Sub Ftp1_BusyChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Ftp1_BusyChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ftp1.BusyChanged
         ' Blocks a second start and minimizing while a transfer is running.
         btnAvvia.Enabled = Not Ftp1.Busy
         Me.MinimizeBox = Not Ftp1.Busy

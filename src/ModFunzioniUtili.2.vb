@@ -425,7 +425,7 @@ Partial Module ModFunzioniUtili
     ' Pads times shown without a leading zero, e.g. "9:05:03" becomes "09:05:03". The substrings
     ' below expect separators at positions 2 and 5.
     sTime = sTime.PadLeft(8, "0")
-    sDay = (Day(Now) + iOffSetDay).ToString.PadLeft(2, "0")
+    sDay = (DateAndTime.Day(Now) + iOffSetDay).ToString.PadLeft(2, "0")
 
     sTime = sTime.Substring(0, 2) + sTime.Substring(3, 2) + (CInt(sTime.Substring(6, 2)) + iOffSetSec).ToString.PadLeft(2, "0")
 

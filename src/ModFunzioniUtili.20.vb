@@ -387,7 +387,7 @@ Partial Module ModFunzioniUtili
     End Function
     'Verifica se il Personale effettua Notte consecutiva
     Public Function EffettuaNotte(ByVal dvD_SchemaLavoro As DataView, _
-                                  ByRef sFascia As String) As Boolean
+                                  Optional ByRef sFascia As String = "") As Boolean
 
         ' The first band whose turn is Notte wins. sFascia returns its column prefix, and "" when
         ' none matches.
@@ -412,8 +412,8 @@ Partial Module ModFunzioniUtili
     'Verifica se il Personale effettua Reperibilità
     Public Function EffettuaReperibilita(ByVal dvD_SchemaLavoro As DataView, _
                                          ByVal dDataCorrente As Date, _
-                                         ByRef sEntrata As String, _
-                                         ByRef sUscita As String) As Boolean
+                                         Optional ByRef sEntrata As String = "", _
+                                         Optional ByRef sUscita As String = "") As Boolean
 
         ' A holiday on a Saturday uses the DF times, not the S ones. As with guard duty, a missing
         ' entry time leaves the ByRef outputs untouched.

@@ -297,7 +297,7 @@ Partial Module ModFunzioniUtili
 
         'Il giorno della nascita fa parte dell'età. Di conseguenza se il compleanno non è ancora arrivato devo diminuire l'età corrente.
         'Imposto l'anno corrente alla data di nascita e nel caso la data sia maggiore della data corrente vuol dire che non ho ancora compiuto gli anni
-        If DateSerial(Year(Now()), Month(dBirthdate), Day(dBirthdate)) > Now Then
+        If DateSerial(Year(Now()), Month(dBirthdate), DateAndTime.Day(dBirthdate)) > Now Then
             CalcolaEta = CalcolaEta - 1
         End If
     End Function

@@ -366,7 +366,7 @@ Partial Module ModFunzioniUtili
 
     Sub LogInsert(ByVal dcDBOverTimeLog As System.Data.OleDb.OleDbConnection, _
                   ByVal sOperazione As String, ByVal sTabella As String, ByVal iRiga As Integer, _
-                  ByVal dr As System.Data.DataRow, ByVal drv As DataRowView, ByVal sValori As String)
+                  Optional ByVal dr As System.Data.DataRow = Nothing, Optional ByVal drv As DataRowView = Nothing, Optional ByVal sValori As String = "")
 
         Dim sbValori As System.Text.StringBuilder
         Dim dtTable As DataTable

@@ -1,0 +1,64 @@
+' Typed DataSet for the table D_Anagrafica (staff personal data), in place of the missing designer-generated class.
+Public Class dsD_Anagrafica
+    Inherits DataSet
+
+    Public Sub New()
+        MyBase.New("dsD_Anagrafica")
+        Locale = New System.Globalization.CultureInfo("it-IT")
+        Tables.Add(New D_AnagraficaDataTable)
+    End Sub
+
+    Public ReadOnly Property D_Anagrafica() As D_AnagraficaDataTable
+        Get
+            Return CType(Tables("D_Anagrafica"), D_AnagraficaDataTable)
+        End Get
+    End Property
+
+    Public Class D_AnagraficaDataTable
+        Inherits DataTable
+
+        Public Sub New()
+            MyBase.New("D_Anagrafica")
+            Dim colID As DataColumn = Columns.Add("IDDipendente", GetType(Integer))
+            colID.AutoIncrement = True
+            colID.AutoIncrementSeed = -1
+            colID.AutoIncrementStep = -1
+            PrimaryKey = New DataColumn() {colID}
+            AddColumns(GetType(String), "Titolo", "Cognome", "Nome", "Sesso")
+            AddColumns(GetType(Date), "DataNascita")
+            AddColumns(GetType(String), "ComuneNascita", "ProvinciaNascita", "CodiceFiscale", "Cittadinanza")
+            AddColumns(GetType(Byte), "IDStatoCivile", "IDTitoloStudio", "IDRegione")
+            AddColumns(GetType(String), "Indirizzo", "CAP", "Citta", "Provincia", "Telefono1", "Telefono2", "Telefono3", "Email")
+            AddColumns(GetType(String), "TesseraRegionale", "MedicoBase", "CodMedicoBase", "ASL")
+        End Sub
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As D_AnagraficaRow
+            Get
+                Return CType(Rows(index), D_AnagraficaRow)
+            End Get
+        End Property
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
+            Return New D_AnagraficaRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Type
+            Return GetType(D_AnagraficaRow)
+        End Function
+
+        Private Sub AddColumns(ByVal tTipo As Type, ByVal ParamArray aNomi() As String)
+            For Each sNome As String In aNomi
+                Columns.Add(sNome, tTipo)
+            Next
+        End Sub
+    End Class
+
+    Public Class D_AnagraficaRow
+        Inherits DataRow
+
+        Friend Sub New(ByVal builder As DataRowBuilder)
+            MyBase.New(builder)
+        End Sub
+    End Class
+
+End Class

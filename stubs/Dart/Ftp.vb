@@ -1,0 +1,499 @@
+' Stand-in for Dart PowerTCP Ftp (Dart.PowerTCP.Ftp): Ftp with Get/Put, progress, trace, connected and busy events; transfers are handed on to System.Net.FtpWebRequest.
+Imports System.Collections.Generic
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Net
+
+Namespace Global.Dart.PowerTCP.Ftp
+
+    Public Enum FileType
+        Binary
+    End Enum
+
+    Public Enum FtpFileStatus
+        Starting
+        InProgress
+        Completed
+    End Enum
+
+    ''' <summary>One line of the conversation with the server: a command sent or a reply received.</summary>
+    Public Class Segment
+        Private ReadOnly bSent As Boolean
+        Private ReadOnly sText As String
+
+        Friend Sub New(ByVal sent As Boolean, ByVal text As String)
+            bSent = sent
+            sText = text
+        End Sub
+
+        Public ReadOnly Property Sent() As Boolean
+            Get
+                Return bSent
+            End Get
+        End Property
+
+        Public Overrides Function ToString() As String
+            Return sText
+        End Function
+    End Class
+
+    Public Class SegmentEventArgs
+        Inherits EventArgs
+        Private ReadOnly oSegment As Segment
+
+        Friend Sub New(ByVal segment As Segment)
+            oSegment = segment
+        End Sub
+
+        Public ReadOnly Property Segment() As Segment
+            Get
+                Return oSegment
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>Progress of a Get/Put: which file of how many, and the bytes of the current file.</summary>
+    Public Class FtpProgressEventArgs
+        Inherits EventArgs
+        Private ReadOnly eStatus As FtpFileStatus
+        Private ReadOnly iCurrentFile As Integer
+        Private ReadOnly iTotalFiles As Integer
+        Private ReadOnly oFile As FtpFile
+
+        Friend Sub New(ByVal status As FtpFileStatus, ByVal currentFile As Integer, ByVal totalFiles As Integer, ByVal file As FtpFile)
+            eStatus = status
+            iCurrentFile = currentFile
+            iTotalFiles = totalFiles
+            oFile = file
+        End Sub
+
+        Public ReadOnly Property Status() As FtpFileStatus
+            Get
+                Return eStatus
+            End Get
+        End Property
+
+        ''' <summary>1 for the first file.</summary>
+        Public ReadOnly Property CurrentFile() As Integer
+            Get
+                Return iCurrentFile
+            End Get
+        End Property
+
+        Public ReadOnly Property TotalFiles() As Integer
+            Get
+                Return iTotalFiles
+            End Get
+        End Property
+
+        ''' <summary>Bytes of the current file moved so far.</summary>
+        Public ReadOnly Property Count() As Long
+            Get
+                Return oFile.Count
+            End Get
+        End Property
+
+        Public ReadOnly Property Length() As Long
+            Get
+                Return oFile.Length
+            End Get
+        End Property
+
+        Public ReadOnly Property Position() As Long
+            Get
+                Return oFile.Position
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>The outcome of one file of a Get/Put. Count is -1 for a file not reached (transfer aborted).</summary>
+    Public Class FtpFile
+        Private sRemoteFileName As String
+        Friend LocalFileName As String
+        Friend lLength As Long
+        Friend lPosition As Long
+        Friend lCount As Long = -1
+        Friend oException As System.Exception
+
+        Friend Sub New(ByVal remoteFileName As String, ByVal localFileName As String)
+            sRemoteFileName = remoteFileName
+            Me.LocalFileName = localFileName
+        End Sub
+
+        Public ReadOnly Property RemoteFileName() As String
+            Get
+                Return sRemoteFileName
+            End Get
+        End Property
+
+        Public ReadOnly Property Length() As Long
+            Get
+                Return lLength
+            End Get
+        End Property
+
+        Public ReadOnly Property Position() As Long
+            Get
+                Return lPosition
+            End Get
+        End Property
+
+        Public ReadOnly Property Count() As Long
+            Get
+                Return lCount
+            End Get
+        End Property
+
+        ''' <summary>The error that stopped this file, or Nothing.</summary>
+        Public ReadOnly Property Exception() As System.Exception
+            Get
+                Return oException
+            End Get
+        End Property
+    End Class
+
+    Public Class Connection
+        Private ReadOnly oRemote As IPEndPoint
+
+        Friend Sub New(ByVal remote As IPEndPoint)
+            oRemote = remote
+        End Sub
+
+        Public ReadOnly Property RemoteEndPoint() As IPEndPoint
+            Get
+                Return oRemote
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>FTP client: Put uploads the local files matching a pattern, Get downloads the remote ones.</summary>
+    Public Class Ftp
+        Inherits Component
+
+        Public Server As String = ""
+        Public ServerPort As String = "21"
+        Public Username As String = ""
+        Public Password As String = ""
+        Public Passive As Boolean = True
+        Public FileType As FileType = Dart.PowerTCP.Ftp.FileType.Binary
+        ''' <summary>Milliseconds.</summary>
+        Public Timeout As Integer = 30000
+        ''' <summary>When True, the form's messages are handled during a transfer (so AbortTransfer can be clicked).</summary>
+        Public DoEvents As Boolean
+        ''' <summary>Designer settings; kept only (FtpWebRequest picks its own data port).</summary>
+        Public ClientDataPort As String = ""
+        Public Editor As Object
+
+        Private oConnection As Connection
+        Private bBusy As Boolean
+        Private bAbort As Boolean
+        Private ReadOnly sGroup As String = Guid.NewGuid().ToString()
+
+        Public Event Progress(ByVal sender As Object, ByVal e As FtpProgressEventArgs)
+        Public Event ConnectedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event Trace(ByVal sender As Object, ByVal e As SegmentEventArgs)
+        Public Event BusyChanged(ByVal sender As Object, ByVal e As EventArgs)
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public ReadOnly Property Connected() As Boolean
+            Get
+                Return oConnection IsNot Nothing
+            End Get
+        End Property
+
+        Public ReadOnly Property Connection() As Connection
+            Get
+                Return oConnection
+            End Get
+        End Property
+
+        ''' <summary>True while a Get or Put runs.</summary>
+        Public ReadOnly Property Busy() As Boolean
+            Get
+                Return bBusy
+            End Get
+        End Property
+
+        ''' <summary>Uploads the files of localDir matching pattern into remoteDir (with subfolders if recursive).</summary>
+        Public Function Put(ByVal localDir As String, ByVal pattern As String, ByVal remoteDir As String, ByVal recursive As Boolean) As FtpFile()
+            Dim files As New List(Of FtpFile)
+            SetBusy(True)
+            Try
+                Connect()
+                Dim sLocal As String = LocalPath(localDir)
+                If sLocal = "" Then sLocal = Directory.GetCurrentDirectory()
+                Dim sBase As String = Path.GetFullPath(sLocal).TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar
+                Dim made As New List(Of String)
+                For Each f As String In Directory.GetFiles(sBase, If(pattern = "", "*", pattern), If(recursive, SearchOption.AllDirectories, SearchOption.TopDirectoryOnly))
+                    Dim rel As String = f.Substring(sBase.Length).Replace(Path.DirectorySeparatorChar, "/"c)
+                    Dim remote As String = RemoteJoin(remoteDir, rel)
+                    If rel.Contains("/") Then MakeRemoteDirs(RemoteJoin(remoteDir, rel.Substring(0, rel.LastIndexOf("/"c))), made)
+                    files.Add(New FtpFile(remote, f))
+                Next
+                For i As Integer = 0 To files.Count - 1
+                    If bAbort Then Exit For
+                    Transfer(files(i), True, i + 1, files.Count)
+                Next
+            Finally
+                SetBusy(False)
+            End Try
+            Return files.ToArray()
+        End Function
+
+        ''' <summary>Downloads the files of remoteDir matching pattern into localDir (with subfolders if recursive).</summary>
+        Public Function [Get](ByVal remoteDir As String, ByVal pattern As String, ByVal localDir As String, ByVal recursive As Boolean) As FtpFile()
+            Dim files As New List(Of FtpFile)
+            SetBusy(True)
+            Try
+                Connect()
+                Dim sLocal As String = LocalPath(localDir)
+                If sLocal = "" Then sLocal = Directory.GetCurrentDirectory()
+                ListRemote(remoteDir, pattern, recursive, sLocal, files)
+                For i As Integer = 0 To files.Count - 1
+                    If bAbort Then Exit For
+                    Transfer(files(i), False, i + 1, files.Count)
+                Next
+            Finally
+                SetBusy(False)
+            End Try
+            Return files.ToArray()
+        End Function
+
+        ''' <summary>Stops the running Get/Put after the current block; the files not reached keep Count -1.</summary>
+        Public Sub AbortTransfer()
+            If bBusy Then bAbort = True
+        End Sub
+
+        ''' <summary>Closes the connections to the server.</summary>
+        Public Sub Close()
+            If oConnection Is Nothing Then Exit Sub
+            Try
+                ServicePointManager.FindServicePoint(ServerUri("/")).CloseConnectionGroup(sGroup)
+            Catch
+            End Try
+            oConnection = Nothing
+            RaiseEvent ConnectedChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then
+                bAbort = bBusy
+                Close()
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
+
+        ' Logs in (the first request opens the connection) and raises ConnectedChanged.
+        Private Sub Connect()
+            bAbort = False
+            If oConnection IsNot Nothing Then Exit Sub
+            Dim r As FtpWebRequest = NewRequest("/", WebRequestMethods.Ftp.PrintWorkingDirectory, False)
+            Using resp As FtpWebResponse = CType(r.GetResponse(), FtpWebResponse)
+                SendTrace(False, resp.BannerMessage)
+                SendTrace(True, "USER " & Username)
+                SendTrace(True, "PASS " & Password)
+                SendTrace(False, resp.WelcomeMessage)
+                SendTrace(True, WebRequestMethods.Ftp.PrintWorkingDirectory)
+                SendTrace(False, resp.StatusDescription)
+            End Using
+            Dim addr As IPAddress = IPAddress.None
+            Try
+                addr = Dns.GetHostAddresses(Server)(0)
+            Catch
+            End Try
+            oConnection = New Connection(New IPEndPoint(addr, Port()))
+            RaiseEvent ConnectedChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub Transfer(ByVal f As FtpFile, ByVal upload As Boolean, ByVal current As Integer, ByVal total As Integer)
+            Dim r As FtpWebRequest = Nothing
+            Try
+                If upload Then
+                    f.lLength = New FileInfo(f.LocalFileName).Length
+                Else
+                    f.lLength = RemoteSize(f.RemoteFileName)
+                    Directory.CreateDirectory(Path.GetDirectoryName(f.LocalFileName))
+                End If
+                f.lCount = 0
+                f.lPosition = 0
+                RaiseEvent Progress(Me, New FtpProgressEventArgs(FtpFileStatus.Starting, current, total, f))
+                r = NewRequest(f.RemoteFileName, If(upload, WebRequestMethods.Ftp.UploadFile, WebRequestMethods.Ftp.DownloadFile))
+                If upload Then
+                    Using src As Stream = File.OpenRead(f.LocalFileName), dst As Stream = r.GetRequestStream()
+                        Copy(src, dst, f, r, current, total)
+                    End Using
+                    If bAbort Then Exit Sub
+                    Using resp As FtpWebResponse = CType(r.GetResponse(), FtpWebResponse)
+                        SendTrace(False, resp.StatusDescription)
+                    End Using
+                Else
+                    Using resp As FtpWebResponse = CType(r.GetResponse(), FtpWebResponse)
+                        SendTrace(False, resp.StatusDescription)
+                        Using src As Stream = resp.GetResponseStream(), dst As Stream = File.Create(f.LocalFileName)
+                            Copy(src, dst, f, r, current, total)
+                        End Using
+                        If bAbort Then Exit Sub
+                    End Using
+                    ' The server gave no size: the file is as long as what came.
+                    If f.lLength < 0 Then f.lLength = f.lPosition
+                End If
+                RaiseEvent Progress(Me, New FtpProgressEventArgs(FtpFileStatus.Completed, current, total, f))
+            Catch ex As Exception
+                ' After an abort the failure is the abort itself: Position < Length tells it.
+                If Not bAbort Then f.oException = ex
+            End Try
+        End Sub
+
+        Private Sub Copy(ByVal src As Stream, ByVal dst As Stream, ByVal f As FtpFile, ByVal r As FtpWebRequest, ByVal current As Integer, ByVal total As Integer)
+            Dim buf(32767) As Byte
+            Do
+                If DoEvents Then System.Windows.Forms.Application.DoEvents()
+                If bAbort Then
+                    r.Abort()
+                    Exit Sub
+                End If
+                Dim n As Integer = src.Read(buf, 0, buf.Length)
+                If n <= 0 Then Exit Do
+                dst.Write(buf, 0, n)
+                f.lPosition += n
+                f.lCount += n
+                RaiseEvent Progress(Me, New FtpProgressEventArgs(FtpFileStatus.InProgress, current, total, f))
+            Loop
+        End Sub
+
+        ' The size of a remote file (SIZE), or -1 when the server doesn't tell it.
+        Private Function RemoteSize(ByVal remoteFile As String) As Long
+            Try
+                Using resp As FtpWebResponse = CType(NewRequest(remoteFile, WebRequestMethods.Ftp.GetFileSize).GetResponse(), FtpWebResponse)
+                    SendTrace(False, resp.StatusDescription)
+                    Return resp.ContentLength
+                End Using
+            Catch
+                Return -1
+            End Try
+        End Function
+
+        ' Adds the files of remoteDir matching pattern; with recursive, also those of its subfolders.
+        Private Sub ListRemote(ByVal remoteDir As String, ByVal pattern As String, ByVal recursive As Boolean, ByVal localDir As String, ByVal files As List(Of FtpFile))
+            Dim names As New List(Of String)
+            Dim dirs As New List(Of String)
+            Dim method As String = If(recursive, WebRequestMethods.Ftp.ListDirectoryDetails, WebRequestMethods.Ftp.ListDirectory)
+            Using resp As FtpWebResponse = CType(NewRequest(remoteDir, method).GetResponse(), FtpWebResponse)
+                Using rd As New StreamReader(resp.GetResponseStream())
+                    Dim line As String = rd.ReadLine()
+                    While line IsNot Nothing
+                        line = line.TrimEnd()
+                        If line <> "" Then
+                            If recursive Then
+                                ' Unix listing: "drwxr-xr-x 1 o g 0 Jan 1 00:00 name"; DOS listing: "01-01-24 00:00AM <DIR> name".
+                                Dim isDos As Boolean = Char.IsDigit(line(0))
+                                Dim parts As String() = line.Split(New Char() {" "c}, If(isDos, 4, 9), StringSplitOptions.RemoveEmptyEntries)
+                                Dim name As String = parts(parts.Length - 1).Trim()
+                                Dim isDir As Boolean = If(isDos, parts.Length > 2 AndAlso parts(2) = "<DIR>", line.StartsWith("d"))
+                                ' Lines that aren't entries ("total 12") are skipped.
+                                If parts.Length = If(isDos, 4, 9) AndAlso name <> "." AndAlso name <> ".." Then
+                                    If isDir Then dirs.Add(name) Else names.Add(name)
+                                End If
+                            Else
+                                names.Add(line.Substring(line.LastIndexOf("/"c) + 1))
+                            End If
+                        End If
+                        line = rd.ReadLine()
+                    End While
+                End Using
+                SendTrace(False, resp.StatusDescription)
+            End Using
+            For Each name As String In names
+                If Matches(name, pattern) Then files.Add(New FtpFile(RemoteJoin(remoteDir, name), Path.Combine(localDir, name)))
+            Next
+            For Each d As String In dirs
+                ListRemote(RemoteJoin(remoteDir, d), pattern, True, Path.Combine(localDir, d), files)
+            Next
+        End Sub
+
+        ' Creates remoteDir and the folders above it that this Put hasn't made yet (existing folders are fine).
+        Private Sub MakeRemoteDirs(ByVal remoteDir As String, ByVal made As List(Of String))
+            Dim sPath As String = ""
+            For Each part As String In remoteDir.Split("/"c)
+                If part = "" Then
+                    If sPath = "" Then sPath = If(remoteDir.StartsWith("/"), "/", "")
+                    Continue For
+                End If
+                sPath = RemoteJoin(sPath, part)
+                If made.Contains(sPath) Then Continue For
+                made.Add(sPath)
+                Try
+                    Using resp As FtpWebResponse = CType(NewRequest(sPath, WebRequestMethods.Ftp.MakeDirectory).GetResponse(), FtpWebResponse)
+                        SendTrace(False, resp.StatusDescription)
+                    End Using
+                Catch
+                End Try
+            Next
+        End Sub
+
+        Private Function NewRequest(ByVal remotePath As String, ByVal method As String, Optional ByVal bTrace As Boolean = True) As FtpWebRequest
+            Dim oUri As Uri = ServerUri(remotePath)
+            Dim r As FtpWebRequest = CType(WebRequest.Create(oUri), FtpWebRequest)
+            r.Method = method
+            r.Credentials = New NetworkCredential(Username, Password)
+            r.UsePassive = Passive
+            r.UseBinary = (FileType = Dart.PowerTCP.Ftp.FileType.Binary)
+            r.Timeout = Timeout
+            r.ReadWriteTimeout = Timeout
+            r.KeepAlive = True
+            r.ConnectionGroupName = sGroup
+            r.Proxy = Nothing
+            If bTrace Then SendTrace(True, method & " " & Uri.UnescapeDataString(oUri.AbsolutePath))
+            Return r
+        End Function
+
+        Private Function ServerUri(ByVal remotePath As String) As Uri
+            Dim p As String = If(remotePath, "").Replace("\"c, "/"c)
+            If Not p.StartsWith("/") Then p = "/" & p
+            Return New Uri("ftp://" & Server & ":" & Port().ToString() & p)
+        End Function
+
+        Private Function Port() As Integer
+            Dim n As Integer
+            If Integer.TryParse(ServerPort, n) Then Return n
+            Return 21
+        End Function
+
+        Private Sub SetBusy(ByVal value As Boolean)
+            bBusy = value
+            RaiseEvent BusyChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub SendTrace(ByVal sent As Boolean, ByVal text As String)
+            If text Is Nothing Then Exit Sub
+            text = text.Trim()
+            If text = "" Then Exit Sub
+            RaiseEvent Trace(Me, New SegmentEventArgs(New Segment(sent, text)))
+        End Sub
+
+        Private Shared Function RemoteJoin(ByVal dir As String, ByVal name As String) As String
+            dir = If(dir, "").Replace("\"c, "/"c)
+            If dir = "" Then Return name
+            Return dir.TrimEnd("/"c) & "/" & name
+        End Function
+
+        Private Shared Function LocalPath(ByVal p As String) As String
+            p = If(p, "")
+            If Path.DirectorySeparatorChar = "/"c Then p = p.Replace("\"c, "/"c)
+            Return p
+        End Function
+
+        ' Windows-style wildcard ("*", "?"); "*.*" takes every name.
+        Private Shared Function Matches(ByVal name As String, ByVal pattern As String) As Boolean
+            If pattern = "" OrElse pattern = "*" OrElse pattern = "*.*" Then Return True
+            Return LCase(name) Like LCase(pattern)
+        End Function
+    End Class
+
+End Namespace
