@@ -1,11 +1,9 @@
 ' Typed DataSet for the table D_Anagrafica (staff personal data), in place of the missing designer-generated class.
 Public Class dsD_Anagrafica
-    Inherits DataSet
+    Inherits DataSetTipizzato
 
     Public Sub New()
-        MyBase.New("dsD_Anagrafica")
-        Locale = New System.Globalization.CultureInfo("it-IT")
-        Tables.Add(New D_AnagraficaDataTable)
+        MyBase.New("dsD_Anagrafica", New D_AnagraficaDataTable)
     End Sub
 
     Public ReadOnly Property D_Anagrafica() As D_AnagraficaDataTable
@@ -15,15 +13,10 @@ Public Class dsD_Anagrafica
     End Property
 
     Public Class D_AnagraficaDataTable
-        Inherits DataTable
+        Inherits TabellaTipizzata
 
         Public Sub New()
-            MyBase.New("D_Anagrafica")
-            Dim colID As DataColumn = Columns.Add("IDDipendente", GetType(Integer))
-            colID.AutoIncrement = True
-            colID.AutoIncrementSeed = -1
-            colID.AutoIncrementStep = -1
-            PrimaryKey = New DataColumn() {colID}
+            MyBase.New("D_Anagrafica", "IDDipendente")
             AddColumns(GetType(String), "Titolo", "Cognome", "Nome", "Sesso")
             AddColumns(GetType(Date), "DataNascita")
             AddColumns(GetType(String), "ComuneNascita", "ProvinciaNascita", "CodiceFiscale", "Cittadinanza")
@@ -45,12 +38,6 @@ Public Class dsD_Anagrafica
         Protected Overrides Function GetRowType() As Type
             Return GetType(D_AnagraficaRow)
         End Function
-
-        Private Sub AddColumns(ByVal tTipo As Type, ByVal ParamArray aNomi() As String)
-            For Each sNome As String In aNomi
-                Columns.Add(sNome, tTipo)
-            Next
-        End Sub
     End Class
 
     Public Class D_AnagraficaRow

@@ -1,11 +1,9 @@
 ' Typed DataSet for the table D_Cartellino (daily timesheet), in place of the missing designer-generated class.
 Public Class dsD_Cartellino
-    Inherits DataSet
+    Inherits DataSetTipizzato
 
     Public Sub New()
-        MyBase.New("dsD_Cartellino")
-        Locale = New System.Globalization.CultureInfo("it-IT")
-        Tables.Add(New D_CartellinoDataTable)
+        MyBase.New("dsD_Cartellino", New D_CartellinoDataTable)
     End Sub
 
     Public ReadOnly Property D_Cartellino() As D_CartellinoDataTable
@@ -15,15 +13,10 @@ Public Class dsD_Cartellino
     End Property
 
     Public Class D_CartellinoDataTable
-        Inherits DataTable
+        Inherits TabellaTipizzata
 
         Public Sub New()
-            MyBase.New("D_Cartellino")
-            Dim colID As DataColumn = Columns.Add("ID", GetType(Integer))
-            colID.AutoIncrement = True
-            colID.AutoIncrementSeed = -1
-            colID.AutoIncrementStep = -1
-            PrimaryKey = New DataColumn() {colID}
+            MyBase.New("D_Cartellino", "ID")
             AddColumns(GetType(Integer), "IDDipendente")
             AddColumns(GetType(Date), "Data")
             AddColumns(GetType(Integer), "IDSchemaLavoro", "IDAssenza1", "IDPermesso", "IDMansione1")
@@ -34,12 +27,6 @@ Public Class dsD_Cartellino
             AddColumns(GetType(String), "StrFer_I", "StrFer_G", "StrFer_R", "StrFoN_I", "StrFoN_G", "StrFoN_R", "StrFen_I", "StrFen_G", "StrFen_R")
             AddColumns(GetType(String), "TotOreServizio", "TotOreDovute", "TotOreEffettuate", "TotOrePausaPranzo", "TotOrePermessoNDR", "TotOreDaDareDSE", "TotOreDaDareDSR")
             AddColumns(GetType(String), "TotOreDaDarePDR", "TotOreRecuperoMAT", "TotOreRecuperoMP", "TotOreRecuperoMP_CNG")
-        End Sub
-
-        Private Sub AddColumns(ByVal tTipo As Type, ByVal ParamArray aNomi() As String)
-            For Each sNome As String In aNomi
-                Columns.Add(sNome, tTipo)
-            Next
         End Sub
     End Class
 

@@ -1,11 +1,9 @@
 ' Typed DataSet for the table D_FiltraggioOrario (punch-filtering rules, one row per work schedule), in place of the missing designer-generated class.
 Public Class dsD_FiltraggioOrario
-    Inherits DataSet
+    Inherits DataSetTipizzato
 
     Public Sub New()
-        MyBase.New("dsD_FiltraggioOrario")
-        Locale = New System.Globalization.CultureInfo("it-IT")
-        Tables.Add(New D_FiltraggioOrarioDataTable)
+        MyBase.New("dsD_FiltraggioOrario", New D_FiltraggioOrarioDataTable)
     End Sub
 
     Public ReadOnly Property D_FiltraggioOrario() As D_FiltraggioOrarioDataTable
@@ -15,33 +13,16 @@ Public Class dsD_FiltraggioOrario
     End Property
 
     Public Class D_FiltraggioOrarioDataTable
-        Inherits DataTable
+        Inherits TabellaTipizzata
 
         Public Sub New()
-            MyBase.New("D_FiltraggioOrario")
-            Dim colID As DataColumn = Columns.Add("ID", GetType(Integer))
-            colID.AutoIncrement = True
-            colID.AutoIncrementSeed = -1
-            colID.AutoIncrementStep = -1
-            PrimaryKey = New DataColumn() {colID}
+            MyBase.New("D_FiltraggioOrario", "ID")
             AddColumns(GetType(Integer), "IDDipendente", "IDSchemaLavoro")
             For Each sF As String In New String() {"F1", "F2", "F3", "F4"}
                 AddColumns(GetType(Byte), sF & "_ApplicaMansione", sF & "_ApplicaTurno")
                 AddColumns(GetType(String), sF & "_Entrata1", sF & "_Entrata2", sF & "_EntrataAuto", sF & "_EntrataFiltrata")
                 AddColumns(GetType(String), sF & "_Uscita1", sF & "_Uscita2", sF & "_UscitaAuto", sF & "_UscitaFiltrata")
                 AddColumns(GetType(String), sF & "_Totale1", sF & "_Totale2", sF & "_TotaleFiltrato")
-            Next
-        End Sub
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Rows.Count
-            End Get
-        End Property
-
-        Private Sub AddColumns(ByVal tTipo As Type, ByVal ParamArray aNomi() As String)
-            For Each sNome As String In aNomi
-                Columns.Add(sNome, tTipo)
             Next
         End Sub
     End Class

@@ -1,11 +1,9 @@
 ' Typed DataSet for the table D_SchemaLavoro (work schedule per validity period), in place of the missing designer-generated class.
 Public Class dsD_SchemaLavoro
-    Inherits DataSet
+    Inherits DataSetTipizzato
 
     Public Sub New()
-        MyBase.New("dsD_SchemaLavoro")
-        Locale = New System.Globalization.CultureInfo("it-IT")
-        Tables.Add(New D_SchemaLavoroDataTable)
+        MyBase.New("dsD_SchemaLavoro", New D_SchemaLavoroDataTable)
     End Sub
 
     Public ReadOnly Property D_SchemaLavoro() As D_SchemaLavoroDataTable
@@ -15,15 +13,10 @@ Public Class dsD_SchemaLavoro
     End Property
 
     Public Class D_SchemaLavoroDataTable
-        Inherits DataTable
+        Inherits TabellaTipizzata
 
         Public Sub New()
-            MyBase.New("D_SchemaLavoro")
-            Dim colID As DataColumn = Columns.Add("ID", GetType(Integer))
-            colID.AutoIncrement = True
-            colID.AutoIncrementSeed = -1
-            colID.AutoIncrementStep = -1
-            PrimaryKey = New DataColumn() {colID}
+            MyBase.New("D_SchemaLavoro", "ID")
             AddColumns(GetType(Integer), "IDDipendente")
             AddColumns(GetType(Date), "Valido_Dal", "Valido_Al")
             AddColumns(GetType(Integer), "IDConteggio")
@@ -41,12 +34,6 @@ Public Class dsD_SchemaLavoro
             AddColumns(GetType(Byte), "StrMaxMensile_I", "StrMaxMensile_G", "StrMaxMensile_R")
             AddColumns(GetType(Byte), "StrOffSetRecupero_I", "StrOffSetRecupero_G", "StrOffSetRecupero_R")
             AddColumns(GetType(Byte), "StrMaxRecuperabile_I", "StrMaxRecuperabile_G", "StrMaxRecuperabile_R")
-        End Sub
-
-        Private Sub AddColumns(ByVal tTipo As Type, ByVal ParamArray aNomi() As String)
-            For Each sNome As String In aNomi
-                Columns.Add(sNome, tTipo)
-            Next
         End Sub
     End Class
 

@@ -1,11 +1,9 @@
 ' Typed DataSet for the table D_Straordinario (monthly overtime and allowance totals), in place of the missing designer-generated class.
 Public Class dsD_Straordinario
-    Inherits DataSet
+    Inherits DataSetTipizzato
 
     Public Sub New()
-        MyBase.New("dsD_Straordinario")
-        Locale = New System.Globalization.CultureInfo("it-IT")
-        Tables.Add(New D_StraordinarioDataTable)
+        MyBase.New("dsD_Straordinario", New D_StraordinarioDataTable)
     End Sub
 
     Public ReadOnly Property D_Straordinario() As D_StraordinarioDataTable
@@ -15,15 +13,10 @@ Public Class dsD_Straordinario
     End Property
 
     Public Class D_StraordinarioDataTable
-        Inherits DataTable
+        Inherits TabellaTipizzata
 
         Public Sub New()
-            MyBase.New("D_Straordinario")
-            Dim colID As DataColumn = Columns.Add("ID", GetType(Integer))
-            colID.AutoIncrement = True
-            colID.AutoIncrementSeed = -1
-            colID.AutoIncrementStep = -1
-            PrimaryKey = New DataColumn() {colID}
+            MyBase.New("D_Straordinario", "ID")
             AddColumns(GetType(Integer), "IDDipendente")
             AddColumns(GetType(Short), "Anno")
             AddColumns(GetType(Byte), "Mese", "IDProfessione", "IDPesoQualifica")
@@ -39,12 +32,6 @@ Public Class dsD_Straordinario
             AddColumns(GetType(Byte), "IndMec", "RG", "Pomeriggi", "Incentivi", "BuoniPasto", "Gettoni", "NottiFatte", "NumReperibilita", "Turnetti", "Turno")
             AddColumns(GetType(String), "OreDaDare_Maturato", "Recupero_Maturato", "Recupero_Preso", "Recupero_PresoCNG", "Recupero_PresoCNM", "Straordinario_PresoCNA")
             AddColumns(GetType(String), "RX", "Categoria")
-        End Sub
-
-        Private Sub AddColumns(ByVal tTipo As Type, ByVal ParamArray aNomi() As String)
-            For Each sNome As String In aNomi
-                Columns.Add(sNome, tTipo)
-            Next
         End Sub
     End Class
 

@@ -1,11 +1,9 @@
 ' Typed DataSet for the table D_StraordinarioRMP (monthly corrections to the totals), in place of the missing designer-generated class.
 Public Class dsD_StraordinarioRMP
-    Inherits DataSet
+    Inherits DataSetTipizzato
 
     Public Sub New()
-        MyBase.New("dsD_StraordinarioRMP")
-        Locale = New System.Globalization.CultureInfo("it-IT")
-        Tables.Add(New D_StraordinarioRMPDataTable)
+        MyBase.New("dsD_StraordinarioRMP", New D_StraordinarioRMPDataTable)
     End Sub
 
     Public ReadOnly Property D_StraordinarioRMP() As D_StraordinarioRMPDataTable
@@ -15,15 +13,10 @@ Public Class dsD_StraordinarioRMP
     End Property
 
     Public Class D_StraordinarioRMPDataTable
-        Inherits DataTable
+        Inherits TabellaTipizzata
 
         Public Sub New()
-            MyBase.New("D_StraordinarioRMP")
-            Dim colID As DataColumn = Columns.Add("ID", GetType(Integer))
-            colID.AutoIncrement = True
-            colID.AutoIncrementSeed = -1
-            colID.AutoIncrementStep = -1
-            PrimaryKey = New DataColumn() {colID}
+            MyBase.New("D_StraordinarioRMP", "ID")
             AddColumns(GetType(Integer), "IDDipendente")
             AddColumns(GetType(Short), "Anno")
             AddColumns(GetType(Byte), "Mese")
@@ -35,12 +28,6 @@ Public Class dsD_StraordinarioRMP
             AddColumns(GetType(Short), "Art44_Co3", "Art44_Co4", "Art44_Co5", "Art44_Co6ab", "Art44_Co6c", "Art44_Co7", "Art44_Co8", "Art44_Co11", "Art44_Co12a", "Art44_Co12b")
             AddColumns(GetType(Short), "B", "CCo1", "CCo1b", "CCo1c", "CCo2", "CCo4", "CCoTA", "CCoTP", "CCoT5", "CCoT5_100", "CCoT5_75", "CCoT5_50")
             AddColumns(GetType(Short), "IndMec", "RG", "Pomeriggi", "Incentivi", "BuoniPasto", "Gettoni", "NottiFatte", "NumReperibilita", "Turnetti")
-        End Sub
-
-        Private Sub AddColumns(ByVal tTipo As Type, ByVal ParamArray aNomi() As String)
-            For Each sNome As String In aNomi
-                Columns.Add(sNome, tTipo)
-            Next
         End Sub
     End Class
 

@@ -1,11 +1,9 @@
 ' Typed DataSet for the table P_Orologio (time-clock terminals), in place of the missing designer-generated class.
 Public Class dsP_Orologio
-    Inherits DataSet
+    Inherits DataSetTipizzato
 
     Public Sub New()
-        MyBase.New("dsP_Orologio")
-        Locale = New System.Globalization.CultureInfo("it-IT")
-        Tables.Add(New P_OrologioDataTable)
+        MyBase.New("dsP_Orologio", New P_OrologioDataTable)
     End Sub
 
     Public ReadOnly Property P_Orologio() As P_OrologioDataTable
@@ -15,15 +13,10 @@ Public Class dsP_Orologio
     End Property
 
     Public Class P_OrologioDataTable
-        Inherits DataTable
+        Inherits TabellaTipizzata
 
         Public Sub New()
-            MyBase.New("P_Orologio")
-            Dim colID As DataColumn = Columns.Add("ID", GetType(Integer))
-            colID.AutoIncrement = True
-            colID.AutoIncrementSeed = -1
-            colID.AutoIncrementStep = -1
-            PrimaryKey = New DataColumn() {colID}
+            MyBase.New("P_Orologio", "ID")
             AddColumns(GetType(String), "Descrizione")
             AddColumns(GetType(Boolean), "Attivo")
             AddColumns(GetType(String), "NomePrgScarico", "NomeFileScarico")
@@ -33,12 +26,6 @@ Public Class dsP_Orologio
             For i As Integer = 1 To 9
                 AddColumns(GetType(String), "Tasto" & i & "_CodiceCausale")
                 AddColumns(GetType(Integer), "Tasto" & i & "_IDMansione")
-            Next
-        End Sub
-
-        Private Sub AddColumns(ByVal tTipo As Type, ByVal ParamArray aNomi() As String)
-            For Each sNome As String In aNomi
-                Columns.Add(sNome, tTipo)
             Next
         End Sub
     End Class

@@ -1,11 +1,9 @@
 ' Typed DataSet for the table R_Contatori (yearly leave and permit counters per validity period), in place of the missing designer-generated class.
 Public Class dsR_Contatori
-    Inherits DataSet
+    Inherits DataSetTipizzato
 
     Public Sub New()
-        MyBase.New("dsR_Contatori")
-        Locale = New System.Globalization.CultureInfo("it-IT")
-        Tables.Add(New R_ContatoriDataTable)
+        MyBase.New("dsR_Contatori", New R_ContatoriDataTable)
     End Sub
 
     Public ReadOnly Property R_Contatori() As R_ContatoriDataTable
@@ -15,15 +13,10 @@ Public Class dsR_Contatori
     End Property
 
     Public Class R_ContatoriDataTable
-        Inherits DataTable
+        Inherits TabellaTipizzata
 
         Public Sub New()
-            MyBase.New("R_Contatori")
-            Dim colID As DataColumn = Columns.Add("ID", GetType(Integer))
-            colID.AutoIncrement = True
-            colID.AutoIncrementSeed = -1
-            colID.AutoIncrementStep = -1
-            PrimaryKey = New DataColumn() {colID}
+            MyBase.New("R_Contatori", "ID")
             AddColumns(GetType(Integer), "IDDipendente")
             AddColumns(GetType(Date), "Valido_Dal", "Valido_Al")
             AddColumns(GetType(Byte), "COA_Inizio", "COA_Ist", "COA_Presi", "COA_Sto", "COAC_Inizio", "COAC_Ist", "COAC_Presi", "COAC_Sto")
@@ -43,12 +36,6 @@ Public Class dsR_Contatori
             AddColumns(GetType(String), "PR_Sindacale_Presi", "PR_Sindacale_Sto", "PR_Vari_Presi", "PR_Vari_Sto")
             AddColumns(GetType(String), "OreDaDare_Inizio", "OreDaDare_Maturato", "Recupero_Inizio", "Recupero_Maturato")
             AddColumns(GetType(String), "Recupero_Preso", "Recupero_PresoCNG", "Recupero_PresoCNM", "Straordinario_PresoCNA")
-        End Sub
-
-        Private Sub AddColumns(ByVal tTipo As Type, ByVal ParamArray aNomi() As String)
-            For Each sNome As String In aNomi
-                Columns.Add(sNome, tTipo)
-            Next
         End Sub
     End Class
 

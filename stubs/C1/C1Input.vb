@@ -36,24 +36,12 @@ Namespace C1.Win.C1Input
     Public Class ValidationErrorEventArgs
         Inherits EventArgs
 
-        Private ReadOnly eReason As ValidationErrorReasonEnum
-        Private ReadOnly oErrorInfo As New Global.C1.Win.C1Input.ErrorInfo
-
         Public Sub New(ByVal reason As ValidationErrorReasonEnum)
-            eReason = reason
+            Me.Reason = reason
         End Sub
 
         Public ReadOnly Property Reason As ValidationErrorReasonEnum
-            Get
-                Return eReason
-            End Get
-        End Property
-
-        Public ReadOnly Property ErrorInfo As Global.C1.Win.C1Input.ErrorInfo
-            Get
-                Return oErrorInfo
-            End Get
-        End Property
+        Public ReadOnly Property ErrorInfo As New Global.C1.Win.C1Input.ErrorInfo
     End Class
 
     Public Class PostValidationEventArgs
@@ -74,7 +62,6 @@ Namespace C1.Win.C1Input
 
         Private oValue As Object = DBNull.Value
         Private sTestoValidato As String = ""
-        Private ReadOnly oPostValidation As New Global.C1.Win.C1Input.PostValidation
 
         Public Event ValidationError(ByVal sender As Object, ByVal e As ValidationErrorEventArgs)
         Public Event PostValidating(ByVal sender As Object, ByVal e As PostValidationEventArgs)
@@ -87,11 +74,7 @@ Namespace C1.Win.C1Input
         Public Property AllowDbNull As Boolean = True
         Public Property TextDetached As Boolean = False
 
-        Public ReadOnly Property PostValidation As Global.C1.Win.C1Input.PostValidation
-            Get
-                Return oPostValidation
-            End Get
-        End Property
+        Public ReadOnly Property PostValidation As New Global.C1.Win.C1Input.PostValidation
 
         Public Property Value As Object
             Get
@@ -119,7 +102,7 @@ Namespace C1.Win.C1Input
             Dim v As Object = Nothing
             If Not Converti(MyBase.Text, v) Then Return Errore(ValidationErrorReasonEnum.ParsingError)
 
-            Select Case oPostValidation.Validation
+            Select Case PostValidation.Validation
                 Case PostValidationTypeEnum.NonEmpty
                     If IsDBNull(v) OrElse Vuoto(MyBase.Text) Then Return Errore(ValidationErrorReasonEnum.PostValidationError)
                 Case PostValidationTypeEnum.PostValidationEvent

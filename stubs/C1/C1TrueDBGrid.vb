@@ -12,20 +12,13 @@ Namespace C1.Win.C1TrueDBGrid
 
     ''' <summary>
     ''' grid(row, "Field") reads a field of the bound row (shown or not); Row is the current row;
-    ''' Columns holds one C1DataColumn per field of the data source (Caption is the header shown,
-    ''' ValueItems can show descriptions instead of codes, FilterText keeps the text to filter on and
-    ''' raises FilterChange when set: the caller turns it into a RowFilter).
+    ''' Columns holds one C1DataColumn per field of the data source (ValueItems can show descriptions
+    ''' instead of codes; FilterText keeps the text to filter on: the caller turns it into a RowFilter).
     ''' </summary>
     Public Class C1TrueDBGrid
         Inherits DataGridView
 
-        Private ReadOnly oColumns As C1DataColumnCollection
-        Private ReadOnly oSelectedRows As SelectedRowCollection
-        Private ReadOnly oSplits As SplitCollection
         Private iRow As Integer = -1
-
-        ''' <summary>Raised when the FilterText of a column is set.</summary>
-        Public Event FilterChange As EventHandler
 
         Public Sub New()
             MyBase.New()
@@ -33,9 +26,9 @@ Namespace C1.Win.C1TrueDBGrid
             Me.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             Me.AllowUserToAddRows = False
             Me.AllowUserToDeleteRows = False
-            oColumns = New C1DataColumnCollection(Me)
-            oSelectedRows = New SelectedRowCollection(Me)
-            oSplits = New SplitCollection(Me)
+            Columns = New C1DataColumnCollection(Me)
+            SelectedRows = New SelectedRowCollection(Me)
+            Splits = New SplitCollection(Me)
         End Sub
 
         ''' <summary>The value of a field of the bound row at the given (displayed) row index.</summary>
@@ -76,22 +69,8 @@ Namespace C1.Win.C1TrueDBGrid
         End Property
 
         Public Shadows ReadOnly Property SelectedRows As SelectedRowCollection
-            Get
-                Return oSelectedRows
-            End Get
-        End Property
-
         Public Shadows ReadOnly Property Columns As C1DataColumnCollection
-            Get
-                Return oColumns
-            End Get
-        End Property
-
         Public ReadOnly Property Splits As SplitCollection
-            Get
-                Return oSplits
-            End Get
-        End Property
 
         ''' <summary>The bound list (a DataView for a DataTable), or Nothing when unbound.</summary>
         Friend Function ListaDati() As IList
@@ -107,17 +86,6 @@ Namespace C1.Win.C1TrueDBGrid
             Return lista.Count
         End Function
 
-        Friend Sub OnFilterChange()
-            RaiseEvent FilterChange(Me, EventArgs.Empty)
-        End Sub
-
-        ''' <summary>Puts the column's caption on the grid columns showing its field.</summary>
-        Friend Sub ApplicaCaption(ByVal c As C1DataColumn)
-            For Each col As DataGridViewColumn In MyBase.Columns
-                If String.Equals(col.DataPropertyName, c.DataField, StringComparison.OrdinalIgnoreCase) Then col.HeaderText = c.Caption
-            Next
-        End Sub
-
         Private Sub RicaricaColonne()
             Dim campi As PropertyDescriptorCollection = Nothing
             Dim lista As IList = ListaDati()
@@ -126,10 +94,7 @@ Namespace C1.Win.C1TrueDBGrid
             ElseIf lista IsNot Nothing AndAlso lista.Count > 0 Then
                 campi = TypeDescriptor.GetProperties(lista(0))
             End If
-            oColumns.Ricarica(campi)
-            For Each c As C1DataColumn In oColumns
-                ApplicaCaption(c)
-            Next
+            Columns.Ricarica(campi)
         End Sub
 
         Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
@@ -142,17 +107,11 @@ Namespace C1.Win.C1TrueDBGrid
             RicaricaColonne()
         End Sub
 
-        Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
-            MyBase.OnColumnAdded(e)
-            Dim c As C1DataColumn = oColumns.Trova(e.Column.DataPropertyName)
-            If c IsNot Nothing Then e.Column.HeaderText = c.Caption
-        End Sub
-
         ''' <summary>With ValueItems.Translate on, a cell whose value matches a ValueItem shows its DisplayValue.</summary>
         Protected Overrides Sub OnCellFormatting(ByVal e As DataGridViewCellFormattingEventArgs)
             MyBase.OnCellFormatting(e)
             If e.ColumnIndex < 0 OrElse e.RowIndex < 0 OrElse e.Value Is Nothing OrElse IsDBNull(e.Value) Then Exit Sub
-            Dim c As C1DataColumn = oColumns.Trova(MyBase.Columns(e.ColumnIndex).DataPropertyName)
+            Dim c As C1DataColumn = Columns.Trova(MyBase.Columns(e.ColumnIndex).DataPropertyName)
             If c Is Nothing OrElse Not c.ValueItems.Translate Then Exit Sub
             Dim s As String = Convert.ToString(e.Value, CultureInfo.InvariantCulture)
             For Each vi As ValueItem In c.ValueItems.Values
@@ -166,50 +125,19 @@ Namespace C1.Win.C1TrueDBGrid
 
     End Class
 
-    ''' <summary>One field of the grid's data source.</summary>
+    ''' <summary>One field of the grid's data source; its Caption is the field name.</summary>
     Public Class C1DataColumn
 
-        Private ReadOnly oGrid As C1TrueDBGrid
-        Private sCaption As String
-        Private sFilterText As String = ""
-        Private ReadOnly oValueItems As New Global.C1.Win.C1TrueDBGrid.ValueItems
-
         Friend Sub New(ByVal grid As C1TrueDBGrid, ByVal sDataField As String)
-            oGrid = grid
             DataField = sDataField
-            sCaption = sDataField
-            oValueItems.oGrid = grid
+            Caption = sDataField
+            ValueItems.oGrid = grid
         End Sub
 
-        Public Property DataField As String
-
-        Public Property Caption As String
-            Get
-                Return sCaption
-            End Get
-            Set(ByVal value As String)
-                sCaption = value
-                oGrid.ApplicaCaption(Me)
-            End Set
-        End Property
-
-        Public Property FilterText As String
-            Get
-                Return sFilterText
-            End Get
-            Set(ByVal value As String)
-                If value Is Nothing Then value = ""
-                If value = sFilterText Then Exit Property
-                sFilterText = value
-                oGrid.OnFilterChange()
-            End Set
-        End Property
-
-        Public ReadOnly Property ValueItems As Global.C1.Win.C1TrueDBGrid.ValueItems
-            Get
-                Return oValueItems
-            End Get
-        End Property
+        Public ReadOnly Property DataField As String
+        Public ReadOnly Property Caption As String
+        Public Property FilterText As String = ""
+        Public ReadOnly Property ValueItems As New Global.C1.Win.C1TrueDBGrid.ValueItems
 
     End Class
 
@@ -234,12 +162,6 @@ Namespace C1.Win.C1TrueDBGrid
                     Throw New ArgumentException("Colonna non trovata: " & name)
                 End If
                 Return c
-            End Get
-        End Property
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return aColonne.Count
             End Get
         End Property
 
@@ -274,7 +196,6 @@ Namespace C1.Win.C1TrueDBGrid
     Public Class ValueItems
         Friend oGrid As C1TrueDBGrid
         Private bTranslate As Boolean
-        Private ReadOnly oValues As New ValueItemCollection
 
         Public Property Translate As Boolean
             Get
@@ -286,31 +207,11 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
-        Public ReadOnly Property Values As ValueItemCollection
-            Get
-                Return oValues
-            End Get
-        End Property
+        Public ReadOnly Property Values As New ValueItemCollection
     End Class
 
     Public Class ValueItemCollection
-        Implements IEnumerable
-
-        Private ReadOnly aItems As New List(Of ValueItem)
-
-        Public Sub Add(ByVal item As ValueItem)
-            aItems.Add(item)
-        End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return aItems.Count
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return aItems.GetEnumerator()
-        End Function
+        Inherits System.Collections.ObjectModel.Collection(Of ValueItem)
     End Class
 
     Public Class ValueItem
@@ -342,12 +243,6 @@ Namespace C1.Win.C1TrueDBGrid
         Default Public ReadOnly Property Item(ByVal index As Integer) As Integer
             Get
                 Return Righe()(index)
-            End Get
-        End Property
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Righe().Count
             End Get
         End Property
 
@@ -386,25 +281,13 @@ Namespace C1.Win.C1TrueDBGrid
 
     Public Class Split
 
-        Private ReadOnly oDisplayColumns As C1DisplayColumnCollection
-        Private ReadOnly oRows As ViewRowCollection
-
         Friend Sub New(ByVal grid As C1TrueDBGrid)
-            oDisplayColumns = New C1DisplayColumnCollection(grid)
-            oRows = New ViewRowCollection(grid)
+            DisplayColumns = New C1DisplayColumnCollection(grid)
+            Rows = New ViewRowCollection(grid)
         End Sub
 
         Public ReadOnly Property DisplayColumns As C1DisplayColumnCollection
-            Get
-                Return oDisplayColumns
-            End Get
-        End Property
-
         Public ReadOnly Property Rows As ViewRowCollection
-            Get
-                Return oRows
-            End Get
-        End Property
 
     End Class
 
@@ -436,29 +319,17 @@ Namespace C1.Win.C1TrueDBGrid
 
     End Class
 
+    ''' <summary>A grid column as it was when asked for (DisplayColumns(i) makes a new one each time).</summary>
     Public Class C1DisplayColumn
 
-        Private ReadOnly oCol As DataGridViewColumn
-
         Friend Sub New(ByVal col As DataGridViewColumn)
-            oCol = col
+            Name = col.HeaderText
+            Visible = col.Visible
         End Sub
 
         ''' <summary>The header shown.</summary>
         Public ReadOnly Property Name As String
-            Get
-                Return oCol.HeaderText
-            End Get
-        End Property
-
-        Public Property Visible As Boolean
-            Get
-                Return oCol.Visible
-            End Get
-            Set(ByVal value As Boolean)
-                oCol.Visible = value
-            End Set
-        End Property
+        Public ReadOnly Property Visible As Boolean
 
     End Class
 

@@ -10,10 +10,9 @@ Namespace C1.C1Zip
     Public Class C1ZipFile
 
         Private sPercorso As String
-        Private ReadOnly oEntries As C1ZipEntryCollection
 
         Public Sub New()
-            oEntries = New C1ZipEntryCollection(Me)
+            Entries = New C1ZipEntryCollection(Me)
         End Sub
 
         ''' <summary>Creates a new empty archive, replacing any file of that name.</summary>
@@ -23,7 +22,7 @@ Namespace C1.C1Zip
                 Using za As New ZipArchive(fs, ZipArchiveMode.Create)
                 End Using
             End Using
-            oEntries.Ricarica()
+            Entries.Ricarica()
         End Sub
 
         ''' <summary>Opens an existing archive and reads its entries.</summary>
@@ -31,14 +30,10 @@ Namespace C1.C1Zip
             Dim s As String = PercorsoLocale(fileName)
             If Not File.Exists(s) Then Throw New FileNotFoundException("File non trovato: " & fileName, fileName)
             sPercorso = s
-            oEntries.Ricarica()
+            Entries.Ricarica()
         End Sub
 
         Public ReadOnly Property Entries As C1ZipEntryCollection
-            Get
-                Return oEntries
-            End Get
-        End Property
 
         Friend ReadOnly Property Percorso As String
             Get
@@ -56,18 +51,12 @@ Namespace C1.C1Zip
 
     Public Class C1ZipEntry
 
-        Private ReadOnly sFileName As String
-
         Friend Sub New(ByVal fileName As String)
-            sFileName = fileName
+            Me.FileName = fileName
         End Sub
 
         ''' <summary>The name of the entry inside the archive.</summary>
         Public ReadOnly Property FileName As String
-            Get
-                Return sFileName
-            End Get
-        End Property
 
     End Class
 
@@ -80,12 +69,6 @@ Namespace C1.C1Zip
         Friend Sub New(ByVal zip As C1ZipFile)
             oZip = zip
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return aEntries.Count
-            End Get
-        End Property
 
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return aEntries.GetEnumerator()

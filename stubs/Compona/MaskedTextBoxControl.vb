@@ -5,7 +5,6 @@
 Namespace Compona.Windows.Forms
 
     Public Enum BorderStyle
-        None
         Bevel
         Etched
         Fixed
@@ -43,14 +42,17 @@ Namespace Compona.Windows.Forms
         Inherits Global.System.Windows.Forms.MaskedTextBox
 
         Private m_Mask As String = ""
-        Private m_AllowNull As Boolean = True
-        Private m_NullString As String = ""
         Private m_ClipMode As MaskedTextBox.TextFormat = MaskedTextBox.TextFormat.IncludeLiterals
         Private m_BorderStyle As BorderStyle = BorderStyle.Fixed3D
-        Private m_BorderColor As Color = SystemColors.Control
-        Private m_ButtonColor As Color = SystemColors.Control
-        Private m_ImageAlign As ImageAlign = ImageAlign.Default
-        Private m_Style As Global.Compona.Drawing.ControlPaint.ControlStyle = Global.Compona.Drawing.ControlPaint.ControlStyle.Normal
+
+        ' Designer settings; kept only.
+        Public Property AllowNull() As Boolean = True
+        ''' <summary>The string that stands for "no value"; Text does not return it.</summary>
+        Public Property NullString() As String = ""
+        Public Property BorderColor() As Color = SystemColors.Control
+        Public Property ButtonColor() As Color = SystemColors.Control
+        Public Property ImageAlign() As ImageAlign = ImageAlign.Default
+        Public Property Style() As Global.Compona.Drawing.ControlPaint.ControlStyle = Global.Compona.Drawing.ControlPaint.ControlStyle.Normal
 
         Public Sub New()
             MyBase.New()
@@ -75,25 +77,6 @@ Namespace Compona.Windows.Forms
             End Get
             Set(ByVal value As Char)
                 MyBase.PromptChar = value
-            End Set
-        End Property
-
-        Public Property AllowNull() As Boolean
-            Get
-                Return m_AllowNull
-            End Get
-            Set(ByVal value As Boolean)
-                m_AllowNull = value
-            End Set
-        End Property
-
-        ''' <summary>The string that stands for "no value"; kept, Text does not return it.</summary>
-        Public Property NullString() As String
-            Get
-                Return m_NullString
-            End Get
-            Set(ByVal value As String)
-                m_NullString = value
             End Set
         End Property
 
@@ -122,49 +105,11 @@ Namespace Compona.Windows.Forms
             Set(ByVal value As BorderStyle)
                 m_BorderStyle = value
                 Select Case value
-                    Case BorderStyle.None
-                        MyBase.BorderStyle = Global.System.Windows.Forms.BorderStyle.None
                     Case BorderStyle.Fixed3D, BorderStyle.Bevel, BorderStyle.Etched
                         MyBase.BorderStyle = Global.System.Windows.Forms.BorderStyle.Fixed3D
                     Case Else
                         MyBase.BorderStyle = Global.System.Windows.Forms.BorderStyle.FixedSingle
                 End Select
-            End Set
-        End Property
-
-        Public Property BorderColor() As Color
-            Get
-                Return m_BorderColor
-            End Get
-            Set(ByVal value As Color)
-                m_BorderColor = value
-            End Set
-        End Property
-
-        Public Property ButtonColor() As Color
-            Get
-                Return m_ButtonColor
-            End Get
-            Set(ByVal value As Color)
-                m_ButtonColor = value
-            End Set
-        End Property
-
-        Public Property ImageAlign() As ImageAlign
-            Get
-                Return m_ImageAlign
-            End Get
-            Set(ByVal value As ImageAlign)
-                m_ImageAlign = value
-            End Set
-        End Property
-
-        Public Property Style() As Global.Compona.Drawing.ControlPaint.ControlStyle
-            Get
-                Return m_Style
-            End Get
-            Set(ByVal value As Global.Compona.Drawing.ControlPaint.ControlStyle)
-                m_Style = value
             End Set
         End Property
 
@@ -214,8 +159,10 @@ Namespace Compona.Windows.Forms
         Inherits Global.System.Windows.Forms.Button
 
         Private m_Align As TextBoxButtonAlign = TextBoxButtonAlign.Right
-        Private m_AutoRepeat As Boolean
-        Private m_Type As TextBoxButtonType = TextBoxButtonType.Standard
+
+        ''' <summary>Kept only: a held button clicks once.</summary>
+        Public Property AutoRepeat() As Boolean
+        Public Property Type() As TextBoxButtonType = TextBoxButtonType.Standard
 
         Public Sub New()
             MyBase.New()
@@ -234,16 +181,6 @@ Namespace Compona.Windows.Forms
             End Set
         End Property
 
-        ''' <summary>Kept only: a held button clicks once.</summary>
-        Public Property AutoRepeat() As Boolean
-            Get
-                Return m_AutoRepeat
-            End Get
-            Set(ByVal value As Boolean)
-                m_AutoRepeat = value
-            End Set
-        End Property
-
         ''' <summary>The picture on the button; without one the button shows "...".</summary>
         Public Shadows Property Image() As Image
             Get
@@ -252,15 +189,6 @@ Namespace Compona.Windows.Forms
             Set(ByVal value As Image)
                 MyBase.Image = value
                 Me.Text = IIf(value Is Nothing, "...", "")
-            End Set
-        End Property
-
-        Public Property Type() As TextBoxButtonType
-            Get
-                Return m_Type
-            End Get
-            Set(ByVal value As TextBoxButtonType)
-                m_Type = value
             End Set
         End Property
     End Class

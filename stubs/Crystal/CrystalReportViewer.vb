@@ -9,10 +9,12 @@ Namespace CrystalDecisions.Windows.Forms
 
         Private m_Testo As Global.System.Windows.Forms.TextBox
         Private m_ReportSource As Object
-        Private m_ActiveViewIndex As Integer = -1
-        Private m_DisplayGroupTree As Boolean = True
-        Private m_ShowCloseButton As Boolean = True
-        Private m_ShowRefreshButton As Boolean = True
+
+        ' Designer settings; kept only.
+        Public Property ActiveViewIndex() As Integer = -1
+        Public Property DisplayGroupTree() As Boolean = True
+        Public Property ShowCloseButton() As Boolean = True
+        Public Property ShowRefreshButton() As Boolean = True
 
         Public Sub New()
             MyBase.New()
@@ -38,53 +40,10 @@ Namespace CrystalDecisions.Windows.Forms
                     m_Testo.Text = ""
                 ElseIf TypeOf value Is ReportDocument Then
                     m_Testo.Text = CType(value, ReportDocument).ToText()
-                    m_ActiveViewIndex = 0
+                    ActiveViewIndex = 0
                 Else
                     m_Testo.Text = value.ToString()
                 End If
-            End Set
-        End Property
-
-        ''' <summary>The text on show.</summary>
-        Public ReadOnly Property TestoReport() As String
-            Get
-                Return m_Testo.Text
-            End Get
-        End Property
-
-        Public Property ActiveViewIndex() As Integer
-            Get
-                Return m_ActiveViewIndex
-            End Get
-            Set(ByVal value As Integer)
-                m_ActiveViewIndex = value
-            End Set
-        End Property
-
-        Public Property DisplayGroupTree() As Boolean
-            Get
-                Return m_DisplayGroupTree
-            End Get
-            Set(ByVal value As Boolean)
-                m_DisplayGroupTree = value
-            End Set
-        End Property
-
-        Public Property ShowCloseButton() As Boolean
-            Get
-                Return m_ShowCloseButton
-            End Get
-            Set(ByVal value As Boolean)
-                m_ShowCloseButton = value
-            End Set
-        End Property
-
-        Public Property ShowRefreshButton() As Boolean
-            Get
-                Return m_ShowRefreshButton
-            End Get
-            Set(ByVal value As Boolean)
-                m_ShowRefreshButton = value
             End Set
         End Property
     End Class

@@ -10,30 +10,18 @@ Imports CrystalDecisions.Shared
 Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class FieldDefinition
-        Private m_Name As String
-        Private m_TableName As String
-
         Public Sub New(ByVal sTableName As String, ByVal sName As String)
-            m_TableName = sTableName
-            m_Name = sName
+            TableName = sTableName
+            Name = sName
         End Sub
 
         Public ReadOnly Property Name() As String
-            Get
-                Return m_Name
-            End Get
-        End Property
-
         Public ReadOnly Property TableName() As String
-            Get
-                Return m_TableName
-            End Get
-        End Property
 
         ''' <summary>Table.Field, or the bare name for a field of no table.</summary>
         Public Overrides Function ToString() As String
-            If m_TableName = "" Then Return m_Name
-            Return m_TableName & "." & m_Name
+            If TableName = "" Then Return Name
+            Return TableName & "." & Name
         End Function
     End Class
 
@@ -45,74 +33,68 @@ Namespace CrystalDecisions.CrystalReports.Engine
         End Sub
     End Class
 
-    ''' <summary>The fields of a table, made when first named (the report's own field list is not read).</summary>
-    Public Class DatabaseFieldDefinitions
+    ''' <summary>Fields found by name (case-insensitive). The report's own lists are not read, so a name not yet known adds a field.</summary>
+    Public MustInherit Class NamedFields(Of T)
         Implements IEnumerable
 
-        Private m_TableName As String
-        Private m_Fields As New List(Of DatabaseFieldDefinition)
+        Protected ReadOnly aFields As New List(Of T)
+        Private ReadOnly fName As Func(Of T, String)
+        Private ReadOnly fNew As Func(Of String, T)
+
+        Protected Sub New(ByVal fName As Func(Of T, String), ByVal fNew As Func(Of String, T))
+            Me.fName = fName
+            Me.fNew = fNew
+        End Sub
+
+        Protected Function FindOrAdd(ByVal sName As String) As T
+            For Each f As T In aFields
+                If String.Compare(fName(f), sName, True) = 0 Then Return f
+            Next
+            Dim fAdded As T = fNew(sName)
+            aFields.Add(fAdded)
+            Return fAdded
+        End Function
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return aFields.GetEnumerator()
+        End Function
+    End Class
+
+    Public Class DatabaseFieldDefinitions
+        Inherits NamedFields(Of DatabaseFieldDefinition)
 
         Public Sub New(ByVal sTableName As String)
-            m_TableName = sTableName
+            MyBase.New(Function(f) f.Name, Function(s) New DatabaseFieldDefinition(sTableName, s))
         End Sub
 
         Default Public ReadOnly Property Item(ByVal sName As String) As DatabaseFieldDefinition
             Get
-                For Each f As DatabaseFieldDefinition In m_Fields
-                    If String.Compare(f.Name, sName, True) = 0 Then Return f
-                Next
-                Dim fNew As New DatabaseFieldDefinition(m_TableName, sName)
-                m_Fields.Add(fNew)
-                Return fNew
+                Return FindOrAdd(sName)
             End Get
         End Property
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return m_Fields.Count
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return m_Fields.GetEnumerator()
-        End Function
     End Class
 
     Public Class Table
-        Private m_Name As String
-        Private m_LogOnInfo As New TableLogOnInfo
-        Private m_Fields As DatabaseFieldDefinitions
+        Private oLogOnInfo As New TableLogOnInfo
 
         Public Sub New(ByVal sName As String)
-            m_Name = sName
-            m_Fields = New DatabaseFieldDefinitions(sName)
+            Name = sName
+            Fields = New DatabaseFieldDefinitions(sName)
         End Sub
 
         Public ReadOnly Property Name() As String
-            Get
-                Return m_Name
-            End Get
-        End Property
+        Public ReadOnly Property Fields() As DatabaseFieldDefinitions
 
         ''' <summary>A copy of the table's log-on info; changes count once handed to ApplyLogOnInfo.</summary>
         Public ReadOnly Property LogOnInfo() As TableLogOnInfo
             Get
-                Dim oInfo As New TableLogOnInfo
-                oInfo.ConnectionInfo.ServerName = m_LogOnInfo.ConnectionInfo.ServerName
-                Return oInfo
+                Return oLogOnInfo.Copy()
             End Get
         End Property
 
         Public Sub ApplyLogOnInfo(ByVal logonInfo As TableLogOnInfo)
-            m_LogOnInfo = New TableLogOnInfo
-            m_LogOnInfo.ConnectionInfo.ServerName = logonInfo.ConnectionInfo.ServerName
+            oLogOnInfo = logonInfo.Copy()
         End Sub
-
-        Public ReadOnly Property Fields() As DatabaseFieldDefinitions
-            Get
-                Return m_Fields
-            End Get
-        End Property
     End Class
 
     Public Class Tables
@@ -120,30 +102,19 @@ Namespace CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class Database
-        Private m_Tables As New Tables
-
-        Public ReadOnly Property Tables() As Tables
-            Get
-                Return m_Tables
-            End Get
-        End Property
+        Public ReadOnly Property Tables() As New Tables
     End Class
 
     Public Class ParameterFieldDefinition
         Implements IParameterField
 
-        Private m_Name As String
-        Private m_CurrentValues As New ParameterValues
-
         Public Sub New(ByVal sName As String)
-            m_Name = sName
+            Name = sName
         End Sub
 
+        Private m_CurrentValues As New ParameterValues
+
         Public ReadOnly Property Name() As String Implements IParameterField.Name
-            Get
-                Return m_Name
-            End Get
-        End Property
 
         Public ReadOnly Property CurrentValues() As ParameterValues
             Get
@@ -162,52 +133,27 @@ Namespace CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class ParameterFieldDefinitions
-        Implements IEnumerable
+        Inherits NamedFields(Of ParameterFieldDefinition)
 
-        Private m_Fields As New List(Of ParameterFieldDefinition)
+        Public Sub New()
+            MyBase.New(Function(p) p.Name, Function(s) New ParameterFieldDefinition(s))
+        End Sub
 
         ''' <summary>By position, or by name (a name not yet known adds the parameter).</summary>
         Default Public ReadOnly Property Item(ByVal index As Object) As ParameterFieldDefinition
             Get
-                If TypeOf index Is String Then
-                    Dim sName As String = CStr(index)
-                    For Each p As ParameterFieldDefinition In m_Fields
-                        If String.Compare(p.Name, sName, True) = 0 Then Return p
-                    Next
-                    Dim pNew As New ParameterFieldDefinition(sName)
-                    m_Fields.Add(pNew)
-                    Return pNew
-                End If
-                Return m_Fields(CInt(index))
+                If TypeOf index Is String Then Return FindOrAdd(CStr(index))
+                Return aFields(CInt(index))
             End Get
         End Property
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return m_Fields.Count
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return m_Fields.GetEnumerator()
-        End Function
     End Class
 
     Public Class SortField
-        Private m_Field As FieldDefinition
-
         Public Sub New(ByVal oField As FieldDefinition)
-            m_Field = oField
+            Field = oField
         End Sub
 
         Public Property Field() As FieldDefinition
-            Get
-                Return m_Field
-            End Get
-            Set(ByVal value As FieldDefinition)
-                m_Field = value
-            End Set
-        End Property
     End Class
 
     Public Class SortFields
@@ -215,76 +161,37 @@ Namespace CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class DataDefinition
-        Private m_ParameterFields As New ParameterFieldDefinitions
-        Private m_SortFields As New SortFields
-
-        Public ReadOnly Property ParameterFields() As ParameterFieldDefinitions
-            Get
-                Return m_ParameterFields
-            End Get
-        End Property
-
-        Public ReadOnly Property SortFields() As SortFields
-            Get
-                Return m_SortFields
-            End Get
-        End Property
+        Public ReadOnly Property ParameterFields() As New ParameterFieldDefinitions
+        Public ReadOnly Property SortFields() As New SortFields
     End Class
 
+    ''' <summary>A section of the report's layout (which is not read).</summary>
     Public Class Section
-        Private m_Name As String
-
-        Public Sub New(ByVal sName As String)
-            m_Name = sName
-        End Sub
-
-        Public ReadOnly Property Name() As String
-            Get
-                Return m_Name
-            End Get
-        End Property
     End Class
 
-    ''' <summary>The report's sections; the layout is not read, so a section is made when first asked for.</summary>
+    ''' <summary>The report's sections; a section is made when first asked for.</summary>
     Public Class Sections
-        Implements IEnumerable
-
-        Private m_Sections As New List(Of Section)
+        Private ReadOnly aSections As New List(Of Section)
 
         Default Public ReadOnly Property Item(ByVal index As Integer) As Section
             Get
-                While m_Sections.Count <= index
-                    m_Sections.Add(New Section("Section" & (m_Sections.Count + 1)))
+                While aSections.Count <= index
+                    aSections.Add(New Section)
                 End While
-                Return m_Sections(index)
+                Return aSections(index)
             End Get
         End Property
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return m_Sections.Count
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return m_Sections.GetEnumerator()
-        End Function
     End Class
 
     Public Class ReportDefinition
-        Private m_Sections As New Sections
-
-        Public ReadOnly Property Sections() As Sections
-            Get
-                Return m_Sections
-            End Get
-        End Property
+        Public ReadOnly Property Sections() As New Sections
     End Class
 
     Public Class ReportDocument
         Inherits System.ComponentModel.Component
 
-        Private m_FileName As String = ""
+        ''' <summary>The report file as the program named it.</summary>
+        Protected m_FileName As String = ""
         Private m_Database As New Database
         Private m_DataDefinition As New DataDefinition
         Private m_ReportDefinition As New ReportDefinition
@@ -327,16 +234,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Next
         End Sub
 
-        ''' <summary>The report file as the program named it.</summary>
-        Public Property FileName() As String
-            Get
-                Return m_FileName
-            End Get
-            Protected Set(ByVal value As String)
-                m_FileName = value
-            End Set
-        End Property
-
         Public ReadOnly Property Database() As Database
             Get
                 Return m_Database
@@ -355,20 +252,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Get
         End Property
 
-        ''' <summary>The report's name: the file name without folder and extension.</summary>
-        Public ReadOnly Property NomeReport() As String
-            Get
-                Dim sNome As String = m_FileName
-                Dim iBarra As Integer = Math.Max(sNome.LastIndexOf("\"c), sNome.LastIndexOf("/"c))
-                If iBarra >= 0 Then sNome = sNome.Substring(iBarra + 1)
-                If sNome.LastIndexOf("."c) > 0 Then sNome = sNome.Substring(0, sNome.LastIndexOf("."c))
-                If sNome = "" Then sNome = "Report"
-                Return sNome
-            End Get
-        End Property
-
         ''' <summary>What the report holds, as plain text: file, log-on server of each table, parameters, sort fields.</summary>
-        Public Function ToText() As String
+        Friend Function ToText() As String
             Dim sb As New System.Text.StringBuilder()
             sb.Append("Report: ").Append(m_FileName).Append(vbCrLf)
             For Each t As Table In m_Database.Tables
@@ -389,13 +274,19 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Return sb.ToString()
         End Function
 
-        ''' <summary>Printing stands in as text: appends ToText to "&lt;report name&gt;.txt" in OVERTIME_PRINT_DIR, or else the temp folder.</summary>
+        ''' <summary>Printing stands in as text: appends ToText to "&lt;report name&gt;.txt" in OVERTIME_PRINT_DIR, or else the temp folder;
+        ''' the report name is the file name without folder and extension.</summary>
         Public Sub PrintToPrinter(ByVal nCopies As Integer, ByVal collated As Boolean, ByVal startPageN As Integer, ByVal endPageN As Integer)
             Dim sCartella As String = Environment.GetEnvironmentVariable("OVERTIME_PRINT_DIR")
             If sCartella Is Nothing OrElse sCartella = "" Then sCartella = Path.GetTempPath()
             Directory.CreateDirectory(sCartella)
+            Dim sNome As String = m_FileName
+            Dim iBarra As Integer = Math.Max(sNome.LastIndexOf("\"c), sNome.LastIndexOf("/"c))
+            If iBarra >= 0 Then sNome = sNome.Substring(iBarra + 1)
+            If sNome.LastIndexOf("."c) > 0 Then sNome = sNome.Substring(0, sNome.LastIndexOf("."c))
+            If sNome = "" Then sNome = "Report"
             Dim sPagine As String = IIf(startPageN = 0 AndAlso endPageN = 0, "tutte", startPageN & "-" & endPageN)
-            File.AppendAllText(Path.Combine(sCartella, NomeReport & ".txt"), _
+            File.AppendAllText(Path.Combine(sCartella, sNome & ".txt"), _
                 "Stampa: copie " & nCopies & ", pagine " & sPagine & vbCrLf & ToText() & vbCrLf)
         End Sub
     End Class
@@ -408,7 +299,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             MyBase.New()
             Dim sRisorsa As String = ResourceName
             If sRisorsa Is Nothing OrElse sRisorsa = "" Then Return
-            FileName = sRisorsa
+            m_FileName = sRisorsa
             Dim oAssembly As System.Reflection.Assembly = Me.GetType().Assembly
             For Each sNome As String In oAssembly.GetManifestResourceNames()
                 If sNome.EndsWith(sRisorsa, StringComparison.OrdinalIgnoreCase) Then

@@ -13,20 +13,11 @@ Namespace CrystalDecisions.[Shared]
     Public Class ParameterDiscreteValue
         Inherits ParameterValue
 
-        Private m_Value As Object
-
         Public Property Value() As Object
-            Get
-                Return m_Value
-            End Get
-            Set(ByVal value As Object)
-                m_Value = value
-            End Set
-        End Property
 
         Public Overrides Function ToString() As String
-            If m_Value Is Nothing OrElse TypeOf m_Value Is DBNull Then Return ""
-            Return m_Value.ToString()
+            If Value Is Nothing OrElse TypeOf Value Is DBNull Then Return ""
+            Return Value.ToString()
         End Function
     End Class
 
@@ -35,29 +26,18 @@ Namespace CrystalDecisions.[Shared]
     End Class
 
     Public Class ConnectionInfo
-        Private m_ServerName As String = ""
-
-        Public Property ServerName() As String
-            Get
-                Return m_ServerName
-            End Get
-            Set(ByVal value As String)
-                m_ServerName = value
-            End Set
-        End Property
+        Public Property ServerName() As String = ""
     End Class
 
     Public Class TableLogOnInfo
-        Private m_ConnectionInfo As New ConnectionInfo
+        Public ReadOnly Property ConnectionInfo() As New ConnectionInfo
 
-        Public Property ConnectionInfo() As ConnectionInfo
-            Get
-                Return m_ConnectionInfo
-            End Get
-            Set(ByVal value As ConnectionInfo)
-                m_ConnectionInfo = value
-            End Set
-        End Property
+        ''' <summary>A copy that shares nothing with this one.</summary>
+        Friend Function Copy() As TableLogOnInfo
+            Dim oInfo As New TableLogOnInfo
+            oInfo.ConnectionInfo.ServerName = ConnectionInfo.ServerName
+            Return oInfo
+        End Function
     End Class
 
     ''' <summary>Named only by the typed reports' ToolboxBitmap attribute.</summary>

@@ -18,19 +18,14 @@ Namespace Global.Dart.PowerTCP.Ftp
 
     ''' <summary>One line of the conversation with the server: a command sent or a reply received.</summary>
     Public Class Segment
-        Private ReadOnly bSent As Boolean
         Private ReadOnly sText As String
 
         Friend Sub New(ByVal sent As Boolean, ByVal text As String)
-            bSent = sent
+            Me.Sent = sent
             sText = text
         End Sub
 
         Public ReadOnly Property Sent() As Boolean
-            Get
-                Return bSent
-            End Get
-        End Property
 
         Public Overrides Function ToString() As String
             Return sText
@@ -39,76 +34,39 @@ Namespace Global.Dart.PowerTCP.Ftp
 
     Public Class SegmentEventArgs
         Inherits EventArgs
-        Private ReadOnly oSegment As Segment
 
         Friend Sub New(ByVal segment As Segment)
-            oSegment = segment
+            Me.Segment = segment
         End Sub
 
         Public ReadOnly Property Segment() As Segment
-            Get
-                Return oSegment
-            End Get
-        End Property
     End Class
 
-    ''' <summary>Progress of a Get/Put: which file of how many, and the bytes of the current file.</summary>
+    ''' <summary>Progress of a Get/Put: which file of how many, and the bytes of the current file when it was raised.</summary>
     Public Class FtpProgressEventArgs
         Inherits EventArgs
-        Private ReadOnly eStatus As FtpFileStatus
-        Private ReadOnly iCurrentFile As Integer
-        Private ReadOnly iTotalFiles As Integer
-        Private ReadOnly oFile As FtpFile
 
         Friend Sub New(ByVal status As FtpFileStatus, ByVal currentFile As Integer, ByVal totalFiles As Integer, ByVal file As FtpFile)
-            eStatus = status
-            iCurrentFile = currentFile
-            iTotalFiles = totalFiles
-            oFile = file
+            Me.Status = status
+            Me.CurrentFile = currentFile
+            Me.TotalFiles = totalFiles
+            Count = file.Count
+            Length = file.Length
+            Position = file.Position
         End Sub
 
         Public ReadOnly Property Status() As FtpFileStatus
-            Get
-                Return eStatus
-            End Get
-        End Property
-
         ''' <summary>1 for the first file.</summary>
         Public ReadOnly Property CurrentFile() As Integer
-            Get
-                Return iCurrentFile
-            End Get
-        End Property
-
         Public ReadOnly Property TotalFiles() As Integer
-            Get
-                Return iTotalFiles
-            End Get
-        End Property
-
         ''' <summary>Bytes of the current file moved so far.</summary>
         Public ReadOnly Property Count() As Long
-            Get
-                Return oFile.Count
-            End Get
-        End Property
-
         Public ReadOnly Property Length() As Long
-            Get
-                Return oFile.Length
-            End Get
-        End Property
-
         Public ReadOnly Property Position() As Long
-            Get
-                Return oFile.Position
-            End Get
-        End Property
     End Class
 
     ''' <summary>The outcome of one file of a Get/Put. Count is -1 for a file not reached (transfer aborted).</summary>
     Public Class FtpFile
-        Private sRemoteFileName As String
         Friend LocalFileName As String
         Friend lLength As Long
         Friend lPosition As Long
@@ -116,15 +74,11 @@ Namespace Global.Dart.PowerTCP.Ftp
         Friend oException As System.Exception
 
         Friend Sub New(ByVal remoteFileName As String, ByVal localFileName As String)
-            sRemoteFileName = remoteFileName
+            Me.RemoteFileName = remoteFileName
             Me.LocalFileName = localFileName
         End Sub
 
         Public ReadOnly Property RemoteFileName() As String
-            Get
-                Return sRemoteFileName
-            End Get
-        End Property
 
         Public ReadOnly Property Length() As Long
             Get
@@ -152,39 +106,18 @@ Namespace Global.Dart.PowerTCP.Ftp
         End Property
     End Class
 
-    Public Class Connection
-        Private ReadOnly oRemote As IPEndPoint
-
-        Friend Sub New(ByVal remote As IPEndPoint)
-            oRemote = remote
-        End Sub
-
-        Public ReadOnly Property RemoteEndPoint() As IPEndPoint
-            Get
-                Return oRemote
-            End Get
-        End Property
-    End Class
-
     ''' <summary>FTP client: Put uploads the local files matching a pattern, Get downloads the remote ones.</summary>
     Public Class Ftp
-        Inherits Component
+        Inherits TcpComponent
 
-        Public Server As String = ""
         Public ServerPort As String = "21"
-        Public Username As String = ""
-        Public Password As String = ""
         Public Passive As Boolean = True
         Public FileType As FileType = Dart.PowerTCP.Ftp.FileType.Binary
-        ''' <summary>Milliseconds.</summary>
-        Public Timeout As Integer = 30000
         ''' <summary>When True, the form's messages are handled during a transfer (so AbortTransfer can be clicked).</summary>
         Public DoEvents As Boolean
-        ''' <summary>Designer settings; kept only (FtpWebRequest picks its own data port).</summary>
+        ''' <summary>Designer setting; kept only (FtpWebRequest picks its own data port).</summary>
         Public ClientDataPort As String = ""
-        Public Editor As Object
 
-        Private oConnection As Connection
         Private bBusy As Boolean
         Private bAbort As Boolean
         Private ReadOnly sGroup As String = Guid.NewGuid().ToString()
@@ -201,18 +134,6 @@ Namespace Global.Dart.PowerTCP.Ftp
             container.Add(Me)
         End Sub
 
-        Public ReadOnly Property Connected() As Boolean
-            Get
-                Return oConnection IsNot Nothing
-            End Get
-        End Property
-
-        Public ReadOnly Property Connection() As Connection
-            Get
-                Return oConnection
-            End Get
-        End Property
-
         ''' <summary>True while a Get or Put runs.</summary>
         Public ReadOnly Property Busy() As Boolean
             Get
@@ -222,47 +143,12 @@ Namespace Global.Dart.PowerTCP.Ftp
 
         ''' <summary>Uploads the files of localDir matching pattern into remoteDir (with subfolders if recursive).</summary>
         Public Function Put(ByVal localDir As String, ByVal pattern As String, ByVal remoteDir As String, ByVal recursive As Boolean) As FtpFile()
-            Dim files As New List(Of FtpFile)
-            SetBusy(True)
-            Try
-                Connect()
-                Dim sLocal As String = LocalPath(localDir)
-                If sLocal = "" Then sLocal = Directory.GetCurrentDirectory()
-                Dim sBase As String = Path.GetFullPath(sLocal).TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar
-                Dim made As New List(Of String)
-                For Each f As String In Directory.GetFiles(sBase, If(pattern = "", "*", pattern), If(recursive, SearchOption.AllDirectories, SearchOption.TopDirectoryOnly))
-                    Dim rel As String = f.Substring(sBase.Length).Replace(Path.DirectorySeparatorChar, "/"c)
-                    Dim remote As String = RemoteJoin(remoteDir, rel)
-                    If rel.Contains("/") Then MakeRemoteDirs(RemoteJoin(remoteDir, rel.Substring(0, rel.LastIndexOf("/"c))), made)
-                    files.Add(New FtpFile(remote, f))
-                Next
-                For i As Integer = 0 To files.Count - 1
-                    If bAbort Then Exit For
-                    Transfer(files(i), True, i + 1, files.Count)
-                Next
-            Finally
-                SetBusy(False)
-            End Try
-            Return files.ToArray()
+            Return Run(localDir, True, Sub(sLocal, files) ListLocal(sLocal, pattern, recursive, remoteDir, files))
         End Function
 
         ''' <summary>Downloads the files of remoteDir matching pattern into localDir (with subfolders if recursive).</summary>
         Public Function [Get](ByVal remoteDir As String, ByVal pattern As String, ByVal localDir As String, ByVal recursive As Boolean) As FtpFile()
-            Dim files As New List(Of FtpFile)
-            SetBusy(True)
-            Try
-                Connect()
-                Dim sLocal As String = LocalPath(localDir)
-                If sLocal = "" Then sLocal = Directory.GetCurrentDirectory()
-                ListRemote(remoteDir, pattern, recursive, sLocal, files)
-                For i As Integer = 0 To files.Count - 1
-                    If bAbort Then Exit For
-                    Transfer(files(i), False, i + 1, files.Count)
-                Next
-            Finally
-                SetBusy(False)
-            End Try
-            Return files.ToArray()
+            Return Run(localDir, False, Sub(sLocal, files) ListRemote(remoteDir, pattern, recursive, sLocal, files))
         End Function
 
         ''' <summary>Stops the running Get/Put after the current block; the files not reached keep Count -1.</summary>
@@ -272,13 +158,12 @@ Namespace Global.Dart.PowerTCP.Ftp
 
         ''' <summary>Closes the connections to the server.</summary>
         Public Sub Close()
-            If oConnection Is Nothing Then Exit Sub
+            If Not Connected Then Exit Sub
             Try
                 ServicePointManager.FindServicePoint(ServerUri("/")).CloseConnectionGroup(sGroup)
             Catch
             End Try
-            oConnection = Nothing
-            RaiseEvent ConnectedChanged(Me, EventArgs.Empty)
+            SetConnection(Nothing)
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -289,10 +174,33 @@ Namespace Global.Dart.PowerTCP.Ftp
             MyBase.Dispose(disposing)
         End Sub
 
+        Protected Overrides Sub OnConnectedChanged()
+            RaiseEvent ConnectedChanged(Me, EventArgs.Empty)
+        End Sub
+
+        ' What Put and Get share: busy while running, log in, list the files (local folder given), move them one by one until aborted.
+        Private Function Run(ByVal localDir As String, ByVal upload As Boolean, ByVal list As Action(Of String, List(Of FtpFile))) As FtpFile()
+            Dim files As New List(Of FtpFile)
+            SetBusy(True)
+            Try
+                Connect()
+                Dim sLocal As String = LocalPath(localDir)
+                If sLocal = "" Then sLocal = Directory.GetCurrentDirectory()
+                list(sLocal, files)
+                For i As Integer = 0 To files.Count - 1
+                    If bAbort Then Exit For
+                    Transfer(files(i), upload, i + 1, files.Count)
+                Next
+            Finally
+                SetBusy(False)
+            End Try
+            Return files.ToArray()
+        End Function
+
         ' Logs in (the first request opens the connection) and raises ConnectedChanged.
         Private Sub Connect()
             bAbort = False
-            If oConnection IsNot Nothing Then Exit Sub
+            If Connected Then Exit Sub
             Dim r As FtpWebRequest = NewRequest("/", WebRequestMethods.Ftp.PrintWorkingDirectory, False)
             Using resp As FtpWebResponse = CType(r.GetResponse(), FtpWebResponse)
                 SendTrace(False, resp.BannerMessage)
@@ -307,12 +215,10 @@ Namespace Global.Dart.PowerTCP.Ftp
                 addr = Dns.GetHostAddresses(Server)(0)
             Catch
             End Try
-            oConnection = New Connection(New IPEndPoint(addr, Port()))
-            RaiseEvent ConnectedChanged(Me, EventArgs.Empty)
+            SetConnection(New Connection(New IPEndPoint(addr, Port())))
         End Sub
 
         Private Sub Transfer(ByVal f As FtpFile, ByVal upload As Boolean, ByVal current As Integer, ByVal total As Integer)
-            Dim r As FtpWebRequest = Nothing
             Try
                 If upload Then
                     f.lLength = New FileInfo(f.LocalFileName).Length
@@ -323,18 +229,15 @@ Namespace Global.Dart.PowerTCP.Ftp
                 f.lCount = 0
                 f.lPosition = 0
                 RaiseEvent Progress(Me, New FtpProgressEventArgs(FtpFileStatus.Starting, current, total, f))
-                r = NewRequest(f.RemoteFileName, If(upload, WebRequestMethods.Ftp.UploadFile, WebRequestMethods.Ftp.DownloadFile))
+                Dim r As FtpWebRequest = NewRequest(f.RemoteFileName, If(upload, WebRequestMethods.Ftp.UploadFile, WebRequestMethods.Ftp.DownloadFile))
                 If upload Then
                     Using src As Stream = File.OpenRead(f.LocalFileName), dst As Stream = r.GetRequestStream()
                         Copy(src, dst, f, r, current, total)
                     End Using
                     If bAbort Then Exit Sub
-                    Using resp As FtpWebResponse = CType(r.GetResponse(), FtpWebResponse)
-                        SendTrace(False, resp.StatusDescription)
-                    End Using
+                    Reply(r).Close()
                 Else
-                    Using resp As FtpWebResponse = CType(r.GetResponse(), FtpWebResponse)
-                        SendTrace(False, resp.StatusDescription)
+                    Using resp As FtpWebResponse = Reply(r)
                         Using src As Stream = resp.GetResponseStream(), dst As Stream = File.Create(f.LocalFileName)
                             Copy(src, dst, f, r, current, total)
                         End Using
@@ -367,17 +270,34 @@ Namespace Global.Dart.PowerTCP.Ftp
             Loop
         End Sub
 
+        ' Sends the request and traces the server's reply.
+        Private Function Reply(ByVal r As FtpWebRequest) As FtpWebResponse
+            Dim resp As FtpWebResponse = CType(r.GetResponse(), FtpWebResponse)
+            SendTrace(False, resp.StatusDescription)
+            Return resp
+        End Function
+
         ' The size of a remote file (SIZE), or -1 when the server doesn't tell it.
         Private Function RemoteSize(ByVal remoteFile As String) As Long
             Try
-                Using resp As FtpWebResponse = CType(NewRequest(remoteFile, WebRequestMethods.Ftp.GetFileSize).GetResponse(), FtpWebResponse)
-                    SendTrace(False, resp.StatusDescription)
+                Using resp As FtpWebResponse = Reply(NewRequest(remoteFile, WebRequestMethods.Ftp.GetFileSize))
                     Return resp.ContentLength
                 End Using
             Catch
                 Return -1
             End Try
         End Function
+
+        ' Adds the files of localDir matching pattern (with recursive, also those of its subfolders), making the remote folders they go to.
+        Private Sub ListLocal(ByVal localDir As String, ByVal pattern As String, ByVal recursive As Boolean, ByVal remoteDir As String, ByVal files As List(Of FtpFile))
+            Dim sBase As String = Path.GetFullPath(localDir).TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar
+            Dim made As New List(Of String)
+            For Each f As String In Directory.GetFiles(sBase, If(pattern = "", "*", pattern), If(recursive, SearchOption.AllDirectories, SearchOption.TopDirectoryOnly))
+                Dim rel As String = f.Substring(sBase.Length).Replace(Path.DirectorySeparatorChar, "/"c)
+                If rel.Contains("/") Then MakeRemoteDirs(RemoteJoin(remoteDir, rel.Substring(0, rel.LastIndexOf("/"c))), made)
+                files.Add(New FtpFile(RemoteJoin(remoteDir, rel), f))
+            Next
+        End Sub
 
         ' Adds the files of remoteDir matching pattern; with recursive, also those of its subfolders.
         Private Sub ListRemote(ByVal remoteDir As String, ByVal pattern As String, ByVal recursive As Boolean, ByVal localDir As String, ByVal files As List(Of FtpFile))
@@ -407,6 +327,7 @@ Namespace Global.Dart.PowerTCP.Ftp
                         line = rd.ReadLine()
                     End While
                 End Using
+                ' Traced after the listing: the reply then says the transfer is complete.
                 SendTrace(False, resp.StatusDescription)
             End Using
             For Each name As String In names
@@ -429,9 +350,7 @@ Namespace Global.Dart.PowerTCP.Ftp
                 If made.Contains(sPath) Then Continue For
                 made.Add(sPath)
                 Try
-                    Using resp As FtpWebResponse = CType(NewRequest(sPath, WebRequestMethods.Ftp.MakeDirectory).GetResponse(), FtpWebResponse)
-                        SendTrace(False, resp.StatusDescription)
-                    End Using
+                    Reply(NewRequest(sPath, WebRequestMethods.Ftp.MakeDirectory)).Close()
                 Catch
                 End Try
             Next
@@ -441,7 +360,7 @@ Namespace Global.Dart.PowerTCP.Ftp
             Dim oUri As Uri = ServerUri(remotePath)
             Dim r As FtpWebRequest = CType(WebRequest.Create(oUri), FtpWebRequest)
             r.Method = method
-            r.Credentials = New NetworkCredential(Username, Password)
+            r.Credentials = Credentials()
             r.UsePassive = Passive
             r.UseBinary = (FileType = Dart.PowerTCP.Ftp.FileType.Binary)
             r.Timeout = Timeout

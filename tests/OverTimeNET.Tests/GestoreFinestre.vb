@@ -32,6 +32,11 @@ Public Class GestoreFinestre
         If errore IsNot Nothing Then Throw New Exception(errore.Message, errore)
     End Sub
 
+    ''' <summary>Clicks a button as the user does: its Click event runs the handler the form joined to it.</summary>
+    Public Shared Sub Clicca(ByVal b As ButtonBase)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(b, New Object() {EventArgs.Empty})
+    End Sub
+
     Private Sub Rispondi()
         For Each f As Form In New ArrayList(Application.OpenForms)
             If f.GetType.Name = "MessageBoxForm" Then
