@@ -4,7 +4,13 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build src/OverTimeNET.vbproj -c Release -o run/bin
-mkdir -p run/Database run/CRReports run/Server run/Server/Import run/Backup run/Scarico
+mkdir -p run/Database run/CRReports run/Server run/Server/Import run/Server/Backup run/Backup run/Scarico
+# The databases are made from the schema that ships with the program when they are missing.
+for schema in src/Database/*.sql; do
+  name=$(basename "$schema" .sql)
+  dir=run/Server; [ "$name" = DBStampa ] && dir=run/Database
+  [ -f "$dir/$name.mdb" ] || python3 -c 'import sqlite3,sys; c=sqlite3.connect(sys.argv[1]); c.executescript(open(sys.argv[2]).read()); c.close()' "$dir/$name.mdb" "$schema"
+done
 export MONO_IOMAP=all
 cd run/bin
 if [ -z "${DISPLAY:-}" ]; then

@@ -37,6 +37,11 @@ Public Class CartellaDiProva
         End Using
     End Function
 
+    ''' <summary>A connection of the program's own OleDb classes (the Jet replacement compiled into it).</summary>
+    Public Shared Function Connessione(ByVal sConnectionString As String) As Object
+        Return Activator.CreateInstance(GetType(FrmLogin).Assembly.GetType("System.Data.OleDb.OleDbConnection"), sConnectionString)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Environment.CurrentDirectory = Path.GetTempPath()
         Try

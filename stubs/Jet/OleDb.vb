@@ -1,0 +1,1137 @@
+' Stand-in for System.Data.OleDb with the Jet 4.0 provider: the OleDb classes the program uses, handing the work to SQLite (Mono.Data.Sqlite).
+Imports System.ComponentModel
+Imports System.Data.Common
+Imports Mono.Data.Sqlite
+
+Namespace Global.System.Data.OleDb
+
+    Public Enum OleDbType
+        Empty = 0 : SmallInt = 2 : [Integer] = 3 : [Single] = 4 : [Double] = 5 : Currency = 6 : [Date] = 7 : BSTR = 8
+        IDispatch = 9 : [Error] = 10 : [Boolean] = 11 : [Variant] = 12 : IUnknown = 13 : [Decimal] = 14 : TinyInt = 16
+        UnsignedTinyInt = 17 : UnsignedSmallInt = 18 : UnsignedInt = 19 : BigInt = 20 : UnsignedBigInt = 21 : Filetime = 64
+        Guid = 72 : Binary = 128 : [Char] = 129 : WChar = 130 : Numeric = 131 : DBDate = 133 : DBTime = 134 : DBTimeStamp = 135
+        PropVariant = 138 : VarNumeric = 139 : VarChar = 200 : LongVarChar = 201 : VarWChar = 202 : LongVarWChar = 203
+        VarBinary = 204 : LongVarBinary = 205
+    End Enum
+
+    Public NotInheritable Class OleDbSchemaGuid
+        Public Shared ReadOnly Tables As New Guid("c8b52229-5cf3-11ce-ade5-00aa0044773d")
+    End Class
+
+    ''' <summary>An error the database engine reports (missing file, bad SQL, missing parameter value).</summary>
+    <Serializable>
+    Public Class OleDbException
+        Inherits DbException
+        Public Sub New(ByVal message As String, Optional ByVal inner As Exception = Nothing)
+            MyBase.New(message, inner)
+        End Sub
+    End Class
+
+#Region "OleDbConnection"
+
+    ''' <summary>A Jet connection string; its Data Source .mdb is one SQLite file.</summary>
+    Public Class OleDbConnection
+        Inherits DbConnection
+        Implements ICloneable
+
+        Private Shared ReadOnly dFileAperti As New Dictionary(Of String, Integer)
+        Private sConnectionString As String = ""
+        Private cn As SqliteConnection
+        Private sFileAperto As String
+        Private oTransazione As OleDbTransaction
+        Private hColonneTesto As HashSet(Of String)
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal connectionString As String)
+            Me.ConnectionString = connectionString
+        End Sub
+
+        <DefaultValue("")>
+        Public Overrides Property ConnectionString As String
+            Get
+                Return sConnectionString
+            End Get
+            Set(ByVal value As String)
+                If State <> ConnectionState.Closed Then Throw New InvalidOperationException("Impossibile modificare ConnectionString con la connessione aperta.")
+                sConnectionString = If(value, "")
+            End Set
+        End Property
+
+        Public Overrides ReadOnly Property Database As String
+            Get
+                Return ""
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property DataSource As String
+            Get
+                Return JRO.JetEngine.FileDaConnectionString(sConnectionString)
+            End Get
+        End Property
+
+        Public ReadOnly Property Provider As String
+            Get
+                Return "Microsoft.Jet.OLEDB.4.0"
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property ServerVersion As String
+            Get
+                Return "04.00.0000"
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property State As ConnectionState
+            Get
+                Return If(cn Is Nothing, ConnectionState.Closed, cn.State)
+            End Get
+        End Property
+
+        Public Overrides Sub Open()
+            If State <> ConnectionState.Closed Then Throw New InvalidOperationException("La connessione non è stata chiusa. Lo stato corrente della connessione è aperto.")
+            Dim sFile As String = DataSource
+            If sFile = "" Then Throw New InvalidOperationException("La stringa di connessione non indica il database (Data Source).")
+            sFile = IO.Path.GetFullPath(sFile)
+            ' Jet fails on a missing file, where SQLite would create it.
+            If Not IO.File.Exists(sFile) Then Throw New OleDbException("Impossibile trovare il file '" & sFile & "'.")
+            JetSql.RegistraFunzioni()
+            ' WAL: readers and writers on other connections to the same file do not block each other, as in Jet.
+            Dim cnNuova As New SqliteConnection("Data Source=" & sFile & ";FailIfMissing=True;Journal Mode=Wal")
+            Try
+                cnNuova.Open()
+            Catch ex As SqliteException
+                cnNuova.Dispose()
+                Throw New OleDbException(ex.Message, ex)
+            End Try
+            cn = cnNuova
+            sFileAperto = sFile
+            SyncLock dFileAperti
+                dFileAperti(sFile) = If(dFileAperti.ContainsKey(sFile), dFileAperti(sFile), 0) + 1
+            End SyncLock
+            OnStateChange(New StateChangeEventArgs(ConnectionState.Closed, ConnectionState.Open))
+        End Sub
+
+        Public Overrides Sub Close()
+            If cn Is Nothing Then Return
+            If oTransazione IsNot Nothing Then oTransazione.Rollback()
+            cn.Dispose()
+            cn = Nothing
+            SyncLock dFileAperti
+                dFileAperti(sFileAperto) -= 1
+                If dFileAperti(sFileAperto) = 0 Then dFileAperti.Remove(sFileAperto)
+            End SyncLock
+            hColonneTesto = Nothing
+            OnStateChange(New StateChangeEventArgs(ConnectionState.Open, ConnectionState.Closed))
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then Close()
+            MyBase.Dispose(disposing)
+        End Sub
+
+        Public Overrides Sub ChangeDatabase(ByVal databaseName As String)
+            Throw New NotSupportedException()
+        End Sub
+
+        Public Shadows Function BeginTransaction() As OleDbTransaction
+            Return BeginTransaction(IsolationLevel.ReadCommitted)
+        End Function
+
+        Public Shadows Function BeginTransaction(ByVal isolationLevel As IsolationLevel) As OleDbTransaction
+            If oTransazione IsNot Nothing Then Throw New InvalidOperationException("Le transazioni parallele non sono supportate.")
+            oTransazione = New OleDbTransaction(Me, Interna.BeginTransaction(), isolationLevel)
+            Return oTransazione
+        End Function
+
+        Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
+            Return BeginTransaction(isolationLevel)
+        End Function
+
+        Public Shadows Function CreateCommand() As OleDbCommand
+            Return New OleDbCommand("", Me)
+        End Function
+
+        Protected Overrides Function CreateDbCommand() As DbCommand
+            Return CreateCommand()
+        End Function
+
+        Public Function Clone() As Object Implements ICloneable.Clone
+            Return New OleDbConnection(sConnectionString)
+        End Function
+
+        ''' <summary>Tables of the file (restrictions: catalog, schema, table name, table type), as Jet lists them.</summary>
+        Public Function GetOleDbSchemaTable(ByVal schema As Guid, ByVal restrictions As Object()) As DataTable
+            If schema <> OleDbSchemaGuid.Tables Then Throw New ArgumentException("Schema non supportato: " & schema.ToString)
+            Dim dt As New DataTable("Tables")
+            For Each sCol In {"TABLE_CATALOG", "TABLE_SCHEMA", "TABLE_NAME", "TABLE_TYPE", "DESCRIPTION"}
+                dt.Columns.Add(sCol, GetType(String))
+            Next
+            Dim sNome As Object = If(restrictions IsNot Nothing AndAlso restrictions.Length > 2, restrictions(2), Nothing)
+            Dim sTipo As Object = If(restrictions IsNot Nothing AndAlso restrictions.Length > 3, restrictions(3), Nothing)
+            Using cmd As New SqliteCommand("SELECT name, type FROM sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite%' ORDER BY name", Interna)
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        ' The saved-query table plays the part of Jet's system tables.
+                        Dim sTipoRiga As String = If(r.GetString(1) = "view", "VIEW", If(r.GetString(0).Equals("SavedQueries", StringComparison.OrdinalIgnoreCase), "SYSTEM TABLE", "TABLE"))
+                        If sNome IsNot Nothing AndAlso Not String.Equals(CStr(sNome), r.GetString(0), StringComparison.OrdinalIgnoreCase) Then Continue While
+                        If sTipo IsNot Nothing AndAlso Not String.Equals(CStr(sTipo), sTipoRiga, StringComparison.OrdinalIgnoreCase) Then Continue While
+                        dt.Rows.Add(DBNull.Value, DBNull.Value, r.GetString(0), sTipoRiga, DBNull.Value)
+                    End While
+                End Using
+            End Using
+            Return dt
+        End Function
+
+        ''' <summary>True while some connection of the program has the file open (Jet then refuses to compact it).</summary>
+        Friend Shared Function FileInUso(ByVal sFile As String) As Boolean
+            SyncLock dFileAperti
+                Return dFileAperti.ContainsKey(IO.Path.GetFullPath(sFile))
+            End SyncLock
+        End Function
+
+        Friend ReadOnly Property Interna As SqliteConnection
+            Get
+                If cn Is Nothing Then Throw New InvalidOperationException("La connessione è chiusa: è necessaria una connessione aperta e disponibile.")
+                Return cn
+            End Get
+        End Property
+
+        Friend ReadOnly Property TransazioneInterna As SqliteTransaction
+            Get
+                Return If(oTransazione Is Nothing, Nothing, oTransazione.Interna)
+            End Get
+        End Property
+
+        Friend Sub FineTransazione()
+            oTransazione = Nothing
+        End Sub
+
+        ''' <summary>Name and declared type of each column of a table.</summary>
+        Friend Function ColonneTabella(ByVal sTabella As String) As List(Of String())
+            Dim aCol As New List(Of String())
+            Using cmd As New SqliteCommand("PRAGMA table_info([" & sTabella.Replace("]", "") & "])", Interna)
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        aCol.Add({CStr(r("name")), CStr(r("type"))})
+                    End While
+                End Using
+            End Using
+            Return aCol
+        End Function
+
+        ''' <summary>Column names declared as text in some table of the file and as no other type elsewhere.</summary>
+        Friend Function ColonneTesto() As HashSet(Of String)
+            If hColonneTesto IsNot Nothing Then Return hColonneTesto
+            Dim hTesto As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase), hAltro As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+            Dim aTabelle As New List(Of String)
+            Using cmd As New SqliteCommand("SELECT name FROM sqlite_master WHERE type = 'table'", Interna)
+                Using r = cmd.ExecuteReader()
+                    While r.Read() : aTabelle.Add(r.GetString(0)) : End While
+                End Using
+            End Using
+            For Each sTab In aTabelle
+                For Each c In ColonneTabella(sTab)
+                    If JetSql.TipoDichiarato(c(1)) Is GetType(String) Then hTesto.Add(c(0)) Else hAltro.Add(c(0))
+                Next
+            Next
+            hTesto.ExceptWith(hAltro)
+            hColonneTesto = hTesto
+            Return hTesto
+        End Function
+
+        ''' <summary>The Jet SQL of a saved query, kept in the SavedQueries table (Name, SQL).</summary>
+        Friend Function QuerySalvata(ByVal sNome As String) As String
+            Using cmd As New SqliteCommand("SELECT SQL FROM SavedQueries WHERE Name = @n COLLATE NOCASE", Interna)
+                cmd.Parameters.Add(New SqliteParameter("@n", sNome.Trim.Trim("["c, "]"c)))
+                Dim o As Object
+                Try
+                    o = cmd.ExecuteScalar()
+                Catch ex As SqliteException
+                    o = Nothing
+                End Try
+                If o Is Nothing OrElse TypeOf o Is DBNull Then Throw New OleDbException("Impossibile trovare la tabella o la query di input '" & sNome & "'.")
+                Return CStr(o)
+            End Using
+        End Function
+    End Class
+
+#End Region
+
+#Region "OleDbTransaction"
+
+    Public NotInheritable Class OleDbTransaction
+        Inherits DbTransaction
+
+        Private oConnessione As OleDbConnection
+        Private ReadOnly tr As SqliteTransaction
+        Private ReadOnly iLivello As IsolationLevel
+
+        Friend Sub New(ByVal connessione As OleDbConnection, ByVal transazione As SqliteTransaction, ByVal livello As IsolationLevel)
+            oConnessione = connessione : tr = transazione : iLivello = livello
+        End Sub
+
+        Public Shadows ReadOnly Property Connection As OleDbConnection
+            Get
+                Return oConnessione
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property DbConnection As DbConnection
+            Get
+                Return oConnessione
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsolationLevel As IsolationLevel
+            Get
+                Return iLivello
+            End Get
+        End Property
+
+        Friend ReadOnly Property Interna As SqliteTransaction
+            Get
+                Return tr
+            End Get
+        End Property
+
+        Public Overrides Sub Commit()
+            If oConnessione Is Nothing Then Throw New InvalidOperationException("La transazione è già stata completata.")
+            tr.Commit()
+            Fine()
+        End Sub
+
+        Public Overrides Sub Rollback()
+            If oConnessione Is Nothing Then Throw New InvalidOperationException("La transazione è già stata completata.")
+            tr.Rollback()
+            Fine()
+        End Sub
+
+        Private Sub Fine()
+            oConnessione.FineTransazione()
+            oConnessione = Nothing
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso oConnessione IsNot Nothing Then Rollback()
+            MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+#End Region
+
+#Region "OleDbParameter"
+
+    Public NotInheritable Class OleDbParameter
+        Inherits DbParameter
+        Implements ICloneable
+
+        Private sNome As String = ""
+        Private iTipo As OleDbType = OleDbType.VarWChar
+        Private oValore As Object
+        Private iDirezione As ParameterDirection = ParameterDirection.Input
+        Private sColonna As String = ""
+        Private iVersione As DataRowVersion = DataRowVersion.Current
+        Friend TipoImpostato As Boolean
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal name As String, ByVal value As Object)
+            ParameterName = name : Me.Value = value
+        End Sub
+
+        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
+            ParameterName = name : OleDbType = dataType
+        End Sub
+
+        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer)
+            Me.New(name, dataType) : Me.Size = size
+        End Sub
+
+        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
+            Me.New(name, dataType, size) : SourceColumn = srcColumn
+        End Sub
+
+        Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection,
+                       ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal srcColumn As String,
+                       ByVal srcVersion As DataRowVersion, ByVal value As Object)
+            Me.New(parameterName, dbType, size, srcColumn)
+            Me.Direction = direction : Me.IsNullable = isNullable : Me.Precision = precision : Me.Scale = scale
+            SourceVersion = srcVersion : Me.Value = value
+        End Sub
+
+        Public Property OleDbType As OleDbType
+            Get
+                Return iTipo
+            End Get
+            Set(ByVal value As OleDbType)
+                iTipo = value : TipoImpostato = True
+            End Set
+        End Property
+
+        Public Overrides Property DbType As DbType
+            Get
+                Select Case iTipo
+                    Case OleDbType.Integer : Return DbType.Int32
+                    Case OleDbType.SmallInt : Return DbType.Int16
+                    Case OleDbType.UnsignedTinyInt : Return DbType.Byte
+                    Case OleDbType.Boolean : Return DbType.Boolean
+                    Case OleDbType.Date, OleDbType.DBTimeStamp : Return DbType.DateTime
+                    Case OleDbType.DBDate : Return DbType.Date
+                    Case OleDbType.Double : Return DbType.Double
+                    Case OleDbType.Single : Return DbType.Single
+                    Case OleDbType.Currency : Return DbType.Currency
+                    Case OleDbType.BigInt : Return DbType.Int64
+                End Select
+                Return DbType.String
+            End Get
+            Set(ByVal value As DbType)
+                Select Case value
+                    Case DbType.Int32 : OleDbType = OleDbType.Integer
+                    Case DbType.Int16 : OleDbType = OleDbType.SmallInt
+                    Case DbType.Byte : OleDbType = OleDbType.UnsignedTinyInt
+                    Case DbType.Boolean : OleDbType = OleDbType.Boolean
+                    Case DbType.Date : OleDbType = OleDbType.DBDate
+                    Case DbType.DateTime, DbType.DateTime2 : OleDbType = OleDbType.Date
+                    Case DbType.Double : OleDbType = OleDbType.Double
+                    Case DbType.Single : OleDbType = OleDbType.Single
+                    Case DbType.Currency, DbType.Decimal : OleDbType = OleDbType.Currency
+                    Case DbType.Int64 : OleDbType = OleDbType.BigInt
+                    Case Else : OleDbType = OleDbType.VarWChar
+                End Select
+            End Set
+        End Property
+
+        Public Overrides Sub ResetDbType()
+            iTipo = OleDbType.VarWChar : TipoImpostato = False
+        End Sub
+
+        Public Overrides Property ParameterName As String
+            Get
+                Return sNome
+            End Get
+            Set(ByVal value As String)
+                sNome = If(value, "")
+            End Set
+        End Property
+
+        Public Overrides Property Value As Object
+            Get
+                Return oValore
+            End Get
+            Set(ByVal value As Object)
+                oValore = value
+            End Set
+        End Property
+
+        Public Overrides Property Direction As ParameterDirection
+            Get
+                Return iDirezione
+            End Get
+            Set(ByVal value As ParameterDirection)
+                iDirezione = value
+            End Set
+        End Property
+
+        Public Overrides Property IsNullable As Boolean
+        Public Overrides Property Size As Integer
+        Public Overrides Property SourceColumnNullMapping As Boolean
+        Public Overrides Property Precision As Byte
+        Public Overrides Property Scale As Byte
+
+        Public Overrides Property SourceColumn As String
+            Get
+                Return sColonna
+            End Get
+            Set(ByVal value As String)
+                sColonna = If(value, "")
+            End Set
+        End Property
+
+        Public Overrides Property SourceVersion As DataRowVersion
+            Get
+                Return iVersione
+            End Get
+            Set(ByVal value As DataRowVersion)
+                iVersione = value
+            End Set
+        End Property
+
+        Public Function Clone() As Object Implements ICloneable.Clone
+            Dim p As OleDbParameter = CType(MemberwiseClone(), OleDbParameter)
+            Return p
+        End Function
+
+        Public Overrides Function ToString() As String
+            Return sNome
+        End Function
+    End Class
+
+    Public NotInheritable Class OleDbParameterCollection
+        Inherits DbParameterCollection
+
+        Private ReadOnly aLista As New List(Of OleDbParameter)
+
+        Default Public Shadows Property Item(ByVal index As Integer) As OleDbParameter
+            Get
+                Return aLista(index)
+            End Get
+            Set(ByVal value As OleDbParameter)
+                aLista(index) = value
+            End Set
+        End Property
+
+        Default Public Shadows Property Item(ByVal parameterName As String) As OleDbParameter
+            Get
+                Dim i As Integer = IndexOf(parameterName)
+                If i < 0 Then Throw New IndexOutOfRangeException("Nessun OleDbParameter con ParameterName '" & parameterName & "' è contenuto in OleDbParameterCollection.")
+                Return aLista(i)
+            End Get
+            Set(ByVal value As OleDbParameter)
+                aLista(IndexOf(parameterName)) = value
+            End Set
+        End Property
+
+        Public Overloads Function Add(ByVal value As OleDbParameter) As OleDbParameter
+            aLista.Add(value)
+            Return value
+        End Function
+
+        Public Overrides Function Add(ByVal value As Object) As Integer
+            aLista.Add(CType(value, OleDbParameter))
+            Return aLista.Count - 1
+        End Function
+
+        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType) As OleDbParameter
+            Return Add(New OleDbParameter(parameterName, oleDbType))
+        End Function
+
+        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer) As OleDbParameter
+            Return Add(New OleDbParameter(parameterName, oleDbType, size))
+        End Function
+
+        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String) As OleDbParameter
+            Return Add(New OleDbParameter(parameterName, oleDbType, size, sourceColumn))
+        End Function
+
+        Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As OleDbParameter
+            Return Add(New OleDbParameter(parameterName, value))
+        End Function
+
+        Public Overrides Sub AddRange(ByVal values As Array)
+            For Each p As OleDbParameter In values : aLista.Add(p) : Next
+        End Sub
+
+        Public Overrides Sub Clear()
+            aLista.Clear()
+        End Sub
+
+        Public Overrides Function Contains(ByVal value As Object) As Boolean
+            Return aLista.Contains(TryCast(value, OleDbParameter))
+        End Function
+
+        Public Overrides Function Contains(ByVal value As String) As Boolean
+            Return IndexOf(value) >= 0
+        End Function
+
+        Public Overrides Sub CopyTo(ByVal array As Array, ByVal index As Integer)
+            CType(aLista, ICollection).CopyTo(array, index)
+        End Sub
+
+        Public Overrides ReadOnly Property Count As Integer
+            Get
+                Return aLista.Count
+            End Get
+        End Property
+
+        Public Overrides Function GetEnumerator() As IEnumerator
+            Return aLista.GetEnumerator()
+        End Function
+
+        Protected Overrides Function GetParameter(ByVal index As Integer) As DbParameter
+            Return aLista(index)
+        End Function
+
+        Protected Overrides Function GetParameter(ByVal parameterName As String) As DbParameter
+            Return Item(parameterName)
+        End Function
+
+        Public Overrides Function IndexOf(ByVal value As Object) As Integer
+            Return aLista.IndexOf(TryCast(value, OleDbParameter))
+        End Function
+
+        Public Overrides Function IndexOf(ByVal parameterName As String) As Integer
+            Return aLista.FindIndex(Function(p) String.Equals(p.ParameterName, parameterName, StringComparison.OrdinalIgnoreCase))
+        End Function
+
+        Public Overrides Sub Insert(ByVal index As Integer, ByVal value As Object)
+            aLista.Insert(index, CType(value, OleDbParameter))
+        End Sub
+
+        Public Overrides Sub Remove(ByVal value As Object)
+            aLista.Remove(CType(value, OleDbParameter))
+        End Sub
+
+        Public Overrides Sub RemoveAt(ByVal index As Integer)
+            aLista.RemoveAt(index)
+        End Sub
+
+        Public Overrides Sub RemoveAt(ByVal parameterName As String)
+            aLista.RemoveAt(IndexOf(parameterName))
+        End Sub
+
+        Protected Overrides Sub SetParameter(ByVal index As Integer, ByVal value As DbParameter)
+            aLista(index) = CType(value, OleDbParameter)
+        End Sub
+
+        Protected Overrides Sub SetParameter(ByVal parameterName As String, ByVal value As DbParameter)
+            aLista(IndexOf(parameterName)) = CType(value, OleDbParameter)
+        End Sub
+
+        Public Overrides ReadOnly Property SyncRoot As Object
+            Get
+                Return CType(aLista, ICollection).SyncRoot
+            End Get
+        End Property
+    End Class
+
+#End Region
+
+#Region "OleDbCommand"
+
+    ''' <summary>A Jet SQL statement (or saved query) run on SQLite, its parameters bound by position.</summary>
+    Public NotInheritable Class OleDbCommand
+        Inherits DbCommand
+        Implements ICloneable
+
+        Private sTesto As String = ""
+        Private oConnessione As OleDbConnection
+        Private oTransazione As OleDbTransaction
+        Private ReadOnly oParametri As New OleDbParameterCollection
+        Private iTipo As CommandType = CommandType.Text
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal cmdText As String)
+            CommandText = cmdText
+        End Sub
+
+        Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
+            CommandText = cmdText : Me.Connection = connection
+        End Sub
+
+        Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection, ByVal transaction As OleDbTransaction)
+            Me.New(cmdText, connection) : Me.Transaction = transaction
+        End Sub
+
+        <DefaultValue("")>
+        Public Overrides Property CommandText As String
+            Get
+                Return sTesto
+            End Get
+            Set(ByVal value As String)
+                sTesto = If(value, "")
+            End Set
+        End Property
+
+        Public Overrides Property CommandTimeout As Integer = 30
+
+        Public Overrides Property CommandType As CommandType
+            Get
+                Return iTipo
+            End Get
+            Set(ByVal value As CommandType)
+                iTipo = value
+            End Set
+        End Property
+
+        Public Overrides Property DesignTimeVisible As Boolean = True
+
+        Public Overrides Property UpdatedRowSource As UpdateRowSource = UpdateRowSource.Both
+
+        Public Shadows Property Connection As OleDbConnection
+            Get
+                Return oConnessione
+            End Get
+            Set(ByVal value As OleDbConnection)
+                oConnessione = value
+            End Set
+        End Property
+
+        Protected Overrides Property DbConnection As DbConnection
+            Get
+                Return oConnessione
+            End Get
+            Set(ByVal value As DbConnection)
+                oConnessione = CType(value, OleDbConnection)
+            End Set
+        End Property
+
+        Public Shadows Property Transaction As OleDbTransaction
+            Get
+                Return oTransazione
+            End Get
+            Set(ByVal value As OleDbTransaction)
+                oTransazione = value
+            End Set
+        End Property
+
+        Protected Overrides Property DbTransaction As DbTransaction
+            Get
+                Return oTransazione
+            End Get
+            Set(ByVal value As DbTransaction)
+                oTransazione = CType(value, OleDbTransaction)
+            End Set
+        End Property
+
+        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
+        Public Shadows ReadOnly Property Parameters As OleDbParameterCollection
+            Get
+                Return oParametri
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property DbParameterCollection As DbParameterCollection
+            Get
+                Return oParametri
+            End Get
+        End Property
+
+        Public Shadows Function CreateParameter() As OleDbParameter
+            Return New OleDbParameter()
+        End Function
+
+        Protected Overrides Function CreateDbParameter() As DbParameter
+            Return CreateParameter()
+        End Function
+
+        Public Overrides Sub Cancel()
+        End Sub
+
+        Public Overrides Sub Prepare()
+        End Sub
+
+        Public Function Clone() As Object Implements ICloneable.Clone
+            Dim c As New OleDbCommand(sTesto, oConnessione, oTransazione)
+            c.CommandType = iTipo
+            For Each p As OleDbParameter In oParametri : c.Parameters.Add(CType(p.Clone(), OleDbParameter)) : Next
+            Return c
+        End Function
+
+        ''' <summary>The SQLite command: the translated SQL with the parameter values by position.</summary>
+        Private Function Prepara() As SqliteCommand
+            If oConnessione Is Nothing Then Throw New InvalidOperationException("Proprietà Connection non inizializzata.")
+            If oConnessione.State <> ConnectionState.Open Then Throw New InvalidOperationException("È necessaria una connessione aperta e disponibile. Lo stato corrente della connessione è chiuso.")
+            Dim sSQL As String = If(iTipo = CommandType.StoredProcedure, oConnessione.QuerySalvata(sTesto), sTesto)
+            Dim nParametri As Integer
+            Dim cmd As New SqliteCommand(JetSql.Traduci(sSQL, oConnessione, nParametri), oConnessione.Interna)
+            cmd.CommandTimeout = CommandTimeout
+            If oConnessione.TransazioneInterna IsNot Nothing Then cmd.Transaction = oConnessione.TransazioneInterna
+            If nParametri > oParametri.Count Then
+                cmd.Dispose()
+                Throw New OleDbException("Nessun valore specificato per uno o più parametri necessari.")
+            End If
+            For i As Integer = 0 To nParametri - 1
+                cmd.Parameters.Add(New SqliteParameter("@p" & i, JetSql.ValoreSqlite(oParametri(i))))
+            Next
+            Return cmd
+        End Function
+
+        Public Shadows Function ExecuteReader() As OleDbDataReader
+            Return ExecuteReader(CommandBehavior.Default)
+        End Function
+
+        Public Shadows Function ExecuteReader(ByVal behavior As CommandBehavior) As OleDbDataReader
+            Dim cmd As SqliteCommand = Prepara()
+            Try
+                Return New OleDbDataReader(cmd, cmd.ExecuteReader(behavior And Not CommandBehavior.CloseConnection),
+                                           If((behavior And CommandBehavior.CloseConnection) <> 0, oConnessione, Nothing))
+            Catch ex As SqliteException
+                cmd.Dispose()
+                Throw New OleDbException(ex.Message, ex)
+            End Try
+        End Function
+
+        Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As DbDataReader
+            Return ExecuteReader(behavior)
+        End Function
+
+        Public Overrides Function ExecuteNonQuery() As Integer
+            Using cmd As SqliteCommand = Prepara()
+                Try
+                    Return cmd.ExecuteNonQuery()
+                Catch ex As SqliteException
+                    Throw New OleDbException(ex.Message, ex)
+                End Try
+            End Using
+        End Function
+
+        Public Overrides Function ExecuteScalar() As Object
+            Using r As OleDbDataReader = ExecuteReader()
+                If r.FieldCount > 0 AndAlso r.Read() Then Return r.GetValue(0)
+                Return Nothing
+            End Using
+        End Function
+    End Class
+
+#End Region
+
+#Region "OleDbDataReader"
+
+    ''' <summary>SQLite rows with each value in the .NET type of its column's declared (Jet) type.</summary>
+    Public NotInheritable Class OleDbDataReader
+        Inherits DbDataReader
+
+        Private ReadOnly cmd As SqliteCommand
+        Private ReadOnly r As SqliteDataReader
+        Private ReadOnly oDaChiudere As OleDbConnection
+        Private ReadOnly aTipi() As Type
+        Private bChiuso As Boolean
+        Private iRecordsAffected As Integer = -1
+
+        Friend Sub New(ByVal comando As SqliteCommand, ByVal lettore As SqliteDataReader, ByVal connessioneDaChiudere As OleDbConnection)
+            cmd = comando : r = lettore : oDaChiudere = connessioneDaChiudere
+            ReDim aTipi(r.FieldCount - 1)
+            For i As Integer = 0 To r.FieldCount - 1
+                aTipi(i) = JetSql.TipoDichiarato(r.GetDataTypeName(i))
+            Next
+        End Sub
+
+        Public Overrides Sub Close()
+            If bChiuso Then Return
+            bChiuso = True
+            r.Close()
+            iRecordsAffected = r.RecordsAffected
+            cmd.Dispose()
+            If oDaChiudere IsNot Nothing Then oDaChiudere.Close()
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then Close()
+            MyBase.Dispose(disposing)
+        End Sub
+
+        Public Overrides ReadOnly Property Depth As Integer
+            Get
+                Return 0
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property FieldCount As Integer
+            Get
+                Return aTipi.Length
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property HasRows As Boolean
+            Get
+                Return Not bChiuso AndAlso r.HasRows
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsClosed As Boolean
+            Get
+                Return bChiuso
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property RecordsAffected As Integer
+            Get
+                Return If(bChiuso, iRecordsAffected, r.RecordsAffected)
+            End Get
+        End Property
+
+        Default Public Overrides ReadOnly Property Item(ByVal ordinal As Integer) As Object
+            Get
+                Return GetValue(ordinal)
+            End Get
+        End Property
+
+        Default Public Overrides ReadOnly Property Item(ByVal name As String) As Object
+            Get
+                Return GetValue(GetOrdinal(name))
+            End Get
+        End Property
+
+        Public Overrides Function Read() As Boolean
+            Return r.Read()
+        End Function
+
+        Public Overrides Function NextResult() As Boolean
+            Return False
+        End Function
+
+        Public Overrides Function GetName(ByVal ordinal As Integer) As String
+            Return r.GetName(ordinal)
+        End Function
+
+        Public Overrides Function GetOrdinal(ByVal name As String) As Integer
+            For i As Integer = 0 To FieldCount - 1
+                If r.GetName(i) = name Then Return i
+            Next
+            For i As Integer = 0 To FieldCount - 1
+                If String.Equals(r.GetName(i), name, StringComparison.OrdinalIgnoreCase) Then Return i
+            Next
+            Throw New IndexOutOfRangeException(name)
+        End Function
+
+        Public Overrides Function GetDataTypeName(ByVal ordinal As Integer) As String
+            Return r.GetDataTypeName(ordinal)
+        End Function
+
+        Public Overrides Function GetFieldType(ByVal ordinal As Integer) As Type
+            If aTipi(ordinal) IsNot Nothing Then Return aTipi(ordinal)
+            Dim t As Type = r.GetFieldType(ordinal)
+            Return If(t Is GetType(Long), GetType(Integer), t)
+        End Function
+
+        Public Overrides Function IsDBNull(ByVal ordinal As Integer) As Boolean
+            Return r.IsDBNull(ordinal)
+        End Function
+
+        Public Overrides Function GetValue(ByVal ordinal As Integer) As Object
+            If r.IsDBNull(ordinal) Then Return DBNull.Value
+            If aTipi(ordinal) Is GetType(Date) Then
+                Try
+                    Return JetSql.LeggiData(r.GetString(ordinal))
+                Catch ex As Exception
+                End Try
+            End If
+            Return JetSql.Converti(r.GetValue(ordinal), aTipi(ordinal))
+        End Function
+
+        Public Overrides Function GetValues(ByVal values() As Object) As Integer
+            Dim n As Integer = Math.Min(values.Length, FieldCount)
+            For i As Integer = 0 To n - 1 : values(i) = GetValue(i) : Next
+            Return n
+        End Function
+
+        Public Overrides Function GetSchemaTable() As DataTable
+            Dim dt As DataTable = r.GetSchemaTable()
+            For i As Integer = 0 To Math.Min(dt.Rows.Count, FieldCount) - 1
+                dt.Rows(i)("DataType") = GetFieldType(i)
+            Next
+            Return dt
+        End Function
+
+        Public Overrides Function GetEnumerator() As IEnumerator
+            Return New DbEnumerator(Me)
+        End Function
+
+        Public Overrides Function GetBoolean(ByVal ordinal As Integer) As Boolean
+            Return CBool(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetByte(ByVal ordinal As Integer) As Byte
+            Return CByte(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetBytes(ByVal ordinal As Integer, ByVal dataOffset As Long, ByVal buffer() As Byte, ByVal bufferOffset As Integer, ByVal length As Integer) As Long
+            Return r.GetBytes(ordinal, dataOffset, buffer, bufferOffset, length)
+        End Function
+
+        Public Overrides Function GetChar(ByVal ordinal As Integer) As Char
+            Return CChar(GetString(ordinal))
+        End Function
+
+        Public Overrides Function GetChars(ByVal ordinal As Integer, ByVal dataOffset As Long, ByVal buffer() As Char, ByVal bufferOffset As Integer, ByVal length As Integer) As Long
+            Dim s As String = GetString(ordinal)
+            Dim n As Integer = CInt(Math.Max(0, Math.Min(length, s.Length - dataOffset)))
+            If buffer IsNot Nothing Then s.CopyTo(CInt(dataOffset), buffer, bufferOffset, n)
+            Return n
+        End Function
+
+        Public Overrides Function GetDateTime(ByVal ordinal As Integer) As Date
+            Return CDate(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetDecimal(ByVal ordinal As Integer) As Decimal
+            Return CDec(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetDouble(ByVal ordinal As Integer) As Double
+            Return CDbl(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetFloat(ByVal ordinal As Integer) As Single
+            Return CSng(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetGuid(ByVal ordinal As Integer) As Guid
+            Return New Guid(GetString(ordinal))
+        End Function
+
+        Public Overrides Function GetInt16(ByVal ordinal As Integer) As Short
+            Return CShort(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetInt32(ByVal ordinal As Integer) As Integer
+            Return CInt(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetInt64(ByVal ordinal As Integer) As Long
+            Return CLng(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetString(ByVal ordinal As Integer) As String
+            Return CStr(GetValue(ordinal))
+        End Function
+    End Class
+
+#End Region
+
+#Region "OleDbDataAdapter"
+
+    Public Delegate Sub OleDbRowUpdatedEventHandler(ByVal sender As Object, ByVal e As OleDbRowUpdatedEventArgs)
+    Public Delegate Sub OleDbRowUpdatingEventHandler(ByVal sender As Object, ByVal e As OleDbRowUpdatingEventArgs)
+
+    Public NotInheritable Class OleDbRowUpdatedEventArgs
+        Inherits RowUpdatedEventArgs
+        Public Sub New(ByVal dataRow As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping)
+            MyBase.New(dataRow, command, statementType, tableMapping)
+        End Sub
+        Public Shadows ReadOnly Property Command As OleDbCommand
+            Get
+                Return CType(MyBase.Command, OleDbCommand)
+            End Get
+        End Property
+    End Class
+
+    Public NotInheritable Class OleDbRowUpdatingEventArgs
+        Inherits RowUpdatingEventArgs
+        Public Sub New(ByVal dataRow As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping)
+            MyBase.New(dataRow, command, statementType, tableMapping)
+        End Sub
+        Public Shadows Property Command As OleDbCommand
+            Get
+                Return CType(MyBase.Command, OleDbCommand)
+            End Get
+            Set(ByVal value As OleDbCommand)
+                MyBase.Command = value
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>Fill and Update as DbDataAdapter does them, with OleDb's typed commands and row events.</summary>
+    Public NotInheritable Class OleDbDataAdapter
+        Inherits DbDataAdapter
+        Implements IDbDataAdapter
+
+        Private cmdSelect, cmdInsert, cmdUpdate, cmdDelete As OleDbCommand
+
+        Public Event RowUpdated As OleDbRowUpdatedEventHandler
+        Public Event RowUpdating As OleDbRowUpdatingEventHandler
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal selectCommand As OleDbCommand)
+            Me.SelectCommand = selectCommand
+        End Sub
+
+        Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
+            Me.New(New OleDbCommand(selectCommandText, selectConnection))
+        End Sub
+
+        Public Sub New(ByVal selectCommandText As String, ByVal selectConnectionString As String)
+            Me.New(selectCommandText, New OleDbConnection(selectConnectionString))
+        End Sub
+
+        Public Shadows Property SelectCommand As OleDbCommand
+            Get
+                Return cmdSelect
+            End Get
+            Set(ByVal value As OleDbCommand)
+                cmdSelect = value
+            End Set
+        End Property
+
+        Public Shadows Property InsertCommand As OleDbCommand
+            Get
+                Return cmdInsert
+            End Get
+            Set(ByVal value As OleDbCommand)
+                cmdInsert = value
+            End Set
+        End Property
+
+        Public Shadows Property UpdateCommand As OleDbCommand
+            Get
+                Return cmdUpdate
+            End Get
+            Set(ByVal value As OleDbCommand)
+                cmdUpdate = value
+            End Set
+        End Property
+
+        Public Shadows Property DeleteCommand As OleDbCommand
+            Get
+                Return cmdDelete
+            End Get
+            Set(ByVal value As OleDbCommand)
+                cmdDelete = value
+            End Set
+        End Property
+
+        Private Property IDbSelectCommand As IDbCommand Implements IDbDataAdapter.SelectCommand
+            Get
+                Return cmdSelect
+            End Get
+            Set(ByVal value As IDbCommand)
+                cmdSelect = CType(value, OleDbCommand)
+            End Set
+        End Property
+
+        Private Property IDbInsertCommand As IDbCommand Implements IDbDataAdapter.InsertCommand
+            Get
+                Return cmdInsert
+            End Get
+            Set(ByVal value As IDbCommand)
+                cmdInsert = CType(value, OleDbCommand)
+            End Set
+        End Property
+
+        Private Property IDbUpdateCommand As IDbCommand Implements IDbDataAdapter.UpdateCommand
+            Get
+                Return cmdUpdate
+            End Get
+            Set(ByVal value As IDbCommand)
+                cmdUpdate = CType(value, OleDbCommand)
+            End Set
+        End Property
+
+        Private Property IDbDeleteCommand As IDbCommand Implements IDbDataAdapter.DeleteCommand
+            Get
+                Return cmdDelete
+            End Get
+            Set(ByVal value As IDbCommand)
+                cmdDelete = CType(value, OleDbCommand)
+            End Set
+        End Property
+
+        Protected Overrides Function CreateRowUpdatedEvent(ByVal dataRow As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping) As RowUpdatedEventArgs
+            Return New OleDbRowUpdatedEventArgs(dataRow, command, statementType, tableMapping)
+        End Function
+
+        Protected Overrides Function CreateRowUpdatingEvent(ByVal dataRow As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping) As RowUpdatingEventArgs
+            Return New OleDbRowUpdatingEventArgs(dataRow, command, statementType, tableMapping)
+        End Function
+
+        Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
+            RaiseEvent RowUpdated(Me, CType(value, OleDbRowUpdatedEventArgs))
+            MyBase.OnRowUpdated(value)
+        End Sub
+
+        Protected Overrides Sub OnRowUpdating(ByVal value As RowUpdatingEventArgs)
+            RaiseEvent RowUpdating(Me, CType(value, OleDbRowUpdatingEventArgs))
+            MyBase.OnRowUpdating(value)
+        End Sub
+    End Class
+
+#End Region
+
+End Namespace
