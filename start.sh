@@ -12,6 +12,8 @@ for schema in src/Database/*.sql; do
   [ -f "$dir/$name.mdb" ] || python3 -c 'import sqlite3,sys; c=sqlite3.connect(sys.argv[1]); c.executescript(open(sys.argv[2]).read()); c.close()' "$dir/$name.mdb" "$schema"
 done
 export MONO_IOMAP=all
+# The program was written for Italian regional settings (dates dd/MM/yyyy, decimal comma).
+export LANG=it_IT.UTF-8
 cd run/bin
 if [ -z "${DISPLAY:-}" ]; then
   exec xvfb-run -a mono OverTimeNET.exe "$@"

@@ -1,9 +1,14 @@
 Option Explicit On
 
+Imports System.Data.OleDb
+
 ''' <summary>
-''' The main window that the log-in opens: its menu opens the program's forms.
+''' The main window that the log-in opens: the staff grid, the start work (look-up tables, Config,
+''' the LogIN/LogOUT rows that UtentiConnessi counts) and the menu that opens the program's forms.
 ''' </summary>
 Public Class MdiPrincipale
+
+    Private dvPersonale As DataView
 
     Public Sub New()
         MyBase.New()
@@ -12,7 +17,69 @@ Public Class MdiPrincipale
 
     Private Sub MdiPrincipale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         oMDIPrincipale = Me
+        dcDBOverTime.ConnectionString = sConnectionStringDBServer
+        dcDBOverTimeLog.ConnectionString = sConnectionStringDBServerLog
+        dcDBWebMovMed_I.ConnectionString = sConnectionStringDBWebMovMed_I
+        Try
+            dcDBOverTime.Open()
+            CampiConfig_Check(dcDBOverTime)
+            CampiConfig_Load(dcDBOverTime)
+            dcDBOverTime.Close()
+            dtComuni = New DataTableComuni(dcDBOverTime, dcDBWebMovMed_I)
+            LogInsert(dcDBOverTimeLog, "L", "Users", iIDUsers, Nothing, Nothing, "LogIN")
+            CaricaPersonale()
+        Catch ex As Exception
+            If dcDBOverTime.State = ConnectionState.Open Then dcDBOverTime.Close()
+            MessageBox.Show(ex.Message, "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
+
+    Private Sub MdiPrincipale_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        LogInsert(dcDBOverTimeLog, "L", "Users", iIDUsers, Nothing, Nothing, "LogOUT")
+    End Sub
+
+    ''' <summary>Loads the staff grid; codes are shown through the look-up tables.</summary>
+    Public Sub CaricaPersonale()
+        Dim dt As New DataTable
+        Dim da As New OleDbDataAdapter("SELECT D_Anagrafica.IDDipendente AS ID, Titolo, Cognome, Nome, NumPosizione, NumBadge, IDQualifica1, IDServizio, IDEnte, IDStatoLavorativo " & _
+            "FROM D_Anagrafica LEFT JOIN D_Amministrazione ON D_Anagrafica.IDDipendente = D_Amministrazione.IDDipendente ORDER BY Cognome, Nome", dcDBOverTime)
+        da.Fill(dt)
+        dvPersonale = dt.DefaultView
+        dgrPersonale.DataSource = dvPersonale
+        CType(dgrPersonale, DataGridView).Columns("ID").Visible = False
+        dgrPersonale.Columns("NumPosizione").Caption = "N.Posizione"
+        dgrPersonale.Columns("NumBadge").Caption = "N.Badge"
+        dgrPersonale.Columns("IDQualifica1").Caption = "Qualifica"
+        dgrPersonale.Columns("IDServizio").Caption = "Servizio"
+        dgrPersonale.Columns("IDEnte").Caption = "Ente"
+        dgrPersonale.Columns("IDStatoLavorativo").Caption = "Stato"
+        CaricaC1DataGridDaDataTable("IDQualifica1", dtComuni.dtLTQualificaUNI, dgrPersonale)
+        CaricaC1DataGridDaDataTable("IDServizio", dtComuni.dtLTServizio, dgrPersonale)
+        CaricaC1DataGridDaArray("IDEnte", aLTEnte, dgrPersonale)
+        CaricaC1DataGridDaArray("IDStatoLavorativo", aLTStatoLavorativo, dgrPersonale)
+        FiltraPersonale()
+    End Sub
+
+    ''' <summary>Each filter box holds the FilterText of the grid column whose caption is in its Tag.</summary>
+    Private Sub editFiltro_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles editFiltroCognome.TextChanged, editFiltroNome.TextChanged, editFiltroQualifica.TextChanged, editFiltroServizio.TextChanged
+        If dvPersonale Is Nothing Then Exit Sub
+        dgrPersonale.Columns(CStr(CType(sender, TextBox).Tag)).FilterText = CType(sender, TextBox).Text
+        FiltraPersonale()
+    End Sub
+
+    Private Sub FiltraPersonale()
+        dvPersonale.RowFilter = FiltraDataGridPersonale(dgrPersonale)
+    End Sub
+
+    ''' <summary>The IDs of the employees selected in the staff grid (none gives the grid's message).</summary>
+    Public Function DipendentiSelezionati() As ArrayList
+        Dim aID As New ArrayList
+        For Each r As DataGridViewRow In CType(dgrPersonale, DataGridView).SelectedRows
+            aID.Add(CInt(dgrPersonale(r.Index, "ID")))
+        Next
+        If aID.Count = 0 Then MessageBox.Show("Selezionare almeno un dipendente.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Return aID
+    End Function
 
     Private Sub mnuCambiaUtente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCambiaUtente.Click
         Dim frm As New FrmLoginDisconnetti
@@ -24,6 +91,80 @@ Public Class MdiPrincipale
         Dim frm As New FrmLogin_ChangePassword
         frm.ShowDialog(Me)
         frm.Dispose()
+    End Sub
+
+    Private Sub mnuBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBackup.Click
+        Try
+            If CreaBackupDataBase(dcDBOverTime, dcDBOverTimeLog, False) Then
+                MessageBox.Show("Backup eseguito con successo.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Else
+                MessageBox.Show("Backup non eseguito: altri utenti sono connessi.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub mnuCompatta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCompatta.Click
+        If CompattaDataBase(sDriveServer & sPathServer & "\DBOverTime", True) Then
+            MessageBox.Show("Database compattato con successo.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    Private Sub mnuEsportaTempo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEsportaTempo.Click
+        EsportaToTXT_TerminaleTempo(dcDBOverTime)
+    End Sub
+
+    Private Sub mnuComunicazioneEMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuComunicazioneEMail.Click
+        ApriComunicazione(ModVarGlobaliApp.Comunicazione_TipoComunicazione.Varie, "", False)
+    End Sub
+
+    Private Sub ApriComunicazione(ByVal iTipo As Integer, ByVal sTesto As String, ByVal bAutoGenerata As Boolean, Optional ByVal aID As ArrayList = Nothing)
+        If aID Is Nothing Then aID = DipendentiSelezionati()
+        If aID.Count = 0 Then Exit Sub
+        Dim frm As New FrmDipComunicazioneDettaglio
+        frm.oSQLConnection = dcDBOverTime
+        frm.iIDComunicazione = 0
+        frm.aIDDipendente = aID
+        frm.iIDTipoComunicazione = iTipo
+        frm.sEMail_Subject = If(bAutoGenerata, "Anomalie del cartellino", "")
+        frm.sEMail_Body = sTesto
+        frm.bAutoGenerata = bAutoGenerata
+        frm.ShowDialog(Me)
+        frm.Dispose()
+    End Sub
+
+    Private Sub mnuComunicazioneSMS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuComunicazioneSMS.Click
+        Dim aID As ArrayList = DipendentiSelezionati()
+        If aID.Count = 0 Then Exit Sub
+        Dim frm As New FrmDipComunicazioneDettaglio_SMS
+        frm.oSQLConnection = dcDBOverTime
+        frm.iIDComunicazione = 0
+        frm.aIDDipendente = aID
+        frm.iIDTipoComunicazione = ModVarGlobaliApp.Comunicazione_TipoComunicazione.Varie
+        frm.sSMS_Testo = ""
+        frm.bAutoGenerata = False
+        frm.ShowDialog(Me)
+        frm.Dispose()
+    End Sub
+
+    ''' <summary>The timecard anomalies of the selected employee in the previous month, sent as a notice.</summary>
+    Private Sub mnuAnomalieCartellino_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAnomalieCartellino.Click
+        Dim aID As ArrayList = DipendentiSelezionati()
+        If aID.Count = 0 Then Exit Sub
+        Dim dDal As Date = DateSerial(Today.Year, Today.Month - 1, 1)
+        Dim sTesto As String
+        dcDBOverTime.Open()
+        Try
+            sTesto = Comunicazione_DetAnomalieCartellino(dcDBOverTime, CInt(aID(0)), dDal, dDal.AddMonths(1).AddDays(-1))
+        Finally
+            dcDBOverTime.Close()
+        End Try
+        If sTesto = "" Then
+            MessageBox.Show("Nessuna anomalia nel cartellino del mese precedente.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            ApriComunicazione(ModVarGlobaliApp.Comunicazione_TipoComunicazione.AnomaliaCartellino, sTesto, True, New ArrayList(New Object() {aID(0)}))
+        End If
     End Sub
 
     Private Sub mnuEsci_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEsci.Click

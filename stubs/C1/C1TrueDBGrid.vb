@@ -128,14 +128,28 @@ Namespace C1.Win.C1TrueDBGrid
     ''' <summary>One field of the grid's data source; its Caption is the field name.</summary>
     Public Class C1DataColumn
 
+        Private sCaption As String
+
         Friend Sub New(ByVal grid As C1TrueDBGrid, ByVal sDataField As String)
             DataField = sDataField
-            Caption = sDataField
             ValueItems.oGrid = grid
+            sCaption = sDataField
         End Sub
 
         Public ReadOnly Property DataField As String
-        Public ReadOnly Property Caption As String
+
+        ''' <summary>The column's header text (the field name until set).</summary>
+        Public Property Caption As String
+            Get
+                Return sCaption
+            End Get
+            Set(ByVal value As String)
+                sCaption = value
+                For Each col As DataGridViewColumn In CType(ValueItems.oGrid, DataGridView).Columns
+                    If String.Equals(col.DataPropertyName, DataField, StringComparison.OrdinalIgnoreCase) Then col.HeaderText = value
+                Next
+            End Set
+        End Property
         Public Property FilterText As String = ""
         Public ReadOnly Property ValueItems As New Global.C1.Win.C1TrueDBGrid.ValueItems
 

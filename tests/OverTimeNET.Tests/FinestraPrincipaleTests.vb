@@ -1,0 +1,83 @@
+Imports System.IO
+
+''' <summary>J6-J8: the main window's start work, staff grid and filter, database maintenance, the Tempo export.</summary>
+Public Class FinestraPrincipaleTests
+    Private Const DB As String = "Server/DBOverTime.mdb"
+
+    ''' <summary>Three employees, two of them with the qualification "MED - Medico".</summary>
+    Friend Shared Sub CreaPersonale(ByVal cartella As CartellaDiProva)
+        cartella.Esegui(DB, "INSERT INTO LTQualifica (Codice, Descrizione, IDEnte1) VALUES ('INF', 'Infermiere', -1), ('MED', 'Medico', -1)")
+        cartella.Esegui(DB, "INSERT INTO D_Anagrafica (IDDipendente, Cognome, Nome, EMail) VALUES (1, 'ROSSI', 'MARIO', 'mario@example.org'), (2, 'BIANCHI', 'ADA', 'ada@example.org'), (3, 'VERDI', 'LUCA', NULL)")
+        cartella.Esegui(DB, "INSERT INTO D_Amministrazione (IDDipendente, NumPosizione, NumBadge, IDQualifica1, IDEnte, IDStatoLavorativo) VALUES (1, '101', '1001', 1, 1, 1), (2, '102', '1002', 2, 1, 1), (3, '103', '1003', 2, 1, 2)")
+    End Sub
+
+    ''' <summary>Shows the main window behind the log-in, runs the action on it, then closes it.</summary>
+    Friend Shared Sub ConFinestraPrincipale(ByVal gf As GestoreFinestre, ByVal azione As Action(Of MdiPrincipale))
+        gf.Esegui(Sub()
+                      Dim frm As New MdiPrincipale
+                      frm.Show()
+                      Try
+                          azione(frm)
+                      Finally
+                          frm.Close()
+                      End Try
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Avvio_CaricaGrigliaConfigELog_EIlFiltroRestringe()
+        Using cartella As New CartellaDiProva
+            CreaPersonale(cartella)
+            Dim iRighe, iFiltrate As Integer
+            ConFinestraPrincipale(New GestoreFinestre, Sub(frm)
+                                                           iRighe = CType(frm.dgrPersonale, DataGridView).Rows.Count
+                                                           frm.editFiltroQualifica.Text = "MED"
+                                                           iFiltrate = CType(frm.dgrPersonale, DataGridView).Rows.Count
+                                                       End Sub)
+            Assert.Equal(3, iRighe)
+            Assert.Equal(2, iFiltrate)
+            Assert.NotNull(dtComuni)
+            Assert.Equal("720", cartella.Esegui(DB, "SELECT Valore FROM Config WHERE Campo = 'SalAcc_Co2_Co#_RifEntrata'"))
+            Assert.Equal("LogIN,LogOUT", cartella.Esegui("Server/DBOverTimeLog.mdb", "SELECT group_concat(Valori) FROM Log WHERE Terminale = ?", sIDTerminale))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Backup_CreaIlDatabaseDiManutenzioneEloZip()
+        Using cartella As New CartellaDiProva
+            CreaPersonale(cartella)
+            Directory.CreateDirectory(Path.Combine(cartella.Radice, "Server/Backup"))
+            Dim gf As New GestoreFinestre
+            ConFinestraPrincipale(gf, Sub(frm) frm.mnuBackup.PerformClick())
+            Assert.Equal("Backup eseguito con successo.", gf.Messaggi(0))
+            Assert.Equal(3L, cartella.Esegui("Server/DBOverTimeMnt.mdb", "SELECT Count(*) FROM D_Anagrafica"))
+            Using zip = IO.Compression.ZipFile.OpenRead(Path.Combine(cartella.Radice, "Server/DBOverTimeMnt.zip"))
+                Assert.Equal({"DBOverTimeLogMnt.mdb", "DBOverTimeMnt.mdb"}, (From e In zip.Entries Select e.Name Order By Name).ToArray)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Backup_ConAltriUtentiConnessi_NonVieneEseguito()
+        Using cartella As New CartellaDiProva
+            cartella.Esegui("Server/DBOverTimeLog.mdb", "INSERT INTO Log (Data, Terminale, Valori) VALUES (?, 'PC09', 'LogIN')", Today.ToString("yyyy-MM-dd 00:00:00"))
+            Dim gf As New GestoreFinestre
+            ConFinestraPrincipale(gf, Sub(frm) frm.mnuBackup.PerformClick())
+            Assert.Equal("Backup non eseguito: altri utenti sono connessi.", gf.Messaggi(0))
+            Assert.False(File.Exists(Path.Combine(cartella.Radice, "Server/DBOverTimeMnt.zip")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EsportaTempo_ScriveUnaRigaATracciatoFissoPerDipendente()
+        Using cartella As New CartellaDiProva
+            CreaPersonale(cartella)
+            ConFinestraPrincipale(New GestoreFinestre, Sub(frm) frm.mnuEsportaTempo.PerformClick())
+            Dim aRighe = File.ReadAllLines(Path.Combine(cartella.Radice, "Server/Anagrafica.Txt"))
+            Assert.Equal(3, aRighe.Length)
+            Assert.Equal("V  100000000102BIANCHI", aRighe(0).Substring(0, 22))
+            Assert.StartsWith("C", aRighe(2))
+            Assert.Equal(128, aRighe(0).Length)
+        End Using
+    End Sub
+End Class
