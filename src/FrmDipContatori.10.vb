@@ -91,7 +91,7 @@ Partial Public Class FrmDipContatori
         btnRicalcolaContatori.Enabled = Not (editID.Text.Trim = "0")
     End Sub
 
-    Private Sub TabContenitore_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabContenitore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabContenitore.Click
 
         AbilitaBtnToolBar(sModalitaForm)
 

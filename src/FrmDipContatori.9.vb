@@ -325,6 +325,7 @@ Partial Public Class FrmDipContatori
             '<<FINE BANCA DELLE ORE>>
 
             dsR_Contatori.R_Contatori.Rows.Add(dr)
+            iPosizione = dsR_Contatori.R_Contatori.Rows.Count - 1
 
         ElseIf sModalitaForm = "Modifica" Then
 

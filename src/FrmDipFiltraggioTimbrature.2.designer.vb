@@ -61,7 +61,7 @@ Partial Public Class FrmDipFiltraggioTimbrature
         "trato, F3_Uscita1, F3_Uscita2, F3_UscitaAuto, F3_UscitaFiltrata, F4_ApplicaMansio" & _
         "ne, F4_ApplicaTurno, F4_Entrata1, F4_Entrata2, F4_EntrataAuto, F4_EntrataFiltrata" & _
         ", F4_Totale1, F4_Totale2, F4_TotaleFiltrato, F4_Uscita1, F4_Uscita2, F4_UscitaAut" & _
-        "o, F4_UscitaFiltrata, IDDipendente, IDSchemaLavoro) VALUES (?, ?, ?, ?, ?, ?, ?, " & _
+        "o, F4_UscitaFiltrata, IDDipendente, IDSchemaLavoro) VALUES (?, ?, ?, ?, ?, ?, ?, ?, " & _
         "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?" & _
         ", ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand1.Connection = Me.dcDBOverTime

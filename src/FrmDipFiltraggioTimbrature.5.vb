@@ -163,8 +163,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
 
         ' The stored value has to match an ID in this band's lookup table for the matching
         ' description to show.
-        cbFiltroF1_ApplicaTurno.SelectedValue = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F1_ApplicaTurno")
-        cbFiltroF1_ApplicaMansione.SelectedValue = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F1_ApplicaMansione")
+        cbFiltroF1_ApplicaTurno.SelectedValue = CInt(ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F1_ApplicaTurno"))
+        cbFiltroF1_ApplicaMansione.SelectedValue = CInt(ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F1_ApplicaMansione"))
 
 
         editF2_Entrata1.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F2_Entrata1")
@@ -181,8 +181,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
         editF2_Totale2.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F2_Totale2")
         editF2_TotaleFiltrato.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F2_TotaleFiltrato")
 
-        cbFiltroF2_ApplicaTurno.SelectedValue = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F2_ApplicaTurno")
-        cbFiltroF2_ApplicaMansione.SelectedValue = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F2_ApplicaMansione")
+        cbFiltroF2_ApplicaTurno.SelectedValue = CInt(ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F2_ApplicaTurno"))
+        cbFiltroF2_ApplicaMansione.SelectedValue = CInt(ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F2_ApplicaMansione"))
 
         editF3_Entrata1.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F3_Entrata1")
         editF3_Entrata2.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F3_Entrata2")
@@ -198,8 +198,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
         editF3_Totale2.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F3_Totale2")
         editF3_TotaleFiltrato.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F3_TotaleFiltrato")
 
-        cbFiltroF3_ApplicaTurno.SelectedValue = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F3_ApplicaTurno")
-        cbFiltroF3_ApplicaMansione.SelectedValue = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F3_ApplicaMansione")
+        cbFiltroF3_ApplicaTurno.SelectedValue = CInt(ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F3_ApplicaTurno"))
+        cbFiltroF3_ApplicaMansione.SelectedValue = CInt(ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F3_ApplicaMansione"))
 
         editF4_Entrata1.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F4_Entrata1")
         editF4_Entrata2.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F4_Entrata2")
@@ -215,8 +215,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
         editF4_Totale2.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F4_Totale2")
         editF4_TotaleFiltrato.Text = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F4_TotaleFiltrato")
 
-        cbFiltroF4_ApplicaTurno.SelectedValue = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F4_ApplicaTurno")
-        cbFiltroF4_ApplicaMansione.SelectedValue = ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F4_ApplicaMansione")
+        cbFiltroF4_ApplicaTurno.SelectedValue = CInt(ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F4_ApplicaTurno"))
+        cbFiltroF4_ApplicaMansione.SelectedValue = CInt(ds_FiltraggioOrario.D_FiltraggioOrario.Rows(i)("F4_ApplicaMansione"))
 
     End Sub
 
@@ -242,8 +242,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
 
         ' The same rule applies as with the dataset: the cell value has to match an ID in the
         ' band's lookup for the combo to show it.
-        cbFiltroF1_ApplicaTurno.SelectedValue = dgrLT(i, "F1_ApplicaTurno")
-        cbFiltroF1_ApplicaMansione.SelectedValue = dgrLT(i, "F1_ApplicaMansione")
+        cbFiltroF1_ApplicaTurno.SelectedValue = CInt(dgrLT(i, "F1_ApplicaTurno"))
+        cbFiltroF1_ApplicaMansione.SelectedValue = CInt(dgrLT(i, "F1_ApplicaMansione"))
 
         editF2_Entrata1.Text = dgrLT(i, "F2_Entrata1")
         editF2_Entrata2.Text = dgrLT(i, "F2_Entrata2")
@@ -259,8 +259,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
         editF2_Totale2.Text = dgrLT(i, "F2_Totale2")
         editF2_TotaleFiltrato.Text = dgrLT(i, "F2_TotaleFiltrato")
 
-        cbFiltroF2_ApplicaTurno.SelectedValue = dgrLT(i, "F2_ApplicaTurno")
-        cbFiltroF2_ApplicaMansione.SelectedValue = dgrLT(i, "F2_ApplicaMansione")
+        cbFiltroF2_ApplicaTurno.SelectedValue = CInt(dgrLT(i, "F2_ApplicaTurno"))
+        cbFiltroF2_ApplicaMansione.SelectedValue = CInt(dgrLT(i, "F2_ApplicaMansione"))
 
         editF3_Entrata1.Text = dgrLT(i, "F3_Entrata1")
         editF3_Entrata2.Text = dgrLT(i, "F3_Entrata2")
@@ -276,8 +276,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
         editF3_Totale2.Text = dgrLT(i, "F3_Totale2")
         editF3_TotaleFiltrato.Text = dgrLT(i, "F3_TotaleFiltrato")
 
-        cbFiltroF3_ApplicaTurno.SelectedValue = dgrLT(i, "F3_ApplicaTurno")
-        cbFiltroF3_ApplicaMansione.SelectedValue = dgrLT(i, "F3_ApplicaMansione")
+        cbFiltroF3_ApplicaTurno.SelectedValue = CInt(dgrLT(i, "F3_ApplicaTurno"))
+        cbFiltroF3_ApplicaMansione.SelectedValue = CInt(dgrLT(i, "F3_ApplicaMansione"))
 
 
         editF4_Entrata1.Text = dgrLT(i, "F4_Entrata1")
@@ -294,8 +294,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
         editF4_Totale2.Text = dgrLT(i, "F4_Totale2")
         editF4_TotaleFiltrato.Text = dgrLT(i, "F4_TotaleFiltrato")
 
-        cbFiltroF4_ApplicaTurno.SelectedValue = dgrLT(i, "F4_ApplicaTurno")
-        cbFiltroF4_ApplicaMansione.SelectedValue = dgrLT(i, "F4_ApplicaMansione")
+        cbFiltroF4_ApplicaTurno.SelectedValue = CInt(dgrLT(i, "F4_ApplicaTurno"))
+        cbFiltroF4_ApplicaMansione.SelectedValue = CInt(dgrLT(i, "F4_ApplicaMansione"))
 
     End Sub
 
@@ -323,7 +323,7 @@ Partial Public Class FrmDipFiltraggioTimbrature
         ' FindStringExact returns -1 when no item reads exactly "Mattina", and index -1 leaves the
         ' combo with no selection.
         cbFiltroF1_ApplicaTurno.SelectedIndex = cbFiltroF1_ApplicaTurno.FindStringExact("Mattina")
-        cbFiltroF1_ApplicaMansione.SelectedValue = "0"
+        cbFiltroF1_ApplicaMansione.SelectedValue = 0
 
         editF2_Entrata1.Text = ""
         editF2_Entrata2.Text = ""
@@ -337,8 +337,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
         editF2_Totale2.Text = ""
         editF2_TotaleFiltrato.Text = ""
         ' Bands 2 to 4 select their default shift by ID "0", unlike band 1.
-        cbFiltroF2_ApplicaTurno.SelectedValue = "0"
-        cbFiltroF2_ApplicaMansione.SelectedValue = "0"
+        cbFiltroF2_ApplicaTurno.SelectedValue = 0
+        cbFiltroF2_ApplicaMansione.SelectedValue = 0
 
         editF3_Entrata1.Text = ""
         editF3_Entrata2.Text = ""
@@ -351,8 +351,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
         editF3_Totale1.Text = ""
         editF3_Totale2.Text = ""
         editF3_TotaleFiltrato.Text = ""
-        cbFiltroF3_ApplicaTurno.SelectedValue = "0"
-        cbFiltroF3_ApplicaMansione.SelectedValue = "0"
+        cbFiltroF3_ApplicaTurno.SelectedValue = 0
+        cbFiltroF3_ApplicaMansione.SelectedValue = 0
 
         editF4_Entrata1.Text = ""
         editF4_Entrata2.Text = ""
@@ -365,8 +365,8 @@ Partial Public Class FrmDipFiltraggioTimbrature
         editF4_Totale1.Text = ""
         editF4_Totale2.Text = ""
         editF4_TotaleFiltrato.Text = ""
-        cbFiltroF4_ApplicaTurno.SelectedValue = "0"
-        cbFiltroF4_ApplicaMansione.SelectedValue = "0"
+        cbFiltroF4_ApplicaTurno.SelectedValue = 0
+        cbFiltroF4_ApplicaMansione.SelectedValue = 0
 
     End Sub
 

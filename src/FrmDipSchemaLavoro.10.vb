@@ -8,7 +8,7 @@ Partial Public Class FrmDipSchemaLavoro
 	'-------------------------------------------------------------------------------------------------
 	Private Sub InizializzaCampiDataGrid(ByVal i As Integer)
 		' Inizializza i controlli con i dati del DataGrid
-		cbContratto.SelectedValue = dgrLT(i, "IDContratto")
+		cbContratto.SelectedValue = CInt(dgrLT(i, "IDContratto"))
 		cbConteggio.SelectedValue = dgrLT(i, "IDConteggio")
 		' The stored option must lie within this control's Minimum and Maximum, or setting Value
 		' throws.
@@ -22,7 +22,7 @@ Partial Public Class FrmDipSchemaLavoro
 		editF1_OreDovute.Text = IIf(Not IsDate(dgrLT(i, "F1_OreDovute")), "", dgrLT(i, "F1_OreDovute"))
 		' A null shift selects the item whose value is "0" rather than leaving the previous row's
 		' choice in place.
-		cbOrarioF1_ApplicaTurno.SelectedValue = IIf(IsDBNull(dgrLT(i, "F1_ApplicaTurno")), "0", dgrLT(i, "F1_ApplicaTurno"))
+		cbOrarioF1_ApplicaTurno.SelectedValue = CInt(IIf(IsDBNull(dgrLT(i, "F1_ApplicaTurno")), "0", dgrLT(i, "F1_ApplicaTurno")))
 		' One stored field feeds six checkboxes by position. Index 0 to 5 follows the order Monday
 		' to Saturday, so reordering these lines or indexes changes which day each box reflects.
 		chkF1_ApplicaLun.Checked = GetCheckBoxAttivato(dgrLT(i, "F1_ApplicaGiorno"), 0)
@@ -35,7 +35,7 @@ Partial Public Class FrmDipSchemaLavoro
 		editF2_Entrata.Text = IIf(Not IsDate(dgrLT(i, "F2_Entrata")), "", dgrLT(i, "F2_Entrata"))
 		editF2_Uscita.Text = IIf(Not IsDate(dgrLT(i, "F2_Uscita")), "", dgrLT(i, "F2_Uscita"))
 		editF2_OreDovute.Text = IIf(Not IsDate(dgrLT(i, "F2_OreDovute")), "", dgrLT(i, "F2_OreDovute"))
-		cbOrarioF2_ApplicaTurno.SelectedValue = IIf(IsDBNull(dgrLT(i, "F2_ApplicaTurno")), "0", dgrLT(i, "F2_ApplicaTurno"))
+		cbOrarioF2_ApplicaTurno.SelectedValue = CInt(IIf(IsDBNull(dgrLT(i, "F2_ApplicaTurno")), "0", dgrLT(i, "F2_ApplicaTurno")))
 		chkF2_ApplicaLun.Checked = GetCheckBoxAttivato(dgrLT(i, "F2_ApplicaGiorno"), 0)
 		chkF2_ApplicaMar.Checked = GetCheckBoxAttivato(dgrLT(i, "F2_ApplicaGiorno"), 1)
 		chkF2_ApplicaMer.Checked = GetCheckBoxAttivato(dgrLT(i, "F2_ApplicaGiorno"), 2)
@@ -46,7 +46,7 @@ Partial Public Class FrmDipSchemaLavoro
 		editF3_Entrata.Text = IIf(Not IsDate(dgrLT(i, "F3_Entrata")), "", dgrLT(i, "F3_Entrata"))
 		editF3_Uscita.Text = IIf(Not IsDate(dgrLT(i, "F3_Uscita")), "", dgrLT(i, "F3_Uscita"))
 		editF3_OreDovute.Text = IIf(Not IsDate(dgrLT(i, "F3_OreDovute")), "", dgrLT(i, "F3_OreDovute"))
-		cbOrarioF3_ApplicaTurno.SelectedValue = IIf(IsDBNull(dgrLT(i, "F3_ApplicaTurno")), "0", dgrLT(i, "F3_ApplicaTurno"))
+		cbOrarioF3_ApplicaTurno.SelectedValue = CInt(IIf(IsDBNull(dgrLT(i, "F3_ApplicaTurno")), "0", dgrLT(i, "F3_ApplicaTurno")))
 		chkF3_ApplicaLun.Checked = GetCheckBoxAttivato(dgrLT(i, "F3_ApplicaGiorno"), 0)
 		chkF3_ApplicaMar.Checked = GetCheckBoxAttivato(dgrLT(i, "F3_ApplicaGiorno"), 1)
 		chkF3_ApplicaMer.Checked = GetCheckBoxAttivato(dgrLT(i, "F3_ApplicaGiorno"), 2)
@@ -57,7 +57,7 @@ Partial Public Class FrmDipSchemaLavoro
 		editF4_Entrata.Text = IIf(Not IsDate(dgrLT(i, "F4_Entrata")), "", dgrLT(i, "F4_Entrata"))
 		editF4_Uscita.Text = IIf(Not IsDate(dgrLT(i, "F4_Uscita")), "", dgrLT(i, "F4_Uscita"))
 		editF4_OreDovute.Text = IIf(Not IsDate(dgrLT(i, "F4_OreDovute")), "", dgrLT(i, "F4_OreDovute"))
-		cbOrarioF4_ApplicaTurno.SelectedValue = IIf(IsDBNull(dgrLT(i, "F4_ApplicaTurno")), "0", dgrLT(i, "F4_ApplicaTurno"))
+		cbOrarioF4_ApplicaTurno.SelectedValue = CInt(IIf(IsDBNull(dgrLT(i, "F4_ApplicaTurno")), "0", dgrLT(i, "F4_ApplicaTurno")))
 		chkF4_ApplicaLun.Checked = GetCheckBoxAttivato(dgrLT(i, "F4_ApplicaGiorno"), 0)
 		chkF4_ApplicaMar.Checked = GetCheckBoxAttivato(dgrLT(i, "F4_ApplicaGiorno"), 1)
 		chkF4_ApplicaMer.Checked = GetCheckBoxAttivato(dgrLT(i, "F4_ApplicaGiorno"), 2)
@@ -73,7 +73,7 @@ Partial Public Class FrmDipSchemaLavoro
 		chkREMP_ApplicaVen.Checked = GetCheckBoxAttivato(dgrLT(i, "REMP_ApplicaGiorno"), 4)
 		chkREMP_ApplicaSab.Checked = GetCheckBoxAttivato(dgrLT(i, "REMP_ApplicaGiorno"), 5)
 
-		cbPartTime.SelectedValue = dgrLT(i, "PartTime")
+		cbPartTime.SelectedValue = CInt(dgrLT(i, "PartTime"))
 		editPP_Totale.Text = IIf(Not IsDate(dgrLT(i, "PP_Totale")), "", dgrLT(i, "PP_Totale"))
 		editPP_Minima.Text = IIf(Not IsDate(dgrLT(i, "PP_Minima")), "", dgrLT(i, "PP_Minima"))
 		editPP_TogliDopo.Text = IIf(Not IsDate(dgrLT(i, "PP_TogliDopo")), "", dgrLT(i, "PP_TogliDopo"))

@@ -132,7 +132,7 @@ Partial Public Class FrmDipSchemaLavoro
             chkREMP_ApplicaSab.Checked = False
 
             'ParTime
-            cbPartTime.SelectedValue = "0"
+            cbPartTime.SelectedValue = 0
             editPP_Totale.Text = ""
             editPP_Minima.Text = ""
             editPP_TogliDopo.Text = ""

@@ -16,7 +16,7 @@ Partial Public Class FrmDipSchemaLavoro
 
 #Region " Metodi Form "
 
-    Private Sub TabContenitore_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabContenitore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabContenitore.Click
         AbilitaBtnToolBar(sModalitaTabOrarioLavoro)
 
         If TabContenitore.SelectedTab.Name = "TabOrarioLavoro" Then
@@ -438,8 +438,8 @@ Partial Public Class FrmDipSchemaLavoro
 
 #End Region
 
-    Private Sub editOrarioValido_Al_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
-        If (dtpValido_Dal.Value) <= (dtpValido_Al.Value) Then
+    Private Sub editOrarioValido_Al_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dtpValido_Al.Validating
+        If (dtpValido_Dal.Value) >= (dtpValido_Al.Value) Then
             e.Cancel = True
             MessageBox.Show("La data di fine validità conteggio deve essere successiva alla data di inizio validità conteggio.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If

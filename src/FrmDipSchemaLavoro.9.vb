@@ -11,7 +11,7 @@ Partial Public Class FrmDipSchemaLavoro
     Private Sub InizializzaCampi(ByVal i As Integer)
         editID.Text = dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("ID")
 
-        cbContratto.SelectedValue = dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("IDContratto")
+        cbContratto.SelectedValue = CInt(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("IDContratto"))
         cbConteggio.SelectedValue = dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("IDConteggio")
 
         ' NumericUpDown.Value raises ArgumentOutOfRangeException for a value outside
@@ -30,7 +30,7 @@ Partial Public Class FrmDipSchemaLavoro
         editF1_OreDovute.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F1_OreDovute")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F1_OreDovute"), "")
         ' A null shift falls back to the value "0". Unlike the day flags below, this column may be
         ' null.
-        cbOrarioF1_ApplicaTurno.SelectedValue = IIf(IsDBNull(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F1_ApplicaTurno")), "0", dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F1_ApplicaTurno"))
+        cbOrarioF1_ApplicaTurno.SelectedValue = CInt(IIf(IsDBNull(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F1_ApplicaTurno")), "0", dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F1_ApplicaTurno")))
         ' ApplicaGiorno is read as a string, and each box takes one position, 0 to 5, in the order
         ' Lun to Sab. CStr raises InvalidCastException on DBNull, so this column must never be
         ' null. Renumbering a position changes which stored flag that box reflects.
@@ -44,7 +44,7 @@ Partial Public Class FrmDipSchemaLavoro
         editF2_Entrata.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_Entrata")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_Entrata"), "")
         editF2_Uscita.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_Uscita")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_Uscita"), "")
         editF2_OreDovute.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_OreDovute")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_OreDovute"), "")
-        cbOrarioF2_ApplicaTurno.SelectedValue = IIf(IsDBNull(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_ApplicaTurno")), "0", dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_ApplicaTurno"))
+        cbOrarioF2_ApplicaTurno.SelectedValue = CInt(IIf(IsDBNull(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_ApplicaTurno")), "0", dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_ApplicaTurno")))
         chkF2_ApplicaLun.Checked = GetCheckBoxAttivato(CStr(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_ApplicaGiorno")), 0)
         chkF2_ApplicaMar.Checked = GetCheckBoxAttivato(CStr(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_ApplicaGiorno")), 1)
         chkF2_ApplicaMer.Checked = GetCheckBoxAttivato(CStr(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F2_ApplicaGiorno")), 2)
@@ -55,7 +55,7 @@ Partial Public Class FrmDipSchemaLavoro
         editF3_Entrata.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_Entrata")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_Entrata"), "")
         editF3_Uscita.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_Uscita")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_Uscita"), "")
         editF3_OreDovute.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_OreDovute")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_OreDovute"), "")
-        cbOrarioF3_ApplicaTurno.SelectedValue = IIf(IsDBNull(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_ApplicaTurno")), "0", dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_ApplicaTurno"))
+        cbOrarioF3_ApplicaTurno.SelectedValue = CInt(IIf(IsDBNull(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_ApplicaTurno")), "0", dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_ApplicaTurno")))
         chkF3_ApplicaLun.Checked = GetCheckBoxAttivato(CStr(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_ApplicaGiorno")), 0)
         chkF3_ApplicaMar.Checked = GetCheckBoxAttivato(CStr(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_ApplicaGiorno")), 1)
         chkF3_ApplicaMer.Checked = GetCheckBoxAttivato(CStr(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F3_ApplicaGiorno")), 2)
@@ -66,7 +66,7 @@ Partial Public Class FrmDipSchemaLavoro
         editF4_Entrata.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_Entrata")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_Entrata"), "")
         editF4_Uscita.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_Uscita")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_Uscita"), "")
         editF4_OreDovute.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_OreDovute")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_OreDovute"), "")
-        cbOrarioF4_ApplicaTurno.SelectedValue = IIf(IsDBNull(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_ApplicaTurno")), "0", dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_ApplicaTurno"))
+        cbOrarioF4_ApplicaTurno.SelectedValue = CInt(IIf(IsDBNull(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_ApplicaTurno")), "0", dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_ApplicaTurno")))
         chkF4_ApplicaLun.Checked = GetCheckBoxAttivato(CStr(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_ApplicaGiorno")), 0)
         chkF4_ApplicaMar.Checked = GetCheckBoxAttivato(CStr(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_ApplicaGiorno")), 1)
         chkF4_ApplicaMer.Checked = GetCheckBoxAttivato(CStr(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("F4_ApplicaGiorno")), 2)
@@ -85,7 +85,7 @@ Partial Public Class FrmDipSchemaLavoro
 
         ' There is no DBNull guard here, unlike the band shifts, so a null PartTime is passed
         ' straight to SelectedValue.
-        cbPartTime.SelectedValue = dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("PartTime")
+        cbPartTime.SelectedValue = CInt(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("PartTime"))
         editPP_Totale.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("PP_Totale")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("PP_Totale"), "")
         editPP_Minima.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("PP_Minima")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("PP_Minima"), "")
         editPP_TogliDopo.Text = IIf(IsDate(dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("PP_TogliDopo")), dsD_SchemaLavoro.D_SchemaLavoro.Rows(i)("PP_TogliDopo"), "")

@@ -24,6 +24,7 @@ Partial Class MdiPrincipale
     Friend WithEvents mnuSeparatore2 As System.Windows.Forms.MenuItem
     Friend WithEvents mnuEsci As System.Windows.Forms.MenuItem
     Friend WithEvents mnuPersonale As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuContatori As System.Windows.Forms.MenuItem
     Friend WithEvents mnuComunicazioni As System.Windows.Forms.MenuItem
     Friend WithEvents mnuComunicazioneEMail As System.Windows.Forms.MenuItem
     Friend WithEvents mnuComunicazioneSMS As System.Windows.Forms.MenuItem
@@ -53,6 +54,7 @@ Partial Class MdiPrincipale
         Me.mnuSeparatore2 = New System.Windows.Forms.MenuItem
         Me.mnuEsci = New System.Windows.Forms.MenuItem
         Me.mnuPersonale = New System.Windows.Forms.MenuItem
+        Me.mnuContatori = New System.Windows.Forms.MenuItem
         Me.mnuComunicazioni = New System.Windows.Forms.MenuItem
         Me.mnuComunicazioneEMail = New System.Windows.Forms.MenuItem
         Me.mnuComunicazioneSMS = New System.Windows.Forms.MenuItem
@@ -86,6 +88,8 @@ Partial Class MdiPrincipale
         Me.mnuSeparatore2.Text = "-"
         Me.mnuEsci.Text = "&Esci"
         Me.mnuPersonale.Text = "&Personale"
+        Me.mnuPersonale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuContatori})
+        Me.mnuContatori.Text = "&Contatori..."
         Me.mnuComunicazioni.Text = "&Comunicazioni"
         Me.mnuComunicazioni.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuComunicazioneEMail, Me.mnuComunicazioneSMS, Me.mnuAnomalieCartellino})
         Me.mnuComunicazioneEMail.Text = "Comunicazione per &e-mail..."

@@ -81,6 +81,25 @@ Public Class MdiPrincipale
         Return aID
     End Function
 
+    ''' <summary>The employee of the grid's current row: ID and "Titolo Cognome Nome" (none gives the grid's message).</summary>
+    Public Function DipendenteCorrente(ByRef iID As Integer, ByRef sDatiDipendente As String) As Boolean
+        Dim iRiga As Integer = dgrPersonale.Row
+        If iRiga < 0 Then
+            MessageBox.Show("Selezionare almeno un dipendente.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Return False
+        End If
+        iID = CInt(dgrPersonale(iRiga, "ID"))
+        sDatiDipendente = Trim(dgrPersonale(iRiga, "Titolo") & " " & dgrPersonale(iRiga, "Cognome") & " " & dgrPersonale(iRiga, "Nome"))
+        Return True
+    End Function
+
+    Private Sub mnuContatori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuContatori.Click
+        Dim frm As New FrmDipContatori
+        If Not DipendenteCorrente(frm.iIDDipendente, frm.sDatiDipendente) Then Exit Sub
+        frm.ShowDialog(Me)
+        frm.Dispose()
+    End Sub
+
     Private Sub mnuCambiaUtente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCambiaUtente.Click
         Dim frm As New FrmLoginDisconnetti
         frm.ShowDialog(Me)
