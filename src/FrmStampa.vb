@@ -31,7 +31,7 @@ Public Class FrmStampa
     ''' </summary>
     Public Shared Function CaricaReport(ByVal sCRReportName As String, ByVal aParametriDiscreti As ArrayList, ByVal aSortFields() As String) As ReportDocument
         Dim crReport As New ReportDocument
-        Dim iCont As Byte
+        Dim iCont As Integer
             crReport.Load(sDriveLocale & sPathLocale & "\CRReports\" & sCRReportName)
             'setto login
             For Each tables As CrystalDecisions.CrystalReports.Engine.Table In crReport.Database.Tables

@@ -25,6 +25,20 @@ Partial Class MdiPrincipale
     Friend WithEvents mnuEsci As System.Windows.Forms.MenuItem
     Friend WithEvents mnuPersonale As System.Windows.Forms.MenuItem
     Friend WithEvents mnuContatori As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSchemaLavoro As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuTimbraturaManuale As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuStrIndMensili As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuTabellone As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuStampe As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuExport As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuVisiteFiscali As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuTimbrature As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPresentiAssenti As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPubblicazioneWeb As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuTabelle As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuLTServizio As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuLTQualifica As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuLTCausale As System.Windows.Forms.MenuItem
     Friend WithEvents mnuComunicazioni As System.Windows.Forms.MenuItem
     Friend WithEvents mnuComunicazioneEMail As System.Windows.Forms.MenuItem
     Friend WithEvents mnuComunicazioneSMS As System.Windows.Forms.MenuItem
@@ -55,6 +69,20 @@ Partial Class MdiPrincipale
         Me.mnuEsci = New System.Windows.Forms.MenuItem
         Me.mnuPersonale = New System.Windows.Forms.MenuItem
         Me.mnuContatori = New System.Windows.Forms.MenuItem
+        Me.mnuSchemaLavoro = New System.Windows.Forms.MenuItem
+        Me.mnuTimbraturaManuale = New System.Windows.Forms.MenuItem
+        Me.mnuStrIndMensili = New System.Windows.Forms.MenuItem
+        Me.mnuTabellone = New System.Windows.Forms.MenuItem
+        Me.mnuStampe = New System.Windows.Forms.MenuItem
+        Me.mnuExport = New System.Windows.Forms.MenuItem
+        Me.mnuVisiteFiscali = New System.Windows.Forms.MenuItem
+        Me.mnuTimbrature = New System.Windows.Forms.MenuItem
+        Me.mnuPresentiAssenti = New System.Windows.Forms.MenuItem
+        Me.mnuPubblicazioneWeb = New System.Windows.Forms.MenuItem
+        Me.mnuTabelle = New System.Windows.Forms.MenuItem
+        Me.mnuLTServizio = New System.Windows.Forms.MenuItem
+        Me.mnuLTQualifica = New System.Windows.Forms.MenuItem
+        Me.mnuLTCausale = New System.Windows.Forms.MenuItem
         Me.mnuComunicazioni = New System.Windows.Forms.MenuItem
         Me.mnuComunicazioneEMail = New System.Windows.Forms.MenuItem
         Me.mnuComunicazioneSMS = New System.Windows.Forms.MenuItem
@@ -76,7 +104,7 @@ Partial Class MdiPrincipale
         '
         'mnuPrincipale
         '
-        Me.mnuPrincipale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuPersonale, Me.mnuComunicazioni})
+        Me.mnuPrincipale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuPersonale, Me.mnuTimbrature, Me.mnuComunicazioni, Me.mnuTabelle})
         Me.mnuFile.Text = "&File"
         Me.mnuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuCambiaUtente, Me.mnuCambiaPassword, Me.mnuSeparatore1, Me.mnuBackup, Me.mnuCompatta, Me.mnuEsportaTempo, Me.mnuSeparatore2, Me.mnuEsci})
         Me.mnuCambiaUtente.Text = "Cambia &utente..."
@@ -88,7 +116,23 @@ Partial Class MdiPrincipale
         Me.mnuSeparatore2.Text = "-"
         Me.mnuEsci.Text = "&Esci"
         Me.mnuPersonale.Text = "&Personale"
-        Me.mnuPersonale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuContatori})
+        Me.mnuPersonale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSchemaLavoro, Me.mnuContatori, Me.mnuTimbraturaManuale, Me.mnuStrIndMensili, Me.mnuTabellone, Me.mnuStampe, Me.mnuExport, Me.mnuVisiteFiscali})
+        Me.mnuTimbrature.Text = "&Timbrature"
+        Me.mnuTimbrature.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuPresentiAssenti, Me.mnuPubblicazioneWeb})
+        Me.mnuTabelle.Text = "T&abelle"
+        Me.mnuTabelle.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuLTServizio, Me.mnuLTQualifica, Me.mnuLTCausale})
+        Me.mnuSchemaLavoro.Text = "&Schema di lavoro..."
+        Me.mnuTimbraturaManuale.Text = "&Timbratura manuale del mese..."
+        Me.mnuStrIndMensili.Text = "S&traordinari e indennità del mese..."
+        Me.mnuTabellone.Text = "Ta&bellone..."
+        Me.mnuStampe.Text = "St&ampe..."
+        Me.mnuExport.Text = "&Export..."
+        Me.mnuVisiteFiscali.Text = "&Visite fiscali..."
+        Me.mnuPresentiAssenti.Text = "&Presenti e assenti..."
+        Me.mnuPubblicazioneWeb.Text = "Pubblicazione &web..."
+        Me.mnuLTServizio.Text = "&Servizi..."
+        Me.mnuLTQualifica.Text = "&Qualifiche..."
+        Me.mnuLTCausale.Text = "&Causali..."
         Me.mnuContatori.Text = "&Contatori..."
         Me.mnuComunicazioni.Text = "&Comunicazioni"
         Me.mnuComunicazioni.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuComunicazioneEMail, Me.mnuComunicazioneSMS, Me.mnuAnomalieCartellino})

@@ -93,11 +93,107 @@ Public Class MdiPrincipale
         Return True
     End Function
 
+    ''' <summary>Opens an employee's form for the employee of the grid's current row.</summary>
+    Private Sub ApriPerDipendente(ByVal frm As Object, Optional ByVal sModalitaForm As String = Nothing)
+        Dim iID As Integer, sDati As String = ""
+        If DipendenteCorrente(iID, sDati) Then
+            frm.iIDDipendente = iID
+            frm.sDatiDipendente = sDati
+            If sModalitaForm IsNot Nothing Then frm.sModalitaForm = sModalitaForm
+            frm.ShowDialog(Me)
+        End If
+        frm.Dispose()
+    End Sub
+
+    ''' <summary>Asks for a month (the first day of the period chosen).</summary>
+    Private Function ScegliMese(ByRef dMese As Date) As Boolean
+        Dim frm As New FrmSelezionaPeriodo
+        frm.Text = "Mese"
+        frm.dtpDal.Value = PrimoGiornoMese(Today)
+        frm.dtpAl.Value = UltimoGiornoMese(Today)
+        ScegliMese = frm.ShowDialog(Me) = DialogResult.OK
+        dMese = PrimoGiornoMese(frm.dtpDal.Value)
+        frm.Dispose()
+    End Function
+
     Private Sub mnuContatori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuContatori.Click
-        Dim frm As New FrmDipContatori
-        If Not DipendenteCorrente(frm.iIDDipendente, frm.sDatiDipendente) Then Exit Sub
+        ApriPerDipendente(New FrmDipContatori)
+    End Sub
+
+    Private Sub mnuSchemaLavoro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSchemaLavoro.Click
+        ApriPerDipendente(New FrmDipSchemaLavoro, "Visione")
+    End Sub
+
+    Private Sub mnuStampe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStampe.Click
+        ApriPerDipendente(New FrmDipStampa, "Visione")
+    End Sub
+
+    Private Sub mnuExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExport.Click
+        ApriPerDipendente(New FrmDipExport, "Visione")
+    End Sub
+
+    Private Sub mnuVisiteFiscali_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVisiteFiscali.Click
+        ApriPerDipendente(New FrmDipVisitaFiscale)
+    End Sub
+
+    ''' <summary>The board of the last three months, as the employee card opens it.</summary>
+    Private Sub mnuTabellone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTabellone.Click
+        Dim frm As New FrmDipTabellone
+        frm.dData = PrimoGiornoMese(DateAdd(DateInterval.Month, -3, Today))
+        frm.dData1 = UltimoGiornoMese(Today)
+        ApriPerDipendente(frm, "Visione")
+    End Sub
+
+    Private Sub mnuTimbraturaManuale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTimbraturaManuale.Click
+        Dim frm As New FrmDipTimbraturaManuale
+        Dim iID As Integer
+        If Not DipendenteCorrente(iID, "") OrElse Not ScegliMese(frm.dMeseAnno) Then Exit Sub
+        ' The form works on the employee's schedules and filters, loaded here.
+        frm.dsD_SchemaLavoroSet = New dsD_SchemaLavoro
+        frm.dsD_FiltraggioOrarioSet = New dsD_FiltraggioOrario
+        Dim da As New OleDbDataAdapter("SELECT * FROM D_SchemaLavoro WHERE IDDipendente = ?", dcDBOverTime)
+        da.SelectCommand.Parameters.Add("IDDipendente", OleDbType.Integer).Value = iID
+        da.Fill(frm.dsD_SchemaLavoroSet.D_SchemaLavoro)
+        da.SelectCommand.CommandText = "SELECT * FROM D_FiltraggioOrario WHERE IDDipendente = ?"
+        da.Fill(frm.dsD_FiltraggioOrarioSet.D_FiltraggioOrario)
+        ApriPerDipendente(frm)
+    End Sub
+
+    Private Sub mnuStrIndMensili_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStrIndMensili.Click
+        Dim frm As New FrmDipStrIndMensili
+        Dim dMese As Date
+        If Not ScegliMese(dMese) Then Exit Sub
+        frm.iAnno = dMese.Year
+        frm.iMese = CByte(dMese.Month)
+        ApriPerDipendente(frm)
+    End Sub
+
+    Private Sub mnuPresentiAssenti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPresentiAssenti.Click
+        Dim frm As New FrmPresentiAssenti
         frm.ShowDialog(Me)
         frm.Dispose()
+    End Sub
+
+    Private Sub mnuPubblicazioneWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPubblicazioneWeb.Click
+        Dim frm As New FrmWebPubblicazione
+        frm.ShowDialog(Me)
+        frm.Dispose()
+    End Sub
+
+    ''' <summary>The look-up table editors; the shared look-up tables are read again afterwards.</summary>
+    Private Sub mnuTabelle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLTServizio.Click, mnuLTQualifica.Click, mnuLTCausale.Click
+        Dim frm As Object
+        If sender Is mnuLTServizio Then
+            frm = New FrmLTServizio
+        ElseIf sender Is mnuLTQualifica Then
+            frm = New FrmLTQualifica
+        Else
+            frm = New FrmLTCausale
+        End If
+        frm.sModalitaForm = "Visione"
+        frm.ShowDialog(Me)
+        frm.Dispose()
+        dtComuni = New DataTableComuni(dcDBOverTime, dcDBWebMovMed_I)
     End Sub
 
     Private Sub mnuCambiaUtente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCambiaUtente.Click

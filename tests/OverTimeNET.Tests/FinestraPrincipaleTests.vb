@@ -80,4 +80,23 @@ Public Class FinestraPrincipaleTests
             Assert.Equal(128, aRighe(0).Length)
         End Using
     End Sub
+    <Fact>
+    Public Sub Menu_ApreIlModuloPerIlDipendenteDellaRigaCorrente()
+        Using cartella As New CartellaDiProva
+            CreaPersonale(cartella)
+            Dim gf As New GestoreFinestre
+            Dim sAperto As String = Nothing
+            gf.AzioneSuFinestra = Sub(f)
+                                      If TypeOf f Is FrmDipVisitaFiscale Then
+                                          sAperto = CType(f, FrmDipVisitaFiscale).iIDDipendente & " " & CType(f, FrmDipVisitaFiscale).sDatiDipendente
+                                          f.Close()
+                                      End If
+                                  End Sub
+            ConFinestraPrincipale(gf, Sub(frm)
+                                          frm.dgrPersonale.Row = 1
+                                          frm.mnuVisiteFiscali.PerformClick()
+                                      End Sub)
+            Assert.Equal("1 ROSSI MARIO", sAperto)
+        End Using
+    End Sub
 End Class

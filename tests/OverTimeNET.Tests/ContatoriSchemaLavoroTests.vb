@@ -1,0 +1,249 @@
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Security.Principal
+Imports System.Threading
+
+''' <summary>J13: counters periods (FrmDipContatori). J14: work schedules (FrmDipSchemaLavoro).</summary>
+Public Class ContatoriSchemaLavoroTests
+    Private Const DB As String = "Server/DBOverTime.mdb"
+    Private Shared ReadOnly iAnno As Integer = Now.Year
+
+    ''' <summary>What the start gives these forms: Italian settings (start.sh), a ReadWrite user, the look-up tables.</summary>
+    Private Shared Sub Prepara()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("it-IT")
+        Thread.CurrentPrincipal = New GenericPrincipal(New GenericIdentity("MARIO"), New String() {"ReadWrite"})
+        dtComuni = New DataTableComuni(CartellaDiProva.Connessione(sConnectionStringDBServer), CartellaDiProva.Connessione(sConnectionStringDBWebMovMed_I))
+    End Sub
+
+    ''' <summary>A click on a toolbar button, as the user makes it.</summary>
+    Private Shared Sub Premi(ByVal tb As ToolBar, ByVal btn As ToolBarButton)
+        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tb, New Object() {New ToolBarButtonClickEventArgs(btn)})
+    End Sub
+
+    Private Shared Sub Lascia(ByVal c As Control)
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Opens the counters as the employee card does; with no period yet the form starts a new one.</summary>
+    Private Shared Function ApriContatori() As FrmDipContatori
+        Dim frm As New FrmDipContatori
+        frm.iIDDipendente = 1
+        frm.sDatiDipendente = "Sig. ROSSI MARIO"
+        frm.Show()
+        Return frm
+    End Function
+
+    Private Shared Function ApriSchema() As FrmDipSchemaLavoro
+        Dim frm As New FrmDipSchemaLavoro
+        frm.sModalitaForm = "Visione"
+        frm.iIDDipendente = 1
+        frm.sDatiDipendente = "Sig. ROSSI MARIO"
+        frm.Show()
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub Contatori_NuovoPeriodo_ResiduiAggiornatiERegistrato()
+        Using cartella As New CartellaDiProva
+            Dim gf As New GestoreFinestre
+            Dim sResiduoGG = "", sResiduoHH = "", sPeriodo = ""
+            gf.Esegui(Sub()
+                          Prepara()
+                          Dim frm = ApriContatori()
+                          frm.nudPR_ConcEsame_Sto.Value = 3
+                          Lascia(frm.nudPR_ConcEsame_Sto)
+                          sResiduoGG = frm.editPR_ConcEsame_Residuo.Text
+                          frm.editPR_H150_Sto.Text = "010.30"
+                          Lascia(frm.editPR_H150_Sto)
+                          sResiduoHH = frm.editPR_H150_Residuo.Text
+                          frm.mnuSchedaRegistra.PerformClick()
+                          sPeriodo = frm.lvRiepContatori.Items(0).SubItems(1).Text
+                          frm.Close()
+                      End Sub)
+            Assert.Empty(gf.Messaggi)
+            Assert.Equal("5", sResiduoGG)
+            Assert.Equal("139:30", sResiduoHH)
+            Assert.Equal("01/01/" & iAnno & "-31/12/" & iAnno, sPeriodo)
+            Assert.Equal(3L, cartella.Esegui(DB, "SELECT PR_ConcEsame_Sto FROM R_Contatori WHERE IDDipendente = 1"))
+            Assert.Equal("010.30", cartella.Esegui(DB, "SELECT PR_H150_Sto FROM R_Contatori WHERE IDDipendente = 1"))
+            Assert.Equal(1L, cartella.Esegui("Server/DBOverTimeLog.mdb", "SELECT COUNT(*) FROM Log WHERE Operazione = 'I' AND Tabella = 'R_Contatori'"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Contatori_PeriodoSovrappostoEResiduoNegativo_Rifiutati()
+        Using cartella As New CartellaDiProva
+            Dim gf As New GestoreFinestre
+            Dim sErrore = ""
+            gf.Risposte.Enqueue(DialogResult.OK)
+            gf.Risposte.Enqueue(DialogResult.No)
+            gf.Esegui(Sub()
+                          Prepara()
+                          Dim frm = ApriContatori()
+                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          ' The next period proposed starts one day after the last one: it overlaps.
+                          Premi(frm.tbForm, frm.tbBtnNuovo)
+                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          frm.dtpValido_Dal.Value = DateSerial(iAnno + 1, 1, 1)
+                          frm.dtpValido_Al.Value = DateSerial(iAnno + 1, 12, 31)
+                          frm.nudPR_ConcEsame_Sto.Value = 9
+                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          sErrore = frm.ErrorProvider1.GetError(frm.editPR_ConcEsame_Residuo)
+                          frm.Close()
+                      End Sub)
+            Assert.Equal(New String() {"Periodo sovrapposto al periodo 01/01/" & iAnno & "-31/12/" & iAnno & ".",
+                                       "Scheda non registrata. Registro i dati modificati?"}, gf.Messaggi.ToArray)
+            Assert.Equal("Non può essere negativo", sErrore)
+            Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM R_Contatori"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Contatori_RicalcoloDaUnMeseDiCartellini()
+        Using cartella As New CartellaDiProva
+            Dim iFerie = CartellaDiProva_Id(cartella, "INSERT INTO LTCausale (Codice, Descrizione, Permesso) VALUES ('CO', 'Ferie', 0)")
+            Dim iBreve = CartellaDiProva_Id(cartella, "INSERT INTO LTCausale (Codice, Descrizione, Permesso) VALUES ('PBREV', 'Permesso breve', -1)")
+            For iGiorno = 2 To 4
+                Cartellino(cartella, iGiorno, iFerie, 0, "00:00")
+            Next
+            Cartellino(cartella, 5, 0, iBreve, "02:00")
+            cartella.Esegui(DB, "INSERT INTO D_Straordinario (IDDipendente, Anno, Mese, Recupero_Maturato, Recupero_Preso, Recupero_PresoCNG, Recupero_PresoCNM, OreDaDare_Maturato, Straordinario_PresoCNA) " &
+                                "VALUES (1, ?, 3, '0005.00', '0000.00', '0000.00', '0000.00', '0000.00', '0000.00')", iAnno)
+            Dim gf As New GestoreFinestre
+            gf.Esegui(Sub()
+                          Prepara()
+                          ' A period of last year, with 10 recovery hours to start from, is shown...
+                          Dim frm = ApriContatori()
+                          frm.dtpValido_Dal.Value = DateSerial(iAnno - 1, 1, 1)
+                          frm.dtpValido_Al.Value = DateSerial(iAnno - 1, 12, 31)
+                          frm.editRecupero_Inizio.Text = "0010.00"
+                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          ' ...when this year's period, starting from 2 hours, is added: its recalculation starts from its own row.
+                          Premi(frm.tbForm, frm.tbBtnNuovo)
+                          frm.dtpValido_Dal.Value = DateSerial(iAnno, 1, 1)
+                          frm.dtpValido_Al.Value = DateSerial(iAnno, 12, 31)
+                          frm.editRecupero_Inizio.Text = "0002.00"
+                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          frm.Close()
+                      End Sub)
+            Assert.Empty(gf.Messaggi)
+            Dim sWhere = " FROM R_Contatori WHERE Valido_Dal >= '" & iAnno & "-01-01'"
+            Assert.Equal(3L, cartella.Esegui(DB, "SELECT COAC_Presi" & sWhere))
+            Assert.Equal("02:00", cartella.Esegui(DB, "SELECT PBrevi_Presi" & sWhere))
+            Assert.Equal("07:00", cartella.Esegui(DB, "SELECT Recupero_Maturato" & sWhere))
+            Assert.Equal(0L, cartella.Esegui(DB, "SELECT COAC_Presi FROM R_Contatori WHERE Valido_Dal < '" & iAnno & "-01-01'"))
+
+            ' The button recalculates the period shown from the timecards as they are now.
+            Cartellino(cartella, 6, iFerie, 0, "00:00")
+            gf.Esegui(Sub()
+                          Prepara()
+                          Dim frm = ApriContatori()
+                          GestoreFinestre.Clicca(frm.btnRicalcolaContatori)
+                          frm.Close()
+                      End Sub)
+            Assert.Equal(4L, cartella.Esegui(DB, "SELECT COAC_Presi" & sWhere))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Contatori_PassaggioAlNuovoAnno()
+        Using cartella As New CartellaDiProva
+            Dim gf As New GestoreFinestre
+            Dim iVoci As Integer
+            gf.Risposte.Enqueue(DialogResult.Yes)
+            gf.Esegui(Sub()
+                          Prepara()
+                          Dim frm = ApriContatori()
+                          frm.nudCOAC_Ist.Value = 28
+                          frm.nudCOAC_Inizio.Value = 20
+                          frm.nudCOAC_Sto.Value = 2
+                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          GestoreFinestre.Clicca(frm.btnPassaggioContatori)
+                          iVoci = frm.lvRiepContatori.Items.Count
+                          frm.Close()
+                      End Sub)
+            Assert.Equal(New String() {"Sei sicuro di voler effettuare il passaggio dei contatori ad un nuovo anno?"}, gf.Messaggi.ToArray)
+            Assert.Equal(2, iVoci)
+            Dim sWhere = " FROM R_Contatori WHERE Valido_Dal = '" & (iAnno + 1) & "-01-01 00:00:00'"
+            Assert.Equal(18L, cartella.Esegui(DB, "SELECT COAP_Inizio" & sWhere))
+            Assert.Equal(28L, cartella.Esegui(DB, "SELECT COAC_Inizio" & sWhere))
+            Assert.Equal(DateSerial(iAnno + 1, 12, 31), cartella.Esegui(DB, "SELECT Valido_Al" & sWhere))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Schema_NuovoCopiatoECancellatoConIFiltraggi()
+        Using cartella As New CartellaDiProva
+            Dim gf As New GestoreFinestre
+            gf.Risposte.Enqueue(DialogResult.Yes)
+            gf.Esegui(Sub()
+                          Prepara()
+                          Dim frm = ApriSchema()
+                          ' No schedule yet: the form opens on a new one with the standard timetable.
+                          frm.chkF1_ApplicaSab.Checked = False
+                          frm.chkArt44_Co3.Checked = True
+                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          ' A new schedule copied from the one shown.
+                          Premi(frm.tbForm, frm.tbBtnNuovo)
+                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          Dim iCopia = CInt(frm.editID.Text)
+                          cartella.Esegui(DB, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro) VALUES (1, ?)", iCopia)
+                          cartella.Esegui(DB, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro) VALUES (1, ?)", iCopia - 1)
+                          gf.Risposte.Enqueue(DialogResult.Yes)
+                          frm.mnuSchedaCancella.PerformClick()
+                          frm.Close()
+                      End Sub)
+            Assert.Equal(New String() {"Creo il nuovo schema in base a quello attualmente selezionato?",
+                                       "Ricordarsi di impostare manualmente i filtraggi" & vbCrLf & "delle timbrature per il nuovo schema.",
+                                       "Sei sicuro di voler Cancellare la Scheda?"}, gf.Messaggi.ToArray)
+            Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_SchemaLavoro"))
+            Assert.Equal("AAAAADD", cartella.Esegui(DB, "SELECT F1_ApplicaGiorno FROM D_SchemaLavoro"))
+            Assert.Equal("ADDDDDDDDD", cartella.Esegui(DB, "SELECT Ind_Art44 FROM D_SchemaLavoro"))
+            Assert.Equal(DateSerial(iAnno, 1, 1), cartella.Esegui(DB, "SELECT Valido_Dal FROM D_SchemaLavoro"))
+            ' Only the filters of the deleted schedule go with it.
+            Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_FiltraggioOrario WHERE IDSchemaLavoro IN (SELECT ID FROM D_SchemaLavoro)"))
+            Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_FiltraggioOrario"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Schema_FineValiditaPrimaDellInizio_Rifiutata()
+        Using cartella As New CartellaDiProva
+            Dim gf As New GestoreFinestre
+            Dim bValido, bRovesciato As Boolean
+            gf.Risposte.Enqueue(DialogResult.OK)
+            gf.Risposte.Enqueue(DialogResult.No)
+            gf.Esegui(Sub()
+                          Prepara()
+                          Dim frm = ApriSchema()
+                          bValido = Convalida(frm.dtpValido_Al)
+                          frm.dtpValido_Al.Value = DateSerial(iAnno - 1, 12, 31)
+                          bRovesciato = Convalida(frm.dtpValido_Al)
+                          frm.dtpValido_Al.Value = DateSerial(iAnno + 1, 12, 31)
+                          frm.Close()
+                      End Sub)
+            Assert.True(bValido)
+            Assert.False(bRovesciato)
+            Assert.Equal(New String() {"La data di fine validità conteggio deve essere successiva alla data di inizio validità conteggio.",
+                                       "Scheda non registrata. Registro i dati modificati?"}, gf.Messaggi.ToArray)
+        End Using
+    End Sub
+
+    ''' <summary>Raises the control's Validating as leaving it does; True when the value is accepted.</summary>
+    Private Shared Function Convalida(ByVal c As Control) As Boolean
+        Dim e As New System.ComponentModel.CancelEventArgs
+        GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {e})
+        Return Not e.Cancel
+    End Function
+
+    Private Shared Function CartellaDiProva_Id(ByVal cartella As CartellaDiProva, ByVal sSql As String) As Integer
+        cartella.Esegui(DB, sSql)
+        Return CInt(cartella.Esegui(DB, "SELECT MAX(ID) FROM LTCausale"))
+    End Function
+
+    ''' <summary>A timecard day of March of this year for employee 1.</summary>
+    Private Shared Sub Cartellino(ByVal cartella As CartellaDiProva, ByVal iGiorno As Integer, ByVal iAssenza As Integer, ByVal iPermesso As Integer, ByVal sOrePermesso As String)
+        cartella.Esegui(DB, "INSERT INTO D_Cartellino (IDDipendente, Data, IDAssenza1, IDPermesso, TotOrePermessoNDR, TotOreDaDarePDR) VALUES (1, ?, ?, ?, ?, '00:00')",
+                        iAnno & "-03-" & iGiorno.ToString("00") & " 00:00:00", iAssenza, iPermesso, sOrePermesso)
+    End Sub
+End Class
