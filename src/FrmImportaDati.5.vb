@@ -106,11 +106,11 @@ Partial Public Class FrmImportaDati
                 ' Jet reads #...# literals as month/day/year whatever the locale. Day 5 of month 3
                 ' must be written 03/05. Both clauses start with AND because ImportDati appends
                 ' them after its own WHERE.
-                sClausolaWherePeriodo = "AND (Data >= #" & Format(dtpPeriodoDal.Value, "MM/dd/yyyy") & "# AND Data <= #" & Format(dtpPeriodoAl.Value, "MM/dd/yyyy") & "#)"
+                sClausolaWherePeriodo = " AND (Data >= #" & Format(dtpPeriodoDal.Value, "MM/dd/yyyy") & "# AND Data <= #" & Format(dtpPeriodoAl.Value, "MM/dd/yyyy") & "#)"
 
                 ' Month window by Anno/Mese, not by date. Example: November of year Y to February
                 ' of Y+1 matches Mese 11-12 of Y and Mese 1-2 of Y+1.
-                sClausolaWhereRicercaStraordinari = "AND ((Anno = " & Me.dtpPeriodoDal.Value.Year.ToString() & " AND Mese >= " & Me.dtpPeriodoDal.Value.Month.ToString() & ")" & _
+                sClausolaWhereRicercaStraordinari = " AND ((Anno = " & Me.dtpPeriodoDal.Value.Year.ToString() & " AND Mese >= " & Me.dtpPeriodoDal.Value.Month.ToString() & ")" & _
                                                 " OR (Anno = " & Me.dtpPeriodoAl.Value.Year.ToString() & " AND Mese <= " & Me.dtpPeriodoAl.Value.Month.ToString() & "))"
 
                 '------------------------------------------------------------------------------------------------------------------
@@ -478,7 +478,7 @@ Partial Public Class FrmImportaDati
             pgrImportazioneParziale.Value = pgrImportazioneParziale.Value + 1
             Application.DoEvents()
 
-            cmdUpDate = New OleDbCommand("DELETE FROM " & sTabella & " WHERE IDDipendente = " & iIDDipendenteOld & sClausolaWherePeriodo, dc)
+            cmdUpDate = New OleDbCommand("DELETE FROM " & sTabella & " WHERE (IDDipendente = " & iIDDipendenteOld & " OR IDDipendente = " & iIDDipendenteNew & ")" & sClausolaWherePeriodo, dc)
             cmdUpDate.ExecuteNonQuery()
 
             dSet = New DataSet()

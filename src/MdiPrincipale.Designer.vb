@@ -36,6 +36,9 @@ Partial Class MdiPrincipale
     Friend WithEvents mnuPresentiAssenti As System.Windows.Forms.MenuItem
     Friend WithEvents mnuPubblicazioneWeb As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTabelle As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuImportazioni As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuImportStorico As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuImportaDati As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLTServizio As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLTQualifica As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLTCausale As System.Windows.Forms.MenuItem
@@ -80,6 +83,9 @@ Partial Class MdiPrincipale
         Me.mnuPresentiAssenti = New System.Windows.Forms.MenuItem
         Me.mnuPubblicazioneWeb = New System.Windows.Forms.MenuItem
         Me.mnuTabelle = New System.Windows.Forms.MenuItem
+        Me.mnuImportazioni = New System.Windows.Forms.MenuItem
+        Me.mnuImportStorico = New System.Windows.Forms.MenuItem
+        Me.mnuImportaDati = New System.Windows.Forms.MenuItem
         Me.mnuLTServizio = New System.Windows.Forms.MenuItem
         Me.mnuLTQualifica = New System.Windows.Forms.MenuItem
         Me.mnuLTCausale = New System.Windows.Forms.MenuItem
@@ -104,7 +110,7 @@ Partial Class MdiPrincipale
         '
         'mnuPrincipale
         '
-        Me.mnuPrincipale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuPersonale, Me.mnuTimbrature, Me.mnuComunicazioni, Me.mnuTabelle})
+        Me.mnuPrincipale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuPersonale, Me.mnuTimbrature, Me.mnuComunicazioni, Me.mnuImportazioni, Me.mnuTabelle})
         Me.mnuFile.Text = "&File"
         Me.mnuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuCambiaUtente, Me.mnuCambiaPassword, Me.mnuSeparatore1, Me.mnuBackup, Me.mnuCompatta, Me.mnuEsportaTempo, Me.mnuSeparatore2, Me.mnuEsci})
         Me.mnuCambiaUtente.Text = "Cambia &utente..."
@@ -119,6 +125,10 @@ Partial Class MdiPrincipale
         Me.mnuPersonale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSchemaLavoro, Me.mnuContatori, Me.mnuTimbraturaManuale, Me.mnuStrIndMensili, Me.mnuTabellone, Me.mnuStampe, Me.mnuExport, Me.mnuVisiteFiscali})
         Me.mnuTimbrature.Text = "&Timbrature"
         Me.mnuTimbrature.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuPresentiAssenti, Me.mnuPubblicazioneWeb})
+        Me.mnuImportazioni.Text = "&Importazioni"
+        Me.mnuImportazioni.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuImportaDati, Me.mnuImportStorico})
+        Me.mnuImportaDati.Text = "Importa &dati da database satellite..."
+        Me.mnuImportStorico.Text = "Import &storico dal programma DOS..."
         Me.mnuTabelle.Text = "T&abelle"
         Me.mnuTabelle.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuLTServizio, Me.mnuLTQualifica, Me.mnuLTCausale})
         Me.mnuSchemaLavoro.Text = "&Schema di lavoro..."

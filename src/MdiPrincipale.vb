@@ -168,6 +168,14 @@ Public Class MdiPrincipale
         ApriPerDipendente(frm)
     End Sub
 
+    Private Sub mnuImportazioni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuImportStorico.Click, mnuImportaDati.Click
+        Dim frm As Form
+        If sender Is mnuImportaDati Then frm = New FrmImportaDati Else frm = New FrmImportStorico
+        frm.ShowDialog(Me)
+        frm.Dispose()
+        CaricaPersonale()
+    End Sub
+
     Private Sub mnuPresentiAssenti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPresentiAssenti.Click
         Dim frm As New FrmPresentiAssenti
         frm.ShowDialog(Me)
