@@ -328,5 +328,8 @@ Partial Public Class FrmInserimentoDomande
         End While
         ' This save must come before RicalcolaContatoriAnnuali, which reads the stored data.
         UpdateDataSet(daD_Cartellino, dsD_Cartellino, BindingContext("D_Cartellino"))
+        ' Reloads the same window so rows just inserted carry the IDs the database gave them;
+        ' otherwise the next save of those days updates no row (concurrency violation).
+        LoadDataSet(daD_Cartellino, dsD_Cartellino)
     End Sub
 End Class

@@ -28,6 +28,7 @@ Partial Class MdiPrincipale
     Friend WithEvents mnuSchemaLavoro As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTimbraturaManuale As System.Windows.Forms.MenuItem
     Friend WithEvents mnuStrIndMensili As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDomande As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTabellone As System.Windows.Forms.MenuItem
     Friend WithEvents mnuStampe As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExport As System.Windows.Forms.MenuItem
@@ -75,6 +76,7 @@ Partial Class MdiPrincipale
         Me.mnuSchemaLavoro = New System.Windows.Forms.MenuItem
         Me.mnuTimbraturaManuale = New System.Windows.Forms.MenuItem
         Me.mnuStrIndMensili = New System.Windows.Forms.MenuItem
+        Me.mnuDomande = New System.Windows.Forms.MenuItem
         Me.mnuTabellone = New System.Windows.Forms.MenuItem
         Me.mnuStampe = New System.Windows.Forms.MenuItem
         Me.mnuExport = New System.Windows.Forms.MenuItem
@@ -122,7 +124,7 @@ Partial Class MdiPrincipale
         Me.mnuSeparatore2.Text = "-"
         Me.mnuEsci.Text = "&Esci"
         Me.mnuPersonale.Text = "&Personale"
-        Me.mnuPersonale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSchemaLavoro, Me.mnuContatori, Me.mnuTimbraturaManuale, Me.mnuStrIndMensili, Me.mnuTabellone, Me.mnuStampe, Me.mnuExport, Me.mnuVisiteFiscali})
+        Me.mnuPersonale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSchemaLavoro, Me.mnuContatori, Me.mnuTimbraturaManuale, Me.mnuStrIndMensili, Me.mnuDomande, Me.mnuTabellone, Me.mnuStampe, Me.mnuExport, Me.mnuVisiteFiscali})
         Me.mnuTimbrature.Text = "&Timbrature"
         Me.mnuTimbrature.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuPresentiAssenti, Me.mnuPubblicazioneWeb})
         Me.mnuImportazioni.Text = "&Importazioni"
@@ -134,6 +136,7 @@ Partial Class MdiPrincipale
         Me.mnuSchemaLavoro.Text = "&Schema di lavoro..."
         Me.mnuTimbraturaManuale.Text = "&Timbratura manuale del mese..."
         Me.mnuStrIndMensili.Text = "S&traordinari e indennità del mese..."
+        Me.mnuDomande.Text = "&Domande (assenze, permessi, firme)..."
         Me.mnuTabellone.Text = "Ta&bellone..."
         Me.mnuStampe.Text = "St&ampe..."
         Me.mnuExport.Text = "&Export..."

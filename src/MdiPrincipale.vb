@@ -176,6 +176,16 @@ Public Class MdiPrincipale
         CaricaPersonale()
     End Sub
 
+    Private Sub mnuDomande_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDomande.Click
+        Dim frm As New FrmInserimentoDomande
+        Dim dMese As Date
+        If Not ScegliMese(dMese) Then Exit Sub
+        frm.iAnnoRif = dMese.Year
+        frm.iMeseRif = CByte(dMese.Month)
+        frm.iTabSelezionato = 0
+        ApriPerDipendente(frm)
+    End Sub
+
     Private Sub mnuPresentiAssenti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPresentiAssenti.Click
         Dim frm As New FrmPresentiAssenti
         frm.ShowDialog(Me)
