@@ -30,8 +30,8 @@ Partial Public Class FrmAcquisisciTimbrature
             ' The connection is open only while loading, and it is closed even when loading fails.
             dcDBOverTime.Close()
 
-            oFrmStato.Close()
-            oFrmStato.Dispose()
+            ' Hidden, not disposed: the acquisition writes its progress into it, and Closing disposes it.
+            oFrmStato.Hide()
 
         End Try
 

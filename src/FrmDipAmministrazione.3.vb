@@ -165,9 +165,9 @@ Partial Public Class FrmDipAmministrazione
         InizializzaControlliDinamici()
 
         editID.Text = dsD_Amministrazione.D_Amministrazione.Rows(i)("ID")
-        cbProfessione.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDProfessione")
-        cbStatoLavorativo.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDStatoLavorativo")
-        cbGestione.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDGestione")
+        cbProfessione.SelectedValue = CInt(dsD_Amministrazione.D_Amministrazione.Rows(i)("IDProfessione"))
+        cbStatoLavorativo.SelectedValue = CInt(dsD_Amministrazione.D_Amministrazione.Rows(i)("IDStatoLavorativo"))
+        cbGestione.SelectedValue = CInt(dsD_Amministrazione.D_Amministrazione.Rows(i)("IDGestione"))
         editNumPosizione.Text = dsD_Amministrazione.D_Amministrazione.Rows(i)("NumPosizione")
         editNumBadge.Text = dsD_Amministrazione.D_Amministrazione.Rows(i)("NumBadge")
         sBadgeTastiAbilitati = dsD_Amministrazione.D_Amministrazione.Rows(i)("BadgeTastiAbilitati")
@@ -176,14 +176,14 @@ Partial Public Class FrmDipAmministrazione
         editDataAssunzione.Text = IIf(IsDate(dsD_Amministrazione.D_Amministrazione.Rows(i)("DataAssunzione")) = False, "", dsD_Amministrazione.D_Amministrazione.Rows(i)("DataAssunzione"))
         editDataPresaServizio.Text = IIf(IsDate(dsD_Amministrazione.D_Amministrazione.Rows(i)("DataPresaServizio")) = False, "", dsD_Amministrazione.D_Amministrazione.Rows(i)("DataPresaServizio"))
         editDataFineServizio.Text = IIf(IsDate(dsD_Amministrazione.D_Amministrazione.Rows(i)("DataFineServizio")) = False, "", dsD_Amministrazione.D_Amministrazione.Rows(i)("DataFineServizio"))
-        cbMotivoFineServizio.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDFineServizio")
+        cbMotivoFineServizio.SelectedValue = CInt(dsD_Amministrazione.D_Amministrazione.Rows(i)("IDFineServizio"))
         cbStruttura.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDStruttura")
         cbServizio.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDServizio")
         chkApicale.Checked = dsD_Amministrazione.D_Amministrazione.Rows(i)("Apicale")
         cbApicale.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDApicale")
         chkCoordinatore.Checked = dsD_Amministrazione.D_Amministrazione.Rows(i)("Coordinatore")
         cbCoordinatore.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDCoordinatore")
-        cbEnte.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDEnte")
+        cbEnte.SelectedValue = CInt(dsD_Amministrazione.D_Amministrazione.Rows(i)("IDEnte"))
         editLivello.Text = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDLivello")
         cbQualificaUNI.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDQualifica1")
         cbQualificaREG.SelectedValue = dsD_Amministrazione.D_Amministrazione.Rows(i)("IDQualifica2")
@@ -215,17 +215,17 @@ Partial Public Class FrmDipAmministrazione
         editDataAssunzione.Text = ""
         editDataPresaServizio.Text = ""
         editDataFineServizio.Text = ""
-        cbMotivoFineServizio.SelectedValue = "0"
-        cbStruttura.SelectedValue = "1"
-        cbServizio.SelectedValue = "0"
+        cbMotivoFineServizio.SelectedValue = 0
+        cbStruttura.SelectedValue = 1
+        cbServizio.SelectedValue = 0
         chkApicale.Checked = False
-        cbApicale.SelectedValue = "0"
+        cbApicale.SelectedValue = 0
         chkCoordinatore.Checked = False
-        cbCoordinatore.SelectedValue = "0"
+        cbCoordinatore.SelectedValue = 0
         cbEnte.SelectedIndex = cbEnte.FindStringExact("Universitario")
         editLivello.Text = ""
-        cbQualificaUNI.SelectedValue = "0"
-        cbQualificaREG.SelectedValue = "0"
+        cbQualificaUNI.SelectedValue = 0
+        cbQualificaREG.SelectedValue = 0
         nudPesoQualifica.Value = 0
         editDataNascitaFiglio1.Text = ""
         editDataNascitaFiglio2.Text = ""

@@ -380,14 +380,14 @@ Partial Public Class FrmDipAmministrazione
 	Private Sub chkApicale_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkApicale.CheckedChanged
 		cbApicale.Enabled = Not chkApicale.Checked
 		If chkApicale.Checked = True Then
-			cbApicale.SelectedValue = "0"
+			cbApicale.SelectedValue = 0
 		End If
 	End Sub
 
 	Private Sub chkCoordinatore_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkCoordinatore.CheckedChanged
 		cbCoordinatore.Enabled = Not chkCoordinatore.Checked
 		If chkCoordinatore.Checked = True Then
-			cbCoordinatore.SelectedValue = "0"
+			cbCoordinatore.SelectedValue = 0
 		End If
 	End Sub
 

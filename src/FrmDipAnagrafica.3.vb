@@ -92,8 +92,8 @@ Partial Public Class FrmDipAnagrafica
         editCodiceFiscale.Text = dsD_Anagrafica.D_Anagrafica(i).Item("CodiceFiscale")
         editCittadinanza.Text = dsD_Anagrafica.D_Anagrafica(i).Item("Cittadinanza")
 
-        cbStatoCivile.SelectedValue = dsD_Anagrafica.D_Anagrafica(i).Item("IDStatoCivile")
-        cbTitoloStudio.SelectedValue = dsD_Anagrafica.D_Anagrafica(i).Item("IDTitoloStudio")
+        cbStatoCivile.SelectedValue = CInt(dsD_Anagrafica.D_Anagrafica(i).Item("IDStatoCivile"))
+        cbTitoloStudio.SelectedValue = CInt(dsD_Anagrafica.D_Anagrafica(i).Item("IDTitoloStudio"))
 
         editIndirizzo.Text = dsD_Anagrafica.D_Anagrafica(i).Item("Indirizzo")
         editCAP.Text = dsD_Anagrafica.D_Anagrafica(i).Item("CAP")
@@ -109,7 +109,7 @@ Partial Public Class FrmDipAnagrafica
         editMedicoBase.Text = dsD_Anagrafica.D_Anagrafica(i).Item("MedicoBase")
         editCodMedicoBase.Text = dsD_Anagrafica.D_Anagrafica(i).Item("CodMedicoBase")
 
-        cbRegione.SelectedValue = dsD_Anagrafica.D_Anagrafica(i).Item("IDRegione")
+        cbRegione.SelectedValue = CInt(dsD_Anagrafica.D_Anagrafica(i).Item("IDRegione"))
         editASL.Text = dsD_Anagrafica.D_Anagrafica(i).Item("ASL")
 
         editEta.Text = CalcolaEta(editDataNascita.Text)

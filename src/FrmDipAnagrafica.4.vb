@@ -100,7 +100,7 @@ Partial Public Class FrmDipAnagrafica
 
                             Catch ex As Exception
                                 MessageBox.Show(ex.Message)
-                                oTrans.Rollback()
+                                If Not oTrans Is Nothing Then oTrans.Rollback()
                             Finally
                                 If iConnectionState = ConnectionState.Closed Then
                                     dcDBOverTime.Close()

@@ -177,23 +177,23 @@ Partial Public Class FrmOrologio
         editTasto1_CodiceCausale.Text = ""
         ' Every key starts on Mansione.Nessuna. The combo can show it only if an item with that ID
         ' exists in its lookup copy.
-        cbTasto1_IDMansione.SelectedValue = Mansione.Nessuna
+        cbTasto1_IDMansione.SelectedValue = CInt(Mansione.Nessuna)
         editTasto2_CodiceCausale.Text = ""
-        cbTasto2_IDMansione.SelectedValue = Mansione.Nessuna
+        cbTasto2_IDMansione.SelectedValue = CInt(Mansione.Nessuna)
         editTasto3_CodiceCausale.Text = ""
-        cbTasto3_IDMansione.SelectedValue = Mansione.Nessuna
+        cbTasto3_IDMansione.SelectedValue = CInt(Mansione.Nessuna)
         editTasto4_CodiceCausale.Text = ""
-        cbTasto4_IDMansione.SelectedValue = Mansione.Nessuna
+        cbTasto4_IDMansione.SelectedValue = CInt(Mansione.Nessuna)
         editTasto5_CodiceCausale.Text = ""
-        cbTasto5_IDMansione.SelectedValue = Mansione.Nessuna
+        cbTasto5_IDMansione.SelectedValue = CInt(Mansione.Nessuna)
         editTasto6_CodiceCausale.Text = ""
-        cbTasto6_IDMansione.SelectedValue = Mansione.Nessuna
+        cbTasto6_IDMansione.SelectedValue = CInt(Mansione.Nessuna)
         editTasto7_CodiceCausale.Text = ""
-        cbTasto7_IDMansione.SelectedValue = Mansione.Nessuna
+        cbTasto7_IDMansione.SelectedValue = CInt(Mansione.Nessuna)
         editTasto8_CodiceCausale.Text = ""
-        cbTasto8_IDMansione.SelectedValue = Mansione.Nessuna
+        cbTasto8_IDMansione.SelectedValue = CInt(Mansione.Nessuna)
         editTasto9_CodiceCausale.Text = ""
-        cbTasto9_IDMansione.SelectedValue = Mansione.Nessuna
+        cbTasto9_IDMansione.SelectedValue = CInt(Mansione.Nessuna)
     End Sub
     ''' <summary>
     ''' Copies the controls back into the in-memory table only. In "Nuovo" a new row is appended and

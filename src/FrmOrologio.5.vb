@@ -65,7 +65,7 @@ Partial Public Class FrmOrologio
     End Sub
 #End Region
 
-    Private Sub TabContenitore_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabContenitore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabContenitore.Click
         ' The toolbar is restored from the detail tab's last mode, not from sModalitaForm.
         Call AbilitaBtnToolBar(sModalitaDettaglioTracciato)
 

@@ -24,6 +24,8 @@ Partial Class MdiPrincipale
     Friend WithEvents mnuSeparatore2 As System.Windows.Forms.MenuItem
     Friend WithEvents mnuEsci As System.Windows.Forms.MenuItem
     Friend WithEvents mnuPersonale As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSchedaDipendente As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuNuovoDipendente As System.Windows.Forms.MenuItem
     Friend WithEvents mnuContatori As System.Windows.Forms.MenuItem
     Friend WithEvents mnuSchemaLavoro As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTimbraturaManuale As System.Windows.Forms.MenuItem
@@ -35,6 +37,8 @@ Partial Class MdiPrincipale
     Friend WithEvents mnuVisiteFiscali As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTimbrature As System.Windows.Forms.MenuItem
     Friend WithEvents mnuPresentiAssenti As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuAcquisizione As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOrologi As System.Windows.Forms.MenuItem
     Friend WithEvents mnuPubblicazioneWeb As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTabelle As System.Windows.Forms.MenuItem
     Friend WithEvents mnuImportazioni As System.Windows.Forms.MenuItem
@@ -72,6 +76,8 @@ Partial Class MdiPrincipale
         Me.mnuSeparatore2 = New System.Windows.Forms.MenuItem
         Me.mnuEsci = New System.Windows.Forms.MenuItem
         Me.mnuPersonale = New System.Windows.Forms.MenuItem
+        Me.mnuSchedaDipendente = New System.Windows.Forms.MenuItem
+        Me.mnuNuovoDipendente = New System.Windows.Forms.MenuItem
         Me.mnuContatori = New System.Windows.Forms.MenuItem
         Me.mnuSchemaLavoro = New System.Windows.Forms.MenuItem
         Me.mnuTimbraturaManuale = New System.Windows.Forms.MenuItem
@@ -83,6 +89,8 @@ Partial Class MdiPrincipale
         Me.mnuVisiteFiscali = New System.Windows.Forms.MenuItem
         Me.mnuTimbrature = New System.Windows.Forms.MenuItem
         Me.mnuPresentiAssenti = New System.Windows.Forms.MenuItem
+        Me.mnuAcquisizione = New System.Windows.Forms.MenuItem
+        Me.mnuOrologi = New System.Windows.Forms.MenuItem
         Me.mnuPubblicazioneWeb = New System.Windows.Forms.MenuItem
         Me.mnuTabelle = New System.Windows.Forms.MenuItem
         Me.mnuImportazioni = New System.Windows.Forms.MenuItem
@@ -124,15 +132,17 @@ Partial Class MdiPrincipale
         Me.mnuSeparatore2.Text = "-"
         Me.mnuEsci.Text = "&Esci"
         Me.mnuPersonale.Text = "&Personale"
-        Me.mnuPersonale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSchemaLavoro, Me.mnuContatori, Me.mnuTimbraturaManuale, Me.mnuStrIndMensili, Me.mnuDomande, Me.mnuTabellone, Me.mnuStampe, Me.mnuExport, Me.mnuVisiteFiscali})
+        Me.mnuPersonale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSchedaDipendente, Me.mnuNuovoDipendente, Me.mnuSchemaLavoro, Me.mnuContatori, Me.mnuTimbraturaManuale, Me.mnuStrIndMensili, Me.mnuDomande, Me.mnuTabellone, Me.mnuStampe, Me.mnuExport, Me.mnuVisiteFiscali})
         Me.mnuTimbrature.Text = "&Timbrature"
-        Me.mnuTimbrature.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuPresentiAssenti, Me.mnuPubblicazioneWeb})
+        Me.mnuTimbrature.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuAcquisizione, Me.mnuOrologi, Me.mnuPresentiAssenti, Me.mnuPubblicazioneWeb})
         Me.mnuImportazioni.Text = "&Importazioni"
         Me.mnuImportazioni.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuImportaDati, Me.mnuImportStorico})
         Me.mnuImportaDati.Text = "Importa &dati da database satellite..."
         Me.mnuImportStorico.Text = "Import &storico dal programma DOS..."
         Me.mnuTabelle.Text = "T&abelle"
         Me.mnuTabelle.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuLTServizio, Me.mnuLTQualifica, Me.mnuLTCausale})
+        Me.mnuSchedaDipendente.Text = "Scheda &dipendente..."
+        Me.mnuNuovoDipendente.Text = "&Nuovo dipendente..."
         Me.mnuSchemaLavoro.Text = "&Schema di lavoro..."
         Me.mnuTimbraturaManuale.Text = "&Timbratura manuale del mese..."
         Me.mnuStrIndMensili.Text = "S&traordinari e indennità del mese..."
@@ -141,6 +151,8 @@ Partial Class MdiPrincipale
         Me.mnuStampe.Text = "St&ampe..."
         Me.mnuExport.Text = "&Export..."
         Me.mnuVisiteFiscali.Text = "&Visite fiscali..."
+        Me.mnuAcquisizione.Text = "&Acquisizione timbrature..."
+        Me.mnuOrologi.Text = "&Orologi marcatempo..."
         Me.mnuPresentiAssenti.Text = "&Presenti e assenti..."
         Me.mnuPubblicazioneWeb.Text = "Pubblicazione &web..."
         Me.mnuLTServizio.Text = "&Servizi..."

@@ -116,6 +116,22 @@ Public Class MdiPrincipale
         frm.Dispose()
     End Function
 
+    ''' <summary>The employee card of the grid's current row (also by double-click), or a new one.</summary>
+    Private Sub mnuSchedaDipendente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSchedaDipendente.Click, mnuNuovoDipendente.Click, dgrPersonale.DoubleClick
+        Dim frm As New FrmDipAnagrafica
+        If sender Is mnuNuovoDipendente Then
+            frm.iIDDipendente = 0
+            frm.sModalitaForm = "Nuovo"
+        Else
+            If Not DipendenteCorrente(frm.iIDDipendente, "") Then Exit Sub
+            frm.sModalitaForm = "Visione"
+            frm.dgr = dgrPersonale
+        End If
+        frm.ShowDialog(Me)
+        frm.Dispose()
+        CaricaPersonale()
+    End Sub
+
     Private Sub mnuContatori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuContatori.Click
         ApriPerDipendente(New FrmDipContatori)
     End Sub
@@ -184,6 +200,20 @@ Public Class MdiPrincipale
         frm.iMeseRif = CByte(dMese.Month)
         frm.iTabSelezionato = 0
         ApriPerDipendente(frm)
+    End Sub
+
+    Private Sub mnuAcquisizione_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAcquisizione.Click
+        Dim frm As New FrmAcquisisciTimbrature
+        frm.ShowDialog(Me)
+        frm.Dispose()
+    End Sub
+
+    Private Sub mnuOrologi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOrologi.Click
+        Dim frm As New FrmOrologio
+        frm.sModalitaForm = "Visione"
+        frm.iID = 0
+        frm.ShowDialog(Me)
+        frm.Dispose()
     End Sub
 
     Private Sub mnuPresentiAssenti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPresentiAssenti.Click
