@@ -35,6 +35,7 @@ Partial Class MdiPrincipale
     Friend WithEvents mnuStampe As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExport As System.Windows.Forms.MenuItem
     Friend WithEvents mnuVisiteFiscali As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuStampaElenco As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTimbrature As System.Windows.Forms.MenuItem
     Friend WithEvents mnuPresentiAssenti As System.Windows.Forms.MenuItem
     Friend WithEvents mnuAcquisizione As System.Windows.Forms.MenuItem
@@ -87,6 +88,7 @@ Partial Class MdiPrincipale
         Me.mnuStampe = New System.Windows.Forms.MenuItem
         Me.mnuExport = New System.Windows.Forms.MenuItem
         Me.mnuVisiteFiscali = New System.Windows.Forms.MenuItem
+        Me.mnuStampaElenco = New System.Windows.Forms.MenuItem
         Me.mnuTimbrature = New System.Windows.Forms.MenuItem
         Me.mnuPresentiAssenti = New System.Windows.Forms.MenuItem
         Me.mnuAcquisizione = New System.Windows.Forms.MenuItem
@@ -132,7 +134,7 @@ Partial Class MdiPrincipale
         Me.mnuSeparatore2.Text = "-"
         Me.mnuEsci.Text = "&Esci"
         Me.mnuPersonale.Text = "&Personale"
-        Me.mnuPersonale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSchedaDipendente, Me.mnuNuovoDipendente, Me.mnuSchemaLavoro, Me.mnuContatori, Me.mnuTimbraturaManuale, Me.mnuStrIndMensili, Me.mnuDomande, Me.mnuTabellone, Me.mnuStampe, Me.mnuExport, Me.mnuVisiteFiscali})
+        Me.mnuPersonale.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSchedaDipendente, Me.mnuNuovoDipendente, Me.mnuSchemaLavoro, Me.mnuContatori, Me.mnuTimbraturaManuale, Me.mnuStrIndMensili, Me.mnuDomande, Me.mnuTabellone, Me.mnuStampe, Me.mnuExport, Me.mnuVisiteFiscali, Me.mnuStampaElenco})
         Me.mnuTimbrature.Text = "&Timbrature"
         Me.mnuTimbrature.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuAcquisizione, Me.mnuOrologi, Me.mnuPresentiAssenti, Me.mnuPubblicazioneWeb})
         Me.mnuImportazioni.Text = "&Importazioni"
@@ -150,6 +152,7 @@ Partial Class MdiPrincipale
         Me.mnuTabellone.Text = "Ta&bellone..."
         Me.mnuStampe.Text = "St&ampe..."
         Me.mnuExport.Text = "&Export..."
+        Me.mnuStampaElenco.Text = "Stampa &elenco del personale..."
         Me.mnuVisiteFiscali.Text = "&Visite fiscali..."
         Me.mnuAcquisizione.Text = "&Acquisizione timbrature..."
         Me.mnuOrologi.Text = "&Orologi marcatempo..."

@@ -244,6 +244,59 @@ Public Class MdiPrincipale
         dtComuni = New DataTableComuni(dcDBOverTime, dcDBWebMovMed_I)
     End Sub
 
+    ''' <summary>The staff list as shown in the grid, with the columns picked in FrmSelezionaColonne, in a print preview.</summary>
+    Private Sub mnuStampaElenco_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStampaElenco.Click
+        Dim frm As New FrmSelezionaColonne
+        Dim aColonne As New ArrayList
+        frm.dgr = dgrPersonale
+        If frm.ShowDialog(Me) = DialogResult.OK Then
+            For Each it As ListViewItem In frm.lvSelezionaColonna.CheckedItems
+                aColonne.Add(it.Text)
+            Next
+            aRigheStampa = RigheElencoPersonale(aColonne)
+            iRigaStampa = 0
+            Dim doc As New System.Drawing.Printing.PrintDocument
+            doc.DocumentName = "Elenco del personale"
+            AddHandler doc.PrintPage, AddressOf StampaElenco_PrintPage
+            Dim frmAnteprima As New PrintPreviewDialog
+            frmAnteprima.Document = doc
+            frmAnteprima.ShowDialog(Me)
+            frmAnteprima.Dispose()
+        End If
+        frm.Dispose()
+    End Sub
+
+    Private aRigheStampa As ArrayList
+    Private iRigaStampa As Integer
+
+    ''' <summary>A heading line, then one line a row of the grid: the named columns' text, tab-separated.</summary>
+    Public Function RigheElencoPersonale(ByVal aColonne As ArrayList) As ArrayList
+        Dim aRighe As New ArrayList
+        Dim aCelle As New ArrayList
+        Dim grid As DataGridView = dgrPersonale
+        aRighe.Add(String.Join(vbTab, CType(aColonne.ToArray(GetType(String)), String())))
+        For Each r As DataGridViewRow In grid.Rows
+            aCelle.Clear()
+            For Each col As DataGridViewColumn In grid.Columns
+                If aColonne.Contains(col.HeaderText) Then aCelle.Add(CStr(r.Cells(col.Index).FormattedValue))
+            Next
+            aRighe.Add(String.Join(vbTab, CType(aCelle.ToArray(GetType(String)), String())))
+        Next
+        Return aRighe
+    End Function
+
+    Private Sub StampaElenco_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Dim fmt As New StringFormat
+        Dim y As Single = e.MarginBounds.Top
+        fmt.SetTabStops(0, New Single() {120})
+        Do While iRigaStampa < aRigheStampa.Count AndAlso y + Me.Font.Height <= e.MarginBounds.Bottom
+            e.Graphics.DrawString(CStr(aRigheStampa(iRigaStampa)), Me.Font, Brushes.Black, e.MarginBounds.Left, y, fmt)
+            y += Me.Font.Height
+            iRigaStampa += 1
+        Loop
+        e.HasMorePages = iRigaStampa < aRigheStampa.Count
+    End Sub
+
     Private Sub mnuCambiaUtente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCambiaUtente.Click
         Dim frm As New FrmLoginDisconnetti
         frm.ShowDialog(Me)

@@ -99,4 +99,13 @@ Public Class FinestraPrincipaleTests
             Assert.Equal("1 ROSSI MARIO", sAperto)
         End Using
     End Sub
+    <Fact>
+    Public Sub StampaElenco_RigheConLeColonneScelteComeMostrate()
+        Using cartella As New CartellaDiProva
+            CreaPersonale(cartella)
+            Dim aRighe As ArrayList = Nothing
+            ConFinestraPrincipale(New GestoreFinestre, Sub(frm) aRighe = frm.RigheElencoPersonale(New ArrayList({"Cognome", "Qualifica"})))
+            Assert.Equal({"Cognome" & vbTab & "Qualifica", "BIANCHI" & vbTab & "MED - Medico", "ROSSI" & vbTab & "INF - Infermiere", "VERDI" & vbTab & "MED - Medico"}, aRighe.ToArray)
+        End Using
+    End Sub
 End Class
