@@ -4,7 +4,9 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build src/OverTimeNET.vbproj -c Release -o run/bin
-mkdir -p run/Database run/CRReports run/Server run/Server/Import run/Server/Backup run/Backup run/Scarico
+mkdir -p run/Database run/CRReports run/Server run/Server/Import run/Server/Backup run/Backup run/Scarico run/Dos/Personal run/Dos/Program
+# The report files (placeholders for the layouts; the report stand-in reads their parameter lines).
+cp src/CRReports/*.rpt run/CRReports/
 # The databases are made from the schema that ships with the program when they are missing.
 for schema in src/Database/*.sql; do
   name=$(basename "$schema" .sql)

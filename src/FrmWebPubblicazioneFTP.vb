@@ -47,8 +47,8 @@ Public Class FrmWebPubblicazioneFTP
 #Region " btnCompattaDB_Click "
     Private Sub btnCompattaDB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCompattaDB.Click
         ' Drops the last 3 characters of the application path. Example: "C:\App\Bin" becomes
-        ' "C:\App\DataBase\DBInfoBox".
-        If ModFunzioniUtili.CompattaDataBase(sPathApplicazione.Substring(0, sPathApplicazione.Length - 3) & "DataBase\DBInfoBox", False) = True Then
+        ' "C:\App\Database\DBInfoBox" (the folder named as the rest of the code names it).
+        If ModFunzioniUtili.CompattaDataBase(sPathApplicazione.Substring(0, sPathApplicazione.Length - 3) & "Database\DBInfoBox", False) = True Then
             MessageBox.Show("Database compattato con successo.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub

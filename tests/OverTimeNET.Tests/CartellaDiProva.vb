@@ -5,7 +5,7 @@ Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' A run folder laid out as the start script lays it out (bin as the working folder, Server with the
-''' .mdb files, Database, CRReports), with the databases made from the program's schema.
+''' .mdb files, Database, CRReports), with the databases made from the program's schema and the report files.
 ''' </summary>
 Public Class CartellaDiProva
     Implements IDisposable
@@ -20,6 +20,9 @@ Public Class CartellaDiProva
         For Each sSchema In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database"), "*.sql")
             Dim sNome = Path.GetFileNameWithoutExtension(sSchema)
             Esegui(If(sNome = "DBStampa", "Database/", "Server/") & sNome & ".mdb", File.ReadAllText(sSchema))
+        Next
+        For Each sReport In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CRReports"), "*.rpt")
+            File.Copy(sReport, Path.Combine(Radice, "CRReports", Path.GetFileName(sReport)))
         Next
         Environment.CurrentDirectory = Path.Combine(Radice, "bin")
     End Sub
