@@ -1,0 +1,49 @@
+''' <summary>J28, J30: staff notices from the main window, by e-mail (recorded in D_Comunicazione) and by SMS.</summary>
+Public Class ComunicazioniTests
+
+    ''' <summary>Selects every employee of the grid, opens the notice form from the menu and presses its send button.</summary>
+    Private Shared Sub InviaATutti(ByVal gf As GestoreFinestre, ByVal menu As Func(Of MdiPrincipale, MenuItem), ByVal invia As Action(Of Form))
+        Dim bInviata As Boolean
+        gf.AzioneSuFinestra = Sub(f)
+                                  If (TypeOf f Is FrmDipComunicazioneDettaglio OrElse TypeOf f Is FrmDipComunicazioneDettaglio_SMS) AndAlso Not bInviata Then
+                                      bInviata = True
+                                      ' Posted, so that the form's message boxes get answered while it runs.
+                                      f.BeginInvoke(New MethodInvoker(Sub()
+                                                                          invia(f)
+                                                                          f.Close()
+                                                                      End Sub))
+                                  End If
+                              End Sub
+        FinestraPrincipaleTests.ConFinestraPrincipale(gf, Sub(frm)
+                                                              CType(frm.dgrPersonale, DataGridView).SelectAll()
+                                                              menu(frm).PerformClick()
+                                                          End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ComunicazioneEMail_ADueDipendenti_ArrivaERegistrata_SenzaIndirizzoSegnalato()
+        Using cartella As New CartellaDiProva, smtp As New ServerSmtpDiProva
+            FinestraPrincipaleTests.CreaPersonale(cartella)
+            Dim gf As New GestoreFinestre
+            InviaATutti(gf, Function(frm) frm.mnuComunicazioneEMail, Sub(f)
+                                                                            Dim frm = CType(f, FrmDipComunicazioneDettaglio)
+                                                                            frm.editEMail_Subject.Text = "Riunione"
+                                                                            frm.editEMail_Body.Text = "Lunedì alle 9."
+                                                                            GestoreFinestre.Clicca(frm.btnInviaComunicazione)
+                                                                        End Sub)
+            Assert.Equal({"<ada@example.org>", "<mario@example.org>"}, smtp.Destinatari.OrderBy(Function(s) s).ToArray)
+            Assert.Contains(gf.Messaggi, Function(m) m.Contains("VERDI") AndAlso m.Contains("e-mail non impostata"))
+            Assert.Equal("1,2", cartella.Esegui("Server/DBOverTime.mdb", "SELECT group_concat(IDDipendente) FROM (SELECT IDDipendente FROM D_Comunicazione WHERE IDModalitaConsegna = 2 AND Oggetto = 'Riunione' ORDER BY IDDipendente)"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComunicazioneSMS_Invio_RispondeCreditoEsaurito()
+        Using cartella As New CartellaDiProva
+            FinestraPrincipaleTests.CreaPersonale(cartella)
+            Dim gf As New GestoreFinestre
+            InviaATutti(gf, Function(frm) frm.mnuComunicazioneSMS, Sub(f) GestoreFinestre.Clicca(CType(f, FrmDipComunicazioneDettaglio_SMS).btnInviaComunicazione))
+            Assert.Contains("Credito SMS esaurito.", gf.Messaggi)
+        End Using
+    End Sub
+End Class
