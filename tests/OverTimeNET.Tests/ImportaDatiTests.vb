@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.IO.Compression
-Imports System.Net.Sockets
 
 ''' <summary>J24-J25: satellite databases fetched by FTP and unzipped, then merged into the main one (FrmImportaDati).</summary>
 Public Class ImportaDatiTests
@@ -34,24 +33,18 @@ Public Class ImportaDatiTests
                     w.Write("fuori")
                 End Using
             End Using
-            Using ftp As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -d " & sFtp) With {.UseShellExecute = False})
-                Try
-                    AttendiPorta(21)
-                    Dim gf As New GestoreFinestre
-                    Dim bCliccato As Boolean
-                    gf.AzioneSuFinestra = Sub(f)
-                                              If TypeOf f Is FrmWebPubblicazioneFTP AndAlso Not bCliccato Then
-                                                  bCliccato = True
-                                                  GestoreFinestre.Clicca(DirectCast(f, FrmWebPubblicazioneFTP).btnAvvia)
-                                                  f.Close()
-                                              End If
-                                          End Sub
-                    ConImportaDati(gf, Sub(frm) GestoreFinestre.Clicca(frm.btnWebGetDataBase))
-                    Assert.Equal({"Importazione terminata con successo."}, gf.Messaggi.ToArray)
-                Finally
-                    ftp.Kill()
-                    ftp.WaitForExit()
-                End Try
+            Using ftp As New ServerFtpDiProva(sFtp)
+                Dim gf As New GestoreFinestre
+                Dim bCliccato As Boolean
+                gf.AzioneSuFinestra = Sub(f)
+                                          If TypeOf f Is FrmWebPubblicazioneFTP AndAlso Not bCliccato Then
+                                              bCliccato = True
+                                              GestoreFinestre.Clicca(DirectCast(f, FrmWebPubblicazioneFTP).btnAvvia)
+                                              f.Close()
+                                          End If
+                                      End Sub
+                ConImportaDati(gf, Sub(frm) GestoreFinestre.Clicca(frm.btnWebGetDataBase))
+                Assert.Equal({"Importazione terminata con successo."}, gf.Messaggi.ToArray)
             End Using
             Dim sImport As String = Path.Combine(cartella.Radice, "Server", "Import")
             Assert.Equal("satellite 1", File.ReadAllText(Path.Combine(sImport, "DBOverTimeT1.mdb")))
@@ -119,17 +112,5 @@ Public Class ImportaDatiTests
             Assert.Equal({"File da importare non presente."}, gf.Messaggi.ToArray)
             Assert.Equal(1L, cartella.Esegui(DB, "SELECT Count(*) FROM D_Anagrafica"))
         End Using
-    End Sub
-
-    Private Shared Sub AttendiPorta(ByVal iPorta As Integer)
-        For i As Integer = 1 To 100
-            Try
-                Using c As New TcpClient("127.0.0.1", iPorta)
-                    Return
-                End Using
-            Catch ex As SocketException
-                Threading.Thread.Sleep(100)
-            End Try
-        Next
     End Sub
 End Class

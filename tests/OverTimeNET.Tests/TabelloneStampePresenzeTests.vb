@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Security.Principal
 Imports System.Threading
@@ -215,52 +214,33 @@ Public Class TabelloneStampePresenzeTests
             cartella.Esegui(DB, "INSERT INTO D_Cartellino (IDDipendente, Data, IDAssenza1) VALUES (7, '2024-03-06 00:00:00', 3)")
             Dim sFtp As String = Path.Combine(cartella.Radice, "ftp")
             Directory.CreateDirectory(Path.Combine(sFtp, "OverTime"))
-            Using ftp As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -w -d " & sFtp) With {.UseShellExecute = False})
-                Try
-                    AttendiPorta(21)
-                    Dim gf As New GestoreFinestre
-                    Dim sLog As String = ""
-                    gf.AzioneSuFinestra = Sub(f)
-                                              If TypeOf f Is FrmWebPubblicazioneFTP AndAlso sLog = "" Then
-                                                  Dim fp = DirectCast(f, FrmWebPubblicazioneFTP)
-                                                  sLog = "-"
-                                                  GestoreFinestre.Clicca(fp.btnAvvia)
-                                                  sLog = fp.txtLog.Text
-                                                  fp.Close()
-                                              End If
-                                          End Sub
-                    gf.Esegui(Sub()
-                                  Dim frm As New FrmWebPubblicazione
-                                  frm.Show()
-                                  frm.dtpMeseAnno.Value = New Date(2024, 3, 15)
-                                  GestoreFinestre.Clicca(frm.btnPubblica)
-                                  frm.Close()
-                              End Sub)
-                    Assert.Contains("Trasferiti con successo 1 files.", sLog)
-                    Using cn As New SqliteConnection("Data Source=" & Path.Combine(sFtp, "OverTime", "DBWebMovMed.mdb"))
-                        cn.Open()
-                        Assert.Equal("mrossi|pw1", New SqliteCommand("SELECT group_concat(UserNameWeb || '|' || PasswordWeb) FROM D_AnagAmm", cn).ExecuteScalar())
-                        Assert.Equal("2024-03-04 00:00:00 08:00 E", New SqliteCommand("SELECT group_concat(Data || ' ' || Orario || ' ' || Verso) FROM D_Timbratura", cn).ExecuteScalar())
-                        Assert.Equal("FE", New SqliteCommand("SELECT group_concat(Assenza) FROM D_Cartellino", cn).ExecuteScalar())
-                    End Using
-                Finally
-                    ftp.Kill()
-                    ftp.WaitForExit()
-                End Try
+            Using ftp As New ServerFtpDiProva(sFtp)
+                Dim gf As New GestoreFinestre
+                Dim sLog As String = ""
+                gf.AzioneSuFinestra = Sub(f)
+                                          If TypeOf f Is FrmWebPubblicazioneFTP AndAlso sLog = "" Then
+                                              Dim fp = DirectCast(f, FrmWebPubblicazioneFTP)
+                                              sLog = "-"
+                                              GestoreFinestre.Clicca(fp.btnAvvia)
+                                              sLog = fp.txtLog.Text
+                                              fp.Close()
+                                          End If
+                                      End Sub
+                gf.Esegui(Sub()
+                              Dim frm As New FrmWebPubblicazione
+                              frm.Show()
+                              frm.dtpMeseAnno.Value = New Date(2024, 3, 15)
+                              GestoreFinestre.Clicca(frm.btnPubblica)
+                              frm.Close()
+                          End Sub)
+                Assert.Contains("Trasferiti con successo 1 files.", sLog)
+                Using cn As New SqliteConnection("Data Source=" & Path.Combine(sFtp, "OverTime", "DBWebMovMed.mdb"))
+                    cn.Open()
+                    Assert.Equal("mrossi|pw1", New SqliteCommand("SELECT group_concat(UserNameWeb || '|' || PasswordWeb) FROM D_AnagAmm", cn).ExecuteScalar())
+                    Assert.Equal("2024-03-04 00:00:00 08:00 E", New SqliteCommand("SELECT group_concat(Data || ' ' || Orario || ' ' || Verso) FROM D_Timbratura", cn).ExecuteScalar())
+                    Assert.Equal("FE", New SqliteCommand("SELECT group_concat(Assenza) FROM D_Cartellino", cn).ExecuteScalar())
+                End Using
             End Using
         End Using
-    End Sub
-
-    Private Shared Sub AttendiPorta(ByVal iPorta As Integer)
-        For i As Integer = 1 To 100
-            Try
-                Using c As New TcpClient("127.0.0.1", iPorta)
-                    Return
-                End Using
-            Catch ex As SocketException
-                Thread.Sleep(100)
-            End Try
-        Next
-        Throw New TimeoutException("Server FTP non avviato sulla porta " & iPorta)
     End Sub
 End Class
