@@ -40,6 +40,7 @@ Namespace Global.System.Data.OleDb
         Private sFileAperto As String
         Private oTransazione As OleDbTransaction
         Private hColonneTesto As HashSet(Of String)
+        Private ReadOnly aLettori As New List(Of OleDbDataReader)
 
         Public Sub New()
         End Sub
@@ -116,6 +117,8 @@ Namespace Global.System.Data.OleDb
         Public Overrides Sub Close()
             If cn Is Nothing Then Return
             If oTransazione IsNot Nothing Then oTransazione.Rollback()
+            ' Closing the connection ends its readers, as in Jet: an unfinished SQLite statement would keep the file open (and locked) until finalized.
+            For Each r In aLettori.ToArray : r.Close() : Next
             cn.Dispose()
             cn = Nothing
             SyncLock dFileAperti
@@ -203,6 +206,10 @@ Namespace Global.System.Data.OleDb
                 Return If(oTransazione Is Nothing, Nothing, oTransazione.Interna)
             End Get
         End Property
+
+        Friend Sub LettoreAperto(ByVal r As OleDbDataReader, ByVal bAperto As Boolean)
+            If bAperto Then aLettori.Add(r) Else aLettori.Remove(r)
+        End Sub
 
         Friend Sub FineTransazione()
             oTransazione = Nothing
@@ -748,8 +755,8 @@ Namespace Global.System.Data.OleDb
         Public Shadows Function ExecuteReader(ByVal behavior As CommandBehavior) As OleDbDataReader
             Dim cmd As SqliteCommand = Prepara()
             Try
-                Return New OleDbDataReader(cmd, cmd.ExecuteReader(behavior And Not CommandBehavior.CloseConnection),
-                                           If((behavior And CommandBehavior.CloseConnection) <> 0, oConnessione, Nothing))
+                Return New OleDbDataReader(cmd, cmd.ExecuteReader(behavior And Not CommandBehavior.CloseConnection), oConnessione,
+                                           (behavior And CommandBehavior.CloseConnection) <> 0)
             Catch ex As SqliteException
                 cmd.Dispose()
                 Throw New OleDbException(ex.Message, ex)
@@ -788,13 +795,15 @@ Namespace Global.System.Data.OleDb
 
         Private ReadOnly cmd As SqliteCommand
         Private ReadOnly r As SqliteDataReader
-        Private ReadOnly oDaChiudere As OleDbConnection
+        Private ReadOnly oConnessione As OleDbConnection
+        Private ReadOnly bChiudiConnessione As Boolean
         Private ReadOnly aTipi() As Type
         Private bChiuso As Boolean
         Private iRecordsAffected As Integer = -1
 
-        Friend Sub New(ByVal comando As SqliteCommand, ByVal lettore As SqliteDataReader, ByVal connessioneDaChiudere As OleDbConnection)
-            cmd = comando : r = lettore : oDaChiudere = connessioneDaChiudere
+        Friend Sub New(ByVal comando As SqliteCommand, ByVal lettore As SqliteDataReader, ByVal connessione As OleDbConnection, ByVal chiudiConnessione As Boolean)
+            cmd = comando : r = lettore : oConnessione = connessione : bChiudiConnessione = chiudiConnessione
+            oConnessione.LettoreAperto(Me, True)
             ReDim aTipi(r.FieldCount - 1)
             For i As Integer = 0 To r.FieldCount - 1
                 aTipi(i) = JetSql.TipoDichiarato(r.GetDataTypeName(i))
@@ -807,7 +816,8 @@ Namespace Global.System.Data.OleDb
             r.Close()
             iRecordsAffected = r.RecordsAffected
             cmd.Dispose()
-            If oDaChiudere IsNot Nothing Then oDaChiudere.Close()
+            oConnessione.LettoreAperto(Me, False)
+            If bChiudiConnessione Then oConnessione.Close()
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)

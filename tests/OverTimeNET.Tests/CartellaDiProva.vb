@@ -29,7 +29,7 @@ Public Class CartellaDiProva
 
     ''' <summary>Runs SQL on a database of the folder (path relative to it) and returns the first value.</summary>
     Public Function Esegui(ByVal sDatabase As String, ByVal sSql As String, ByVal ParamArray aValori() As Object) As Object
-        Using cn As New SqliteConnection("Data Source=" & Path.Combine(Radice, sDatabase))
+        Using cn As New SqliteConnection("Data Source=" & Path.Combine(Radice, sDatabase) & ";Default Timeout=10")
             cn.Open()
             Using cmd As New SqliteCommand(sSql, cn)
                 For Each v In aValori

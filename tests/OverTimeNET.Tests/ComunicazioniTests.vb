@@ -1,4 +1,4 @@
-''' <summary>J28, J30: staff notices from the main window, by e-mail (recorded in D_Comunicazione) and by SMS.</summary>
+''' <summary>J28, J30: staff notices from the main window, by e-mail (recorded in D_Comunicazione), of timecard anomalies, and by SMS.</summary>
 Public Class ComunicazioniTests
 
     ''' <summary>Selects every employee of the grid, opens the notice form from the menu and presses its send button.</summary>
@@ -44,6 +44,42 @@ Public Class ComunicazioniTests
             Dim gf As New GestoreFinestre
             InviaATutti(gf, Function(frm) frm.mnuComunicazioneSMS, Sub(f) GestoreFinestre.Clicca(CType(f, FrmDipComunicazioneDettaglio_SMS).btnInviaComunicazione))
             Assert.Contains("Credito SMS esaurito.", gf.Messaggi)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnomalieCartellino_DelMesePrecedente_InviateERegistrate()
+        Using cartella As New CartellaDiProva, smtp As New ServerSmtpDiProva
+            FinestraPrincipaleTests.CreaPersonale(cartella)
+            Const DB As String = "Server/DBOverTime.mdb"
+            ' ROSSI (1) has two days of last month marked "@": the first without punches, the second with one.
+            Dim dGiorno = DateSerial(Today.Year, Today.Month - 1, 3)
+            cartella.Esegui(DB, "INSERT INTO LTCausale (ID, Codice, Descrizione, Permesso) VALUES (9, '@', 'Anomalia', 0)")
+            cartella.Esegui(DB, "INSERT INTO D_Cartellino (IDDipendente, Data, IDAssenza1) VALUES (1, ?, 9), (1, ?, 9)", dGiorno.ToString("yyyy-MM-dd 00:00:00"), dGiorno.AddDays(1).ToString("yyyy-MM-dd 00:00:00"))
+            cartella.Esegui(DB, "INSERT INTO D_Timbratura (IDDipendente, Data, Orario, Verso) VALUES (1, ?, '08:00', 'E')", dGiorno.AddDays(1).ToString("yyyy-MM-dd 00:00:00"))
+            Dim gf As New GestoreFinestre
+            Dim sMostrato = "", sAtteso = ""
+            gf.AzioneSuFinestra = Sub(f)
+                                      If TypeOf f Is FrmDipComunicazioneDettaglio AndAlso sMostrato = "" Then
+                                          Dim frm = CType(f, FrmDipComunicazioneDettaglio)
+                                          sMostrato = frm.editEMail_Subject.Text & "|" & frm.editEMail_Body.Text
+                                          f.BeginInvoke(New MethodInvoker(Sub()
+                                                                              GestoreFinestre.Clicca(frm.btnInviaComunicazione)
+                                                                              f.Close()
+                                                                          End Sub))
+                                      End If
+                                  End Sub
+            FinestraPrincipaleTests.ConFinestraPrincipale(gf, Sub(mdi)
+                                                                  sAtteso = "Anomalie del cartellino|" & dGiorno.ToShortDateString & ": omessa giustificazione/timbratura;" & vbCrLf &
+                                                                            dGiorno.AddDays(1).ToShortDateString & ": omessa timbratura;" & vbCrLf
+                                                                  Dim grid = CType(mdi.dgrPersonale, DataGridView)
+                                                                  grid.ClearSelection()
+                                                                  grid.Rows(1).Selected = True ' ROSSI
+                                                                  mdi.mnuAnomalieCartellino.PerformClick()
+                                                              End Sub)
+            Assert.Equal(sAtteso, sMostrato)
+            Assert.Equal({"<mario@example.org>"}, smtp.Destinatari.ToArray)
+            Assert.Equal(1L, cartella.Esegui(DB, "SELECT Count(*) FROM D_Comunicazione WHERE IDDipendente = 1 AND IDTipoComunicazione = 1 AND AutoGenerata <> 0"))
         End Using
     End Sub
 End Class

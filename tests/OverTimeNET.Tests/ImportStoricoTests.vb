@@ -177,4 +177,32 @@ Public Class ImportStoricoTests
             Assert.Equal("0", Valore(cartella, "SELECT COUNT(*) FROM LTServizio"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Sistemazioni_AccountWebNuoviContatoriSpecializzandiETimbratureRipuntate()
+        Using cartella As New CartellaDiProva
+            ' 1: an active specialist (IDProfessione 3); 2: not in service, another profession.
+            cartella.Esegui(DB, "INSERT INTO D_Amministrazione (IDDipendente, NumPosizione, IDStatoLavorativo, IDProfessione) VALUES (1, '123', 1, 3), (2, '456', 2, 1)")
+            cartella.Esegui(DB, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al, COAC_Ist) VALUES (1, '2024-01-01 00:00:00', '2024-12-31 00:00:00', 0), (2, '2024-01-01 00:00:00', '2024-12-31 00:00:00', 0)")
+            cartella.Esegui(DB, "INSERT INTO D_Stampa (IDDipendente, IDStampa) VALUES (1, 1), (1, 2), (2, 2)")
+            cartella.Esegui(DB, "INSERT INTO D_Export (IDDipendente, IDExport) VALUES (1, 1), (2, 1)")
+            cartella.Esegui(DB, "INSERT INTO D_Timbratura (IDDipendente, Data, Orario, Verso) VALUES (61, '2024-03-04 00:00:00', '08:00', 'E')")
+            cartella.Esegui(DB, "INSERT INTO D_Cartellino (IDDipendente, Data) VALUES (231, '2024-03-04 00:00:00')")
+
+            Dim messaggi = Clicca(Sub(f)
+                                      f.dtpPeriodoDal.Value = #11/1/2024#
+                                      f.dtpPeriodoAl.Value = #10/31/2025#
+                                  End Sub,
+                                  Function(f) f.btnAttivaAccountWeb, Function(f) f.btnAttivaNewCont, Function(f) f.btnImpostaSpecilizzandi, Function(f) f.btnCompletaTimbrature)
+
+            Assert.Equal(Enumerable.Repeat("Operazione completata con successo.", 4), messaggi)
+            Assert.Equal("0000000123|9", Valore(cartella, "SELECT UserNameWeb || '|' || length(PasswordWeb) FROM D_Amministrazione WHERE IDDipendente = 1"))
+            Assert.Equal("", Valore(cartella, "SELECT UserNameWeb FROM D_Amministrazione WHERE IDDipendente = 2"))
+            Assert.Equal("8|208:00|20:00,8|208:00|20:00", Valore(cartella, "SELECT group_concat(PR_CorsoAgg_Ist || '|' || PR_AggProf_Ist || '|' || PR_NascPersoHH_Ist) FROM R_Contatori"))
+            Assert.Equal("1 2024-11-01 2025-10-31 30,2 2024-01-01 2024-12-31 0", Valore(cartella, "SELECT group_concat(IDDipendente || ' ' || substr(Valido_Dal, 1, 10) || ' ' || substr(Valido_Al, 1, 10) || ' ' || COAC_Ist) FROM (SELECT * FROM R_Contatori ORDER BY IDDipendente)"))
+            Assert.Equal("1 1,2 2", Valore(cartella, "SELECT group_concat(IDDipendente || ' ' || IDStampa) FROM (SELECT * FROM D_Stampa ORDER BY IDDipendente)"))
+            Assert.Equal("2", Valore(cartella, "SELECT group_concat(IDDipendente) FROM D_Export"))
+            Assert.Equal("338|312", Valore(cartella, "SELECT (SELECT IDDipendente FROM D_Timbratura) || '|' || (SELECT IDDipendente FROM D_Cartellino)"))
+        End Using
+    End Sub
 End Class

@@ -245,4 +245,44 @@ Public Class SchedaDipendenteTests
             Assert.Equal("FrmLTServizio", sAperta)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AccountWeb_GeneratoRegistratoEMessoNellaEMail_SenzaEMailAvvisato()
+        Using cartella As New CartellaDiProva
+            CreaDipendente(cartella, 1, "ROSSI", "MARIO")
+            cartella.Esegui(DB, "INSERT INTO LTServizio (IDStruttura, Codice, Descrizione) VALUES (1, 'LAB', 'Laboratorio')")
+            cartella.Esegui(DB, "INSERT INTO LTQualifica (Codice, Descrizione, IDEnte1) VALUES ('INF', 'Infermiere', -1)")
+            Dim gf As New GestoreFinestre
+            Dim sPosta As String = Nothing
+            ' The e-mail form opens with the account in the message; sending it is PostaFtpStampaTests' job.
+            gf.AzioneSuFinestra = Sub(f)
+                                      If TypeOf f Is FrmInvioEMail AndAlso sPosta Is Nothing Then
+                                          Dim msg = CType(f, FrmInvioEMail).Msg
+                                          sPosta = msg.To.ToString & "|" & msg.Subject & "|" & msg.Text
+                                          f.Close()
+                                      End If
+                                  End Sub
+            Dim sPassword = ""
+            ConUtente(gf, Sub(mdi)
+                              Dim frm = ApriAmministrazione(1)
+                              frm.editNumPosizione.Text = "123"
+                              frm.editNumBadge.Text = "456"
+                              frm.cbServizio.SelectedIndex = frm.cbServizio.FindStringExact("LAB - Laboratorio")
+                              frm.cbQualificaUNI.SelectedIndex = frm.cbQualificaUNI.FindStringExact("INF - Infermiere")
+                              GestoreFinestre.Clicca(frm.btnGeneraAccountWeb)
+                              sPassword = frm.editPasswordWeb.Text
+                              frm.mnuSchedaRegistra.PerformClick()
+                              Dim clic = Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm.lnkAccountWeb, New Object() {New LinkLabelLinkClickedEventArgs(frm.lnkAccountWeb.Links(0))})
+                              clic()
+                              cartella.Esegui(DB, "UPDATE D_Anagrafica SET Email = 'mario.rossi@localhost'")
+                              clic()
+                              frm.Close()
+                          End Sub)
+            Assert.Equal({"E-mail non presente nella scheda Anagrafica del dipendente."}, gf.Messaggi.ToArray)
+            Assert.Equal("0000000123|" & sPassword, cartella.Esegui(DB, "SELECT UserNameWeb || '|' || PasswordWeb FROM D_Amministrazione WHERE IDDipendente = 1"))
+            Assert.Equal(9, sPassword.Length)
+            Assert.StartsWith("mario.rossi@localhost|Accesso internet Cartellino Presenze - Struttura|", sPosta)
+            Assert.Contains("UserName: 0000000123" & vbCrLf & "Password: " & sPassword & vbCrLf, sPosta)
+        End Using
+    End Sub
 End Class
