@@ -100,11 +100,28 @@ Public Class FinestraPrincipaleTests
         End Using
     End Sub
     <Fact>
-    Public Sub StampaElenco_RigheConLeColonneScelteComeMostrate()
+    Public Sub StampaElenco_ConLeColonneScelte_ApreLAnteprima()
         Using cartella As New CartellaDiProva
             CreaPersonale(cartella)
+            Dim gf As New GestoreFinestre
+            Dim doc As System.Drawing.Printing.PrintDocument = Nothing
+            gf.AzioneSuFinestra = Sub(f)
+                                      If TypeOf f Is FrmSelezionaColonne Then
+                                          For Each it As ListViewItem In CType(f, FrmSelezionaColonne).lvSelezionaColonna.Items
+                                              it.Checked = (it.Text = "Cognome" OrElse it.Text = "Qualifica")
+                                          Next
+                                          GestoreFinestre.Clicca(CType(f, FrmSelezionaColonne).btnOk)
+                                      ElseIf TypeOf f Is PrintPreviewDialog AndAlso doc Is Nothing Then
+                                          doc = CType(f, PrintPreviewDialog).Document
+                                          f.Close()
+                                      End If
+                                  End Sub
             Dim aRighe As ArrayList = Nothing
-            ConFinestraPrincipale(New GestoreFinestre, Sub(frm) aRighe = frm.RigheElencoPersonale(New ArrayList({"Cognome", "Qualifica"})))
+            ConFinestraPrincipale(gf, Sub(frm)
+                                          frm.mnuStampaElenco.PerformClick()
+                                          aRighe = frm.RigheElencoPersonale(New ArrayList({"Cognome", "Qualifica"}))
+                                      End Sub)
+            Assert.Equal("Elenco del personale", doc.DocumentName)
             Assert.Equal({"Cognome" & vbTab & "Qualifica", "BIANCHI" & vbTab & "MED - Medico", "ROSSI" & vbTab & "INF - Infermiere", "VERDI" & vbTab & "MED - Medico"}, aRighe.ToArray)
         End Using
     End Sub
