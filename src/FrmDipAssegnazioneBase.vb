@@ -139,7 +139,7 @@ Public Class FrmDipAssegnazioneBase
     Private Sub BlankCampi()
         iID = 0
         If cbAssegnazione.Items.Count > 0 Then cbAssegnazione.SelectedIndex = 0
-        dtpValido_Dal.Value = DateSerial(Now.Year, Now.Month, 1)
+        dtpValido_Dal.Value = PrimoGiornoMese(Now)
         dtpValido_Al.Value = DateSerial(Now.Year + 10, 12, 31)
     End Sub
 

@@ -71,12 +71,8 @@ Public Class FrmDipVisitaFiscale
     Private Sub StampaRichiesta(ByVal drVF As DataRow)
         Dim oDataReader As OleDbDataReader
         Dim cCommand As OleDbCommand
-        Dim oValore As Object
         Dim sNomeIstituto As String = ""
-        Dim sIndirizzo As String = ""
-        Dim sCAP As String = ""
-        Dim sCitta As String = ""
-        Dim sASL As String = ""
+        Dim dtAnagrafica As DataTable
         Dim iIDEnte As Integer
         Dim iComponGenUniv As Integer
         Dim aParamFields As New ArrayList(13)
@@ -88,22 +84,10 @@ Public Class FrmDipVisitaFiscale
             sNomeIstituto = cCommand.ExecuteScalar & ""
 
             ' indirizzo del dipendente
-            cCommand = New OleDbCommand("SELECT Indirizzo,CAP,Citta,ASL FROM D_Anagrafica WHERE IDDipendente = ?", dcDBOverTime)
-            cCommand.Parameters.AddWithValue("IDDipendente", iIDDipendente)
-            oDataReader = cCommand.ExecuteReader
-            If oDataReader.Read Then
-                sIndirizzo = oDataReader("Indirizzo").ToString
-                sCAP = oDataReader("CAP").ToString
-                sCitta = oDataReader("Citta").ToString
-                sASL = oDataReader("ASL").ToString
-            End If
-            oDataReader.Close()
+            dtAnagrafica = DetValoreAnagrafica(dcDBOverTime, iIDDipendente)
 
             ' dipendente GENERALE o UNIVERSITARIO
-            cCommand = New OleDbCommand("SELECT IDEnte FROM D_Amministrazione WHERE IDDipendente = ?", dcDBOverTime)
-            cCommand.Parameters.AddWithValue("IDDipendente", iIDDipendente)
-            oValore = cCommand.ExecuteScalar
-            If Not oValore Is Nothing AndAlso Not IsDBNull(oValore) Then iIDEnte = CInt(oValore)
+            iIDEnte = DetIDDipendenteToEnte(dcDBOverTime, iIDDipendente)
 
             ' opzione NS: the last schedule read wins, as when the request is made
             cCommand = New OleDbCommand("SELECT OpzioneNS FROM D_SchemaLavoro WHERE IDDipendente = ?", dcDBOverTime)
@@ -146,10 +130,9 @@ Public Class FrmDipVisitaFiscale
             AggiungiParametro(aParamFields, "pDataInizio", dDataInizio.ToLongDateString)
         End If
         AggiungiParametro(aParamFields, "pDataRichiesta", TestoData(drVF("DataRichiesta")))
-        AggiungiParametro(aParamFields, "pIndirizzo", sIndirizzo)
-        AggiungiParametro(aParamFields, "pCAP", sCAP)
-        AggiungiParametro(aParamFields, "pCitta", sCitta)
-        AggiungiParametro(aParamFields, "pASL", sASL)
+        For Each sCampo As String In New String() {"Indirizzo", "CAP", "Citta", "ASL"}
+            AggiungiParametro(aParamFields, "p" & sCampo, If(dtAnagrafica.Rows.Count > 0, dtAnagrafica.Rows(0)(sCampo).ToString, ""))
+        Next
 
         Dim myPreviewForm As New FrmCentroStampa
         myPreviewForm.Stampa("CR_VisitaFiscale.rpt", aParamFields, New String() {"-1", "-1"}, PrintOnConfirmation.NoConfirm, 0, 0)

@@ -98,17 +98,12 @@ Public Class FrmPresentiAssenti
             dr = cmd.ExecuteReader
             While dr.Read
                 iID = CInt(dr("IDDipendente"))
+                Elem = New ListViewItem(CStr(dr("Titolo") & " " & dr("Cognome") & " " & dr("Nome")))
                 If htTimbrature.ContainsKey(iID) Then
-                    Elem = New ListViewItem(CStr(dr("Titolo") & " " & dr("Cognome") & " " & dr("Nome")))
                     Elem.SubItems.Add(CStr(htTimbrature(iID)).Trim)
                     lvPresenti.Items.Add(Elem)
                 ElseIf aIDCausali.Count = 0 OrElse aIDCausali.Contains(htAssenze(iID)) Then
-                    Elem = New ListViewItem(CStr(dr("Titolo") & " " & dr("Cognome") & " " & dr("Nome")))
-                    If htAssenze.ContainsKey(iID) Then
-                        Elem.SubItems.Add(htCausali(htAssenze(iID)))
-                    Else
-                        Elem.SubItems.Add("")
-                    End If
+                    Elem.SubItems.Add(If(htAssenze.ContainsKey(iID), CStr(htCausali(htAssenze(iID))), ""))
                     lvAssenti.Items.Add(Elem)
                 End If
             End While

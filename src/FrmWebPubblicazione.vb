@@ -48,7 +48,7 @@ Public Class FrmWebPubblicazione
     ''' Empties DBWebMovMed and copies into it the month's data, in one transaction.
     ''' </summary>
     Private Function PreparaDBWebMovMed() As Boolean
-        Dim dDal As Date = DateSerial(dtpMeseAnno.Value.Year, dtpMeseAnno.Value.Month, 1)
+        Dim dDal As Date = PrimoGiornoMese(dtpMeseAnno.Value)
         Dim dAl As Date = dDal.AddMonths(1)
         Dim oTrans As OleDbTransaction
 

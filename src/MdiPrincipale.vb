@@ -368,11 +368,11 @@ Public Class MdiPrincipale
     Private Sub mnuAnomalieCartellino_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAnomalieCartellino.Click
         Dim aID As ArrayList = DipendentiSelezionati()
         If aID.Count = 0 Then Exit Sub
-        Dim dDal As Date = DateSerial(Today.Year, Today.Month - 1, 1)
+        Dim dDal As Date = PrimoGiornoMese(Today.AddMonths(-1))
         Dim sTesto As String
         dcDBOverTime.Open()
         Try
-            sTesto = Comunicazione_DetAnomalieCartellino(dcDBOverTime, CInt(aID(0)), dDal, dDal.AddMonths(1).AddDays(-1))
+            sTesto = Comunicazione_DetAnomalieCartellino(dcDBOverTime, CInt(aID(0)), dDal, UltimoGiornoMese(dDal))
         Finally
             dcDBOverTime.Close()
         End Try

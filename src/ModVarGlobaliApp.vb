@@ -97,8 +97,6 @@ Partial Module ModVarGlobaliApp
     GuardiaNotteReperibilita = 8
     RientroPomeridiano = 9
     RientroPomeridianoReperibilita = 10
-    Indennita_RP = 11
-    Indennita_Trasporto = 12
     Intramoenia = 11
   End Enum
 

@@ -25,27 +25,11 @@ Public Class dsD_Anagrafica
             AddColumns(GetType(String), "TesseraRegionale", "MedicoBase", "CodMedicoBase", "ASL")
         End Sub
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As D_AnagraficaRow
+        Default Public ReadOnly Property Item(ByVal index As Integer) As DataRow
             Get
-                Return CType(Rows(index), D_AnagraficaRow)
+                Return Rows(index)
             End Get
         End Property
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
-            Return New D_AnagraficaRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Type
-            Return GetType(D_AnagraficaRow)
-        End Function
-    End Class
-
-    Public Class D_AnagraficaRow
-        Inherits DataRow
-
-        Friend Sub New(ByVal builder As DataRowBuilder)
-            MyBase.New(builder)
-        End Sub
     End Class
 
 End Class

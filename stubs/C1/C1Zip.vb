@@ -99,22 +99,12 @@ Namespace C1.C1Zip
             Dim sCartella As String = Path.GetDirectoryName(Path.GetFullPath(oZip.Percorso))
             Using fs As New FileStream(oZip.Percorso, FileMode.Open, FileAccess.Read, FileShare.Read)
                 Using za As New ZipArchive(fs, ZipArchiveMode.Read)
-                    Dim ze As ZipArchiveEntry = Nothing
-                    For Each e As ZipArchiveEntry In za.Entries
-                        If String.Equals(e.FullName, fileName, StringComparison.OrdinalIgnoreCase) Then
-                            ze = e
-                            Exit For
-                        End If
-                    Next
+                    ' The caller names entries as Entries gives them.
+                    Dim ze As ZipArchiveEntry = za.GetEntry(fileName)
                     If ze Is Nothing Then Throw New ArgumentException("Elemento non trovato nel file zip: " & fileName)
                     Dim sDest As String = Path.Combine(sCartella, C1ZipFile.PercorsoLocale(ze.FullName))
                     Directory.CreateDirectory(Path.GetDirectoryName(sDest))
-                    Using src As Stream = ze.Open()
-                        Using dst As New FileStream(sDest, FileMode.Create, FileAccess.Write)
-                            src.CopyTo(dst)
-                        End Using
-                    End Using
-                    File.SetLastWriteTime(sDest, ze.LastWriteTime.DateTime)
+                    ze.ExtractToFile(sDest, True)
                 End Using
             End Using
         End Sub

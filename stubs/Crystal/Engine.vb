@@ -191,7 +191,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Inherits System.ComponentModel.Component
 
         ''' <summary>The report file as the program named it.</summary>
-        Protected m_FileName As String = ""
+        Private m_FileName As String = ""
         Private m_Database As New Database
         Private m_DataDefinition As New DataDefinition
         Private m_ReportDefinition As New ReportDefinition
@@ -211,7 +211,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         End Sub
 
         ' Reads the "key=value" lines that declare tables, parameters and sort fields.
-        Protected Sub LeggiDefinizione(ByVal aRighe As IEnumerable(Of String))
+        Private Sub LeggiDefinizione(ByVal aRighe As IEnumerable(Of String))
             For Each sRiga As String In aRighe
                 Dim iUguale As Integer = sRiga.IndexOf("="c)
                 If iUguale <= 0 Then Continue For
@@ -280,10 +280,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Dim sCartella As String = Environment.GetEnvironmentVariable("OVERTIME_PRINT_DIR")
             If sCartella Is Nothing OrElse sCartella = "" Then sCartella = Path.GetTempPath()
             Directory.CreateDirectory(sCartella)
-            Dim sNome As String = m_FileName
-            Dim iBarra As Integer = Math.Max(sNome.LastIndexOf("\"c), sNome.LastIndexOf("/"c))
-            If iBarra >= 0 Then sNome = sNome.Substring(iBarra + 1)
-            If sNome.LastIndexOf("."c) > 0 Then sNome = sNome.Substring(0, sNome.LastIndexOf("."c))
+            Dim sNome As String = Path.GetFileNameWithoutExtension(m_FileName.Replace("\"c, "/"c))
             If sNome = "" Then sNome = "Report"
             Dim sPagine As String = IIf(startPageN = 0 AndAlso endPageN = 0, "tutte", startPageN & "-" & endPageN)
             File.AppendAllText(Path.Combine(sCartella, sNome & ".txt"), _
@@ -291,37 +288,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
         End Sub
     End Class
 
-    ''' <summary>A typed report: its definition comes from the embedded resource named ResourceName, if the assembly has one.</summary>
+    ''' <summary>A typed report (CR_Cartellino, CR_Autocertificazione) names its report file; the program never creates one.</summary>
     Public Class ReportClass
         Inherits ReportDocument
 
-        Public Sub New()
-            MyBase.New()
-            Dim sRisorsa As String = ResourceName
-            If sRisorsa Is Nothing OrElse sRisorsa = "" Then Return
-            m_FileName = sRisorsa
-            Dim oAssembly As System.Reflection.Assembly = Me.GetType().Assembly
-            For Each sNome As String In oAssembly.GetManifestResourceNames()
-                If sNome.EndsWith(sRisorsa, StringComparison.OrdinalIgnoreCase) Then
-                    Dim aRighe As New List(Of String)
-                    Using sr As New StreamReader(oAssembly.GetManifestResourceStream(sNome))
-                        While sr.Peek() >= 0
-                            aRighe.Add(sr.ReadLine())
-                        End While
-                    End Using
-                    LeggiDefinizione(aRighe)
-                    Exit For
-                End If
-            Next
-        End Sub
-
-        Public Overridable Property ResourceName() As String
-            Get
-                Return ""
-            End Get
-            Set(ByVal value As String)
-            End Set
-        End Property
+        Public Overridable Property ResourceName() As String = ""
     End Class
 
 End Namespace

@@ -67,11 +67,7 @@ Namespace Global.Dart.PowerTCP.Ftp
 
     ''' <summary>The outcome of one file of a Get/Put. Count is -1 for a file not reached (transfer aborted).</summary>
     Public Class FtpFile
-        Friend LocalFileName As String
-        Friend lLength As Long
-        Friend lPosition As Long
-        Friend lCount As Long = -1
-        Friend oException As System.Exception
+        Friend ReadOnly LocalFileName As String
 
         Friend Sub New(ByVal remoteFileName As String, ByVal localFileName As String)
             Me.RemoteFileName = remoteFileName
@@ -79,31 +75,11 @@ Namespace Global.Dart.PowerTCP.Ftp
         End Sub
 
         Public ReadOnly Property RemoteFileName() As String
-
-        Public ReadOnly Property Length() As Long
-            Get
-                Return lLength
-            End Get
-        End Property
-
-        Public ReadOnly Property Position() As Long
-            Get
-                Return lPosition
-            End Get
-        End Property
-
-        Public ReadOnly Property Count() As Long
-            Get
-                Return lCount
-            End Get
-        End Property
-
+        Public Property Length() As Long
+        Public Property Position() As Long
+        Public Property Count() As Long = -1
         ''' <summary>The error that stopped this file, or Nothing.</summary>
-        Public ReadOnly Property Exception() As System.Exception
-            Get
-                Return oException
-            End Get
-        End Property
+        Public Property Exception() As System.Exception
     End Class
 
     ''' <summary>FTP client: Put uploads the local files matching a pattern, Get downloads the remote ones.</summary>
@@ -215,19 +191,19 @@ Namespace Global.Dart.PowerTCP.Ftp
                 addr = Dns.GetHostAddresses(Server)(0)
             Catch
             End Try
-            SetConnection(New Connection(New IPEndPoint(addr, Port())))
+            SetConnection(New Connection(New IPEndPoint(addr, CInt(ServerPort))))
         End Sub
 
         Private Sub Transfer(ByVal f As FtpFile, ByVal upload As Boolean, ByVal current As Integer, ByVal total As Integer)
             Try
                 If upload Then
-                    f.lLength = New FileInfo(f.LocalFileName).Length
+                    f.Length = New FileInfo(f.LocalFileName).Length
                 Else
-                    f.lLength = RemoteSize(f.RemoteFileName)
+                    f.Length = RemoteSize(f.RemoteFileName)
                     Directory.CreateDirectory(Path.GetDirectoryName(f.LocalFileName))
                 End If
-                f.lCount = 0
-                f.lPosition = 0
+                f.Count = 0
+                f.Position = 0
                 RaiseEvent Progress(Me, New FtpProgressEventArgs(FtpFileStatus.Starting, current, total, f))
                 Dim r As FtpWebRequest = NewRequest(f.RemoteFileName, If(upload, WebRequestMethods.Ftp.UploadFile, WebRequestMethods.Ftp.DownloadFile))
                 If upload Then
@@ -244,12 +220,12 @@ Namespace Global.Dart.PowerTCP.Ftp
                         If bAbort Then Exit Sub
                     End Using
                     ' The server gave no size: the file is as long as what came.
-                    If f.lLength < 0 Then f.lLength = f.lPosition
+                    If f.Length < 0 Then f.Length = f.Position
                 End If
                 RaiseEvent Progress(Me, New FtpProgressEventArgs(FtpFileStatus.Completed, current, total, f))
             Catch ex As Exception
                 ' After an abort the failure is the abort itself: Position < Length tells it.
-                If Not bAbort Then f.oException = ex
+                If Not bAbort Then f.Exception = ex
             End Try
         End Sub
 
@@ -264,8 +240,8 @@ Namespace Global.Dart.PowerTCP.Ftp
                 Dim n As Integer = src.Read(buf, 0, buf.Length)
                 If n <= 0 Then Exit Do
                 dst.Write(buf, 0, n)
-                f.lPosition += n
-                f.lCount += n
+                f.Position += n
+                f.Count += n
                 RaiseEvent Progress(Me, New FtpProgressEventArgs(FtpFileStatus.InProgress, current, total, f))
             Loop
         End Sub
@@ -375,13 +351,7 @@ Namespace Global.Dart.PowerTCP.Ftp
         Private Function ServerUri(ByVal remotePath As String) As Uri
             Dim p As String = If(remotePath, "").Replace("\"c, "/"c)
             If Not p.StartsWith("/") Then p = "/" & p
-            Return New Uri("ftp://" & Server & ":" & Port().ToString() & p)
-        End Function
-
-        Private Function Port() As Integer
-            Dim n As Integer
-            If Integer.TryParse(ServerPort, n) Then Return n
-            Return 21
+            Return New Uri("ftp://" & Server & ":" & CInt(ServerPort).ToString() & p)
         End Function
 
         Private Sub SetBusy(ByVal value As Boolean)

@@ -16,7 +16,7 @@ Namespace Global.System.Data.OleDb
 #Region "Translation"
 
         ''' <summary>
-        ''' Jet SQL to SQLite SQL. Every parameter (? in order, [@name] or @name by first appearance)
+        ''' Jet SQL to SQLite SQL. Every parameter (? in order, [@name] by first appearance)
         ''' becomes @pN; nParametri returns how many values the statement takes, bound by position.
         ''' </summary>
         Shared Function Traduci(ByVal sSQL As String, ByVal cn As OleDbConnection, ByRef nParametri As Integer) As String
@@ -45,7 +45,6 @@ Namespace Global.System.Data.OleDb
                         If sTesto = "+" AndAlso (ETesto(aTok, i, -1, cn) OrElse ETesto(aTok, i, 1, cn)) Then aTok(i)(1) = "||"
                 End Select
             Next
-            OrdinaPerColonna(aTok, cn)
             Dim sb As New StringBuilder
             For Each t In aTok : sb.Append(t(1)) : Next
             Return EspandiAsterisco(sb.ToString, cn)
@@ -57,8 +56,7 @@ Namespace Global.System.Data.OleDb
             Dim i As Integer = 0
             While i < s.Length
                 Dim c As Char = s(i), j As Integer = i + 1
-                If c = "'"c OrElse c = """"c Then
-                    ' Jet takes '...' and "..." as text; SQLite only '...'.
+                If c = "'"c Then
                     Dim sb As New StringBuilder
                     While j < s.Length
                         If s(j) = c Then
@@ -80,9 +78,9 @@ Namespace Global.System.Data.OleDb
                 ElseIf c = "@"c AndAlso j < s.Length AndAlso s(j) = "@"c Then
                     While j + 1 < s.Length AndAlso Char.IsLetter(s(j + 1)) : j += 1 : End While
                     aTok.Add({"o", "last_insert_rowid()"}) : j += 1
-                ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "@"c Then
+                ElseIf Char.IsLetter(c) OrElse c = "_"c Then
                     While j < s.Length AndAlso (Char.IsLetterOrDigit(s(j)) OrElse s(j) = "_"c) : j += 1 : End While
-                    aTok.Add({If(c = "@"c, "@", "i"), s.Substring(i, j - i)})
+                    aTok.Add({"i", s.Substring(i, j - i)})
                 ElseIf Char.IsDigit(c) Then
                     While j < s.Length AndAlso (Char.IsDigit(s(j)) OrElse s(j) = "."c) : j += 1 : End While
                     aTok.Add({"n", s.Substring(i, j - i)})
@@ -97,28 +95,6 @@ Namespace Global.System.Data.OleDb
             Return aTok
         End Function
 
-        ''' <summary>
-        ''' ORDER BY a name that is also an output alias (Codice + ' - ' + Descrizione AS Descrizione … ORDER BY
-        ''' Descrizione): Jet orders by the table's column, SQLite by the alias, so the column is qualified.
-        ''' </summary>
-        Private Shared Sub OrdinaPerColonna(ByVal aTok As List(Of String()), ByVal cn As OleDbConnection)
-            Dim hAlias As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase), aTabelle As New List(Of String)
-            Dim sParte As String = ""
-            For i As Integer = 0 To aTok.Count - 1
-                Dim sTipo As String = aTok(i)(0), sNome As String = aTok(i)(1).Trim("["c, "]"c)
-                If sTipo <> "i" AndAlso sTipo <> "b" Then Continue For
-                If sTipo = "i" AndAlso Array.IndexOf({"FROM", "WHERE", "ORDER", "GROUP", "HAVING"}, sNome.ToUpperInvariant) >= 0 Then
-                    sParte = sNome.ToUpperInvariant
-                ElseIf sParte = "" AndAlso Vicino(aTok, i, -1).Equals("AS", StringComparison.OrdinalIgnoreCase) Then
-                    hAlias.Add(sNome)
-                ElseIf sParte = "FROM" Then
-                    aTabelle.Add(sNome)
-                ElseIf sParte = "ORDER" AndAlso cn IsNot Nothing AndAlso hAlias.Contains(sNome) AndAlso Vicino(aTok, i, -1) <> "." AndAlso Vicino(aTok, i, 1) <> "." Then
-                    Dim sTab As String = aTabelle.Find(Function(t) cn.ColonneTabella(t).Exists(Function(c) c(0).Equals(sNome, StringComparison.OrdinalIgnoreCase)))
-                    If sTab IsNot Nothing Then aTok(i)(1) = "[" & sTab & "].[" & sNome & "]"
-                End If
-            Next
-        End Sub
 
         ''' <summary>The text of the nearest non-blank token before (-1) or after (1) token i.</summary>
         Private Shared Function Vicino(ByVal aTok As List(Of String()), ByVal i As Integer, ByVal iPasso As Integer) As String
@@ -188,7 +164,7 @@ Namespace Global.System.Data.OleDb
             Dim v As Object = p.Value
             If v Is Nothing OrElse TypeOf v Is DBNull Then Return DBNull.Value
             Select Case If(p.TipoImpostato, p.OleDbType, OleDbType.Empty)
-                Case OleDbType.Date, OleDbType.DBDate, OleDbType.DBTimeStamp, OleDbType.DBTime
+                Case OleDbType.Date, OleDbType.DBDate
                     Dim d As Date
                     If TypeOf v Is Date Then
                         d = CDate(v)
@@ -207,11 +183,9 @@ Namespace Global.System.Data.OleDb
                 Case OleDbType.Boolean
                     If TypeOf v Is String Then Return If(CBool(v), -1, 0)
                     Return If(Convert.ToBoolean(v, CultureInfo.CurrentCulture), -1, 0)
-                Case OleDbType.Integer, OleDbType.SmallInt, OleDbType.UnsignedTinyInt, OleDbType.TinyInt, OleDbType.BigInt, OleDbType.UnsignedSmallInt, OleDbType.UnsignedInt
+                Case OleDbType.Integer, OleDbType.SmallInt, OleDbType.UnsignedTinyInt
                     If TypeOf v Is String AndAlso IsNumeric(v) Then Return CLng(CDbl(v))
                     If TypeOf v Is Double OrElse TypeOf v Is Single OrElse TypeOf v Is Decimal Then Return CLng(v)
-                Case OleDbType.Double, OleDbType.Single, OleDbType.Currency, OleDbType.Decimal, OleDbType.Numeric
-                    If TypeOf v Is String AndAlso IsNumeric(v) Then Return CDbl(v)
             End Select
             If TypeOf v Is Date Then Return TestoData(CDate(v))
             If TypeOf v Is Boolean Then Return If(CBool(v), -1, 0)
@@ -237,16 +211,14 @@ Namespace Global.System.Data.OleDb
         Shared Function TipoDichiarato(ByVal sDecl As String) As Type
             Dim s As String = If(sDecl, "").ToUpperInvariant
             If s.Contains("(") Then s = s.Substring(0, s.IndexOf("("c))
+            ' The types that the schema (src/Database/*.sql) declares.
             Select Case s.Trim
-                Case "INTEGER", "LONG", "INT", "COUNTER", "AUTOINCREMENT" : Return GetType(Integer)
-                Case "SHORT", "SMALLINT" : Return GetType(Short)
-                Case "BYTE", "TINYINT" : Return GetType(Byte)
-                Case "YESNO", "BIT", "BOOLEAN" : Return GetType(Boolean)
-                Case "DATETIME", "DATE" : Return GetType(Date)
-                Case "TEXT", "MEMO", "VARCHAR", "CHAR" : Return GetType(String)
-                Case "DOUBLE", "FLOAT", "REAL" : Return GetType(Double)
-                Case "SINGLE" : Return GetType(Single)
-                Case "CURRENCY", "MONEY", "DECIMAL" : Return GetType(Decimal)
+                Case "INTEGER", "LONG" : Return GetType(Integer)
+                Case "SHORT" : Return GetType(Short)
+                Case "BYTE" : Return GetType(Byte)
+                Case "YESNO" : Return GetType(Boolean)
+                Case "DATETIME" : Return GetType(Date)
+                Case "TEXT" : Return GetType(String)
             End Select
             Return Nothing
         End Function
@@ -317,15 +289,13 @@ Namespace Global.System.Data.OleDb
             End Function
         End Class
 
-        ''' <summary>InStr([start,] text, sought), comparing text as Jet does (case-insensitive).</summary>
-        <SqliteFunction(Name:="VbaInStr", Arguments:=-1, FuncType:=FunctionType.Scalar)>
+        ''' <summary>InStr(text, sought), comparing text as Jet does (case-insensitive).</summary>
+        <SqliteFunction(Name:="VbaInStr", Arguments:=2, FuncType:=FunctionType.Scalar)>
         Private Class VbaInStr
             Inherits SqliteFunction
             Public Overrides Function Invoke(ByVal args() As Object) As Object
-                Dim iInizio As Integer = 1, k As Integer = 0
-                If args.Length = 3 Then iInizio = CInt(args(0)) : k = 1
-                If TypeOf args(k) Is DBNull OrElse TypeOf args(k + 1) Is DBNull Then Return DBNull.Value
-                Return CLng(Strings.InStr(iInizio, CStr(args(k)), CStr(args(k + 1)), CompareMethod.Text))
+                If TypeOf args(0) Is DBNull OrElse TypeOf args(1) Is DBNull Then Return DBNull.Value
+                Return CLng(Strings.InStr(CStr(args(0)), CStr(args(1)), CompareMethod.Text))
             End Function
         End Class
 

@@ -1,17 +1,12 @@
 ' Stand-in for System.Data.OleDb with the Jet 4.0 provider: the OleDb classes the program uses, handing the work to SQLite (Mono.Data.Sqlite).
-Imports System.ComponentModel
 Imports System.Data.Common
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 
+    ''' <summary>The types the program's parameters declare (Empty: none declared).</summary>
     Public Enum OleDbType
-        Empty = 0 : SmallInt = 2 : [Integer] = 3 : [Single] = 4 : [Double] = 5 : Currency = 6 : [Date] = 7 : BSTR = 8
-        IDispatch = 9 : [Error] = 10 : [Boolean] = 11 : [Variant] = 12 : IUnknown = 13 : [Decimal] = 14 : TinyInt = 16
-        UnsignedTinyInt = 17 : UnsignedSmallInt = 18 : UnsignedInt = 19 : BigInt = 20 : UnsignedBigInt = 21 : Filetime = 64
-        Guid = 72 : Binary = 128 : [Char] = 129 : WChar = 130 : Numeric = 131 : DBDate = 133 : DBTime = 134 : DBTimeStamp = 135
-        PropVariant = 138 : VarNumeric = 139 : VarChar = 200 : LongVarChar = 201 : VarWChar = 202 : LongVarWChar = 203
-        VarBinary = 204 : LongVarBinary = 205
+        Empty = 0 : SmallInt = 2 : [Integer] = 3 : [Date] = 7 : [Boolean] = 11 : UnsignedTinyInt = 17 : DBDate = 133 : VarWChar = 202
     End Enum
 
     Public NotInheritable Class OleDbSchemaGuid
@@ -19,7 +14,6 @@ Namespace Global.System.Data.OleDb
     End Class
 
     ''' <summary>An error the database engine reports (missing file, bad SQL, missing parameter value).</summary>
-    <Serializable>
     Public Class OleDbException
         Inherits DbException
         Public Sub New(ByVal message As String, Optional ByVal inner As Exception = Nothing)
@@ -32,7 +26,6 @@ Namespace Global.System.Data.OleDb
     ''' <summary>A Jet connection string; its Data Source .mdb is one SQLite file.</summary>
     Public Class OleDbConnection
         Inherits DbConnection
-        Implements ICloneable
 
         Private Shared ReadOnly dFileAperti As New Dictionary(Of String, Integer)
         Private sConnectionString As String = ""
@@ -49,7 +42,6 @@ Namespace Global.System.Data.OleDb
             Me.ConnectionString = connectionString
         End Sub
 
-        <DefaultValue("")>
         Public Overrides Property ConnectionString As String
             Get
                 Return sConnectionString
@@ -72,11 +64,6 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Public ReadOnly Property Provider As String
-            Get
-                Return "Microsoft.Jet.OLEDB.4.0"
-            End Get
-        End Property
 
         Public Overrides ReadOnly Property ServerVersion As String
             Get
@@ -139,48 +126,31 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Shadows Function BeginTransaction() As OleDbTransaction
-            Return BeginTransaction(IsolationLevel.ReadCommitted)
-        End Function
-
-        Public Shadows Function BeginTransaction(ByVal isolationLevel As IsolationLevel) As OleDbTransaction
             If oTransazione IsNot Nothing Then Throw New InvalidOperationException("Le transazioni parallele non sono supportate.")
-            oTransazione = New OleDbTransaction(Me, Interna.BeginTransaction(), isolationLevel)
+            oTransazione = New OleDbTransaction(Me, Interna.BeginTransaction())
             Return oTransazione
         End Function
 
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
-            Return BeginTransaction(isolationLevel)
-        End Function
-
-        Public Shadows Function CreateCommand() As OleDbCommand
-            Return New OleDbCommand("", Me)
+            Return BeginTransaction()
         End Function
 
         Protected Overrides Function CreateDbCommand() As DbCommand
-            Return CreateCommand()
+            Return New OleDbCommand("", Me)
         End Function
 
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Return New OleDbConnection(sConnectionString)
-        End Function
-
-        ''' <summary>Tables of the file (restrictions: catalog, schema, table name, table type), as Jet lists them.</summary>
+        ''' <summary>Tables of the file, as Jet lists them; of the restrictions (catalog, schema, name, type) the program gives the type.</summary>
         Public Function GetOleDbSchemaTable(ByVal schema As Guid, ByVal restrictions As Object()) As DataTable
             If schema <> OleDbSchemaGuid.Tables Then Throw New ArgumentException("Schema non supportato: " & schema.ToString)
             Dim dt As New DataTable("Tables")
-            For Each sCol In {"TABLE_CATALOG", "TABLE_SCHEMA", "TABLE_NAME", "TABLE_TYPE", "DESCRIPTION"}
-                dt.Columns.Add(sCol, GetType(String))
-            Next
-            Dim sNome As Object = If(restrictions IsNot Nothing AndAlso restrictions.Length > 2, restrictions(2), Nothing)
+            dt.Columns.Add("TABLE_NAME", GetType(String)) : dt.Columns.Add("TABLE_TYPE", GetType(String))
             Dim sTipo As Object = If(restrictions IsNot Nothing AndAlso restrictions.Length > 3, restrictions(3), Nothing)
             Using cmd As New SqliteCommand("SELECT name, type FROM sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite%' ORDER BY name", Interna)
                 Using r = cmd.ExecuteReader()
                     While r.Read()
                         ' The saved-query table plays the part of Jet's system tables.
                         Dim sTipoRiga As String = If(r.GetString(1) = "view", "VIEW", If(r.GetString(0).Equals("SavedQueries", StringComparison.OrdinalIgnoreCase), "SYSTEM TABLE", "TABLE"))
-                        If sNome IsNot Nothing AndAlso Not String.Equals(CStr(sNome), r.GetString(0), StringComparison.OrdinalIgnoreCase) Then Continue While
-                        If sTipo IsNot Nothing AndAlso Not String.Equals(CStr(sTipo), sTipoRiga, StringComparison.OrdinalIgnoreCase) Then Continue While
-                        dt.Rows.Add(DBNull.Value, DBNull.Value, r.GetString(0), sTipoRiga, DBNull.Value)
+                        If sTipo Is Nothing OrElse String.Equals(CStr(sTipo), sTipoRiga, StringComparison.OrdinalIgnoreCase) Then dt.Rows.Add(r.GetString(0), sTipoRiga)
                     End While
                 End Using
             End Using
@@ -273,10 +243,9 @@ Namespace Global.System.Data.OleDb
 
         Private oConnessione As OleDbConnection
         Private ReadOnly tr As SqliteTransaction
-        Private ReadOnly iLivello As IsolationLevel
 
-        Friend Sub New(ByVal connessione As OleDbConnection, ByVal transazione As SqliteTransaction, ByVal livello As IsolationLevel)
-            oConnessione = connessione : tr = transazione : iLivello = livello
+        Friend Sub New(ByVal connessione As OleDbConnection, ByVal transazione As SqliteTransaction)
+            oConnessione = connessione : tr = transazione
         End Sub
 
         Public Shadows ReadOnly Property Connection As OleDbConnection
@@ -293,7 +262,7 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides ReadOnly Property IsolationLevel As IsolationLevel
             Get
-                Return iLivello
+                Return tr.IsolationLevel
             End Get
         End Property
 
@@ -332,14 +301,8 @@ Namespace Global.System.Data.OleDb
 
     Public NotInheritable Class OleDbParameter
         Inherits DbParameter
-        Implements ICloneable
 
-        Private sNome As String = ""
         Private iTipo As OleDbType = OleDbType.VarWChar
-        Private oValore As Object
-        Private iDirezione As ParameterDirection = ParameterDirection.Input
-        Private sColonna As String = ""
-        Private iVersione As DataRowVersion = DataRowVersion.Current
         Friend TipoImpostato As Boolean
 
         Public Sub New()
@@ -353,12 +316,8 @@ Namespace Global.System.Data.OleDb
             ParameterName = name : OleDbType = dataType
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer)
-            Me.New(name, dataType) : Me.Size = size
-        End Sub
-
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
-            Me.New(name, dataType, size) : SourceColumn = srcColumn
+            Me.New(name, dataType) : Me.Size = size : SourceColumn = srcColumn
         End Sub
 
         Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection,
@@ -378,36 +337,18 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
+        ' Each OleDbType the program declares and its DbType, at the same place.
+        Private Shared ReadOnly aTipiOleDb() As OleDbType = {OleDbType.Integer, OleDbType.SmallInt, OleDbType.UnsignedTinyInt, OleDbType.Boolean, OleDbType.Date, OleDbType.DBDate}
+        Private Shared ReadOnly aTipiDb() As DbType = {DbType.Int32, DbType.Int16, DbType.Byte, DbType.Boolean, DbType.DateTime, DbType.Date}
+
         Public Overrides Property DbType As DbType
             Get
-                Select Case iTipo
-                    Case OleDbType.Integer : Return DbType.Int32
-                    Case OleDbType.SmallInt : Return DbType.Int16
-                    Case OleDbType.UnsignedTinyInt : Return DbType.Byte
-                    Case OleDbType.Boolean : Return DbType.Boolean
-                    Case OleDbType.Date, OleDbType.DBTimeStamp : Return DbType.DateTime
-                    Case OleDbType.DBDate : Return DbType.Date
-                    Case OleDbType.Double : Return DbType.Double
-                    Case OleDbType.Single : Return DbType.Single
-                    Case OleDbType.Currency : Return DbType.Currency
-                    Case OleDbType.BigInt : Return DbType.Int64
-                End Select
-                Return DbType.String
+                Dim i As Integer = Array.IndexOf(aTipiOleDb, iTipo)
+                Return If(i < 0, DbType.String, aTipiDb(i))
             End Get
             Set(ByVal value As DbType)
-                Select Case value
-                    Case DbType.Int32 : OleDbType = OleDbType.Integer
-                    Case DbType.Int16 : OleDbType = OleDbType.SmallInt
-                    Case DbType.Byte : OleDbType = OleDbType.UnsignedTinyInt
-                    Case DbType.Boolean : OleDbType = OleDbType.Boolean
-                    Case DbType.Date : OleDbType = OleDbType.DBDate
-                    Case DbType.DateTime, DbType.DateTime2 : OleDbType = OleDbType.Date
-                    Case DbType.Double : OleDbType = OleDbType.Double
-                    Case DbType.Single : OleDbType = OleDbType.Single
-                    Case DbType.Currency, DbType.Decimal : OleDbType = OleDbType.Currency
-                    Case DbType.Int64 : OleDbType = OleDbType.BigInt
-                    Case Else : OleDbType = OleDbType.VarWChar
-                End Select
+                Dim i As Integer = Array.IndexOf(aTipiDb, value)
+                OleDbType = If(i < 0, OleDbType.VarWChar, aTipiOleDb(i))
             End Set
         End Property
 
@@ -415,65 +356,16 @@ Namespace Global.System.Data.OleDb
             iTipo = OleDbType.VarWChar : TipoImpostato = False
         End Sub
 
-        Public Overrides Property ParameterName As String
-            Get
-                Return sNome
-            End Get
-            Set(ByVal value As String)
-                sNome = If(value, "")
-            End Set
-        End Property
-
+        Public Overrides Property ParameterName As String = ""
         Public Overrides Property Value As Object
-            Get
-                Return oValore
-            End Get
-            Set(ByVal value As Object)
-                oValore = value
-            End Set
-        End Property
-
-        Public Overrides Property Direction As ParameterDirection
-            Get
-                Return iDirezione
-            End Get
-            Set(ByVal value As ParameterDirection)
-                iDirezione = value
-            End Set
-        End Property
-
+        Public Overrides Property Direction As ParameterDirection = ParameterDirection.Input
         Public Overrides Property IsNullable As Boolean
         Public Overrides Property Size As Integer
         Public Overrides Property SourceColumnNullMapping As Boolean
         Public Overrides Property Precision As Byte
         Public Overrides Property Scale As Byte
-
-        Public Overrides Property SourceColumn As String
-            Get
-                Return sColonna
-            End Get
-            Set(ByVal value As String)
-                sColonna = If(value, "")
-            End Set
-        End Property
-
-        Public Overrides Property SourceVersion As DataRowVersion
-            Get
-                Return iVersione
-            End Get
-            Set(ByVal value As DataRowVersion)
-                iVersione = value
-            End Set
-        End Property
-
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Dim p As OleDbParameter = CType(MemberwiseClone(), OleDbParameter)
-            Return p
-        End Function
-
-        Public Overrides Function ToString() As String
-            Return sNome
-        End Function
+        Public Overrides Property SourceColumn As String = ""
+        Public Overrides Property SourceVersion As DataRowVersion = DataRowVersion.Current
     End Class
 
     Public NotInheritable Class OleDbParameterCollection
@@ -481,24 +373,18 @@ Namespace Global.System.Data.OleDb
 
         Private ReadOnly aLista As New List(Of OleDbParameter)
 
-        Default Public Shadows Property Item(ByVal index As Integer) As OleDbParameter
+        Default Public Shadows ReadOnly Property Item(ByVal index As Integer) As OleDbParameter
             Get
                 Return aLista(index)
             End Get
-            Set(ByVal value As OleDbParameter)
-                aLista(index) = value
-            End Set
         End Property
 
-        Default Public Shadows Property Item(ByVal parameterName As String) As OleDbParameter
+        Default Public Shadows ReadOnly Property Item(ByVal parameterName As String) As OleDbParameter
             Get
                 Dim i As Integer = IndexOf(parameterName)
                 If i < 0 Then Throw New IndexOutOfRangeException("Nessun OleDbParameter con ParameterName '" & parameterName & "' è contenuto in OleDbParameterCollection.")
                 Return aLista(i)
             End Get
-            Set(ByVal value As OleDbParameter)
-                aLista(IndexOf(parameterName)) = value
-            End Set
         End Property
 
         Public Overloads Function Add(ByVal value As OleDbParameter) As OleDbParameter
@@ -515,13 +401,6 @@ Namespace Global.System.Data.OleDb
             Return Add(New OleDbParameter(parameterName, oleDbType))
         End Function
 
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType, size))
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType, size, sourceColumn))
-        End Function
 
         Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As OleDbParameter
             Return Add(New OleDbParameter(parameterName, value))
@@ -611,19 +490,13 @@ Namespace Global.System.Data.OleDb
     ''' <summary>A Jet SQL statement (or saved query) run on SQLite, its parameters bound by position.</summary>
     Public NotInheritable Class OleDbCommand
         Inherits DbCommand
-        Implements ICloneable
 
         Private sTesto As String = ""
         Private oConnessione As OleDbConnection
         Private oTransazione As OleDbTransaction
         Private ReadOnly oParametri As New OleDbParameterCollection
-        Private iTipo As CommandType = CommandType.Text
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal cmdText As String)
-            CommandText = cmdText
         End Sub
 
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
@@ -634,7 +507,6 @@ Namespace Global.System.Data.OleDb
             Me.New(cmdText, connection) : Me.Transaction = transaction
         End Sub
 
-        <DefaultValue("")>
         Public Overrides Property CommandText As String
             Get
                 Return sTesto
@@ -646,14 +518,7 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Property CommandTimeout As Integer = 30
 
-        Public Overrides Property CommandType As CommandType
-            Get
-                Return iTipo
-            End Get
-            Set(ByVal value As CommandType)
-                iTipo = value
-            End Set
-        End Property
+        Public Overrides Property CommandType As CommandType = CommandType.Text
 
         Public Overrides Property DesignTimeVisible As Boolean = True
 
@@ -695,7 +560,6 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Shadows ReadOnly Property Parameters As OleDbParameterCollection
             Get
                 Return oParametri
@@ -708,12 +572,8 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Public Shadows Function CreateParameter() As OleDbParameter
-            Return New OleDbParameter()
-        End Function
-
         Protected Overrides Function CreateDbParameter() As DbParameter
-            Return CreateParameter()
+            Return New OleDbParameter()
         End Function
 
         Public Overrides Sub Cancel()
@@ -722,18 +582,12 @@ Namespace Global.System.Data.OleDb
         Public Overrides Sub Prepare()
         End Sub
 
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Dim c As New OleDbCommand(sTesto, oConnessione, oTransazione)
-            c.CommandType = iTipo
-            For Each p As OleDbParameter In oParametri : c.Parameters.Add(CType(p.Clone(), OleDbParameter)) : Next
-            Return c
-        End Function
 
         ''' <summary>The SQLite command: the translated SQL with the parameter values by position.</summary>
         Private Function Prepara() As SqliteCommand
             If oConnessione Is Nothing Then Throw New InvalidOperationException("Proprietà Connection non inizializzata.")
             If oConnessione.State <> ConnectionState.Open Then Throw New InvalidOperationException("È necessaria una connessione aperta e disponibile. Lo stato corrente della connessione è chiuso.")
-            Dim sSQL As String = If(iTipo = CommandType.StoredProcedure, oConnessione.QuerySalvata(sTesto), sTesto)
+            Dim sSQL As String = If(CommandType = CommandType.StoredProcedure, oConnessione.QuerySalvata(sTesto), sTesto)
             Dim nParametri As Integer
             Dim cmd As New SqliteCommand(JetSql.Traduci(sSQL, oConnessione, nParametri), oConnessione.Interna)
             cmd.CommandTimeout = CommandTimeout
@@ -997,129 +851,60 @@ Namespace Global.System.Data.OleDb
 #Region "OleDbDataAdapter"
 
     Public Delegate Sub OleDbRowUpdatedEventHandler(ByVal sender As Object, ByVal e As OleDbRowUpdatedEventArgs)
-    Public Delegate Sub OleDbRowUpdatingEventHandler(ByVal sender As Object, ByVal e As OleDbRowUpdatingEventArgs)
 
     Public NotInheritable Class OleDbRowUpdatedEventArgs
         Inherits RowUpdatedEventArgs
         Public Sub New(ByVal dataRow As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping)
             MyBase.New(dataRow, command, statementType, tableMapping)
         End Sub
-        Public Shadows ReadOnly Property Command As OleDbCommand
-            Get
-                Return CType(MyBase.Command, OleDbCommand)
-            End Get
-        End Property
     End Class
 
-    Public NotInheritable Class OleDbRowUpdatingEventArgs
-        Inherits RowUpdatingEventArgs
-        Public Sub New(ByVal dataRow As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping)
-            MyBase.New(dataRow, command, statementType, tableMapping)
-        End Sub
-        Public Shadows Property Command As OleDbCommand
-            Get
-                Return CType(MyBase.Command, OleDbCommand)
-            End Get
-            Set(ByVal value As OleDbCommand)
-                MyBase.Command = value
-            End Set
-        End Property
-    End Class
-
-    ''' <summary>Fill and Update as DbDataAdapter does them, with OleDb's typed commands and row events.</summary>
+    ''' <summary>Fill and Update as DbDataAdapter does them (it keeps the commands), with OleDb's typed commands and RowUpdated event.</summary>
     Public NotInheritable Class OleDbDataAdapter
         Inherits DbDataAdapter
-        Implements IDbDataAdapter
-
-        Private cmdSelect, cmdInsert, cmdUpdate, cmdDelete As OleDbCommand
 
         Public Event RowUpdated As OleDbRowUpdatedEventHandler
-        Public Event RowUpdating As OleDbRowUpdatingEventHandler
 
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal selectCommand As OleDbCommand)
-            Me.SelectCommand = selectCommand
-        End Sub
-
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
-            Me.New(New OleDbCommand(selectCommandText, selectConnection))
-        End Sub
-
-        Public Sub New(ByVal selectCommandText As String, ByVal selectConnectionString As String)
-            Me.New(selectCommandText, New OleDbConnection(selectConnectionString))
+            SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
         End Sub
 
         Public Shadows Property SelectCommand As OleDbCommand
             Get
-                Return cmdSelect
+                Return CType(MyBase.SelectCommand, OleDbCommand)
             End Get
             Set(ByVal value As OleDbCommand)
-                cmdSelect = value
+                MyBase.SelectCommand = value
             End Set
         End Property
 
         Public Shadows Property InsertCommand As OleDbCommand
             Get
-                Return cmdInsert
+                Return CType(MyBase.InsertCommand, OleDbCommand)
             End Get
             Set(ByVal value As OleDbCommand)
-                cmdInsert = value
+                MyBase.InsertCommand = value
             End Set
         End Property
 
         Public Shadows Property UpdateCommand As OleDbCommand
             Get
-                Return cmdUpdate
+                Return CType(MyBase.UpdateCommand, OleDbCommand)
             End Get
             Set(ByVal value As OleDbCommand)
-                cmdUpdate = value
+                MyBase.UpdateCommand = value
             End Set
         End Property
 
         Public Shadows Property DeleteCommand As OleDbCommand
             Get
-                Return cmdDelete
+                Return CType(MyBase.DeleteCommand, OleDbCommand)
             End Get
             Set(ByVal value As OleDbCommand)
-                cmdDelete = value
-            End Set
-        End Property
-
-        Private Property IDbSelectCommand As IDbCommand Implements IDbDataAdapter.SelectCommand
-            Get
-                Return cmdSelect
-            End Get
-            Set(ByVal value As IDbCommand)
-                cmdSelect = CType(value, OleDbCommand)
-            End Set
-        End Property
-
-        Private Property IDbInsertCommand As IDbCommand Implements IDbDataAdapter.InsertCommand
-            Get
-                Return cmdInsert
-            End Get
-            Set(ByVal value As IDbCommand)
-                cmdInsert = CType(value, OleDbCommand)
-            End Set
-        End Property
-
-        Private Property IDbUpdateCommand As IDbCommand Implements IDbDataAdapter.UpdateCommand
-            Get
-                Return cmdUpdate
-            End Get
-            Set(ByVal value As IDbCommand)
-                cmdUpdate = CType(value, OleDbCommand)
-            End Set
-        End Property
-
-        Private Property IDbDeleteCommand As IDbCommand Implements IDbDataAdapter.DeleteCommand
-            Get
-                Return cmdDelete
-            End Get
-            Set(ByVal value As IDbCommand)
-                cmdDelete = CType(value, OleDbCommand)
+                MyBase.DeleteCommand = value
             End Set
         End Property
 
@@ -1127,18 +912,9 @@ Namespace Global.System.Data.OleDb
             Return New OleDbRowUpdatedEventArgs(dataRow, command, statementType, tableMapping)
         End Function
 
-        Protected Overrides Function CreateRowUpdatingEvent(ByVal dataRow As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping) As RowUpdatingEventArgs
-            Return New OleDbRowUpdatingEventArgs(dataRow, command, statementType, tableMapping)
-        End Function
-
         Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
             RaiseEvent RowUpdated(Me, CType(value, OleDbRowUpdatedEventArgs))
             MyBase.OnRowUpdated(value)
-        End Sub
-
-        Protected Overrides Sub OnRowUpdating(ByVal value As RowUpdatingEventArgs)
-            RaiseEvent RowUpdating(Me, CType(value, OleDbRowUpdatingEventArgs))
-            MyBase.OnRowUpdating(value)
         End Sub
     End Class
 

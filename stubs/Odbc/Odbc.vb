@@ -1,8 +1,8 @@
 ' Stand-in for Microsoft.Data.Odbc (the .NET 1.0 ODBC add-on) with the dBase (xBase) ODBC driver behind it.
 ' Written from the callers in src/ (FrmImportStorico.2-8.vb): New(connString), Open, Close; New(sql, cn),
 ' ExecuteReader; Read, Item(name), Close. No ODBC driver exists here, so it reads the .DBF files itself:
-' - a DSN names a folder through the appSettings key "Odbc_<DSN>" (e.g. "Odbc_MS xBase Personal"), or the
-'   DBQ/DefaultDir that the connection string holds; relative folders start from the working folder;
+' - a DSN names a folder through the appSettings key "Odbc_<DSN>" (e.g. "Odbc_MS xBase Personal");
+'   relative folders start from the working folder;
 ' - a table is a .DBF file of that folder (dBase III/IV; fields C, N, F, D, L, M), "SELECT * FROM t [ORDER BY a, b]";
 ' - values come typed as the driver gives them: C -> String without its trailing blanks, N -> Integer (no
 '   decimals, up to 9 digits), Decimal (no decimals, longer) or Double, F -> Double, D -> Date, L -> Boolean,
@@ -28,15 +28,12 @@ Namespace Microsoft.Data.Odbc
         ''' <summary>Finds the folder of the data source; it must exist, as for the driver.</summary>
         Public Sub Open()
             If sCartella IsNot Nothing Then Throw New InvalidOperationException("La connessione è già aperta.")
-            Dim dsn As String = "", sDir As String = Nothing
+            Dim dsn As String = ""
             For Each sParte In sConnectionString.Split(";"c)
                 Dim i = sParte.IndexOf("="c)
-                If i < 0 Then Continue For
-                Dim sChiave = sParte.Substring(0, i).Trim.ToUpperInvariant, sValore = sParte.Substring(i + 1).Trim
-                If sChiave = "DSN" Then dsn = sValore
-                If sChiave = "DBQ" OrElse sChiave = "DEFAULTDIR" Then sDir = sValore
+                If i > 0 AndAlso sParte.Substring(0, i).Trim.Equals("DSN", StringComparison.OrdinalIgnoreCase) Then dsn = sParte.Substring(i + 1).Trim
             Next
-            If sDir Is Nothing AndAlso dsn <> "" Then sDir = System.Configuration.ConfigurationSettings.AppSettings.Get("Odbc_" & dsn)
+            Dim sDir As String = System.Configuration.ConfigurationSettings.AppSettings.Get("Odbc_" & dsn)
             If String.IsNullOrEmpty(sDir) Then
                 Throw New ArgumentException("ERROR [IM002] Nome origine dati '" & dsn & "' non trovato: nessuna cartella configurata (chiave Odbc_" & dsn & ").")
             End If

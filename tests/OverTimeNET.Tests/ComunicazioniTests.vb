@@ -14,7 +14,7 @@ Public Class ComunicazioniTests
                                                                       End Sub))
                                   End If
                               End Sub
-        FinestraPrincipaleTests.ConFinestraPrincipale(gf, Sub(frm)
+        gf.ConFinestra(Function() New MdiPrincipale, Sub(frm)
                                                               CType(frm.dgrPersonale, DataGridView).SelectAll()
                                                               menu(frm).PerformClick()
                                                           End Sub)
@@ -33,7 +33,7 @@ Public Class ComunicazioniTests
                                                                         End Sub)
             Assert.Equal({"<ada@example.org>", "<mario@example.org>"}, smtp.Destinatari.OrderBy(Function(s) s).ToArray)
             Assert.Contains(gf.Messaggi, Function(m) m.Contains("VERDI") AndAlso m.Contains("e-mail non impostata"))
-            Assert.Equal("1,2", cartella.Esegui("Server/DBOverTime.mdb", "SELECT group_concat(IDDipendente) FROM (SELECT IDDipendente FROM D_Comunicazione WHERE IDModalitaConsegna = 2 AND Oggetto = 'Riunione' ORDER BY IDDipendente)"))
+            Assert.Equal("1,2", cartella.Esegui(DB, "SELECT group_concat(IDDipendente) FROM (SELECT IDDipendente FROM D_Comunicazione WHERE IDModalitaConsegna = 2 AND Oggetto = 'Riunione' ORDER BY IDDipendente)"))
         End Using
     End Sub
 
@@ -51,7 +51,6 @@ Public Class ComunicazioniTests
     Public Sub AnomalieCartellino_DelMesePrecedente_InviateERegistrate()
         Using cartella As New CartellaDiProva, smtp As New ServerSmtpDiProva
             FinestraPrincipaleTests.CreaPersonale(cartella)
-            Const DB As String = "Server/DBOverTime.mdb"
             ' ROSSI (1) has two days of last month marked "@": the first without punches, the second with one.
             Dim dGiorno = DateSerial(Today.Year, Today.Month - 1, 3)
             cartella.Esegui(DB, "INSERT INTO LTCausale (ID, Codice, Descrizione, Permesso) VALUES (9, '@', 'Anomalia', 0)")
@@ -69,7 +68,7 @@ Public Class ComunicazioniTests
                                                                           End Sub))
                                       End If
                                   End Sub
-            FinestraPrincipaleTests.ConFinestraPrincipale(gf, Sub(mdi)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(mdi)
                                                                   sAtteso = "Anomalie del cartellino|" & dGiorno.ToShortDateString & ": omessa giustificazione/timbratura;" & vbCrLf &
                                                                             dGiorno.AddDays(1).ToShortDateString & ": omessa timbratura;" & vbCrLf
                                                                   Dim grid = CType(mdi.dgrPersonale, DataGridView)

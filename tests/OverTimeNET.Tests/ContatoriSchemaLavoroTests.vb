@@ -1,64 +1,32 @@
-Imports System.Globalization
-Imports System.Reflection
-Imports System.Security.Principal
-Imports System.Threading
-
 ''' <summary>J13: counters periods (FrmDipContatori). J14: work schedules (FrmDipSchemaLavoro).</summary>
 Public Class ContatoriSchemaLavoroTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
     Private Shared ReadOnly iAnno As Integer = Now.Year
 
-    ''' <summary>What the start gives these forms: Italian settings (start.sh), a ReadWrite user, the look-up tables.</summary>
-    Private Shared Sub Prepara()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("it-IT")
-        Thread.CurrentPrincipal = New GenericPrincipal(New GenericIdentity("MARIO"), New String() {"ReadWrite"})
-        dtComuni = New DataTableComuni(CartellaDiProva.Connessione(sConnectionStringDBServer), CartellaDiProva.Connessione(sConnectionStringDBWebMovMed_I))
+    ''' <summary>Opens the counters of employee 1 as the employee card does, runs the action and closes them; with no period yet the form starts a new one.</summary>
+    Private Shared Sub ConContatori(ByVal gf As GestoreFinestre, ByVal azione As Action(Of FrmDipContatori))
+        CartellaDiProva.CaricaComuni()
+        gf.ConFinestra(Function() New FrmDipContatori With {.iIDDipendente = 1, .sDatiDipendente = "Sig. ROSSI MARIO"}, azione)
     End Sub
 
-    ''' <summary>A click on a toolbar button, as the user makes it.</summary>
-    Private Shared Sub Premi(ByVal tb As ToolBar, ByVal btn As ToolBarButton)
-        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tb, New Object() {New ToolBarButtonClickEventArgs(btn)})
+    Private Shared Sub ConSchema(ByVal gf As GestoreFinestre, ByVal azione As Action(Of FrmDipSchemaLavoro))
+        CartellaDiProva.CaricaComuni()
+        gf.ConFinestra(Function() New FrmDipSchemaLavoro With {.sModalitaForm = "Visione", .iIDDipendente = 1, .sDatiDipendente = "Sig. ROSSI MARIO"}, azione)
     End Sub
-
-    Private Shared Sub Lascia(ByVal c As Control)
-        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Opens the counters as the employee card does; with no period yet the form starts a new one.</summary>
-    Private Shared Function ApriContatori() As FrmDipContatori
-        Dim frm As New FrmDipContatori
-        frm.iIDDipendente = 1
-        frm.sDatiDipendente = "Sig. ROSSI MARIO"
-        frm.Show()
-        Return frm
-    End Function
-
-    Private Shared Function ApriSchema() As FrmDipSchemaLavoro
-        Dim frm As New FrmDipSchemaLavoro
-        frm.sModalitaForm = "Visione"
-        frm.iIDDipendente = 1
-        frm.sDatiDipendente = "Sig. ROSSI MARIO"
-        frm.Show()
-        Return frm
-    End Function
 
     <Fact>
     Public Sub Contatori_NuovoPeriodo_ResiduiAggiornatiERegistrato()
         Using cartella As New CartellaDiProva
             Dim gf As New GestoreFinestre
             Dim sResiduoGG = "", sResiduoHH = "", sPeriodo = ""
-            gf.Esegui(Sub()
-                          Prepara()
-                          Dim frm = ApriContatori()
+            ConContatori(gf, Sub(frm)
                           frm.nudPR_ConcEsame_Sto.Value = 3
-                          Lascia(frm.nudPR_ConcEsame_Sto)
+                          GestoreFinestre.Lascia(frm.nudPR_ConcEsame_Sto)
                           sResiduoGG = frm.editPR_ConcEsame_Residuo.Text
                           frm.editPR_H150_Sto.Text = "010.30"
-                          Lascia(frm.editPR_H150_Sto)
+                          GestoreFinestre.Lascia(frm.editPR_H150_Sto)
                           sResiduoHH = frm.editPR_H150_Residuo.Text
                           frm.mnuSchedaRegistra.PerformClick()
                           sPeriodo = frm.lvRiepContatori.Items(0).SubItems(1).Text
-                          frm.Close()
                       End Sub)
             Assert.Empty(gf.Messaggi)
             Assert.Equal("5", sResiduoGG)
@@ -66,7 +34,7 @@ Public Class ContatoriSchemaLavoroTests
             Assert.Equal("01/01/" & iAnno & "-31/12/" & iAnno, sPeriodo)
             Assert.Equal(3L, cartella.Esegui(DB, "SELECT PR_ConcEsame_Sto FROM R_Contatori WHERE IDDipendente = 1"))
             Assert.Equal("010.30", cartella.Esegui(DB, "SELECT PR_H150_Sto FROM R_Contatori WHERE IDDipendente = 1"))
-            Assert.Equal(1L, cartella.Esegui("Server/DBOverTimeLog.mdb", "SELECT COUNT(*) FROM Log WHERE Operazione = 'I' AND Tabella = 'R_Contatori'"))
+            Assert.Equal(1L, cartella.Esegui(DBLOG, "SELECT COUNT(*) FROM Log WHERE Operazione = 'I' AND Tabella = 'R_Contatori'"))
         End Using
     End Sub
 
@@ -77,19 +45,16 @@ Public Class ContatoriSchemaLavoroTests
             Dim sErrore = ""
             gf.Risposte.Enqueue(DialogResult.OK)
             gf.Risposte.Enqueue(DialogResult.No)
-            gf.Esegui(Sub()
-                          Prepara()
-                          Dim frm = ApriContatori()
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
+            ConContatori(gf, Sub(frm)
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           ' The next period proposed starts one day after the last one: it overlaps.
-                          Premi(frm.tbForm, frm.tbBtnNuovo)
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          GestoreFinestre.Clicca(frm.tbBtnNuovo)
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           frm.dtpValido_Dal.Value = DateSerial(iAnno + 1, 1, 1)
                           frm.dtpValido_Al.Value = DateSerial(iAnno + 1, 12, 31)
                           frm.nudPR_ConcEsame_Sto.Value = 9
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           sErrore = frm.ErrorProvider1.GetError(frm.editPR_ConcEsame_Residuo)
-                          frm.Close()
                       End Sub)
             Assert.Equal(New String() {"Periodo sovrapposto al periodo 01/01/" & iAnno & "-31/12/" & iAnno & ".",
                                        "Scheda non registrata. Registro i dati modificati?"}, gf.Messaggi.ToArray)
@@ -101,8 +66,8 @@ Public Class ContatoriSchemaLavoroTests
     <Fact>
     Public Sub Contatori_RicalcoloDaUnMeseDiCartellini()
         Using cartella As New CartellaDiProva
-            Dim iFerie = CartellaDiProva_Id(cartella, "INSERT INTO LTCausale (Codice, Descrizione, Permesso) VALUES ('CO', 'Ferie', 0)")
-            Dim iBreve = CartellaDiProva_Id(cartella, "INSERT INTO LTCausale (Codice, Descrizione, Permesso) VALUES ('PBREV', 'Permesso breve', -1)")
+            cartella.Esegui(DB, "INSERT INTO LTCausale (Codice, Descrizione, Permesso) VALUES ('CO', 'Ferie', 0), ('PBREV', 'Permesso breve', -1)")
+            Dim iFerie = cartella.IDCausale("CO"), iBreve = cartella.IDCausale("PBREV")
             For iGiorno = 2 To 4
                 Cartellino(cartella, iGiorno, iFerie, 0, "00:00")
             Next
@@ -110,21 +75,18 @@ Public Class ContatoriSchemaLavoroTests
             cartella.Esegui(DB, "INSERT INTO D_Straordinario (IDDipendente, Anno, Mese, Recupero_Maturato, Recupero_Preso, Recupero_PresoCNG, Recupero_PresoCNM, OreDaDare_Maturato, Straordinario_PresoCNA) " &
                                 "VALUES (1, ?, 3, '0005.00', '0000.00', '0000.00', '0000.00', '0000.00', '0000.00')", iAnno)
             Dim gf As New GestoreFinestre
-            gf.Esegui(Sub()
-                          Prepara()
+            ConContatori(gf, Sub(frm)
                           ' A period of last year, with 10 recovery hours to start from, is shown...
-                          Dim frm = ApriContatori()
                           frm.dtpValido_Dal.Value = DateSerial(iAnno - 1, 1, 1)
                           frm.dtpValido_Al.Value = DateSerial(iAnno - 1, 12, 31)
                           frm.editRecupero_Inizio.Text = "0010.00"
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           ' ...when this year's period, starting from 2 hours, is added: its recalculation starts from its own row.
-                          Premi(frm.tbForm, frm.tbBtnNuovo)
+                          GestoreFinestre.Clicca(frm.tbBtnNuovo)
                           frm.dtpValido_Dal.Value = DateSerial(iAnno, 1, 1)
                           frm.dtpValido_Al.Value = DateSerial(iAnno, 12, 31)
                           frm.editRecupero_Inizio.Text = "0002.00"
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
-                          frm.Close()
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
                       End Sub)
             Assert.Empty(gf.Messaggi)
             Dim sWhere = " FROM R_Contatori WHERE Valido_Dal >= '" & iAnno & "-01-01'"
@@ -135,12 +97,7 @@ Public Class ContatoriSchemaLavoroTests
 
             ' The button recalculates the period shown from the timecards as they are now.
             Cartellino(cartella, 6, iFerie, 0, "00:00")
-            gf.Esegui(Sub()
-                          Prepara()
-                          Dim frm = ApriContatori()
-                          GestoreFinestre.Clicca(frm.btnRicalcolaContatori)
-                          frm.Close()
-                      End Sub)
+            ConContatori(gf, Sub(frm) GestoreFinestre.Clicca(frm.btnRicalcolaContatori))
             Assert.Equal(4L, cartella.Esegui(DB, "SELECT COAC_Presi" & sWhere))
         End Using
     End Sub
@@ -151,16 +108,13 @@ Public Class ContatoriSchemaLavoroTests
             Dim gf As New GestoreFinestre
             Dim iVoci As Integer
             gf.Risposte.Enqueue(DialogResult.Yes)
-            gf.Esegui(Sub()
-                          Prepara()
-                          Dim frm = ApriContatori()
+            ConContatori(gf, Sub(frm)
                           frm.nudCOAC_Ist.Value = 28
                           frm.nudCOAC_Inizio.Value = 20
                           frm.nudCOAC_Sto.Value = 2
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           GestoreFinestre.Clicca(frm.btnPassaggioContatori)
                           iVoci = frm.lvRiepContatori.Items.Count
-                          frm.Close()
                       End Sub)
             Assert.Equal(New String() {"Sei sicuro di voler effettuare il passaggio dei contatori ad un nuovo anno?"}, gf.Messaggi.ToArray)
             Assert.Equal(2, iVoci)
@@ -176,22 +130,19 @@ Public Class ContatoriSchemaLavoroTests
         Using cartella As New CartellaDiProva
             Dim gf As New GestoreFinestre
             gf.Risposte.Enqueue(DialogResult.Yes)
-            gf.Esegui(Sub()
-                          Prepara()
-                          Dim frm = ApriSchema()
+            ConSchema(gf, Sub(frm)
                           ' No schedule yet: the form opens on a new one with the standard timetable.
                           frm.chkF1_ApplicaSab.Checked = False
                           frm.chkArt44_Co3.Checked = True
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           ' A new schedule copied from the one shown.
-                          Premi(frm.tbForm, frm.tbBtnNuovo)
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          GestoreFinestre.Clicca(frm.tbBtnNuovo)
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           Dim iCopia = CInt(frm.editID.Text)
                           cartella.Esegui(DB, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro) VALUES (1, ?)", iCopia)
                           cartella.Esegui(DB, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro) VALUES (1, ?)", iCopia - 1)
                           gf.Risposte.Enqueue(DialogResult.Yes)
                           frm.mnuSchedaCancella.PerformClick()
-                          frm.Close()
                       End Sub)
             Assert.Equal(New String() {"Creo il nuovo schema in base a quello attualmente selezionato?",
                                        "Ricordarsi di impostare manualmente i filtraggi" & vbCrLf & "delle timbrature per il nuovo schema.",
@@ -213,14 +164,11 @@ Public Class ContatoriSchemaLavoroTests
             Dim bValido, bRovesciato As Boolean
             gf.Risposte.Enqueue(DialogResult.OK)
             gf.Risposte.Enqueue(DialogResult.No)
-            gf.Esegui(Sub()
-                          Prepara()
-                          Dim frm = ApriSchema()
+            ConSchema(gf, Sub(frm)
                           bValido = Convalida(frm.dtpValido_Al)
                           frm.dtpValido_Al.Value = DateSerial(iAnno - 1, 12, 31)
                           bRovesciato = Convalida(frm.dtpValido_Al)
                           frm.dtpValido_Al.Value = DateSerial(iAnno + 1, 12, 31)
-                          frm.Close()
                       End Sub)
             Assert.True(bValido)
             Assert.False(bRovesciato)
@@ -232,13 +180,8 @@ Public Class ContatoriSchemaLavoroTests
     ''' <summary>Raises the control's Validating as leaving it does; True when the value is accepted.</summary>
     Private Shared Function Convalida(ByVal c As Control) As Boolean
         Dim e As New System.ComponentModel.CancelEventArgs
-        GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {e})
+        GestoreFinestre.Solleva(c, "OnValidating", e)
         Return Not e.Cancel
-    End Function
-
-    Private Shared Function CartellaDiProva_Id(ByVal cartella As CartellaDiProva, ByVal sSql As String) As Integer
-        cartella.Esegui(DB, sSql)
-        Return CInt(cartella.Esegui(DB, "SELECT MAX(ID) FROM LTCausale"))
     End Function
 
     ''' <summary>A timecard day of March of this year for employee 1.</summary>

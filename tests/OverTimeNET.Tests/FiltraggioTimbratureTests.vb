@@ -1,48 +1,25 @@
-Imports System.Reflection
 Imports System.Security.Principal
-Imports System.Threading
 
 ''' <summary>J15: the punch filters of a work schedule (FrmDipFiltraggioTimbrature), opened as FrmDipSchemaLavoro opens it.</summary>
 Public Class FiltraggioTimbratureTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
 
     ''' <summary>A schedule (ID 7 of employee 3) with one filter row: band 1 filled, bands 2-4 empty.</summary>
     Private Function CreaFiltro(ByVal cartella As CartellaDiProva) As Integer
-        Dim sColonne As String = "IDDipendente, IDSchemaLavoro"
-        Dim sValori As String = "3, 7"
-        For Each sF In {"F1", "F2", "F3", "F4"}
-            For Each sC In {"Entrata1", "Entrata2", "EntrataFiltrata", "EntrataAuto", "Uscita1", "Uscita2", "UscitaFiltrata", "UscitaAuto", "Totale1", "Totale2", "TotaleFiltrato"}
-                sColonne &= ", " & sF & "_" & sC
-                sValori &= If(sF = "F1", ", '07:45'", ", '  :  '")
-            Next
-            sColonne &= ", " & sF & "_ApplicaTurno, " & sF & "_ApplicaMansione"
-            sValori &= If(sF = "F1", ", 1, 2", ", 0, 0")
-        Next
-        cartella.Esegui(DB, "INSERT INTO D_FiltraggioOrario (" & sColonne & ") VALUES (" & sValori & ")")
+        cartella.Esegui(DB, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro, F1_ApplicaTurno, F1_ApplicaMansione) VALUES (3, 7, 1, 2)")
+        cartella.Esegui(DB, "UPDATE D_FiltraggioOrario SET " & String.Join(", ", From sC In {"Entrata1", "Entrata2", "EntrataFiltrata", "EntrataAuto", "Uscita1", "Uscita2",
+                            "UscitaFiltrata", "UscitaAuto", "Totale1", "Totale2", "TotaleFiltrato"} Select "F1_" & sC & " = '07:45'"))
+        cartella.Azzera("D_FiltraggioOrario", "  :  ")
         Return CInt(cartella.Esegui(DB, "SELECT ID FROM D_FiltraggioOrario"))
     End Function
 
-    Private Shared Sub Prepara()
-        Thread.CurrentPrincipal = New GenericPrincipal(New GenericIdentity("mario"), {"ReadWrite"})
-        dtComuni = New DataTableComuni(CartellaDiProva.Connessione(sConnectionStringDBServer), CartellaDiProva.Connessione(sConnectionStringDBWebMovMed_I))
-    End Sub
-
-    Private Shared Function Apri() As FrmDipFiltraggioTimbrature
-        Dim frm As New FrmDipFiltraggioTimbrature
-        frm.iIDDipendente = 3
-        frm.iIDSchemaLavoro = 7
-        frm.iIDConteggio = 2
-        frm.sModalitaForm = "Visione"
-        frm.sDatiDipendente = "ROSSI MARIO"
-        frm.Show()
-        Application.DoEvents()
-        Return frm
-    End Function
-
-    ''' <summary>Clicks a toolbar button as the user does: the toolbar raises ButtonClick.</summary>
-    Private Shared Sub Premi(ByVal frm As FrmDipFiltraggioTimbrature, ByVal btn As ToolBarButton)
-        Assert.True(btn.Enabled, btn.ToolTipText & " non abilitato")
-        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm.tbForm, New Object() {New ToolBarButtonClickEventArgs(btn)})
+    ''' <summary>Opens the filters as FrmDipSchemaLavoro does, runs the action and closes them.</summary>
+    Private Shared Sub ConFiltri(ByVal gf As GestoreFinestre, ByVal azione As Action(Of FrmDipFiltraggioTimbrature))
+        CartellaDiProva.CaricaComuni()
+        gf.ConFinestra(Function() New FrmDipFiltraggioTimbrature With {.iIDDipendente = 3, .iIDSchemaLavoro = 7, .iIDConteggio = 2, .sModalitaForm = "Visione", .sDatiDipendente = "ROSSI MARIO"},
+                       Sub(frm)
+                           Application.DoEvents()
+                           azione(frm)
+                       End Sub)
     End Sub
 
     <Fact>
@@ -52,27 +29,24 @@ Public Class FiltraggioTimbratureTests
             Dim gf As New GestoreFinestre
             Dim sVisto, sRiaperto, sAnnullato, sTurno, sConteggio, sPosizione As String
             Dim bEditabileInVisione As Boolean
-            gf.Esegui(Sub()
-                          Prepara()
-                          Dim frm = Apri()
+            ConFiltri(gf, Sub(frm)
                           sVisto = frm.editF1_Entrata1.Text
                           sTurno = frm.cbFiltroF1_ApplicaTurno.Text
                           sConteggio = frm.cbConteggio.Text
                           sPosizione = frm.lblNavLocation.Text
                           bEditabileInVisione = frm.editF1_Entrata1.Enabled
-                          Premi(frm, frm.tbBtnModifica)
+                          GestoreFinestre.Clicca(frm.tbBtnModifica)
                           frm.editF1_Entrata1.Text = "08:00"
                           frm.cbFiltroF2_ApplicaTurno.SelectedValue = 3
-                          Premi(frm, frm.tbBtnRegistra)
-                          frm.Close()
-                          frm = Apri()
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
+                      End Sub)
+            ConFiltri(gf, Sub(frm)
                           sRiaperto = frm.editF1_Entrata1.Text & "|" & frm.cbFiltroF2_ApplicaTurno.Text
                           ' Undo, from the Scheda menu: the edit is dropped and the saved values come back.
                           frm.mnuSchedaModifica.PerformClick()
                           frm.editF1_Entrata1.Text = "09:30"
                           frm.mnuSchedaAnnulla.PerformClick()
                           sAnnullato = frm.editF1_Entrata1.Text
-                          frm.Close()
                       End Sub)
             Assert.Equal("07:45", sVisto)
             Assert.Equal("Mattina", sTurno)
@@ -84,7 +58,7 @@ Public Class FiltraggioTimbratureTests
             Assert.Equal("08:00", cartella.Esegui(DB, "SELECT F1_Entrata1 FROM D_FiltraggioOrario WHERE ID = ?", iID))
             Assert.Equal(3L, cartella.Esegui(DB, "SELECT F2_ApplicaTurno FROM D_FiltraggioOrario"))
             Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_FiltraggioOrario"))
-            Assert.Equal("U", cartella.Esegui("Server/DBOverTimeLog.mdb", "SELECT Operazione FROM Log WHERE Tabella = 'D_FiltraggioOrario' AND Riga = ?", iID))
+            Assert.Equal("U", cartella.Esegui(DBLOG, "SELECT Operazione FROM Log WHERE Tabella = 'D_FiltraggioOrario' AND Riga = ?", iID))
             Assert.Empty(gf.Messaggi)
         End Using
     End Sub
@@ -94,15 +68,10 @@ Public Class FiltraggioTimbratureTests
         Using cartella As New CartellaDiProva
             Dim gf As New GestoreFinestre
             gf.Risposte.Enqueue(DialogResult.Yes)
-            gf.Esegui(Sub()
-                          Prepara()
-                          Dim frm = Apri()
-                          frm.editF1_Entrata1.Text = "07:30"
-                          frm.Close()
-                      End Sub)
+            ConFiltri(gf, Sub(frm) frm.editF1_Entrata1.Text = "07:30")
             Assert.Equal({"Scheda non registrata. Registro i dati modificati?"}, gf.Messaggi.ToArray)
             Assert.Equal("07:30", cartella.Esegui(DB, "SELECT F1_Entrata1 FROM D_FiltraggioOrario WHERE IDSchemaLavoro = 7 AND IDDipendente = 3"))
-            Assert.Equal("I", cartella.Esegui("Server/DBOverTimeLog.mdb", "SELECT Operazione FROM Log WHERE Tabella = 'D_FiltraggioOrario'"))
+            Assert.Equal("I", cartella.Esegui(DBLOG, "SELECT Operazione FROM Log WHERE Tabella = 'D_FiltraggioOrario'"))
         End Using
     End Sub
 
@@ -112,13 +81,10 @@ Public Class FiltraggioTimbratureTests
             CreaFiltro(cartella)
             Dim gf As New GestoreFinestre
             Dim bRegistraAbilitato As Boolean
-            gf.Esegui(Sub()
-                          Prepara()
-                          Thread.CurrentPrincipal = New GenericPrincipal(New GenericIdentity("ospite"), {"ReadOnly"})
-                          Dim frm = Apri()
-                          Premi(frm, frm.tbBtnModifica)
+            gf.Utente = New GenericPrincipal(New GenericIdentity("ospite"), {"ReadOnly"})
+            ConFiltri(gf, Sub(frm)
+                          GestoreFinestre.Clicca(frm.tbBtnModifica)
                           bRegistraAbilitato = frm.tbBtnRegistra.Enabled
-                          frm.Close()
                       End Sub)
             Assert.Equal({"Non hai i diritti necessari per effettuare questa operazione."}, gf.Messaggi.ToArray)
             Assert.False(bRegistraAbilitato)

@@ -2,8 +2,6 @@ Imports System.IO
 
 ''' <summary>J6-J8: the main window's start work, staff grid and filter, database maintenance, the Tempo export.</summary>
 Public Class FinestraPrincipaleTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
-
     ''' <summary>Three employees, two of them with the qualification "MED - Medico".</summary>
     Friend Shared Sub CreaPersonale(ByVal cartella As CartellaDiProva)
         cartella.Esegui(DB, "INSERT INTO LTQualifica (Codice, Descrizione, IDEnte1) VALUES ('INF', 'Infermiere', -1), ('MED', 'Medico', -1)")
@@ -11,25 +9,12 @@ Public Class FinestraPrincipaleTests
         cartella.Esegui(DB, "INSERT INTO D_Amministrazione (IDDipendente, NumPosizione, NumBadge, IDQualifica1, IDEnte, IDStatoLavorativo) VALUES (1, '101', '1001', 1, 1, 1), (2, '102', '1002', 2, 1, 1), (3, '103', '1003', 2, 1, 2)")
     End Sub
 
-    ''' <summary>Shows the main window behind the log-in, runs the action on it, then closes it.</summary>
-    Friend Shared Sub ConFinestraPrincipale(ByVal gf As GestoreFinestre, ByVal azione As Action(Of MdiPrincipale))
-        gf.Esegui(Sub()
-                      Dim frm As New MdiPrincipale
-                      frm.Show()
-                      Try
-                          azione(frm)
-                      Finally
-                          frm.Close()
-                      End Try
-                  End Sub)
-    End Sub
-
     <Fact>
     Public Sub Avvio_CaricaGrigliaConfigELog_EIlFiltroRestringe()
         Using cartella As New CartellaDiProva
             CreaPersonale(cartella)
             Dim iRighe, iFiltrate As Integer
-            ConFinestraPrincipale(New GestoreFinestre, Sub(frm)
+            Call New GestoreFinestre().ConFinestra(Function() New MdiPrincipale, Sub(frm)
                                                            iRighe = CType(frm.dgrPersonale, DataGridView).Rows.Count
                                                            frm.editFiltroQualifica.Text = "MED"
                                                            iFiltrate = CType(frm.dgrPersonale, DataGridView).Rows.Count
@@ -38,7 +23,7 @@ Public Class FinestraPrincipaleTests
             Assert.Equal(2, iFiltrate)
             Assert.NotNull(dtComuni)
             Assert.Equal("720", cartella.Esegui(DB, "SELECT Valore FROM Config WHERE Campo = 'SalAcc_Co2_Co#_RifEntrata'"))
-            Assert.Equal("LogIN,LogOUT", cartella.Esegui("Server/DBOverTimeLog.mdb", "SELECT group_concat(Valori) FROM Log WHERE Terminale = ?", sIDTerminale))
+            Assert.Equal("LogIN,LogOUT", cartella.Esegui(DBLOG, "SELECT group_concat(Valori) FROM Log WHERE Terminale = ?", sIDTerminale))
         End Using
     End Sub
 
@@ -48,7 +33,7 @@ Public Class FinestraPrincipaleTests
             CreaPersonale(cartella)
             Directory.CreateDirectory(Path.Combine(cartella.Radice, "Server/Backup"))
             Dim gf As New GestoreFinestre
-            ConFinestraPrincipale(gf, Sub(frm) frm.mnuBackup.PerformClick())
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(frm) frm.mnuBackup.PerformClick())
             Assert.Equal("Backup eseguito con successo.", gf.Messaggi(0))
             Assert.Equal(3L, cartella.Esegui("Server/DBOverTimeMnt.mdb", "SELECT Count(*) FROM D_Anagrafica"))
             Using zip = IO.Compression.ZipFile.OpenRead(Path.Combine(cartella.Radice, "Server/DBOverTimeMnt.zip"))
@@ -60,9 +45,9 @@ Public Class FinestraPrincipaleTests
     <Fact>
     Public Sub Backup_ConAltriUtentiConnessi_NonVieneEseguito()
         Using cartella As New CartellaDiProva
-            cartella.Esegui("Server/DBOverTimeLog.mdb", "INSERT INTO Log (Data, Terminale, Valori) VALUES (?, 'PC09', 'LogIN')", Today.ToString("yyyy-MM-dd 00:00:00"))
+            cartella.Esegui(DBLOG, "INSERT INTO Log (Data, Terminale, Valori) VALUES (?, 'PC09', 'LogIN')", Today.ToString("yyyy-MM-dd 00:00:00"))
             Dim gf As New GestoreFinestre
-            ConFinestraPrincipale(gf, Sub(frm) frm.mnuBackup.PerformClick())
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(frm) frm.mnuBackup.PerformClick())
             Assert.Equal("Backup non eseguito: altri utenti sono connessi.", gf.Messaggi(0))
             Assert.False(File.Exists(Path.Combine(cartella.Radice, "Server/DBOverTimeMnt.zip")))
         End Using
@@ -72,7 +57,7 @@ Public Class FinestraPrincipaleTests
     Public Sub EsportaTempo_ScriveUnaRigaATracciatoFissoPerDipendente()
         Using cartella As New CartellaDiProva
             CreaPersonale(cartella)
-            ConFinestraPrincipale(New GestoreFinestre, Sub(frm) frm.mnuEsportaTempo.PerformClick())
+            Call New GestoreFinestre().ConFinestra(Function() New MdiPrincipale, Sub(frm) frm.mnuEsportaTempo.PerformClick())
             Dim aRighe = File.ReadAllLines(Path.Combine(cartella.Radice, "Server/Anagrafica.Txt"))
             Assert.Equal(3, aRighe.Length)
             Assert.Equal("V  100000000102BIANCHI", aRighe(0).Substring(0, 22))
@@ -92,7 +77,7 @@ Public Class FinestraPrincipaleTests
                                           f.Close()
                                       End If
                                   End Sub
-            ConFinestraPrincipale(gf, Sub(frm)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(frm)
                                           frm.dgrPersonale.Row = 1
                                           frm.mnuVisiteFiscali.PerformClick()
                                       End Sub)
@@ -117,7 +102,7 @@ Public Class FinestraPrincipaleTests
                                       End If
                                   End Sub
             Dim aRighe As ArrayList = Nothing
-            ConFinestraPrincipale(gf, Sub(frm)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(frm)
                                           frm.mnuStampaElenco.PerformClick()
                                           aRighe = frm.RigheElencoPersonale(New ArrayList({"Cognome", "Qualifica"}))
                                       End Sub)

@@ -8,7 +8,6 @@ Imports System.Text
 ''' through the Microsoft.Data.Odbc stand-in) and from DBDea.mdb, with its tax-code step.
 ''' </summary>
 Public Class ImportStoricoTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
 
     ''' <summary>
     ''' Writes a dBase III file. Fields: "Nome:TL" (type C, N, D or L and length; D and L take their own
@@ -56,16 +55,14 @@ Public Class ImportStoricoTests
     ''' <summary>Opens the form as the main window does and clicks the buttons in order.</summary>
     Private Shared Function Clicca(ByVal prepara As Action(Of FrmImportStorico), ByVal ParamArray pulsanti() As Func(Of FrmImportStorico, Button)) As List(Of String)
         Dim gf As New GestoreFinestre
-        gf.Esegui(Sub()
-                      dtComuni = New DataTableComuni(CartellaDiProva.Connessione(sConnectionStringDBServer), CartellaDiProva.Connessione(sConnectionStringDBWebMovMed_I))
-                      Dim frm As New FrmImportStorico
-                      frm.Show()
-                      If prepara IsNot Nothing Then prepara(frm)
-                      For Each p In pulsanti
-                          GestoreFinestre.Clicca(p(frm))
-                      Next
-                      frm.Close()
-                  End Sub)
+        CartellaDiProva.CaricaComuni()
+        gf.ConFinestra(Function() New FrmImportStorico,
+                       Sub(frm)
+                           If prepara IsNot Nothing Then prepara(frm)
+                           For Each p In pulsanti
+                               GestoreFinestre.Clicca(p(frm))
+                           Next
+                       End Sub)
         Return gf.Messaggi
     End Function
 

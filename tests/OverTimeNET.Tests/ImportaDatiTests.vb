@@ -3,21 +3,7 @@ Imports System.IO.Compression
 
 ''' <summary>J24-J25: satellite databases fetched by FTP and unzipped, then merged into the main one (FrmImportaDati).</summary>
 Public Class ImportaDatiTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
     Private Const SATELLITE As String = "Server/Import/DBOverTimeT1.mdb"
-
-    ''' <summary>Shows the form as the main window opens it, runs the action on it, then closes it.</summary>
-    Private Shared Sub ConImportaDati(ByVal gf As GestoreFinestre, ByVal azione As Action(Of FrmImportaDati))
-        gf.Esegui(Sub()
-                      Dim frm As New FrmImportaDati
-                      frm.Show()
-                      Try
-                          azione(frm)
-                      Finally
-                          frm.Close()
-                      End Try
-                  End Sub)
-    End Sub
 
     <Fact>
     Public Sub ImportaDalWeb_ScaricaLoZipDalServerFtpELoEstraeInImport()
@@ -43,7 +29,7 @@ Public Class ImportaDatiTests
                                               f.Close()
                                           End If
                                       End Sub
-                ConImportaDati(gf, Sub(frm) GestoreFinestre.Clicca(frm.btnWebGetDataBase))
+                gf.ConFinestra(Function() New FrmImportaDati, Sub(frm) GestoreFinestre.Clicca(frm.btnWebGetDataBase))
                 Assert.Equal({"Importazione terminata con successo."}, gf.Messaggi.ToArray)
             End Using
             Dim sImport As String = Path.Combine(cartella.Radice, "Server", "Import")
@@ -75,7 +61,7 @@ Public Class ImportaDatiTests
             cartella.Esegui(SATELLITE, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al) VALUES (10, '2024-01-01 00:00:00', '2024-12-31 00:00:00')")
 
             Dim gf As New GestoreFinestre
-            ConImportaDati(gf, Sub(frm)
+            gf.ConFinestra(Function() New FrmImportaDati, Sub(frm)
                                    frm.dtpPeriodoDal.Value = New Date(2024, 3, 1)
                                    frm.dtpPeriodoAl.Value = New Date(2024, 3, 31)
                                    GestoreFinestre.Clicca(frm.btnAvviaImport)
@@ -105,7 +91,7 @@ Public Class ImportaDatiTests
         Using cartella As New CartellaDiProva
             cartella.Esegui(DB, "INSERT INTO D_Anagrafica (IDDipendente, Cognome, Nome) VALUES (1, 'ROSSI', 'MARIO')")
             Dim gf As New GestoreFinestre
-            ConImportaDati(gf, Sub(frm)
+            gf.ConFinestra(Function() New FrmImportaDati, Sub(frm)
                                    frm.editDBImport.Text = "..\Server\Import\DBOverTimeT9.mdb"
                                    GestoreFinestre.Clicca(frm.btnAvviaImport)
                                End Sub)

@@ -5,7 +5,6 @@ Imports System.IO
 ''' 2024 counters, opened as the main window opens it for June 2024: each kind of request through Registra.
 ''' </summary>
 Public Class InserimentoDomandeTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
 
     ''' <summary>The reasons, employee 1, the schedule with its punch filter, the 2024 counters (zero but those given).</summary>
     Private Shared Sub Prepara(ByVal c As CartellaDiProva, ByVal ParamArray aContatori() As String)
@@ -20,25 +19,15 @@ Public Class InserimentoDomandeTests
         c.Esegui(DB, "INSERT INTO D_SchemaLavoro (ID, IDDipendente, Valido_Dal, Valido_Al, IDConteggio, Categoria, RX, F1_Entrata, F1_Uscita, F1_OreDovute, F1_ApplicaGiorno, " &
                      "REMP_ApplicaGiorno, Reperibilita_EntrataLV, Reperibilita_UscitaLV) " &
                      "VALUES (1, 1, '2024-01-01 00:00:00', '2099-12-31 00:00:00', 1, 'A', '', '08:00', '14:00', '06:00', 'AAAAADD', 'DDDDDDD', '14:00', '20:00')")
-        Azzera(c, "D_SchemaLavoro", "")
+        c.Azzera("D_SchemaLavoro", "")
         c.Esegui(DB, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro, F1_Entrata1, F1_Entrata2, F1_EntrataFiltrata, F1_Uscita1, F1_Uscita2, F1_UscitaFiltrata) " &
                      "VALUES (1, 1, '07:30', '08:30', '08:00', '13:30', '14:30', '14:00')")
-        Azzera(c, "D_FiltraggioOrario", "")
+        c.Azzera("D_FiltraggioOrario", "")
         c.Esegui(DB, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al) VALUES (1, '2024-01-01 00:00:00', '2024-12-31 00:00:00')")
-        Azzera(c, "R_Contatori", "00:00")
+        c.Azzera("R_Contatori", "00:00")
         For Each s In aContatori
             Dim a = s.Split("="c)
             c.Esegui(DB, "UPDATE R_Contatori SET " & a(0) & " = ?", a(1))
-        Next
-    End Sub
-
-    ''' <summary>Gives every empty column of a table zero, or sTesto when it is text.</summary>
-    Private Shared Sub Azzera(ByVal c As CartellaDiProva, ByVal sTabella As String, ByVal sTesto As String)
-        For Each sTipo In {"TEXT", "BYTE", "SHORT", "LONG"}
-            Dim sColonne = c.Esegui(DB, "SELECT ifnull(group_concat(name), '') FROM pragma_table_info('" & sTabella & "') WHERE type LIKE '" & sTipo & "%'")
-            For Each sCol In CStr(sColonne).Split({","c}, StringSplitOptions.RemoveEmptyEntries)
-                c.Esegui(DB, "UPDATE " & sTabella & " SET [" & sCol & "] = COALESCE([" & sCol & "], ?)", If(sTipo = "TEXT", CObj(sTesto), CObj(0)))
-            Next
         Next
     End Sub
 
@@ -46,12 +35,8 @@ Public Class InserimentoDomandeTests
     Private Shared Sub Cartellino(ByVal c As CartellaDiProva, ByVal sData As String, ByVal sTotOreServizio As String)
         c.Esegui(DB, "INSERT INTO D_Cartellino (IDDipendente, Data, IDSchemaLavoro, Turno, TotOreServizio, TotOreDovute, Ind_Art44, Ind_SalAcc, Ind_Altre, Ind_Altre1) " &
                      "VALUES (1, ?, 1, 1, ?, '06:00', '0000000000', '000000000', '000000', '0000')", sData & " 00:00:00", sTotOreServizio)
-        Azzera(c, "D_Cartellino", "")
+        c.Azzera("D_Cartellino", "")
     End Sub
-
-    Private Shared Function IDCausale(ByVal c As CartellaDiProva, ByVal sCodice As String) As Integer
-        Return CInt(c.Esegui(DB, "SELECT ID FROM LTCausale WHERE Codice = ?", sCodice))
-    End Function
 
     ''' <summary>One value of employee 1's timecard of a day.</summary>
     Private Shared Function Giorno(ByVal c As CartellaDiProva, ByVal sData As String, ByVal sColonna As String) As Object
@@ -67,17 +52,9 @@ Public Class InserimentoDomandeTests
     ''' clicks Registra answering Yes and then the answers given, and closes it.
     ''' </summary>
     Private Shared Sub Registra(ByVal gf As GestoreFinestre, ByVal iTab As Integer, ByVal compila As Action(Of FrmInserimentoDomande), ByVal ParamArray aRisposte() As DialogResult)
-        gf.Esegui(Sub()
-                      ' The program counts on the Italian culture (dates built as dd/MM/yyyy text).
-                      Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
-                      dtComuni = New DataTableComuni(CartellaDiProva.Connessione(sConnectionStringDBServer), CartellaDiProva.Connessione(sConnectionStringDBWebMovMed_I))
-                      Dim frm As New FrmInserimentoDomande
-                      frm.iIDDipendente = 1
-                      frm.sDatiDipendente = "ROSSI MARIO"
-                      frm.iAnnoRif = 2024
-                      frm.iMeseRif = 6
-                      frm.iTabSelezionato = iTab
-                      frm.Show()
+        CartellaDiProva.CaricaComuni()
+        gf.ConFinestra(Function() New FrmInserimentoDomande With {.iIDDipendente = 1, .sDatiDipendente = "ROSSI MARIO", .iAnnoRif = 2024, .iMeseRif = 6, .iTabSelezionato = iTab},
+                  Sub(frm)
                       Assert.Equal(iTab, frm.TabContenitore.SelectedIndex)
                       compila(frm)
                       gf.Risposte.Enqueue(DialogResult.Yes)
@@ -85,7 +62,6 @@ Public Class InserimentoDomandeTests
                           gf.Risposte.Enqueue(r)
                       Next
                       GestoreFinestre.Clicca(frm.btnRegistra)
-                      frm.Close()
                   End Sub)
     End Sub
 
@@ -113,7 +89,7 @@ Public Class InserimentoDomandeTests
         Using c As New CartellaDiProva
             Prepara(c, "Recupero_Inizio=12:00")
             Dim gf As New GestoreFinestre
-            Registra(gf, 0, Sub(f) Assenza(f, IDCausale(c, "REMP"), #6/3/2024#, #6/4/2024#))
+            Registra(gf, 0, Sub(f) Assenza(f, c.IDCausale("REMP"), #6/3/2024#, #6/4/2024#))
             Assert.Equal({"Procedo con l'inserimento per ROSSI MARIO?"}, gf.Messaggi)
             Assert.Equal({"REMP", "REMP"}, {Causale(c, "2024-06-03"), Causale(c, "2024-06-04")})
             Assert.Equal("06:00", Giorno(c, "2024-06-03", "TotOreRecuperoMP"))
@@ -126,17 +102,15 @@ Public Class InserimentoDomandeTests
         Using c As New CartellaDiProva
             Prepara(c)
             File.WriteAllText(Path.Combine(c.Radice, "CRReports", "CR_VisitaFiscale.rpt"), "parameter=pNominativo" & vbLf & "sort=D_VisitaFiscale.DataInizio" & vbLf)
-            Environment.SetEnvironmentVariable("OVERTIME_PRINT_DIR", Path.Combine(c.Radice, "Stampe"))
             Dim gf As New GestoreFinestre
             Registra(gf, 0, Sub(f)
-                                Assenza(f, IDCausale(c, "M"), #6/7/2024#, #6/9/2024#)
+                                Assenza(f, c.IDCausale("M"), #6/7/2024#, #6/9/2024#)
                                 f.chkVisitaFiscale1.Checked = True
                             End Sub, DialogResult.No, DialogResult.Yes)
-            Environment.SetEnvironmentVariable("OVERTIME_PRINT_DIR", Nothing)
             Assert.Equal({"Procedo con l'inserimento per ROSSI MARIO?", "Sulla richiesta di visita fiscale stampo la data di fine assenza?", "Stampare CR_VisitaFiscale.rpt?"}, gf.Messaggi)
             Assert.Equal({"M", "M", "M"}, {Causale(c, "2024-06-07"), Causale(c, "2024-06-08"), Causale(c, "2024-06-09")})
-            Assert.Equal(1L, c.Esegui(DB, "SELECT COUNT(*) FROM D_VisitaFiscale WHERE IDDipendente = 1 AND IDAssenza = ? AND DataInizio = '2024-06-07 00:00:00' AND DataFine = '2024-06-09 00:00:00'", IDCausale(c, "M")))
-            Dim sStampa = File.ReadAllText(Path.Combine(c.Radice, "Stampe", "CR_VisitaFiscale.txt"))
+            Assert.Equal(1L, c.Esegui(DB, "SELECT COUNT(*) FROM D_VisitaFiscale WHERE IDDipendente = 1 AND IDAssenza = ? AND DataInizio = '2024-06-07 00:00:00' AND DataFine = '2024-06-09 00:00:00'", c.IDCausale("M")))
+            Dim sStampa = c.Stampato("CR_VisitaFiscale")
             Assert.Contains("ROSSI MARIO", sStampa)
             Assert.Contains("Via Roma 1", sStampa)
         End Using
@@ -171,7 +145,7 @@ Public Class InserimentoDomandeTests
             Dim gf As New GestoreFinestre
             Registra(gf, 4, Sub(f)
                                 f.chkPermesso1.Checked = True
-                                f.cbPermesso1.SelectedValue = IDCausale(c, "PBREV")
+                                f.cbPermesso1.SelectedValue = c.IDCausale("PBREV")
                                 f.dtpGiornoP_1.Value = #6/11/2024#
                                 f.editDalleOreP_1.Text = "09:00"
                                 f.editAlleOreP_1.Text = "11:00"
@@ -184,7 +158,7 @@ Public Class InserimentoDomandeTests
                             End Sub)
             Assert.Equal({"Procedo con l'inserimento per ROSSI MARIO?"}, gf.Messaggi)
             Assert.Equal({"09:00", "11:00", "02:00"}, {Giorno(c, "2024-06-11", "Permesso_Dalle"), Giorno(c, "2024-06-11", "Permesso_Alle"), Giorno(c, "2024-06-11", "TotOrePermessoNDR")})
-            Assert.Equal(CLng(IDCausale(c, "PBREV")), Giorno(c, "2024-06-11", "IDPermesso"))
+            Assert.Equal(CLng(c.IDCausale("PBREV")), Giorno(c, "2024-06-11", "IDPermesso"))
             Assert.Equal(CLng(Mansione.Reperibilita), Giorno(c, "2024-06-12", "IDMansione1"))
             Assert.Equal({"14:00", "16:00"}, {Giorno(c, "2024-06-12", "Rep_Dalle"), Giorno(c, "2024-06-12", "Rep_Alle")})
         End Using
@@ -195,7 +169,7 @@ Public Class InserimentoDomandeTests
         Using c As New CartellaDiProva
             Prepara(c)
             c.Esegui(DB, "INSERT INTO D_Straordinario (IDDipendente, Anno, Mese, Categoria, RX) VALUES (1, 2024, 6, 'A', '')")
-            Azzera(c, "D_Straordinario", "00:00")
+            c.Azzera("D_Straordinario", "00:00")
             Dim gf As New GestoreFinestre
             Registra(gf, 2, Sub(f)
                                 f.chkAutocertificazione1.Checked = True
@@ -212,7 +186,7 @@ Public Class InserimentoDomandeTests
         Using c As New CartellaDiProva
             Prepara(c, "PR_ConcEsame_Ist=0")
             Dim gf As New GestoreFinestre
-            Registra(gf, 0, Sub(f) Assenza(f, IDCausale(c, "C.ES"), #6/13/2024#, #6/13/2024#))
+            Registra(gf, 0, Sub(f) Assenza(f, c.IDCausale("C.ES"), #6/13/2024#, #6/13/2024#))
             Assert.Equal("La disponibilità (0) non è sufficiente ad esaudire la richiesta (1)." & vbCr & "Saranno autorizzati solo 0 giorni di C.ES.", gf.Messaggi(1))
             Assert.NotEqual("C.ES", Causale(c, "2024-06-13"))
         End Using

@@ -5,7 +5,6 @@ Imports System.IO
 ''' through a piece of the program whose SQL rests on the rules it names.
 ''' </summary>
 Public Class JetSqlTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
 
     ''' <summary>String concatenation with +, True literals on Yes/No columns, a join, a second database.</summary>
     <Fact>
@@ -36,7 +35,7 @@ Public Class JetSqlTests
             Dim sSql = "INSERT INTO Log (Data, Terminale, Valori) VALUES (?, ?, ?)"
             For Each riga In {({sOggi, "PC02", "LogIN"}), ({sOggi, "PC03", "LogIN"}), ({sOggi, "PC02", "LogOUT"}),
                               ({sIeri, "PC04", "LogIN"}), ({sOggi, sIDTerminale, "LogIN"})}
-                cartella.Esegui("Server/DBOverTimeLog.mdb", sSql, riga)
+                cartella.Esegui(DBLOG, sSql, riga)
             Next
 
             Assert.Equal(1, UtentiConnessi(CartellaDiProva.Connessione(sConnectionStringDBServerLog)))
@@ -58,11 +57,11 @@ Public Class JetSqlTests
     <Fact>
     Public Sub DatabaseMancante_MostraLErrore_ENonCreaIlFile()
         Using cartella As New CartellaDiProva
-            File.Delete(Path.Combine(cartella.Radice, "Server/DBOverTimeLog.mdb"))
+            File.Delete(Path.Combine(cartella.Radice, DBLOG))
             Dim gf As New GestoreFinestre
             gf.Esegui(Sub() UtentiConnessi(CartellaDiProva.Connessione(sConnectionStringDBServerLog)))
             Assert.Contains("DBOverTimeLog.mdb", gf.Messaggi(0))
-            Assert.False(File.Exists(Path.Combine(cartella.Radice, "Server/DBOverTimeLog.mdb")))
+            Assert.False(File.Exists(Path.Combine(cartella.Radice, DBLOG)))
         End Using
     End Sub
 

@@ -2,7 +2,6 @@ Imports System.Threading
 
 ''' <summary>J2-J5: log-in by name and password or as administrator, switch user, change password.</summary>
 Public Class LoginTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
 
     Private Function CreaUtente(ByVal cartella As CartellaDiProva) As Integer
         cartella.Esegui(DB, "INSERT INTO Users (Name, Password, Role, RoleLevel) VALUES ('MARIO', 'segreta', 'ReadWrite', 2)")
@@ -12,6 +11,7 @@ Public Class LoginTests
     ''' <summary>Runs FrmLogin's OK and returns the name of the principal seen when the main window opened.</summary>
     Private Function Accedi(ByVal gf As GestoreFinestre, ByVal sNome As String, ByVal sPassword As String, ByVal bAmministratore As Boolean) As String
         Dim sUtenteFinestra As String = Nothing
+        gf.Utente = Nothing
         gf.AzioneSuFinestra = Sub(f)
                                   If TypeOf f Is MdiPrincipale Then
                                       sUtenteFinestra = Thread.CurrentPrincipal.Identity.Name

@@ -1,68 +1,38 @@
 Imports System.IO
-Imports System.Reflection
-Imports System.Security.Principal
-Imports System.Threading
 
 ''' <summary>Step 5: the look-up table editors and the pickers.</summary>
 Public Class LookUpESelezioneTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
-
-    ''' <summary>A toolbar button pressed as the user presses it.</summary>
-    Private Shared Sub Premi(ByVal tb As ToolBar, ByVal btn As ToolBarButton)
-        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tb, New Object() {New ToolBarButtonClickEventArgs(btn)})
-    End Sub
-
-    Private Shared Sub UtenteReadWrite()
-        Thread.CurrentPrincipal = New GenericPrincipal(New GenericIdentity("MARIO"), {"ReadWrite"})
-    End Sub
 
     Private Shared Function Voci(ByVal lv As ListView) As String()
         Return lv.Items.Cast(Of ListViewItem).Select(Function(x) x.SubItems(1).Text).ToArray
     End Function
 
     <Fact>
-    Public Sub LTServizio_NuovoRegistrato_SiRivedeRiaprendo()
-        Using cartella As New CartellaDiProva
-            Dim gf As New GestoreFinestre
-            Dim aRiaperto As String() = Nothing
-            gf.Esegui(Sub()
-                          UtenteReadWrite()
-                          ' An empty table opens on a new record.
-                          Dim frm As New FrmLTServizio With {.sModalitaForm = "Visione"}
-                          frm.Show()
-                          frm.editCodice.Text = "CARD"
-                          frm.editDescrizione.Text = "Cardiologia"
-                          frm.editUbicazione.Text = "Piano 2"
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
-                          frm.Close()
-                          Dim frm2 As New FrmLTServizio With {.sModalitaForm = "Visione"}
-                          frm2.Show()
-                          aRiaperto = Voci(frm2.lvLT)
-                          frm2.Close()
-                      End Sub)
-            Assert.Empty(gf.Messaggi)
-            Assert.Equal({"Cardiologia"}, aRiaperto)
-            Assert.Equal(1L, cartella.Esegui(DB, "SELECT IDStruttura FROM LTServizio WHERE Codice = 'CARD' AND Ubicazione = 'Piano 2'"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub LTQualifica_NuovaUniversitaria_EntraNellaListaUNI()
+    Public Sub LTServizioELTQualifica_NuoviRegistrati_SiRivedonoRiaprendo()
         Using cartella As New CartellaDiProva
             cartella.Esegui(DB, "INSERT INTO LTQualifica (Codice, Descrizione, IDEnte2) VALUES ('INF', 'Infermiere', -1)")
             Dim gf As New GestoreFinestre
-            gf.Esegui(Sub()
-                          UtenteReadWrite()
-                          Dim frm As New FrmLTQualifica With {.sModalitaForm = "Visione"}
-                          frm.Show()
-                          Premi(frm.tbForm, frm.tbBtnNuovo)
-                          frm.editCodice.Text = "RIC"
-                          frm.editDescrizione.Text = "Ricercatore"
-                          frm.chkIDEnte1.Checked = True
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
-                          frm.Close()
-                      End Sub)
+            ' An empty table opens on a new record.
+            gf.ConFinestra(Function() New FrmLTServizio With {.sModalitaForm = "Visione"},
+                           Sub(frm)
+                               frm.editCodice.Text = "CARD"
+                               frm.editDescrizione.Text = "Cardiologia"
+                               frm.editUbicazione.Text = "Piano 2"
+                               GestoreFinestre.Clicca(frm.tbBtnRegistra)
+                           End Sub)
+            Dim aRiaperto As String() = Nothing
+            gf.ConFinestra(Function() New FrmLTServizio With {.sModalitaForm = "Visione"}, Sub(frm) aRiaperto = Voci(frm.lvLT))
+            gf.ConFinestra(Function() New FrmLTQualifica With {.sModalitaForm = "Visione"},
+                           Sub(frm)
+                               GestoreFinestre.Clicca(frm.tbBtnNuovo)
+                               frm.editCodice.Text = "RIC"
+                               frm.editDescrizione.Text = "Ricercatore"
+                               frm.chkIDEnte1.Checked = True
+                               GestoreFinestre.Clicca(frm.tbBtnRegistra)
+                           End Sub)
             Assert.Empty(gf.Messaggi)
+            Assert.Equal({"Cardiologia"}, aRiaperto)
+            Assert.Equal(1L, cartella.Esegui(DB, "SELECT IDStruttura FROM LTServizio WHERE Codice = 'CARD' AND Ubicazione = 'Piano 2'"))
             ' FrmDipAmministrazione reloads its university list with "Where IDEnte1 = True" (Jet's True is -1).
             Assert.Equal("RIC", cartella.Esegui(DB, "SELECT Codice FROM LTQualifica WHERE IDEnte1 = -1 AND IDEnte2 = 0"))
         End Using
@@ -74,21 +44,17 @@ Public Class LookUpESelezioneTests
             cartella.Esegui(DB, "INSERT INTO LTCausale (Codice, Descrizione, Modificabile) VALUES ('@', 'Assenza indeterminata', 0)")
             Dim gf As New GestoreFinestre
             Dim sErroreVuoto As String = "", sErroreRipetuto As String = ""
-            gf.Esegui(Sub()
-                          UtenteReadWrite()
-                          Dim frm As New FrmLTCausale With {.sModalitaForm = "Visione"}
-                          frm.Show()
-                          Premi(frm.tbForm, frm.tbBtnModifica)
-                          Premi(frm.tbForm, frm.tbBtnCancella)
-                          Premi(frm.tbForm, frm.tbBtnNuovo)
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
+            gf.ConFinestra(Function() New FrmLTCausale With {.sModalitaForm = "Visione"}, Sub(frm)
+                          GestoreFinestre.Clicca(frm.tbBtnModifica)
+                          GestoreFinestre.Clicca(frm.tbBtnCancella)
+                          GestoreFinestre.Clicca(frm.tbBtnNuovo)
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           sErroreVuoto = frm.ErrorProvider1.GetError(frm.editCodice)
                           frm.editCodice.Text = "@"
                           frm.editDescrizione.Text = "Doppione"
-                          Premi(frm.tbForm, frm.tbBtnRegistra)
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           sErroreRipetuto = frm.ErrorProvider1.GetError(frm.editCodice)
-                          Premi(frm.tbForm, frm.tbBtnAnnulla)
-                          frm.Close()
+                          GestoreFinestre.Clicca(frm.tbBtnAnnulla)
                       End Sub)
             Assert.Equal({"La causale selezionata non è modificabile.", "La causale selezionata non è modificabile."}, gf.Messaggi.ToArray)
             Assert.Equal("Non può essere vuoto", sErroreVuoto)
@@ -128,9 +94,7 @@ Public Class LookUpESelezioneTests
             Dim iID = CInt(cartella.Esegui(DB, "SELECT IDDipendente FROM D_Anagrafica WHERE Cognome = 'ROSSI'"))
             Dim gf As New GestoreFinestre
             Dim esito As DialogResult, iScelto As Integer, sScelto As String = ""
-            gf.Esegui(Sub()
-                          Dim frm As New FrmSelezionaVeloce
-                          frm.Show()
+            gf.ConFinestra(Function() New FrmSelezionaVeloce, Sub(frm)
                           frm.editCerca.Text = "zzz"
                           GestoreFinestre.Clicca(frm.btnOk)
                           frm.editCerca.Text = "ros"
@@ -180,30 +144,20 @@ Public Class LookUpESelezioneTests
             cartella.Esegui(DB, "INSERT INTO D_VisitaFiscale (IDDipendente, IDAssenza, DataRichiesta, DataInizio, DataFine) VALUES (7, 3, '2024-05-20 00:00:00', '2024-05-20 00:00:00', '2024-05-21 00:00:00')")
             cartella.Esegui(DB, "INSERT INTO D_VisitaFiscale (IDDipendente, IDAssenza, DataRichiesta, DataInizio, DataFine) VALUES (8, 3, '2024-05-20 00:00:00', '2024-05-20 00:00:00', '2024-05-21 00:00:00')")
             File.WriteAllText(Path.Combine(cartella.Radice, "CRReports", "CR_VisitaFiscale.rpt"), "parameter=pNominativo" & vbCrLf & "sort=D_VisitaFiscale.DataInizio" & vbCrLf)
-            Dim sStampe = Path.Combine(cartella.Radice, "Stampe")
-            Environment.SetEnvironmentVariable("OVERTIME_PRINT_DIR", sStampe)
-            Try
-                Dim gf As New GestoreFinestre
-                gf.Risposte.Enqueue(DialogResult.No)
-                Dim aAssenze As String() = Nothing
-                gf.Esegui(Sub()
-                              Dim frm As New FrmDipVisitaFiscale
-                              frm.iIDDipendente = "7"
-                              frm.sDatiDipendente = "ROSSI MARIO"
-                              frm.Show()
-                              aAssenze = Voci(frm.lvVisitaFiscale)
-                              GestoreFinestre.Clicca(frm.btnRistampa)
-                              frm.Close()
-                          End Sub)
-                Assert.Equal({"MAL - Malattia", "MAL - Malattia"}, aAssenze)
-                Assert.Equal({"Sulla richiesta di visita fiscale stampo la data di fine assenza?"}, gf.Messaggi.ToArray)
-                Dim sStampa = File.ReadAllText(Path.Combine(sStampe, "CR_VisitaFiscale.txt"))
-                Assert.Contains("pNominativo = ROSSI MARIO", sStampa)
-                Assert.Contains("pIndirizzo = Via Roma 1", sStampa)
-                Assert.Contains("pDataInizio = " & New Date(2024, 5, 20).ToLongDateString, sStampa)
-            Finally
-                Environment.SetEnvironmentVariable("OVERTIME_PRINT_DIR", Nothing)
-            End Try
+            Dim gf As New GestoreFinestre
+            gf.Risposte.Enqueue(DialogResult.No)
+            Dim aAssenze As String() = Nothing
+            gf.ConFinestra(Function() New FrmDipVisitaFiscale With {.iIDDipendente = "7", .sDatiDipendente = "ROSSI MARIO"},
+                           Sub(frm)
+                               aAssenze = Voci(frm.lvVisitaFiscale)
+                               GestoreFinestre.Clicca(frm.btnRistampa)
+                           End Sub)
+            Assert.Equal({"MAL - Malattia", "MAL - Malattia"}, aAssenze)
+            Assert.Equal({"Sulla richiesta di visita fiscale stampo la data di fine assenza?"}, gf.Messaggi.ToArray)
+            Dim sStampa = cartella.Stampato("CR_VisitaFiscale")
+            Assert.Contains("pNominativo = ROSSI MARIO", sStampa)
+            Assert.Contains("pIndirizzo = Via Roma 1", sStampa)
+            Assert.Contains("pDataInizio = " & New Date(2024, 5, 20).ToLongDateString, sStampa)
         End Using
     End Sub
 End Class

@@ -370,13 +370,11 @@ Public Class PostaFtpStampaTests
             Dim sDb = "Database/DBInfoBox.mdb"
             cartella.Esegui(sDb, "CREATE TABLE Info (ID INTEGER PRIMARY KEY, Testo TEXT); INSERT INTO Info (Testo) VALUES ('prova')")
             Dim gf As New GestoreFinestre
-            gf.Esegui(Sub()
-                          Dim frm As New FrmWebPubblicazioneFTP With {.bBtnCompattaDBVisible = True, .sModalita = "PUT"}
-                          frm.Show()
-                          Assert.True(frm.btnCompattaDB.Visible)
-                          GestoreFinestre.Clicca(frm.btnCompattaDB)
-                          frm.Close()
-                      End Sub)
+            gf.ConFinestra(Function() New FrmWebPubblicazioneFTP With {.bBtnCompattaDBVisible = True, .sModalita = "PUT"},
+                           Sub(frm)
+                               Assert.True(frm.btnCompattaDB.Visible)
+                               GestoreFinestre.Clicca(frm.btnCompattaDB)
+                           End Sub)
             Assert.Equal({"Database compattato con successo."}, gf.Messaggi.ToArray())
             Assert.Equal("prova", cartella.Esegui(sDb, "SELECT Testo FROM Info"))
             Assert.False(File.Exists(Path.Combine(cartella.Radice, "Database", "DBInfoBox2.mdb")))
@@ -408,21 +406,15 @@ Public Class PostaFtpStampaTests
     <Fact>
     Public Sub Comunicazione_Stampa_StampaIParametriSenzaAnteprima()
         Using cartella As New CartellaDiProva
-            Dim sStampe = Path.Combine(cartella.Radice, "Stampe")
-            Environment.SetEnvironmentVariable("OVERTIME_PRINT_DIR", sStampe)
-            Try
-                Dim gf As New GestoreFinestre
-                Dim bAnteprima = False
-                gf.AzioneSuFinestra = Sub(f) bAnteprima = bAnteprima OrElse TypeOf f Is FrmStampa
-                gf.Esegui(Sub() Comunicazione_Anteprima("Dipartimento di Medicina", "Rossi Mario", "15/03/2024", "Orario estivo", "Dal 1 luglio ...", True))
-                Assert.Empty(gf.Messaggi)
-                Assert.False(bAnteprima)
-                Dim sStampa = File.ReadAllText(Path.Combine(sStampe, "CR_Comunicazione.txt"))
-                Assert.Contains("pNominativo = Rossi Mario", sStampa)
-                Assert.Contains("pOggetto = Orario estivo", sStampa)
-            Finally
-                Environment.SetEnvironmentVariable("OVERTIME_PRINT_DIR", Nothing)
-            End Try
+            Dim gf As New GestoreFinestre
+            Dim bAnteprima = False
+            gf.AzioneSuFinestra = Sub(f) bAnteprima = bAnteprima OrElse TypeOf f Is FrmStampa
+            gf.Esegui(Sub() Comunicazione_Anteprima("Dipartimento di Medicina", "Rossi Mario", "15/03/2024", "Orario estivo", "Dal 1 luglio ...", True))
+            Assert.Empty(gf.Messaggi)
+            Assert.False(bAnteprima)
+            Dim sStampa = cartella.Stampato("CR_Comunicazione")
+            Assert.Contains("pNominativo = Rossi Mario", sStampa)
+            Assert.Contains("pOggetto = Orario estivo", sStampa)
         End Using
     End Sub
 

@@ -1,11 +1,5 @@
-Imports System.Reflection
-Imports System.Security.Principal
-Imports System.Threading
-
 ''' <summary>J9-J12: the employee card (FrmDipAnagrafica) and its administrative data (FrmDipAmministrazione).</summary>
 Public Class SchedaDipendenteTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
-    Private Const DBLOG As String = "Server/DBOverTimeLog.mdb"
 
     ''' <summary>An employee as the card saves one: every text field filled, empty when unknown.</summary>
     Private Shared Sub CreaDipendente(ByVal cartella As CartellaDiProva, ByVal iID As Integer, ByVal sCognome As String, ByVal sNome As String)
@@ -17,16 +11,6 @@ Public Class SchedaDipendenteTests
 
     Private Shared Sub CreaAmministrazione(ByVal cartella As CartellaDiProva, ByVal iID As Integer, ByVal sBadge As String)
         cartella.Esegui(DB, "INSERT INTO D_Amministrazione (IDDipendente, NumPosizione, NumBadge, IDStatoLavorativo) VALUES (?, ?, ?, 1)", iID, sBadge, sBadge)
-    End Sub
-
-    ''' <summary>Runs the action behind the main window (which loads the look-up tables and the staff grid) as a ReadWrite user in Italian settings.</summary>
-    Private Shared Sub ConUtente(ByVal gf As GestoreFinestre, ByVal azione As Action(Of MdiPrincipale))
-        FinestraPrincipaleTests.ConFinestraPrincipale(gf,
-            Sub(mdi)
-                Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
-                Thread.CurrentPrincipal = New GenericPrincipal(New GenericIdentity("prova"), {"ReadWrite"})
-                azione(mdi)
-            End Sub)
     End Sub
 
     Private Shared Function ApriScheda(ByVal iID As Integer, Optional ByVal dgr As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Nothing) As FrmDipAnagrafica
@@ -47,18 +31,13 @@ Public Class SchedaDipendenteTests
         Return frm
     End Function
 
-    ''' <summary>The user leaving a box: its Leave handlers run.</summary>
-    Private Shared Sub Lascia(ByVal c As Control)
-        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub NuovoDipendente_RegistratoConLog_ERiaperto()
         Using cartella As New CartellaDiProva
             Dim iID As Integer
             Dim sCognome = "", sTitolo = "", sData = ""
             Dim gf As New GestoreFinestre
-            ConUtente(gf, Sub(mdi)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(mdi)
                               Dim frm = ApriScheda(0)
                               frm.cbTitolo.SelectedItem = "Dott.ssa"
                               frm.editCognome.Text = "NERI"
@@ -86,7 +65,7 @@ Public Class SchedaDipendenteTests
             Dim sErrTitolo = "", sErrCognome = "", sModo = ""
             Dim gf As New GestoreFinestre
             gf.Risposte.Enqueue(DialogResult.No)
-            ConUtente(gf, Sub(mdi)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(mdi)
                               Dim frm = ApriScheda(0)
                               frm.cbTitolo.SelectedIndex = -1
                               frm.editNome.Text = "ANNA"
@@ -110,11 +89,11 @@ Public Class SchedaDipendenteTests
             CreaDipendente(cartella, 1, "ROSSI", "MARIO")
             Dim gf As New GestoreFinestre
             gf.Risposte.Enqueue(DialogResult.OK) : gf.Risposte.Enqueue(DialogResult.No)
-            ConUtente(gf, Sub(mdi)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(mdi)
                               Dim frm = ApriScheda(0)
                               frm.editCognome.Text = "Rossi"
                               frm.editNome.Text = "Mario"
-                              Lascia(frm.editNome)
+                              GestoreFinestre.Lascia(frm.editNome)
                               frm.Close()
                           End Sub)
             Assert.Equal("Nominativo già presente in archivio.", gf.Messaggi(0))
@@ -127,7 +106,7 @@ Public Class SchedaDipendenteTests
             CreaDipendente(cartella, 1, "ROSSI", "MARIO") : CreaDipendente(cartella, 2, "BIANCHI", "ADA") : CreaDipendente(cartella, 3, "VERDI", "LUCA")
             For i = 1 To 3 : CreaAmministrazione(cartella, i, CStr(i)) : Next
             Dim aVisti As New List(Of String)
-            ConUtente(New GestoreFinestre, Sub(mdi)
+            Call New GestoreFinestre().ConFinestra(Function() New MdiPrincipale, Sub(mdi)
                               mdi.dgrPersonale.Row = 0
                               Dim frm = ApriScheda(CInt(mdi.dgrPersonale(0, "ID")), mdi.dgrPersonale)
                               aVisti.Add(frm.editCognome.Text)
@@ -150,7 +129,7 @@ Public Class SchedaDipendenteTests
             CreaDipendente(cartella, 1, "ROSSI", "MARIO")
             Dim gf As New GestoreFinestre
             Dim bAperta As Boolean
-            ConUtente(gf, Sub(mdi)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(mdi)
                               Dim frm = ApriScheda(1)
                               frm.Close()
                               bAperta = frm.Visible
@@ -173,7 +152,7 @@ Public Class SchedaDipendenteTests
             Next
             Dim gf As New GestoreFinestre
             For Each r In {DialogResult.Yes, DialogResult.Yes, DialogResult.No} : gf.Risposte.Enqueue(r) : Next
-            ConUtente(gf, Sub(mdi)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(mdi)
                               Dim frm = ApriScheda(1)
                               frm.mnuSchedaCancella.PerformClick()
                               frm.Close()
@@ -187,39 +166,16 @@ Public Class SchedaDipendenteTests
     End Sub
 
     <Fact>
-    Public Sub DatiAmministrativi_Registrati()
-        Using cartella As New CartellaDiProva
-            CreaDipendente(cartella, 1, "ROSSI", "MARIO")
-            cartella.Esegui(DB, "INSERT INTO LTServizio (IDStruttura, Codice, Descrizione) VALUES (1, 'LAB', 'Laboratorio')")
-            cartella.Esegui(DB, "INSERT INTO LTQualifica (Codice, Descrizione, IDEnte1) VALUES ('INF', 'Infermiere', -1)")
-            Dim gf As New GestoreFinestre
-            ConUtente(gf, Sub(mdi)
-                              Dim frm = ApriAmministrazione(1)
-                              frm.editNumPosizione.Text = "123"
-                              frm.editNumBadge.Text = "456"
-                              frm.cbServizio.SelectedIndex = frm.cbServizio.FindStringExact("LAB - Laboratorio")
-                              frm.cbQualificaUNI.SelectedIndex = frm.cbQualificaUNI.FindStringExact("INF - Infermiere")
-                              frm.editDataAssunzione.Text = "01/03/2001"
-                              frm.mnuSchedaRegistra.PerformClick()
-                              frm.Close()
-                          End Sub)
-            Assert.Empty(gf.Messaggi)
-            Assert.Equal("123|456|1|1|2001-03-01 00:00:00|DDDDDDDDD", cartella.Esegui(DB, "SELECT NumPosizione || '|' || NumBadge || '|' || IDServizio || '|' || IDQualifica1 || '|' || DataAssunzione || '|' || BadgeTastiAbilitati FROM D_Amministrazione WHERE IDDipendente = 1"))
-            Assert.Equal("I", cartella.Esegui(DBLOG, "SELECT Operazione FROM Log WHERE Tabella = 'D_Amministrazione'"))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub BadgeGiaAssegnato_Rifiutato()
         Using cartella As New CartellaDiProva
             CreaDipendente(cartella, 1, "ROSSI", "MARIO") : CreaDipendente(cartella, 2, "BIANCHI", "ADA")
             CreaAmministrazione(cartella, 2, "0000000456")
             Dim gf As New GestoreFinestre
             gf.Risposte.Enqueue(DialogResult.OK) : gf.Risposte.Enqueue(DialogResult.No)
-            ConUtente(gf, Sub(mdi)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(mdi)
                               Dim frm = ApriAmministrazione(1)
                               frm.editNumBadge.Text = "456"
-                              Lascia(frm.editNumBadge)
+                              GestoreFinestre.Lascia(frm.editNumBadge)
                               frm.Close()
                           End Sub)
             Assert.Equal("Numero di badge già assegnato.", gf.Messaggi(0))
@@ -237,7 +193,7 @@ Public Class SchedaDipendenteTests
                                       If TypeOf f Is FrmLTServizio Then sAperta &= f.Name : f.Close()
                                   End Sub
             gf.Risposte.Enqueue(DialogResult.No)
-            ConUtente(gf, Sub(mdi)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(mdi)
                               Dim frm = ApriAmministrazione(1)
                               frm.cbServizio.SelectedIndex = frm.cbServizio.FindStringExact("<Altro>")
                               frm.Close()
@@ -247,7 +203,7 @@ Public Class SchedaDipendenteTests
     End Sub
 
     <Fact>
-    Public Sub AccountWeb_GeneratoRegistratoEMessoNellaEMail_SenzaEMailAvvisato()
+    Public Sub DatiAmministrativi_RegistratiConLAccountWeb_MessoNellaEMail_SenzaEMailAvvisato()
         Using cartella As New CartellaDiProva
             CreaDipendente(cartella, 1, "ROSSI", "MARIO")
             cartella.Esegui(DB, "INSERT INTO LTServizio (IDStruttura, Codice, Descrizione) VALUES (1, 'LAB', 'Laboratorio')")
@@ -263,16 +219,17 @@ Public Class SchedaDipendenteTests
                                       End If
                                   End Sub
             Dim sPassword = ""
-            ConUtente(gf, Sub(mdi)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(mdi)
                               Dim frm = ApriAmministrazione(1)
                               frm.editNumPosizione.Text = "123"
                               frm.editNumBadge.Text = "456"
                               frm.cbServizio.SelectedIndex = frm.cbServizio.FindStringExact("LAB - Laboratorio")
                               frm.cbQualificaUNI.SelectedIndex = frm.cbQualificaUNI.FindStringExact("INF - Infermiere")
+                              frm.editDataAssunzione.Text = "01/03/2001"
                               GestoreFinestre.Clicca(frm.btnGeneraAccountWeb)
                               sPassword = frm.editPasswordWeb.Text
                               frm.mnuSchedaRegistra.PerformClick()
-                              Dim clic = Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm.lnkAccountWeb, New Object() {New LinkLabelLinkClickedEventArgs(frm.lnkAccountWeb.Links(0))})
+                              Dim clic = Sub() GestoreFinestre.Solleva(frm.lnkAccountWeb, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(frm.lnkAccountWeb.Links(0)))
                               clic()
                               cartella.Esegui(DB, "UPDATE D_Anagrafica SET Email = 'mario.rossi@localhost'")
                               clic()
@@ -280,6 +237,8 @@ Public Class SchedaDipendenteTests
                           End Sub)
             Assert.Equal({"E-mail non presente nella scheda Anagrafica del dipendente."}, gf.Messaggi.ToArray)
             Assert.Equal("0000000123|" & sPassword, cartella.Esegui(DB, "SELECT UserNameWeb || '|' || PasswordWeb FROM D_Amministrazione WHERE IDDipendente = 1"))
+            Assert.Equal("123|456|1|1|2001-03-01 00:00:00|DDDDDDDDD", cartella.Esegui(DB, "SELECT NumPosizione || '|' || NumBadge || '|' || IDServizio || '|' || IDQualifica1 || '|' || DataAssunzione || '|' || BadgeTastiAbilitati FROM D_Amministrazione WHERE IDDipendente = 1"))
+            Assert.Equal("I", cartella.Esegui(DBLOG, "SELECT Operazione FROM Log WHERE Tabella = 'D_Amministrazione'"))
             Assert.Equal(9, sPassword.Length)
             Assert.StartsWith("mario.rossi@localhost|Accesso internet Cartellino Presenze - Struttura|", sPosta)
             Assert.Contains("UserName: 0000000123" & vbCrLf & "Password: " & sPassword & vbCrLf, sPosta)

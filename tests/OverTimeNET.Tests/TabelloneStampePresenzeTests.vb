@@ -1,28 +1,10 @@
 Imports System.IO
-Imports System.Reflection
-Imports System.Security.Principal
-Imports System.Threading
-Imports Mono.Data.Sqlite
 
 ''' <summary>
-''' J19, J20, J23: the timesheet board, an employee's prints and exports, the present/absent list of
-''' a day and the web publication.
+''' J19, J20, J23: the timesheet board, an employee's prints (the exports run the same assignment
+''' form, FrmDipAssegnazioneBase), the present/absent list of a day and the web publication.
 ''' </summary>
 Public Class TabelloneStampePresenzeTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
-
-    ''' <summary>Clicks a toolbar button as the user does: the toolbar's ButtonClick runs the form's handler.</summary>
-    Private Shared Sub CliccaToolBar(ByVal tb As ToolBar, ByVal btn As ToolBarButton)
-        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tb, New Object() {New ToolBarButtonClickEventArgs(btn)})
-    End Sub
-
-    Private Shared Sub UtenteReadWrite()
-        Thread.CurrentPrincipal = New GenericPrincipal(New GenericIdentity("MARIO"), New String() {"ReadWrite"})
-    End Sub
-
-    Private Shared Sub CaricaComuni()
-        dtComuni = New DataTableComuni(CartellaDiProva.Connessione(sConnectionStringDBServer), CartellaDiProva.Connessione(sConnectionStringDBWebMovMed_I))
-    End Sub
 
     <Fact>
     Public Sub Tabellone_MostraIGiorniConTimbratureAssenzeETotali()
@@ -35,15 +17,9 @@ Public Class TabelloneStampePresenzeTests
                             "(7, '2024-03-04 00:00:00', NULL, '06:00', '06:00'), (7, '2024-03-05 00:00:00', NULL, '06:00', '07:30'), " &
                             "(7, '2024-03-06 00:00:00', 3, '06:00', NULL), (7, '2024-04-01 00:00:00', NULL, '06:00', '06:00')")
             Dim gf As New GestoreFinestre
-            gf.Esegui(Sub()
-                          Dim frm As New FrmDipTabellone
-                          frm.sModalitaForm = "Visione"
-                          frm.iIDDipendente = 7
-                          frm.sDatiDipendente = "Sig. ROSSI MARIO"
-                          frm.dData = New Date(2024, 3, 1)
-                          frm.dData1 = New Date(2024, 3, 31)
-                          frm.dDataInEvidenza = New Date(2024, 3, 5)
-                          frm.Show()
+            gf.ConFinestra(Function() New FrmDipTabellone With {.sModalitaForm = "Visione", .iIDDipendente = 7, .sDatiDipendente = "Sig. ROSSI MARIO",
+                                                               .dData = New Date(2024, 3, 1), .dData1 = New Date(2024, 3, 31), .dDataInEvidenza = New Date(2024, 3, 5)},
+                           Sub(frm)
                           Assert.Equal(31, frm.lvTabellone.Items.Count)
                           Assert.Equal("E 08:00  U 14:00", frm.lvTabellone.Items(3).SubItems(2).Text)
                           Assert.Equal("FE", frm.lvTabellone.Items(5).SubItems(3).Text)
@@ -53,26 +29,22 @@ Public Class TabelloneStampePresenzeTests
                           Assert.Equal("-04:30", frm.editTotDifferenza.Text)
                           Assert.Equal("2", frm.editGiorniPresenza.Text)
                           Assert.Equal("1", frm.editGiorniAssenza.Text)
-                          frm.Close()
                       End Sub)
             Assert.Empty(gf.Messaggi)
         End Using
     End Sub
 
-    ''' <summary>Opens FrmDipStampa for employee 7, runs a new assignment through the toolbar and closes.</summary>
-    Private Shared Sub NuovaStampa(ByVal iIDStampa As Integer, ByVal dDal As Date, ByVal dAl As Date)
-        Dim frm As New FrmDipStampa
-        frm.sModalitaForm = "Visione"
-        frm.iIDDipendente = 7
-        frm.sDatiDipendente = "Sig. ROSSI MARIO"
-        frm.Show()
-        CliccaToolBar(frm.tbForm, frm.tbBtnNuovo)
-        frm.cbStampa.SelectedValue = iIDStampa
-        frm.dtpValido_Dal.Value = dDal
-        frm.dtpValido_Al.Value = dAl
-        CliccaToolBar(frm.tbForm, frm.tbBtnRegistra)
-        If frm.sModalitaForm <> "Visione" Then CliccaToolBar(frm.tbForm, frm.tbBtnAnnulla)
-        frm.Close()
+    ''' <summary>Opens FrmDipStampa for employee 7 and runs a new assignment through the toolbar.</summary>
+    Private Shared Sub NuovaStampa(ByVal gf As GestoreFinestre, ByVal iIDStampa As Integer, ByVal dDal As Date, ByVal dAl As Date)
+        gf.ConFinestra(Function() New FrmDipStampa With {.sModalitaForm = "Visione", .iIDDipendente = 7, .sDatiDipendente = "Sig. ROSSI MARIO"},
+                       Sub(frm)
+                           GestoreFinestre.Clicca(frm.tbBtnNuovo)
+                           frm.cbStampa.SelectedValue = iIDStampa
+                           frm.dtpValido_Dal.Value = dDal
+                           frm.dtpValido_Al.Value = dAl
+                           GestoreFinestre.Clicca(frm.tbBtnRegistra)
+                           If frm.sModalitaForm <> "Visione" Then GestoreFinestre.Clicca(frm.tbBtnAnnulla)
+                       End Sub)
     End Sub
 
     <Fact>
@@ -81,53 +53,18 @@ Public Class TabelloneStampePresenzeTests
             cartella.Esegui(DB, "INSERT INTO LTStampa (ID, Descrizione, IDReport) VALUES (1, 'Cartellino standard', 15), (2, 'Tabellone UNI - A4', 1)")
             Dim gf As New GestoreFinestre
             Dim aRighe As New List(Of String)
-            gf.Esegui(Sub()
-                          UtenteReadWrite()
-                          CaricaComuni()
-                          NuovaStampa(1, New Date(2024, 1, 1), New Date(2034, 12, 31))
-                          NuovaStampa(2, New Date(2024, 6, 1), New Date(2024, 1, 1))
-                          Dim frm As New FrmDipStampa
-                          frm.sModalitaForm = "Visione"
-                          frm.iIDDipendente = 7
-                          frm.Show()
-                          For Each it As ListViewItem In frm.lvStampa.Items
-                              aRighe.Add(it.SubItems(1).Text & " " & it.SubItems(2).Text)
-                          Next
-                          frm.Close()
-                      End Sub)
+            CartellaDiProva.CaricaComuni()
+            NuovaStampa(gf, 1, New Date(2024, 1, 1), New Date(2034, 12, 31))
+            NuovaStampa(gf, 2, New Date(2024, 6, 1), New Date(2024, 1, 1))
+            gf.ConFinestra(Function() New FrmDipStampa With {.sModalitaForm = "Visione", .iIDDipendente = 7},
+                           Sub(frm)
+                               For Each it As ListViewItem In frm.lvStampa.Items
+                                   aRighe.Add(it.SubItems(1).Text & " " & it.SubItems(2).Text)
+                               Next
+                           End Sub)
             Assert.Equal({"Cartellino standard 01/01/2024-31/12/2034"}, aRighe.ToArray)
             Assert.Equal({"La data di fine validità precede quella di inizio."}, gf.Messaggi.ToArray)
             Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_Stampa WHERE IDDipendente = 7 AND IDStampa = 1 AND Valido_Dal = '2024-01-01 00:00:00'"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Stampe_StampaIlReportDellaStampaAssegnata()
-        Using cartella As New CartellaDiProva
-            cartella.Esegui(DB, "INSERT INTO LTStampa (ID, Descrizione, IDReport) VALUES (1, 'Cartellino standard', 15)")
-            cartella.Esegui(DB, "INSERT INTO D_Stampa (IDDipendente, IDStampa, Valido_Dal, Valido_Al) VALUES (7, 1, '2024-01-01 00:00:00', '2034-12-31 00:00:00')")
-            File.WriteAllText(Path.Combine(cartella.Radice, "CRReports", "CR_Cartellino.rpt"), "table=D_Cartellino" & vbLf & "sort=D_Cartellino.Data" & vbLf)
-            Dim sStampe As String = Path.Combine(cartella.Radice, "Stampe")
-            Environment.SetEnvironmentVariable("OVERTIME_PRINT_DIR", sStampe)
-            Try
-                Dim gf As New GestoreFinestre
-                gf.Risposte.Enqueue(DialogResult.Yes)
-                gf.Esegui(Sub()
-                              CaricaComuni()
-                              Dim frm As New FrmDipStampa
-                              frm.sModalitaForm = "Visione"
-                              frm.iIDDipendente = 7
-                              frm.Show()
-                              CliccaToolBar(frm.tbForm, frm.tbBtnStampa)
-                              frm.Close()
-                          End Sub)
-                Assert.Equal({"Stampare CR_Cartellino.rpt?"}, gf.Messaggi.ToArray)
-                Dim sStampato As String = File.ReadAllText(Path.Combine(sStampe, "CR_Cartellino.txt"))
-                Assert.Contains("CR_Cartellino.rpt", sStampato)
-                Assert.Contains("pNomeIstitutoDipartimento = Struttura", sStampato)
-            Finally
-                Environment.SetEnvironmentVariable("OVERTIME_PRINT_DIR", Nothing)
-            End Try
         End Using
     End Sub
 
@@ -137,28 +74,36 @@ Public Class TabelloneStampePresenzeTests
             cartella.Esegui(DB, "INSERT INTO LTExport (ID, Descrizione, IDExport) VALUES (4, 'Personale Strutturato - UNI', 1)")
             Dim gf As New GestoreFinestre
             Dim sRiga As String = ""
-            gf.Esegui(Sub()
-                          UtenteReadWrite()
-                          CaricaComuni()
-                          Dim frm As New FrmDipExport
-                          frm.sModalitaForm = "Visione"
-                          frm.iIDDipendente = 7
-                          frm.Show()
-                          CliccaToolBar(frm.tbForm, frm.tbBtnNuovo)
-                          frm.cbExport.SelectedValue = 4
-                          frm.dtpValido_Dal.Value = New Date(2024, 1, 1)
-                          frm.dtpValido_Al.Value = New Date(2024, 12, 31)
-                          CliccaToolBar(frm.tbForm, frm.tbBtnRegistra)
-                          frm.Close()
-                          frm = New FrmDipExport
-                          frm.sModalitaForm = "Visione"
-                          frm.iIDDipendente = 7
-                          frm.Show()
-                          sRiga = frm.lvExport.Items(0).SubItems(1).Text & " " & frm.lvExport.Items(0).SubItems(2).Text
-                          frm.Close()
-                      End Sub)
+            CartellaDiProva.CaricaComuni()
+            gf.ConFinestra(Function() New FrmDipExport With {.sModalitaForm = "Visione", .iIDDipendente = 7},
+                           Sub(frm)
+                               GestoreFinestre.Clicca(frm.tbBtnNuovo)
+                               frm.cbExport.SelectedValue = 4
+                               frm.dtpValido_Dal.Value = New Date(2024, 1, 1)
+                               frm.dtpValido_Al.Value = New Date(2024, 12, 31)
+                               GestoreFinestre.Clicca(frm.tbBtnRegistra)
+                           End Sub)
+            gf.ConFinestra(Function() New FrmDipExport With {.sModalitaForm = "Visione", .iIDDipendente = 7},
+                           Sub(frm) sRiga = frm.lvExport.Items(0).SubItems(1).Text & " " & frm.lvExport.Items(0).SubItems(2).Text)
             Assert.Empty(gf.Messaggi)
             Assert.Equal("Personale Strutturato - UNI 01/01/2024-31/12/2024", sRiga)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Stampe_StampaIlReportDellaStampaAssegnata()
+        Using cartella As New CartellaDiProva
+            cartella.Esegui(DB, "INSERT INTO LTStampa (ID, Descrizione, IDReport) VALUES (1, 'Cartellino standard', 15)")
+            cartella.Esegui(DB, "INSERT INTO D_Stampa (IDDipendente, IDStampa, Valido_Dal, Valido_Al) VALUES (7, 1, '2024-01-01 00:00:00', '2034-12-31 00:00:00')")
+            File.WriteAllText(Path.Combine(cartella.Radice, "CRReports", "CR_Cartellino.rpt"), "table=D_Cartellino" & vbLf & "sort=D_Cartellino.Data" & vbLf)
+            Dim gf As New GestoreFinestre
+            gf.Risposte.Enqueue(DialogResult.Yes)
+            CartellaDiProva.CaricaComuni()
+            gf.ConFinestra(Function() New FrmDipStampa With {.sModalitaForm = "Visione", .iIDDipendente = 7}, Sub(frm) GestoreFinestre.Clicca(frm.tbBtnStampa))
+            Assert.Equal({"Stampare CR_Cartellino.rpt?"}, gf.Messaggi.ToArray)
+            Dim sStampato As String = cartella.Stampato("CR_Cartellino")
+            Assert.Contains("CR_Cartellino.rpt", sStampato)
+            Assert.Contains("pNomeIstitutoDipartimento = Struttura", sStampato)
         End Using
     End Sub
 
@@ -181,10 +126,12 @@ Public Class TabelloneStampePresenzeTests
                                           GestoreFinestre.Clicca(fc.btnOk)
                                       End If
                                   End Sub
-            gf.Esegui(Sub()
-                          Dim frm As New FrmPresentiAssenti
-                          frm.dtpData.Value = New Date(2024, 3, 4)
-                          frm.Show()
+            gf.ConFinestra(Function()
+                               Dim f As New FrmPresentiAssenti
+                               f.dtpData.Value = New Date(2024, 3, 4)
+                               Return f
+                           End Function,
+                           Sub(frm)
                           For Each it As ListViewItem In frm.lvPresenti.Items
                               aPresenti.Add(it.Text & "|" & it.SubItems(1).Text)
                           Next
@@ -195,7 +142,6 @@ Public Class TabelloneStampePresenzeTests
                           For Each it As ListViewItem In frm.lvAssenti.Items
                               aAssentiFE.Add(it.Text)
                           Next
-                          frm.Close()
                       End Sub)
             Assert.Empty(gf.Messaggi)
             Assert.Equal({"Sig. ROSSI MARIO|E 08:00"}, aPresenti.ToArray)
@@ -226,20 +172,15 @@ Public Class TabelloneStampePresenzeTests
                                               fp.Close()
                                           End If
                                       End Sub
-                gf.Esegui(Sub()
-                              Dim frm As New FrmWebPubblicazione
-                              frm.Show()
+                gf.ConFinestra(Function() New FrmWebPubblicazione, Sub(frm)
                               frm.dtpMeseAnno.Value = New Date(2024, 3, 15)
                               GestoreFinestre.Clicca(frm.btnPubblica)
-                              frm.Close()
                           End Sub)
                 Assert.Contains("Trasferiti con successo 1 files.", sLog)
-                Using cn As New SqliteConnection("Data Source=" & Path.Combine(sFtp, "OverTime", "DBWebMovMed.mdb"))
-                    cn.Open()
-                    Assert.Equal("mrossi|pw1", New SqliteCommand("SELECT group_concat(UserNameWeb || '|' || PasswordWeb) FROM D_AnagAmm", cn).ExecuteScalar())
-                    Assert.Equal("2024-03-04 00:00:00 08:00 E", New SqliteCommand("SELECT group_concat(Data || ' ' || Orario || ' ' || Verso) FROM D_Timbratura", cn).ExecuteScalar())
-                    Assert.Equal("FE", New SqliteCommand("SELECT group_concat(Assenza) FROM D_Cartellino", cn).ExecuteScalar())
-                End Using
+                Dim sWeb = "ftp/OverTime/DBWebMovMed.mdb"
+                Assert.Equal("mrossi|pw1", cartella.Esegui(sWeb, "SELECT group_concat(UserNameWeb || '|' || PasswordWeb) FROM D_AnagAmm"))
+                Assert.Equal("2024-03-04 00:00:00 08:00 E", cartella.Esegui(sWeb, "SELECT group_concat(Data || ' ' || Orario || ' ' || Verso) FROM D_Timbratura"))
+                Assert.Equal("FE", cartella.Esegui(sWeb, "SELECT group_concat(Assenza) FROM D_Cartellino"))
             End Using
         End Using
     End Sub

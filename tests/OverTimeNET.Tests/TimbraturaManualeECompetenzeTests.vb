@@ -1,12 +1,8 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' J16: a month of punches and absence codes typed by hand (FrmDipTimbraturaManuale).
 ''' J17: the month's overtime and allowances, with adjustments from earlier months (FrmDipStrIndMensili).
 ''' </summary>
 Public Class TimbraturaManualeECompetenzeTests
-    Private Const DB As String = "Server/DBOverTime.mdb"
-    Private Const DBLOG As String = "Server/DBOverTimeLog.mdb"
     Private Const ID_DIP As Integer = 7
 
     ''' <summary>The lookup tables that the main window loads at start (dtComuni), with a few absence codes.</summary>
@@ -14,55 +10,33 @@ Public Class TimbraturaManualeECompetenzeTests
         For Each sCodice In {"MAL", "C.ES", "CO", "COAP", "FS"}
             cartella.Esegui(DB, "INSERT INTO LTCausale (Codice, Descrizione, Permesso) VALUES (?, ?, 0)", sCodice, "Causale " & sCodice)
         Next
-        dtComuni = New DataTableComuni(CartellaDiProva.Connessione(sConnectionStringDBServer), CartellaDiProva.Connessione(sConnectionStringDBWebMovMed_I))
+        CartellaDiProva.CaricaComuni()
     End Sub
 
-    Private Shared Function IDCausale(ByVal cartella As CartellaDiProva, ByVal sCodice As String) As Integer
-        Return CInt(cartella.Esegui(DB, "SELECT ID FROM LTCausale WHERE Codice = ?", sCodice))
-    End Function
-
-    ''' <summary>The form as the main window opens it: employee, month, and the employee's schedules and filters.</summary>
-    Private Shared Function ApriTimbraturaManuale(ByVal dMese As Date) As FrmDipTimbraturaManuale
-        ItalianoSulThread()
-        Dim frm As New FrmDipTimbraturaManuale
-        frm.iIDDipendente = ID_DIP
-        frm.sDatiDipendente = "ROSSI MARIO"
-        frm.dMeseAnno = dMese
-        frm.dsD_SchemaLavoroSet = New dsD_SchemaLavoro
-        frm.dsD_FiltraggioOrarioSet = New dsD_FiltraggioOrario
-        Dim tAdapter = GetType(FrmLogin).Assembly.GetType("System.Data.OleDb.OleDbDataAdapter")
-        Dim cn = CartellaDiProva.Connessione(sConnectionStringDBServer)
-        Dim da As Object = Activator.CreateInstance(tAdapter, "SELECT * FROM D_SchemaLavoro WHERE IDDipendente = " & ID_DIP, cn)
-        da.Fill(frm.dsD_SchemaLavoroSet.D_SchemaLavoro)
-        da = Activator.CreateInstance(tAdapter, "SELECT * FROM D_FiltraggioOrario WHERE IDDipendente = " & ID_DIP, cn)
-        da.Fill(frm.dsD_FiltraggioOrarioSet.D_FiltraggioOrario)
-        frm.Show()
-        Return frm
-    End Function
-
-    ''' <summary>
-    ''' The program reads and writes dates day first (PrimoGiornoMese, Festa): it runs in the Italian
-    ''' culture, as on the machines it was written for.
-    ''' </summary>
-    Private Shared Sub ItalianoSulThread()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
-    End Sub
-
-    ''' <summary>Leaves a box as the user does by moving to the next one: its Leave handler runs.</summary>
-    Private Shared Sub Lascia(ByVal c As Control)
-        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+    ''' <summary>Opens the form for February 2024 as the main window does (employee, month, the employee's schedules and filters), runs the action and closes it.</summary>
+    Private Shared Sub ConTimbraturaManuale(ByVal gf As GestoreFinestre, ByVal azione As Action(Of FrmDipTimbraturaManuale))
+        gf.ConFinestra(Function()
+                           Dim frm As New FrmDipTimbraturaManuale With {.iIDDipendente = ID_DIP, .sDatiDipendente = "ROSSI MARIO", .dMeseAnno = New Date(2024, 2, 1),
+                                                                        .dsD_SchemaLavoroSet = New dsD_SchemaLavoro, .dsD_FiltraggioOrarioSet = New dsD_FiltraggioOrario}
+                           Dim tAdapter = GetType(FrmLogin).Assembly.GetType("System.Data.OleDb.OleDbDataAdapter")
+                           Dim cn = CartellaDiProva.Connessione(sConnectionStringDBServer)
+                           Dim da As Object = Activator.CreateInstance(tAdapter, "SELECT * FROM D_SchemaLavoro WHERE IDDipendente = " & ID_DIP, cn)
+                           da.Fill(frm.dsD_SchemaLavoroSet.D_SchemaLavoro)
+                           da = Activator.CreateInstance(tAdapter, "SELECT * FROM D_FiltraggioOrario WHERE IDDipendente = " & ID_DIP, cn)
+                           da.Fill(frm.dsD_FiltraggioOrarioSet.D_FiltraggioOrario)
+                           Return frm
+                       End Function, azione)
     End Sub
 
     <Fact>
     Public Sub TimbraturaManuale_MeseRegistrato_InTimbratureCartellinoELog()
         Using cartella As New CartellaDiProva
             Prepara(cartella)
-            Dim iMAL = IDCausale(cartella, "MAL")
+            Dim iMAL = cartella.IDCausale("MAL")
             ' Day 6 already has a timecard row: the absence updates it; day 20 gets a new row.
             cartella.Esegui(DB, "INSERT INTO D_Cartellino (IDDipendente, Data, IDAssenza1) VALUES (?, '2024-02-06 00:00:00', 0)", ID_DIP)
             Dim gf As New GestoreFinestre
-            gf.Esegui(Sub()
-                          Dim frm = ApriTimbraturaManuale(New Date(2024, 2, 1))
+            ConTimbraturaManuale(gf, Sub(frm)
                           Assert.Same(frm, frm.btnRegistra.FindForm)
                           Assert.Equal("16 Ven.", frm.lblG16.Text)
                           Assert.True(frm.lblG29.Visible)
@@ -73,12 +47,11 @@ Public Class TimbraturaManualeECompetenzeTests
                           frm.editEntrata201.Text = "07:30"
                           frm.editUscita202.Text = "18:15"
                           frm.editAssenza06.Text = "MAL"
-                          Lascia(frm.editAssenza06)
+                          GestoreFinestre.Lascia(frm.editAssenza06)
                           frm.editAssenza20.Text = "MAL"
-                          Lascia(frm.editAssenza20)
+                          GestoreFinestre.Lascia(frm.editAssenza20)
                           GestoreFinestre.Clicca(frm.btnRegistra)
                           Assert.True(frm.bCalcolaCompetenzeMensili)
-                          frm.Close()
                       End Sub)
             Assert.Equal({"Registrazione avvenuta con successo."}, gf.Messaggi.ToArray)
             Assert.Equal(4L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_Timbratura WHERE IDDipendente = ? AND Inserimento = 'M'", ID_DIP))
@@ -101,21 +74,19 @@ Public Class TimbraturaManualeECompetenzeTests
             cartella.Esegui(DB, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al, PR_ConcEsame_Ist, PR_ConcEsame_Sto, PR_ConcEsame_Presi) " &
                                 "VALUES (?, '2024-01-01 00:00:00', '2024-12-31 00:00:00', 1, 0, 0)", ID_DIP)
             Dim gf As New GestoreFinestre
-            gf.Esegui(Sub()
-                          Dim frm = ApriTimbraturaManuale(New Date(2024, 2, 1))
+            ConTimbraturaManuale(gf, Sub(frm)
                           frm.editAssenza02.Text = "C.ES"
-                          Lascia(frm.editAssenza02)
+                          GestoreFinestre.Lascia(frm.editAssenza02)
                           Assert.Equal("C.ES", frm.editAssenza02.Text)
                           Assert.Equal("", frm.ErrorProvider1.GetError(frm.editAssenza02))
                           frm.editAssenza03.Text = "C.ES"
-                          Lascia(frm.editAssenza03)
+                          GestoreFinestre.Lascia(frm.editAssenza03)
                           Assert.Equal("", frm.editAssenza03.Text)
                           Assert.Equal("Disponibilità terminata.", frm.ErrorProvider1.GetError(frm.editAssenza03))
                           frm.editAssenza04.Text = "XYZ"
-                          Lascia(frm.editAssenza04)
+                          GestoreFinestre.Lascia(frm.editAssenza04)
                           Assert.Equal("Codice inesistente.", frm.ErrorProvider1.GetError(frm.editAssenza04))
                           Assert.False(frm.btnRegistra.Enabled)
-                          frm.Close()
                       End Sub)
         End Using
     End Sub
@@ -130,19 +101,17 @@ Public Class TimbraturaManualeECompetenzeTests
             cartella.Esegui(DB, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al, COAP_Inizio, COAP_Sto, COAP_Presi, FSAC_Inizio, FSAC_Sto, FSAC_Presi, COAC_Inizio, COAC_Sto, COAC_Presi) " &
                                 "VALUES (?, '2024-01-01 00:00:00', '2024-12-31 00:00:00', 1, 0, 0, 0, 0, 0, 20, 0, 0)", ID_DIP)
             Dim gf As New GestoreFinestre
-            gf.Esegui(Sub()
-                          Dim frm = ApriTimbraturaManuale(New Date(2024, 2, 1))
+            ConTimbraturaManuale(gf, Sub(frm)
                           frm.editAssenza12.Text = "CO"   ' Monday 12 February
-                          Lascia(frm.editAssenza12)
+                          GestoreFinestre.Lascia(frm.editAssenza12)
                           Assert.Equal("COAP", frm.editAssenza12.Text)
                           frm.editAssenza13.Text = "CO"   ' the previous year's day is spent: this year's CO
-                          Lascia(frm.editAssenza13)
+                          GestoreFinestre.Lascia(frm.editAssenza13)
                           Assert.Equal("CO", frm.editAssenza13.Text)
                           frm.editAssenza11.Text = "CO"   ' Sunday 11 February
-                          Lascia(frm.editAssenza11)
+                          GestoreFinestre.Lascia(frm.editAssenza11)
                           Assert.Equal("", frm.editAssenza11.Text)
                           Assert.Equal("CO non permesso in un giorno non lavorativo.", frm.ErrorProvider1.GetError(frm.editAssenza11))
-                          frm.Close()
                       End Sub)
         End Using
     End Sub
@@ -162,24 +131,16 @@ Public Class TimbraturaManualeECompetenzeTests
         cartella.Esegui(DB, "UPDATE D_Straordinario SET OreLavorate = 150, GiorniLavorati = 21, OreDovute = 144, StrFer_I = 90, Art44_Co3 = 2, Turnetti = 4")
     End Sub
 
-    Private Shared Function ApriCompetenze() As FrmDipStrIndMensili
-        ItalianoSulThread()
-        Dim frm As New FrmDipStrIndMensili
-        frm.iIDDipendente = ID_DIP
-        frm.iAnno = 2024
-        frm.iMese = 3
-        frm.sDatiDipendente = "ROSSI MARIO"
-        frm.Show()
-        Return frm
+    Private Shared Function Competenze() As FrmDipStrIndMensili
+        Return New FrmDipStrIndMensili With {.iIDDipendente = ID_DIP, .iAnno = 2024, .iMese = 3, .sDatiDipendente = "ROSSI MARIO"}
     End Function
 
     <Fact>
-    Public Sub Competenze_MeseMostrato()
+    Public Sub Competenze_MeseMostrato_RettificaSalvataERivista()
         Using cartella As New CartellaDiProva
             CreaStraordinario(cartella)
             Dim gf As New GestoreFinestre
-            gf.Esegui(Sub()
-                          Dim frm = ApriCompetenze()
+            gf.ConFinestra(AddressOf Competenze, Sub(frm)
                           Assert.Equal("150", frm.editTotOreLavorate.Text)
                           Assert.Equal("21", frm.editTotGiorniLavorati.Text)
                           Assert.Equal("01:30", frm.editStrFer_I.Text)
@@ -189,19 +150,6 @@ Public Class TimbraturaManualeECompetenzeTests
                           Assert.False(frm.editArt44_Co4.Font.Bold)
                           Assert.True(frm.editTurnetti.Font.Bold)
                           Assert.False(frm.lblEsistonoRMP.Visible)
-                          frm.Close()
-                      End Sub)
-            Assert.Empty(gf.Messaggi)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Competenze_RettificaSalvataERivista()
-        Using cartella As New CartellaDiProva
-            CreaStraordinario(cartella)
-            Dim gf As New GestoreFinestre
-            gf.Esegui(Sub()
-                          Dim frm = ApriCompetenze()
                           Assert.Same(frm, frm.btnRegistra.FindForm)
                           frm.nudStrFer_IP.Value = 3
                           frm.nudB.Value = 1
@@ -209,15 +157,14 @@ Public Class TimbraturaManualeECompetenzeTests
                           GestoreFinestre.Clicca(frm.btnRegistra)
                           GestoreFinestre.Clicca(frm.btnEsci)
                           Assert.True(frm.IsDisposed)
-
-                          frm = ApriCompetenze()
+                      End Sub)
+            gf.ConFinestra(AddressOf Competenze, Sub(frm)
                           Assert.Equal(3D, frm.nudStrFer_IP.Value)
                           Assert.Equal(1D, frm.nudB.Value)
                           Assert.Equal("Errore di febbraio", frm.editMotivazione.Text)
                           Assert.True(frm.lblEsistonoRMP.Visible)
                           frm.nudStrFer_IP.Value = 5
                           GestoreFinestre.Clicca(frm.btnRegistra)
-                          frm.Close()
                       End Sub)
             Assert.Equal({"Registrazione avvenuta con successo.", "Registrazione avvenuta con successo."}, gf.Messaggi.ToArray)
             Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_StraordinarioRMP"))
