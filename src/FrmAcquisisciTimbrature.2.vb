@@ -38,7 +38,7 @@ Partial Public Class FrmAcquisisciTimbrature
     End Sub
 
     Private Sub InizializzaCampi()
-        Dim i As Byte
+        Dim i As Integer
         Dim oListViewItem As ListViewItem
 
         lvTerminali.BeginUpdate()

@@ -26,10 +26,10 @@ Partial Public Class FrmDipContatori
             Dim MaxValidoDal As Date = CDate(lvRiepContatori.Items(lvRiepContatori.Items.Count - 1).SubItems(1).Text.Substring(0, 10))
             Dim MaxValidoAl As Date = CDate(lvRiepContatori.Items(lvRiepContatori.Items.Count - 1).SubItems(1).Text.Substring(11, 10))
 
-            ' Each default is the last period's date moved forward by one day, not by one period.
-            ' For example, a last row of 01/01 to 31/12 proposes 02/01 to 01/01 of the next year.
-            dtpValido_Dal.Value = DateAdd(DateInterval.Day, 1, MaxValidoDal)
-            dtpValido_Al.Value = DateAdd(DateInterval.Day, 1, MaxValidoAl)
+            ' The new period starts the day after the last one ends and ends a year after it.
+            ' For example, a last row of 01/01 to 31/12 proposes 01/01 to 31/12 of the next year.
+            dtpValido_Dal.Value = DateAdd(DateInterval.Day, 1, MaxValidoAl)
+            dtpValido_Al.Value = DateAdd(DateInterval.Year, 1, MaxValidoAl)
         Else
             ' With no periods for this employee, the default is the whole current year, 1 January
             ' to 31 December.

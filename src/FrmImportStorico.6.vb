@@ -256,8 +256,8 @@ Partial Public Class FrmImportStorico
             '----------------------------------------------
             'OreDaDare
             '----------------------------------------------
-            cmOleDb.Parameters.Item("OreDaDare_Inizio").Value = IIf(Not IsDBNull(reOdbc("OreSotto")), CType(reOdbc("OreSotto"), String).PadLeft(4, "0"c) & ".00", "0000.00")
-            cmOleDb.Parameters.Item("OreDaDare_Maturato").Value = IIf(Not IsDBNull(reOdbc("OreSotto")), CType(reOdbc("OreSotto"), String).PadLeft(4, "0"c) & ".00", "0000.00")
+            cmOleDb.Parameters.Item("OreDaDare_Inizio").Value = If(Not IsDBNull(reOdbc("OreSotto")), CType(reOdbc("OreSotto"), String).PadLeft(4, "0"c) & ".00", "0000.00")
+            cmOleDb.Parameters.Item("OreDaDare_Maturato").Value = If(Not IsDBNull(reOdbc("OreSotto")), CType(reOdbc("OreSotto"), String).PadLeft(4, "0"c) & ".00", "0000.00")
 
             '----------------------------------------------
             'Recupero

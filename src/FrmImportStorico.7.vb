@@ -177,8 +177,6 @@ Partial Public Class FrmImportStorico
                         cmdInsCartellino.Parameters("RecuperoMP_Dalle").Value = ""
                         cmdInsCartellino.Parameters("RecuperoMP_Alle").Value = ""
 
-                        cmdInsCartellino.Parameters("Permesso_Dalle").Value = ""
-
                         If Not drCartellini("OreLavoro") Is DBNull.Value AndAlso Not drCartellini("MinLavoro") Is DBNull.Value Then
                             If drCartellini("OreLavoro") <> 0 OrElse drCartellini("MinLavoro") <> 0 Then
                                 ' Pads each part to two digits, so 7 h 5 min becomes "07:05",

@@ -109,9 +109,9 @@ Partial Public Class FrmImportaDati
                 sClausolaWherePeriodo = " AND (Data >= #" & Format(dtpPeriodoDal.Value, "MM/dd/yyyy") & "# AND Data <= #" & Format(dtpPeriodoAl.Value, "MM/dd/yyyy") & "#)"
 
                 ' Month window by Anno/Mese, not by date. Example: November of year Y to February
-                ' of Y+1 matches Mese 11-12 of Y and Mese 1-2 of Y+1.
-                sClausolaWhereRicercaStraordinari = " AND ((Anno = " & Me.dtpPeriodoDal.Value.Year.ToString() & " AND Mese >= " & Me.dtpPeriodoDal.Value.Month.ToString() & ")" & _
-                                                " OR (Anno = " & Me.dtpPeriodoAl.Value.Year.ToString() & " AND Mese <= " & Me.dtpPeriodoAl.Value.Month.ToString() & "))"
+                ' of Y+1 matches Mese 11-12 of Y and Mese 1-2 of Y+1; within one year, only the months between.
+                sClausolaWhereRicercaStraordinari = " AND (Anno * 100 + Mese >= " & Me.dtpPeriodoDal.Value.ToString("yyyyMM") & _
+                                                " AND Anno * 100 + Mese <= " & Me.dtpPeriodoAl.Value.ToString("yyyyMM") & ")"
 
                 '------------------------------------------------------------------------------------------------------------------
                 pgrImportazioneTotale.Maximum = 6

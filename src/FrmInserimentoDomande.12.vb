@@ -331,6 +331,24 @@ Partial Public Class FrmInserimentoDomande
         dsD_Cartellino = dsD_Cartellino_Mese_Prec_Copy.Copy
     End Sub
 
+    ''' <summary>
+    ''' Recomputes a month of the employee in iIDDipendente (timecards, monthly totals, yearly counters) as after a
+    ''' send, without showing the form: MdiPrincipale calls it when FrmDipTimbraturaManuale asks for it
+    ''' (bCalcolaCompetenzeMensili).
+    ''' </summary>
+    Friend Sub RicalcolaMese(ByVal dMese As Date)
+        oFrmStato = New FrmStato
+        dcDBOverTime.ConnectionString = sConnectionStringDBServer
+        dcDBOverTimeLog.ConnectionString = sConnectionStringDBServerLog
+        editIDDipendente.Text = iIDDipendente
+        CaricaDataSet()
+        RicalcolaCompetenzeMensili(PrimoGiornoMese(dMese), UltimoGiornoMese(dMese), True)
+        Dim dtR_Contatori As DataTable = DetValoreContatore(dcDBOverTime, iIDDipendente, dMese)
+        If dtR_Contatori.Rows.Count > 0 Then RicalcolaContatoriAnnuali(dtR_Contatori, True)
+        oFrmStato.Close()
+        oFrmStato.Dispose()
+    End Sub
+
 #End Region
 
     Private Sub btnEsci_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEsci.Click

@@ -173,6 +173,13 @@ Public Class MdiPrincipale
         da.SelectCommand.CommandText = "SELECT * FROM D_FiltraggioOrario WHERE IDDipendente = ?"
         da.Fill(frm.dsD_FiltraggioOrarioSet.D_FiltraggioOrario)
         ApriPerDipendente(frm)
+        ' A save asks for the month to be recomputed, as the requests form does after a send.
+        If frm.bCalcolaCompetenzeMensili Then
+            Dim frmDomande As New FrmInserimentoDomande
+            frmDomande.iIDDipendente = iID
+            frmDomande.RicalcolaMese(frm.dMeseAnno)
+            frmDomande.Dispose()
+        End If
     End Sub
 
     Private Sub mnuStrIndMensili_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStrIndMensili.Click

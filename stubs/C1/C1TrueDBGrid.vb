@@ -53,6 +53,7 @@ Namespace C1.Win.C1TrueDBGrid
         Public Property Row As Integer
             Get
                 If MyBase.CurrentCellAddress.Y >= 0 Then Return MyBase.CurrentCellAddress.Y
+                If iRow >= ContaRighe() Then Return -1
                 Return iRow
             End Get
             Set(ByVal value As Integer)

@@ -1,7 +1,8 @@
 ' Stand-in for Compona's masked edit box (Compona.Windows.Forms.MaskedTextBoxControl) and the enums its designers set.
-' Built on the WinForms MaskedTextBox. Text always gives the mask's literals with blanks as spaces ("08:30", "  :  "),
+' Built on the WinForms MaskedTextBox. Text gives the mask's literals with blanks as spaces ("08:30", "8 :  "),
 ' whatever ClipMode says: the forms read every box alike (FrmDipTimbraturaManuale.7: Text.Trim.Length = 5;
-' ConvertiOreToMinuti and IsDate on the text) and their designers set the empty text "  :  ".
+' ConvertiOreToMinuti and IsDate on the text). A box with AllowNull and nothing typed reads "", as the forms
+' compare an empty time with "".
 Namespace Compona.Windows.Forms
 
     Public Enum BorderStyle
@@ -45,8 +46,9 @@ Namespace Compona.Windows.Forms
         Private m_ClipMode As MaskedTextBox.TextFormat = MaskedTextBox.TextFormat.IncludeLiterals
         Private m_BorderStyle As BorderStyle = BorderStyle.Fixed3D
 
-        ' Designer settings; kept only.
+        ''' <summary>Nothing typed reads as "".</summary>
         Public Property AllowNull() As Boolean = True
+        ' Designer settings; kept only.
         ''' <summary>The string that stands for "no value"; Text does not return it.</summary>
         Public Property NullString() As String = ""
         Public Property BorderColor() As Color = SystemColors.Control
@@ -113,9 +115,11 @@ Namespace Compona.Windows.Forms
             End Set
         End Property
 
-        ''' <summary>The typed characters and the mask's literals, blanks as spaces, as long as the mask; without a mask, the plain text.</summary>
+        ''' <summary>The typed characters and the mask's literals, blanks as spaces, as long as the mask; without a mask, the plain text;
+        ''' "" when AllowNull is set and nothing is typed.</summary>
         Public Overrides Property Text() As String
             Get
+                If AllowNull AndAlso m_Mask <> "" AndAlso MyBase.MaskedTextProvider.AssignedEditPositionCount = 0 Then Return ""
                 ' The base text (TextMaskFormat IncludeLiterals) drops the trailing blanks: they are put back. Each character
                 ' of a Compona mask is one position.
                 Dim sTesto As String = MyBase.Text

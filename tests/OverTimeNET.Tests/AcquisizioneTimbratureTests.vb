@@ -28,7 +28,7 @@ Public Class AcquisizioneTimbratureTests
             cartella.Esegui(DB, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro) VALUES (?, (SELECT max(ID) FROM D_SchemaLavoro))", iID)
             cartella.Esegui(DB, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al) VALUES (?, '2024-01-01 00:00:00', '2024-12-31 00:00:00')", iID)
         Next
-        cartella.Azzera("D_FiltraggioOrario", "  :  ")
+        cartella.Azzera("D_FiltraggioOrario", "")
         ' Every counter at zero, hours as the counters form writes them.
         cartella.Azzera("R_Contatori", "0000.00")
     End Sub
@@ -170,8 +170,14 @@ Public Class AcquisizioneTimbratureTests
     End Sub
 
     <Fact>
-    Public Sub Terminali_DoppioClic_ApreIlTracciatoDelTerminale()
+    Public Sub Terminali_NessunoPoiDoppioClic_ApreIlTracciatoDelTerminale()
         Using cartella As New CartellaDiProva
+            Dim iSenzaTerminali = -1
+            CartellaDiProva.CaricaComuni()
+            Dim gfVuoto As New GestoreFinestre
+            gfVuoto.ConFinestra(Function() New FrmAcquisisciTimbrature, Sub(frm) iSenzaTerminali = frm.lvTerminali.Items.Count)
+            Assert.Empty(gfVuoto.Messaggi)
+            Assert.Equal(0, iSenzaTerminali)
             cartella.Esegui(DB, "INSERT INTO P_Orologio (Descrizione, Attivo, NomePrgScarico, NomeFileScarico) VALUES ('Cotini', -1, '', 'a.txt'), ('Benzing920', 0, '', 'b.txt')")
             Dim gf As New GestoreFinestre
             Dim sVisto = ""

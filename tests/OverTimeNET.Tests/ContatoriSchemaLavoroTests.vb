@@ -39,7 +39,7 @@ Public Class ContatoriSchemaLavoroTests
     End Sub
 
     <Fact>
-    Public Sub Contatori_PeriodoSovrappostoEResiduoNegativo_Rifiutati()
+    Public Sub Contatori_NuovoPeriodoDopoLUltimo_SovrappostoEResiduoNegativo_Rifiutati()
         Using cartella As New CartellaDiProva
             Dim gf As New GestoreFinestre
             Dim sErrore = ""
@@ -47,19 +47,24 @@ Public Class ContatoriSchemaLavoroTests
             gf.Risposte.Enqueue(DialogResult.No)
             ConContatori(gf, Sub(frm)
                           GestoreFinestre.Clicca(frm.tbBtnRegistra)
-                          ' The next period proposed starts one day after the last one: it overlaps.
+                          ' The next period proposed is the year after the last one.
                           GestoreFinestre.Clicca(frm.tbBtnNuovo)
                           GestoreFinestre.Clicca(frm.tbBtnRegistra)
-                          frm.dtpValido_Dal.Value = DateSerial(iAnno + 1, 1, 1)
-                          frm.dtpValido_Al.Value = DateSerial(iAnno + 1, 12, 31)
+                          GestoreFinestre.Clicca(frm.tbBtnNuovo)
+                          frm.dtpValido_Dal.Value = DateSerial(iAnno + 1, 6, 1)
+                          frm.dtpValido_Al.Value = DateSerial(iAnno + 2, 5, 31)
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
+                          frm.dtpValido_Dal.Value = DateSerial(iAnno + 2, 1, 1)
+                          frm.dtpValido_Al.Value = DateSerial(iAnno + 2, 12, 31)
                           frm.nudPR_ConcEsame_Sto.Value = 9
                           GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           sErrore = frm.ErrorProvider1.GetError(frm.editPR_ConcEsame_Residuo)
                       End Sub)
-            Assert.Equal(New String() {"Periodo sovrapposto al periodo 01/01/" & iAnno & "-31/12/" & iAnno & ".",
+            Assert.Equal(New String() {"Periodo sovrapposto al periodo 01/01/" & (iAnno + 1) & "-31/12/" & (iAnno + 1) & ".",
                                        "Scheda non registrata. Registro i dati modificati?"}, gf.Messaggi.ToArray)
             Assert.Equal("Non può essere negativo", sErrore)
-            Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM R_Contatori"))
+            Assert.Equal((iAnno + 1) & "-01-01 00:00:00 " & (iAnno + 1) & "-12-31 00:00:00", cartella.Esegui(DB, "SELECT MAX(Valido_Dal) || ' ' || MAX(Valido_Al) FROM R_Contatori"))
+            Assert.Equal(2L, cartella.Esegui(DB, "SELECT COUNT(*) FROM R_Contatori"))
         End Using
     End Sub
 
@@ -150,6 +155,7 @@ Public Class ContatoriSchemaLavoroTests
             Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_SchemaLavoro"))
             Assert.Equal("AAAAADD", cartella.Esegui(DB, "SELECT F1_ApplicaGiorno FROM D_SchemaLavoro"))
             Assert.Equal("ADDDDDDDDD", cartella.Esegui(DB, "SELECT Ind_Art44 FROM D_SchemaLavoro"))
+            Assert.Equal("", cartella.Esegui(DB, "SELECT F2_Entrata FROM D_SchemaLavoro"))
             Assert.Equal(DateSerial(iAnno, 1, 1), cartella.Esegui(DB, "SELECT Valido_Dal FROM D_SchemaLavoro"))
             ' Only the filters of the deleted schedule go with it.
             Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_FiltraggioOrario WHERE IDSchemaLavoro IN (SELECT ID FROM D_SchemaLavoro)"))
@@ -158,10 +164,11 @@ Public Class ContatoriSchemaLavoroTests
     End Sub
 
     <Fact>
-    Public Sub Schema_FineValiditaPrimaDellInizio_Rifiutata()
+    Public Sub Schema_FineValiditaPrimaDellInizioEOrarioVuoto_Rifiutati()
         Using cartella As New CartellaDiProva
             Dim gf As New GestoreFinestre
             Dim bValido, bRovesciato As Boolean
+            Dim sVuoto = ""
             gf.Risposte.Enqueue(DialogResult.OK)
             gf.Risposte.Enqueue(DialogResult.No)
             ConSchema(gf, Sub(frm)
@@ -169,9 +176,14 @@ Public Class ContatoriSchemaLavoroTests
                           frm.dtpValido_Al.Value = DateSerial(iAnno - 1, 12, 31)
                           bRovesciato = Convalida(frm.dtpValido_Al)
                           frm.dtpValido_Al.Value = DateSerial(iAnno + 1, 12, 31)
+                          frm.editF1_Entrata.Text = ""
+                          GestoreFinestre.Clicca(frm.tbBtnRegistra)
+                          sVuoto = frm.ErrorProvider1.GetError(frm.editF1_Entrata)
                       End Sub)
             Assert.True(bValido)
             Assert.False(bRovesciato)
+            Assert.Equal("Non può essere vuoto", sVuoto)
+            Assert.Equal(0L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_SchemaLavoro"))
             Assert.Equal(New String() {"La data di fine validità conteggio deve essere successiva alla data di inizio validità conteggio.",
                                        "Scheda non registrata. Registro i dati modificati?"}, gf.Messaggi.ToArray)
         End Using

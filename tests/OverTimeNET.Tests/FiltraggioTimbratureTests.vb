@@ -8,7 +8,7 @@ Public Class FiltraggioTimbratureTests
         cartella.Esegui(DB, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro, F1_ApplicaTurno, F1_ApplicaMansione) VALUES (3, 7, 1, 2)")
         cartella.Esegui(DB, "UPDATE D_FiltraggioOrario SET " & String.Join(", ", From sC In {"Entrata1", "Entrata2", "EntrataFiltrata", "EntrataAuto", "Uscita1", "Uscita2",
                             "UscitaFiltrata", "UscitaAuto", "Totale1", "Totale2", "TotaleFiltrato"} Select "F1_" & sC & " = '07:45'"))
-        cartella.Azzera("D_FiltraggioOrario", "  :  ")
+        cartella.Azzera("D_FiltraggioOrario", "")
         Return CInt(cartella.Esegui(DB, "SELECT ID FROM D_FiltraggioOrario"))
     End Function
 

@@ -66,7 +66,7 @@ Public Class FinestraPrincipaleTests
         End Using
     End Sub
     <Fact>
-    Public Sub Menu_ApreIlModuloPerIlDipendenteDellaRigaCorrente()
+    Public Sub Menu_ApreIlModuloPerIlDipendenteDellaRigaCorrente_NessunaRigaDopoIlFiltro()
         Using cartella As New CartellaDiProva
             CreaPersonale(cartella)
             Dim gf As New GestoreFinestre
@@ -80,8 +80,12 @@ Public Class FinestraPrincipaleTests
             gf.ConFinestra(Function() New MdiPrincipale, Sub(frm)
                                           frm.dgrPersonale.Row = 1
                                           frm.mnuVisiteFiscali.PerformClick()
+                                          frm.dgrPersonale.Row = 2
+                                          frm.editFiltroQualifica.Text = "XXX"
+                                          frm.mnuVisiteFiscali.PerformClick()
                                       End Sub)
             Assert.Equal("1 ROSSI MARIO", sAperto)
+            Assert.Equal({"Selezionare almeno un dipendente."}, gf.Messaggi.ToArray)
         End Using
     End Sub
     <Fact>

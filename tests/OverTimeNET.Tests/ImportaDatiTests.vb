@@ -48,6 +48,7 @@ Public Class ImportaDatiTests
             cartella.Esegui(DB, "INSERT INTO D_SchemaLavoro (ID, IDDipendente, Valido_Dal) VALUES (1, 1, '2023-01-01 00:00:00')")
             cartella.Esegui(DB, "INSERT INTO D_Cartellino (IDDipendente, Data, [Note]) VALUES (1, '2024-03-05 00:00:00', 'vecchio'), (1, '2024-01-10 00:00:00', 'gennaio')")
             cartella.Esegui(DB, "INSERT INTO D_Timbratura (IDDipendente, Data, Orario, Verso) VALUES (1, '2024-01-10 00:00:00', '07:55', 'E')")
+            cartella.Esegui(DB, "INSERT INTO D_Straordinario (IDDipendente, Anno, Mese) VALUES (1, 2024, 1)")
             ' Satellite: ROSSI (10) and NERI (11); "MAL" is missing from the main LTCausale, "FE" has another key.
             cartella.Esegui(SATELLITE, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "DBOverTime.sql")))
             cartella.Esegui(SATELLITE, "INSERT INTO LTCausale (ID, Codice, Descrizione) VALUES (4, 'MAL', 'Malattia'), (5, 'FE', 'Ferie')")
@@ -57,7 +58,7 @@ Public Class ImportaDatiTests
             cartella.Esegui(SATELLITE, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro) VALUES (10, 20), (11, 21)")
             cartella.Esegui(SATELLITE, "INSERT INTO D_Cartellino (IDDipendente, Data, IDSchemaLavoro, IDAssenza1) VALUES (10, '2024-03-05 00:00:00', 20, 4), (10, '2024-03-06 00:00:00', 20, 5), (10, '2024-04-01 00:00:00', 20, NULL), (11, '2024-03-05 00:00:00', 21, NULL)")
             cartella.Esegui(SATELLITE, "INSERT INTO D_Timbratura (IDDipendente, Data, Orario, Verso) VALUES (10, '2024-03-04 00:00:00', '08:00', 'E'), (11, '2024-03-04 00:00:00', '09:00', 'E')")
-            cartella.Esegui(SATELLITE, "INSERT INTO D_Straordinario (IDDipendente, Anno, Mese) VALUES (10, 2024, 3)")
+            cartella.Esegui(SATELLITE, "INSERT INTO D_Straordinario (IDDipendente, Anno, Mese) VALUES (10, 2024, 3), (10, 2024, 6)")
             cartella.Esegui(SATELLITE, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al) VALUES (10, '2024-01-01 00:00:00', '2024-12-31 00:00:00')")
 
             Dim gf As New GestoreFinestre
@@ -78,7 +79,8 @@ Public Class ImportaDatiTests
             Assert.Equal("07:55,08:00", cartella.Esegui(DB, "SELECT group_concat(Orario) FROM (SELECT * FROM D_Timbratura WHERE IDDipendente = 4 ORDER BY Data)"))
             Assert.Equal(0L, cartella.Esegui(DB, "SELECT Count(*) FROM D_Cartellino WHERE IDDipendente = 1"))
             Assert.Equal(3L, cartella.Esegui(DB, "SELECT IDApicale FROM D_Amministrazione WHERE IDDipendente = 4"))
-            Assert.Equal(1L, cartella.Esegui(DB, "SELECT Count(*) FROM D_Straordinario WHERE IDDipendente = 4 AND Anno = 2024 AND Mese = 3"))
+            ' Only the period's overtime months are replaced.
+            Assert.Equal("1,3", cartella.Esegui(DB, "SELECT group_concat(Mese) FROM (SELECT * FROM D_Straordinario WHERE IDDipendente = 4 ORDER BY Mese)"))
             Assert.Equal(1L, cartella.Esegui(DB, "SELECT Count(*) FROM R_Contatori WHERE IDDipendente = 4"))
             ' The working copy is removed and the main database compacted in place.
             Assert.False(File.Exists(Path.Combine(cartella.Radice, "Server", "Import", "DBImportCopy.mdb")))

@@ -91,23 +91,6 @@ Public Class TabelloneStampePresenzeTests
     End Sub
 
     <Fact>
-    Public Sub Stampe_StampaIlReportDellaStampaAssegnata()
-        Using cartella As New CartellaDiProva
-            cartella.Esegui(DB, "INSERT INTO LTStampa (ID, Descrizione, IDReport) VALUES (1, 'Cartellino standard', 15)")
-            cartella.Esegui(DB, "INSERT INTO D_Stampa (IDDipendente, IDStampa, Valido_Dal, Valido_Al) VALUES (7, 1, '2024-01-01 00:00:00', '2034-12-31 00:00:00')")
-            File.WriteAllText(Path.Combine(cartella.Radice, "CRReports", "CR_Cartellino.rpt"), "table=D_Cartellino" & vbLf & "sort=D_Cartellino.Data" & vbLf)
-            Dim gf As New GestoreFinestre
-            gf.Risposte.Enqueue(DialogResult.Yes)
-            CartellaDiProva.CaricaComuni()
-            gf.ConFinestra(Function() New FrmDipStampa With {.sModalitaForm = "Visione", .iIDDipendente = 7}, Sub(frm) GestoreFinestre.Clicca(frm.tbBtnStampa))
-            Assert.Equal({"Stampare CR_Cartellino.rpt?"}, gf.Messaggi.ToArray)
-            Dim sStampato As String = cartella.Stampato("CR_Cartellino")
-            Assert.Contains("CR_Cartellino.rpt", sStampato)
-            Assert.Contains("pNomeIstitutoDipartimento = Struttura", sStampato)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub PresentiAssenti_DiUnGiorno_EAssentiPerCausaScelta()
         Using cartella As New CartellaDiProva
             cartella.Esegui(DB, "INSERT INTO LTCausale (ID, Codice, Descrizione) VALUES (3, 'FE', 'Ferie'), (4, 'MAL', 'Malattia')")

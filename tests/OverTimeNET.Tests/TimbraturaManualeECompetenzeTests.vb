@@ -91,15 +91,62 @@ Public Class TimbraturaManualeECompetenzeTests
         End Using
     End Sub
 
+    ''' <summary>Monday to Friday, six hours a day; one day of last year's leave (COAP) and 20 of this year's, the rest empty or zero as the forms write them.</summary>
+    Private Shared Sub CreaSchemaEContatori(ByVal cartella As CartellaDiProva, ByVal iID As Integer)
+        cartella.Esegui(DB, "INSERT INTO D_SchemaLavoro (IDDipendente, Valido_Dal, Valido_Al, IDConteggio, F1_ApplicaGiorno, F1_OreDovute, F2_ApplicaGiorno, F3_ApplicaGiorno, F4_ApplicaGiorno, REMP_ApplicaGiorno) " &
+                            "VALUES (?, '2024-01-01 00:00:00', '2024-12-31 00:00:00', 1, 'AAAAADD', '06:00', 'DDDDDDD', 'DDDDDDD', 'DDDDDDD', 'DDDDDDD')", iID)
+        cartella.Esegui(DB, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al, COAP_Inizio, COAP_Sto, COAP_Presi, FSAC_Inizio, FSAC_Sto, FSAC_Presi, COAC_Inizio, COAC_Sto, COAC_Presi) " &
+                            "VALUES (?, '2024-01-01 00:00:00', '2024-12-31 00:00:00', 1, 0, 0, 0, 0, 0, 20, 0, 0)", iID)
+        cartella.Esegui(DB, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro) VALUES (?, (SELECT max(ID) FROM D_SchemaLavoro))", iID)
+        cartella.Azzera("D_SchemaLavoro", "")
+        cartella.Azzera("D_FiltraggioOrario", "")
+        cartella.Azzera("R_Contatori", "0000.00")
+    End Sub
+
+    ''' <summary>From the main window's menu, as the user does: the save recomputes the month's timecards, totals and counters.</summary>
+    <Fact>
+    Public Sub TimbraturaManuale_DalMenu_RicalcolaMeseEContatori()
+        Using cartella As New CartellaDiProva
+            Prepara(cartella)
+            FinestraPrincipaleTests.CreaPersonale(cartella)
+            CreaSchemaEContatori(cartella, 1)
+            cartella.Esegui(DB, "UPDATE D_Amministrazione SET IDProfessione = 2, IDServizio = 1, IDPesoQualifica = 1")
+            Dim gf As New GestoreFinestre
+            Dim bFatto As Boolean
+            gf.AzioneSuFinestra = Sub(f)
+                                      If TypeOf f Is FrmSelezionaPeriodo Then
+                                          CType(f, FrmSelezionaPeriodo).dtpDal.Value = New Date(2024, 2, 1)
+                                          CType(f, FrmSelezionaPeriodo).dtpAl.Value = New Date(2024, 2, 29)
+                                          GestoreFinestre.Clicca(CType(f, FrmSelezionaPeriodo).btnOk)
+                                      ElseIf TypeOf f Is FrmDipTimbraturaManuale AndAlso Not bFatto Then
+                                          bFatto = True
+                                          Dim frm = CType(f, FrmDipTimbraturaManuale)
+                                          f.BeginInvoke(Sub()
+                                                            frm.editAssenza12.Text = "CO"
+                                                            GestoreFinestre.Lascia(frm.editAssenza12)
+                                                            frm.editEntrata131.Text = "08:00"
+                                                            frm.editUscita131.Text = "15:00"
+                                                            GestoreFinestre.Clicca(frm.btnRegistra)
+                                                            frm.Close()
+                                                        End Sub)
+                                      End If
+                                  End Sub
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(frm)
+                                                             frm.dgrPersonale.Row = 1
+                                                             frm.mnuTimbraturaManuale.PerformClick()
+                                                         End Sub)
+            Assert.Equal({"Registrazione avvenuta con successo."}, gf.Messaggi.ToArray)
+            Assert.Equal(1L, cartella.Esegui(DB, "SELECT COAP_Presi FROM R_Contatori WHERE IDDipendente = 1"))
+            ' The month's totals hold the punches typed on the 13th (hours worked, due, days worked).
+            Assert.Equal("7|6|1", Convert.ToString(cartella.Esegui(DB, "SELECT group_concat(OreLavorate || '|' || OreDovute || '|' || GiorniLavorati) FROM D_Straordinario WHERE IDDipendente = 1 AND Anno = 2024 AND Mese = 2")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub TimbraturaManuale_CO_SuGiornoLavorativoPrendeCOAP_NonAllaDomenica()
         Using cartella As New CartellaDiProva
             Prepara(cartella)
-            ' Monday to Friday, six hours a day.
-            cartella.Esegui(DB, "INSERT INTO D_SchemaLavoro (IDDipendente, Valido_Dal, Valido_Al, IDConteggio, F1_ApplicaGiorno, F1_OreDovute, F2_ApplicaGiorno, F3_ApplicaGiorno, F4_ApplicaGiorno) " &
-                                "VALUES (?, '2024-01-01 00:00:00', '2024-12-31 00:00:00', 1, 'AAAAA  ', '06:00', '       ', '       ', '       ')", ID_DIP)
-            cartella.Esegui(DB, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al, COAP_Inizio, COAP_Sto, COAP_Presi, FSAC_Inizio, FSAC_Sto, FSAC_Presi, COAC_Inizio, COAC_Sto, COAC_Presi) " &
-                                "VALUES (?, '2024-01-01 00:00:00', '2024-12-31 00:00:00', 1, 0, 0, 0, 0, 0, 20, 0, 0)", ID_DIP)
+            CreaSchemaEContatori(cartella, ID_DIP)
             Dim gf As New GestoreFinestre
             ConTimbraturaManuale(gf, Sub(frm)
                           frm.editAssenza12.Text = "CO"   ' Monday 12 February
