@@ -261,9 +261,9 @@ Public Class MdiPrincipale
                 aColonne.Add(it.Text)
             Next
             aRigheStampa = RigheElencoPersonale(aColonne)
-            iRigaStampa = 0
             Dim doc As New System.Drawing.Printing.PrintDocument
             doc.DocumentName = "Elenco del personale"
+            AddHandler doc.BeginPrint, Sub() iRigaStampa = 0
             AddHandler doc.PrintPage, AddressOf StampaElenco_PrintPage
             Dim frmAnteprima As New PrintPreviewDialog
             frmAnteprima.Document = doc

@@ -88,30 +88,49 @@ Public Class FinestraPrincipaleTests
             Assert.Equal({"Selezionare almeno un dipendente."}, gf.Messaggi.ToArray)
         End Using
     End Sub
+
+    ''' <summary>The printer's stand-in: the cups-pdf queue that .ci/run and the README set up writes its PDFs here.</summary>
+    Private Const CARTELLA_PDF As String = "/var/spool/cups-pdf/OverTime"
+
     <Fact>
-    Public Sub StampaElenco_ConLeColonneScelte_ApreLAnteprima()
+    Public Sub StampaElenco_ConLeColonneScelte_StampaSullaCodaPDF()
         Using cartella As New CartellaDiProva
             CreaPersonale(cartella)
+            Directory.CreateDirectory(CARTELLA_PDF)
+            For Each sPdf In Directory.GetFiles(CARTELLA_PDF, "*.pdf")
+                File.Delete(sPdf)
+            Next
             Dim gf As New GestoreFinestre
-            Dim doc As System.Drawing.Printing.PrintDocument = Nothing
             gf.AzioneSuFinestra = Sub(f)
                                       If TypeOf f Is FrmSelezionaColonne Then
                                           For Each it As ListViewItem In CType(f, FrmSelezionaColonne).lvSelezionaColonna.Items
                                               it.Checked = (it.Text = "Cognome" OrElse it.Text = "Qualifica")
                                           Next
                                           GestoreFinestre.Clicca(CType(f, FrmSelezionaColonne).btnOk)
-                                      ElseIf TypeOf f Is PrintPreviewDialog AndAlso doc Is Nothing Then
-                                          doc = CType(f, PrintPreviewDialog).Document
+                                      ElseIf TypeOf f Is PrintPreviewDialog Then
+                                          ' What its Print button does on Windows (Mono's only writes "do print here"), with a printing
+                                          ' controller again: Mono's preview leaves the document on its preview controller.
+                                          Dim doc = CType(f, PrintPreviewDialog).Document
+                                          doc.PrintController = New Drawing.Printing.StandardPrintController
+                                          doc.Print()
                                           f.Close()
                                       End If
                                   End Sub
-            Dim aRighe As ArrayList = Nothing
-            gf.ConFinestra(Function() New MdiPrincipale, Sub(frm)
-                                          frm.mnuStampaElenco.PerformClick()
-                                          aRighe = frm.RigheElencoPersonale(New ArrayList({"Cognome", "Qualifica"}))
-                                      End Sub)
-            Assert.Equal("Elenco del personale", doc.DocumentName)
-            Assert.Equal({"Cognome" & vbTab & "Qualifica", "BIANCHI" & vbTab & "MED - Medico", "ROSSI" & vbTab & "INF - Infermiere", "VERDI" & vbTab & "MED - Medico"}, aRighe.ToArray)
+            gf.ConFinestra(Function() New MdiPrincipale, Sub(frm) frm.mnuStampaElenco.PerformClick())
+            Dim sTesto = ""
+            Dim dFine = Now.AddSeconds(60)
+            Do While Not sTesto.Contains("VERDI") AndAlso Now < dFine
+                Threading.Thread.Sleep(500)
+                For Each sPdf In Directory.GetFiles(CARTELLA_PDF, "*.pdf")
+                    Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & sPdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    sTesto = p.StandardOutput.ReadToEnd
+                    p.WaitForExit()
+                Next
+            Loop
+            For Each sAtteso In {"Cognome", "BIANCHI", "MED - Medico", "ROSSI", "INF - Infermiere", "VERDI"}
+                Assert.Contains(sAtteso, sTesto)
+            Next
+            Assert.DoesNotContain("MARIO", sTesto)
         End Using
     End Sub
 End Class
