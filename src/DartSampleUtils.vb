@@ -23,10 +23,11 @@ Module DartSampleUtils
             Try
                 ' OpenOrCreate plus a seek to the end appends to the file, or creates it if it
                 ' does not exist.
-                Dim stream As New IO.FileStream(Filename, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
-                stream.Seek(0, IO.SeekOrigin.End)
-                stream.Write(System.Text.Encoding.ASCII.GetBytes(s.ToCharArray), 0, System.Text.Encoding.ASCII.GetByteCount(s.ToCharArray))
-                stream.Close()
+                Using stream As New IO.FileStream(Filename, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
+                    stream.Seek(0, IO.SeekOrigin.End)
+                    stream.Write(System.Text.Encoding.ASCII.GetBytes(s.ToCharArray), 0, System.Text.Encoding.ASCII.GetByteCount(s.ToCharArray))
+                    stream.Close()
+                End Using
                 retry = 0
             Catch e As Exception
                 retry = retry - 1
@@ -67,24 +68,27 @@ Module DartSampleUtils
         Try
             ' CreateSubKey builds any missing keys, so even reads create the key path. All errors
             ' are swallowed.
-            Dim dart_key As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE").CreateSubKey("FENMEBEX Informatica").CreateSubKey("Applicazioni").CreateSubKey(APP_NAME)
-            dart_key.SetValue(Keyname, Value)
+            Using sw_key As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE"), co_key As RegistryKey = sw_key.CreateSubKey("FENMEBEX Informatica"), ap_key As RegistryKey = co_key.CreateSubKey("Applicazioni"), dart_key As RegistryKey = ap_key.CreateSubKey(APP_NAME)
+                dart_key.SetValue(Keyname, Value)
+            End Using
         Catch
         End Try
     End Sub
 
     Sub SaveDartSampleSettingAsObject(ByVal APP_NAME As String, ByVal Keyname As String, ByVal Value As Object)
         Try
-            Dim dart_key As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE").CreateSubKey("FENMEBEX Informatica").CreateSubKey("Applicazioni").CreateSubKey(APP_NAME)
-            dart_key.SetValue(Keyname, Value)
+            Using sw_key As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE"), co_key As RegistryKey = sw_key.CreateSubKey("FENMEBEX Informatica"), ap_key As RegistryKey = co_key.CreateSubKey("Applicazioni"), dart_key As RegistryKey = ap_key.CreateSubKey(APP_NAME)
+                dart_key.SetValue(Keyname, Value)
+            End Using
         Catch
         End Try
     End Sub
 
     Function GetDartSampleSettingAsObject(ByVal APP_NAME As String, ByVal Keyname As String, Optional ByVal DefVal As Object = 1) As Object
         Try
-            Dim dart_key As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE").CreateSubKey("FENMEBEX Informatica").CreateSubKey("Applicazioni").CreateSubKey(APP_NAME)
-            Return dart_key.GetValue(Keyname, DefVal)
+            Using sw_key As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE"), co_key As RegistryKey = sw_key.CreateSubKey("FENMEBEX Informatica"), ap_key As RegistryKey = co_key.CreateSubKey("Applicazioni"), dart_key As RegistryKey = ap_key.CreateSubKey(APP_NAME)
+                Return dart_key.GetValue(Keyname, DefVal)
+            End Using
         Catch
             Return DefVal
         End Try
@@ -95,8 +99,9 @@ Module DartSampleUtils
     ''' </summary>
     Function GetDartSampleSetting(ByVal APP_NAME As String, ByVal Keyname As String, Optional ByVal DefVal As String = "") As String
         Try
-            Dim dart_key As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE").CreateSubKey("FENMEBEX Informatica").CreateSubKey("Applicazioni").CreateSubKey(APP_NAME)
-            Return dart_key.GetValue(Keyname, DefVal)
+            Using sw_key As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE"), co_key As RegistryKey = sw_key.CreateSubKey("FENMEBEX Informatica"), ap_key As RegistryKey = co_key.CreateSubKey("Applicazioni"), dart_key As RegistryKey = ap_key.CreateSubKey(APP_NAME)
+                Return dart_key.GetValue(Keyname, DefVal)
+            End Using
         Catch
             Return DefVal
         End Try
