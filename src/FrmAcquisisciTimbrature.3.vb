@@ -41,6 +41,8 @@ Partial Public Class FrmAcquisisciTimbrature
 		lblPercentualeErrori.Text = "0%"
 		lblPercentualeErroriCorretti.Text = "0%"
 		lblPercentualeErroriNonCorretti.Text = "0%"
+		editTotaleErroriFormali.Text = "0"
+		lblPercentualeErroriFormali.Text = "0%"
 
 		Try
 
@@ -256,8 +258,10 @@ Partial Public Class FrmAcquisisciTimbrature
 						liItem.SubItems.Add(aDipDettaglio.Item(iRow_Dettaglio).Item(ErroreTimb.Stato))
 					Next
 
-					editTotaleErroriFormali.Text = aDipDettaglio.Count
-					lblPercentualeErroriFormali.Text = Int(CInt(editTotaleErroriFormali.Text) / CInt(editTotaleTimbAnalizzate.Text) * 100) & "%"
+					editTotaleErroriFormali.Text = CInt(editTotaleErroriFormali.Text) + aDipDettaglio.Count
+					If CInt(editTotaleTimbAnalizzate.Text) > 0 Then
+						lblPercentualeErroriFormali.Text = Int(CInt(editTotaleErroriFormali.Text) / CInt(editTotaleTimbAnalizzate.Text) * 100) & "%"
+					End If
 				End If
 
 				iRow = iRow + 1
@@ -283,6 +287,8 @@ Partial Public Class FrmAcquisisciTimbrature
 			MessageBox.Show(ex.Message)
 		Finally
 			dcDBOverTime.Close()
+			btnAvviaAcquisizione.Enabled = True
+			btnEsci.Enabled = True
 		End Try
 
 
