@@ -49,6 +49,7 @@ Partial Public Class FrmDipAmministrazione
 			LogInsert(dcDBOverTimeLog, IIf(sModalitaForm = "Nuovo", "I", "U"), "D_Amministrazione", CInt(editID.Text), Me.dsD_Amministrazione.D_Amministrazione.Rows(0), Nothing, "")
 		Catch ex As Exception
 			MessageBox.Show(ex.Message)
+			Return
 		Finally
 			dcDBOverTime.Close()
 		End Try
@@ -352,7 +353,7 @@ Partial Public Class FrmDipAmministrazione
 			'Mette il codice fiscale del dipendente come default solo se il campo è vuoto
 			'(vedi gestione multiingresso)
 			If editUserNameWeb.Text = "" Then
-				If DirectCast(dcDataReader.Item("CodiceFiscale"), String).Trim <> "" Then
+				If dcDataReader.Item("CodiceFiscale").ToString.Trim <> "" Then
 					editUserNameWeb.Text = dcDataReader.Item("CodiceFiscale")
 				Else
 					If editNumPosizione.Text.Trim <> "" Then
@@ -442,6 +443,9 @@ Partial Public Class FrmDipAmministrazione
 			If MsgRes = Windows.Forms.DialogResult.Yes Then
 				If CtrlValiditaForm() = True Then
 					Registra()
+				Else
+					e.Cancel = True
+					Return
 				End If
 			End If
 		End If
