@@ -316,6 +316,7 @@ Partial Public Class FrmDipContatori
 
         ' The handler has to be attached before UpdateDataSet, because it is what collects the new
         ' key while the connection is still open.
+        RemoveHandler daR_Contatori.RowUpdated, AddressOf Me.HandleRowUpdateRiepContatori
         AddHandler daR_Contatori.RowUpdated, AddressOf Me.HandleRowUpdateRiepContatori
 
 
@@ -330,7 +331,7 @@ Partial Public Class FrmDipContatori
 
             ' This runs after the update so that for an insert editID already holds the key read
             ' by the RowUpdated handler, not the placeholder.
-            ModFunzioniUtili.LogInsert(dcDBOverTimeLog, IIf(sModalitaForm = "Nuovo", "I", "U"), "R_Contatori", CInt(editID.Text), dsR_Contatori.R_Contatori.Rows(0), Nothing, "")
+            ModFunzioniUtili.LogInsert(dcDBOverTimeLog, IIf(sModalitaForm = "Nuovo", "I", "U"), "R_Contatori", CInt(editID.Text), dsR_Contatori.R_Contatori.Rows(CInt(IIf(sModalitaForm = "Nuovo", dsR_Contatori.R_Contatori.Rows.Count - 1, iPosizione))), Nothing, "")
 
             RicalcolaContatoriAnnuali()
 
