@@ -451,13 +451,16 @@ Partial Public Class FrmDipContatori
 
     Private Sub FrmDipRiepContatori_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Dim msgRtn As DialogResult
-        ' Closing is never cancelled here: answering No, or failing CtrlValiditaForm, closes the
-        ' form without saving.
+        ' Answering No closes the form without saving; failing CtrlValiditaForm cancels the
+        ' close so the edits can be corrected.
         If sModalitaForm <> "Visione" Then
             msgRtn = MessageBox.Show("Scheda non registrata. Registro i dati modificati?", "Attenzione", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             If msgRtn = Windows.Forms.DialogResult.Yes Then
                 If CtrlValiditaForm() Then
                     Me.Registra()
+                Else
+                    e.Cancel = True
+                    Exit Sub
                 End If
             End If
         End If
