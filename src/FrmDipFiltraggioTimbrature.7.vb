@@ -239,6 +239,7 @@ Partial Public Class FrmDipFiltraggioTimbrature
         dcmdCommand = New OleDb.OleDbCommand("SELECT @@IDENTITY", dcConnection)
 
         '...inoltre è necessario aggiungere l'Handler del RowUpdated del DataAdapter della primary table
+        RemoveHandler daD_FiltraggioOrario.RowUpdated, AddressOf HandleRowUpdateFiltraggioOrario
         AddHandler daD_FiltraggioOrario.RowUpdated, AddressOf HandleRowUpdateFiltraggioOrario
         'ramo try-catch-finally per effettuare le modifiche sul database
         Try
@@ -252,7 +253,7 @@ Partial Public Class FrmDipFiltraggioTimbrature
             ' The action code comes from sModalitaForm as it stood before saving: "I" after Nuovo,
             ' otherwise "U". If editID.Text is not a number, CInt throws and the error only
             ' appears in the message box.
-            ModFunzioniUtili.LogInsert(dcDBOverTimeLog, IIf(sModalitaForm = "Nuovo", "I", "U"), "D_FiltraggioOrario", CInt(Me.editID.Text), ds_FiltraggioOrario.D_FiltraggioOrario.Rows(0))
+            ModFunzioniUtili.LogInsert(dcDBOverTimeLog, IIf(sModalitaForm = "Nuovo", "I", "U"), "D_FiltraggioOrario", CInt(Me.editID.Text), ds_FiltraggioOrario.D_FiltraggioOrario.Rows.Find(CInt(Me.editID.Text)))
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
