@@ -252,11 +252,12 @@ Partial Public Class FrmDipSchemaLavoro
             ' A delete is logged in Cancella before the row is removed, so it is not logged a
             ' second time here. A new record is logged as "I" and an edit as "U".
             If sModalitaForm <> "Cancella" Then
-                ModFunzioniUtili.LogInsert(dcDBOverTimeLog, IIf(sModalitaForm = "Nuovo", "I", "U"), "D_SchemaLavoro", editID.Text, dsD_SchemaLavoro.D_SchemaLavoro.Rows(0), Nothing, "")
+                ModFunzioniUtili.LogInsert(dcDBOverTimeLog, IIf(sModalitaForm = "Nuovo", "I", "U"), "D_SchemaLavoro", editID.Text, dsD_SchemaLavoro.D_SchemaLavoro.Select("ID = " & editID.Text)(0), Nothing, "")
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
+            RemoveHandler Me.daD_SchemaLavoro.RowUpdated, New System.Data.OleDb.OleDbRowUpdatedEventHandler(AddressOf HandleRowUpdateSchemaLavoro)
             dcDBOverTime.Close()
         End Try
 
@@ -420,6 +421,7 @@ Partial Public Class FrmDipSchemaLavoro
         oFrmDipFiltraggioTimbrature.sDatiDipendente = Me.sDatiDipendente
 
         oFrmDipFiltraggioTimbrature.ShowDialog()
+        oFrmDipFiltraggioTimbrature.Dispose()
     End Sub
 
     ''' <summary>
@@ -434,6 +436,7 @@ Partial Public Class FrmDipSchemaLavoro
             dgrLT = objFrmSl.dgrLT
             InizializzaCampiDataGrid(objFrmSl.idgrLTIndex)
         End If
+        objFrmSl.Dispose()
     End Sub
 
 #End Region
