@@ -319,7 +319,7 @@ Partial Public Class FrmDipTimbraturaManuale
 
                         ' The other boxes on this screen that already hold the same code count
                         ' against the balance before this one is accepted.
-                        If iDispGG - iDaRichieste = 0 Then
+                        If iDispGG - iDaRichieste <= 0 Then
                             txt.Text = ""
                             ErrorProvider1.SetError(txt, "Disponibilità terminata.")
                             txt.Focus()
