@@ -114,6 +114,7 @@ Partial Public Class FrmImportStorico
 
     ' Attiva gli account delle persone che non possiedono ancora un account
     Private Sub btnAttivaAccountWeb_Click(sender As System.Object, e As System.EventArgs) Handles btnAttivaAccountWeb.Click
+        Dim dcDBOverTime2 As OleDbConnection = Nothing
         Try
             dcDBOverTime.Open()
 
@@ -121,7 +122,6 @@ Partial Public Class FrmImportStorico
             Dim DtrPersone As OleDbDataReader
 
             Dim MyCmdOleDB As OleDbCommand
-            Dim dcDBOverTime2 As OleDbConnection
 
             ' The reader holds this connection open, so the updates run on a second connection. It
             ' uses the same connection string, so it points at the same database.
@@ -174,6 +174,7 @@ Partial Public Class FrmImportStorico
             MessageBox.Show(ErroreLavoro.Message)
         Finally
             dcDBOverTime.Close()
+            If dcDBOverTime2 IsNot Nothing Then dcDBOverTime2.Close()
         End Try
     End Sub
 
