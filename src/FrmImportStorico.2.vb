@@ -12,11 +12,13 @@ Partial Public Class FrmImportStorico
 
 	Private Sub btnImport_Servizi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImport_Servizi.Click
 
+		Dim cnServizio As Microsoft.Data.Odbc.OdbcConnection = Nothing
+
 		Try
 			' The named ODBC data source must be configured on this machine, or Open raises an
 			' error that the Catch below shows.
 			Dim ConnStr_ODBC As String = "DSN=MS xBase Personal;"
-			Dim cnServizio As New Microsoft.Data.Odbc.OdbcConnection(ConnStr_ODBC)
+			cnServizio = New Microsoft.Data.Odbc.OdbcConnection(ConnStr_ODBC)
 			cnServizio.Open()
 
 			dcDBOverTime.Open()
@@ -82,6 +84,7 @@ Partial Public Class FrmImportStorico
 		Finally
 			' Closing a connection that is already closed does nothing, so this is harmless when
 			' an error occurs before Open.
+			If Not cnServizio Is Nothing Then cnServizio.Close()
 			dcDBOverTime.Close()
 		End Try
 
