@@ -160,13 +160,11 @@ Partial Public Class FrmImportStorico
 
             filesOdbc = Directory.GetFiles(editDirProgram.Text)
             For iCount = 0 To filesOdbc.Length - 1
-                ' This strips the folder and its separator and assumes the text has no trailing
-                ' backslash, so "C:\Dati" plus "\TIMB0001.DBF" gives "TIMB0001.DBF".
-                fileToProcess = filesOdbc(iCount).Substring(editDirProgram.Text.Length + 1)
+                ' This keeps only the file name, so "C:\Dati\TIMB0001.DBF" gives "TIMB0001.DBF".
+                fileToProcess = Path.GetFileName(filesOdbc(iCount))
                 ' Only 8.3 names such as TIMB0001.DBF qualify, and the match is case-sensitive. A
-                ' name shorter than 12 characters makes Substring throw, which ends the whole
-                ' import through the Catch block.
-                If fileToProcess.Substring(0, 4) = "TIMB" AndAlso fileToProcess.Substring(9, 3) = "DBF" Then
+                ' name shorter than 12 characters is skipped.
+                If fileToProcess.Length >= 12 AndAlso fileToProcess.Substring(0, 4) = "TIMB" AndAlso fileToProcess.Substring(9, 3) = "DBF" Then
                     ' The date and time order makes the punches go in chronologically.
                     Selection_str = "SELECT * FROM " & fileToProcess & " ORDER BY Ann,Mes,Gio,Ore,Minuti"
                     dcCMD = New OdbcCommand(Selection_str, dcDBOdbc)
@@ -232,6 +230,8 @@ Partial Public Class FrmImportStorico
             MessageBox.Show(ex.Message)
             Exit Sub
         Finally
+            If Not dcReader Is Nothing Then dcReader.Close()
+            If Not dcDBOdbc Is Nothing Then dcDBOdbc.Close()
             dcDBOverTime.Close()
         End Try
 
