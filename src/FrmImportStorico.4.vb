@@ -12,12 +12,12 @@ Partial Public Class FrmImportStorico
     ''' is used, so rows written before an error remain.
     ''' </summary>
     Private Sub ImportDatiAnagrafici(ByVal sTabella As String)
+        Dim dcSorgente As OdbcConnection = Nothing
+        Dim drReaderSorg As OdbcDataReader = Nothing
         Try
             ' IMPORTAZIONE DATI DIPENDENTI
-            Dim dcSorgente As OdbcConnection
             Dim sConnessioneSorgente As String
             Dim dcCommSorg As OdbcCommand
-            Dim drReaderSorg As OdbcDataReader
             Dim dcCommand As OleDb.OleDbCommand
             Dim dcCommand1 As OleDb.OleDbCommand
             Dim dcCommandID As OleDb.OleDbCommand
@@ -127,8 +127,8 @@ Partial Public Class FrmImportStorico
                 If drReaderSorg("Nominativo") IsNot DBNull.Value Then
                     ' Only the first space splits the name. For "ROSSI MARIA" the index is 5, so
                     ' the surname part is "rossi" and the first name part is "maria". With no
-                    ' space the index is -1, Substring throws, and the Catch ends the whole
-                    ' import.
+                    ' space the index is -1, and the whole value becomes the surname with an
+                    ' empty first name.
                     iSpaziNome = CType(drReaderSorg("Nominativo"), String).IndexOf(" ")
                     ' Sex is inferred from the last character of Nominativo: "A" gives "F",
                     ' anything else gives "M". For example, "ROSSI MARIA" becomes "F".
@@ -155,8 +155,13 @@ Partial Public Class FrmImportStorico
                     End If
 
                     'COGNOME E NOME
-                    dcCommand.Parameters("Cognome").Value = InizialeMaiuscola(CType(drReaderSorg("Nominativo"), String).Substring(0, iSpaziNome).ToLower)
-                    dcCommand.Parameters("Nome").Value = InizialeMaiuscola(CType(drReaderSorg("Nominativo"), String).Substring(iSpaziNome + 1).ToLower)
+                    If iSpaziNome >= 0 Then
+                        dcCommand.Parameters("Cognome").Value = InizialeMaiuscola(CType(drReaderSorg("Nominativo"), String).Substring(0, iSpaziNome).ToLower)
+                        dcCommand.Parameters("Nome").Value = InizialeMaiuscola(CType(drReaderSorg("Nominativo"), String).Substring(iSpaziNome + 1).ToLower)
+                    Else
+                        dcCommand.Parameters("Cognome").Value = InizialeMaiuscola(CType(drReaderSorg("Nominativo"), String).ToLower)
+                        dcCommand.Parameters("Nome").Value = ""
+                    End If
 
                     ' Both commands and their parameters are reused for every row. Every parameter
                     ' is assigned on each pass, constants included, so no value carries over from
@@ -228,7 +233,7 @@ Partial Public Class FrmImportStorico
                     Else
                         ' Outside "Medico", only Settore "OLD" gives working state 2. Every other
                         ' value gives 1.
-                        dcCommand1.Parameters("IDStatoLavorativo").Value = IIf(drReaderSorg("Settore") = "OLD", 2, 1)
+                        dcCommand1.Parameters("IDStatoLavorativo").Value = IIf(Not IsDBNull(drReaderSorg("Settore")) AndAlso drReaderSorg("Settore") = "OLD", 2, 1)
                     End If
 
                     dcCommand1.Parameters("IDGestione").Value = 1
@@ -339,6 +344,8 @@ Partial Public Class FrmImportStorico
             ' This runs on success and on failure. It also runs when the source Open failed before
             ' this connection was opened, and Close on a closed connection does nothing.
             dcDBOverTime.Close()
+            If drReaderSorg IsNot Nothing Then drReaderSorg.Close()
+            If dcSorgente IsNot Nothing Then dcSorgente.Close()
         End Try
     End Sub
 
