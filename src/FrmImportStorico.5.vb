@@ -240,6 +240,7 @@ Partial Public Class FrmImportStorico
 
                     'determina Turno (VarGlobaliApp) + NS(per schemi AggNS)
                     Turno = 0
+                    Conteggio = 0
 
                     ' These are declared inside the loop so each employee starts from empty
                     ' strings. The day masks are built by concatenation and would otherwise grow
@@ -266,8 +267,8 @@ Partial Public Class FrmImportStorico
                     drAmministrazione.Close()
 
                     ' Conteggio is declared outside the loop and only the branches below assign
-                    ' it. A TipoCalcol not listed here leaves it at the previous employee's value,
-                    ' or 0 for the first row. Turno is reset to 0 above, so it does not carry
+                    ' it. A TipoCalcol not listed here leaves it at 0. Turno and Conteggio are
+                    ' reset to 0 above, so they do not carry
                     ' over.
                     If sTabella <> "Medico" Then
                         'imposta automaticamente il conteggio in base al tipo di calcolo
@@ -905,6 +906,8 @@ Partial Public Class FrmImportStorico
 
         Finally
 
+            If drSchemi IsNot Nothing Then drSchemi.Close()
+            If dbOverTime IsNot Nothing Then dbOverTime.Close()
             dcDBOverTime.Close()
 
         End Try
