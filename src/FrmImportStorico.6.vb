@@ -5,11 +5,11 @@ Partial Public Class FrmImportStorico
   Inherits System.Windows.Forms.Form
 
   Private Sub ImportContatori(ByVal sTabella As String)
-    Dim cnOdbcDB As OdbcConnection
+    Dim cnOdbcDB As OdbcConnection = Nothing
     Dim cmOleDb As OleDbCommand
     Dim sSql As String
     Dim cmOdbc As OdbcCommand
-    Dim reOdbc As OdbcDataReader
+    Dim reOdbc As OdbcDataReader = Nothing
     Dim sNomignolo, sConnString As String
     Dim Posiz, iCnt As Integer
     Dim CN As Integer
@@ -309,6 +309,8 @@ Partial Public Class FrmImportStorico
       ' transaction wraps the inserts.
       MessageBox.Show(excthr.Message)
     Finally
+      If reOdbc IsNot Nothing Then reOdbc.Close()
+      If cnOdbcDB IsNot Nothing Then cnOdbcDB.Close()
       dcDBOverTime.Close()
     End Try
 
