@@ -239,14 +239,18 @@ Partial Public Class FrmImportStorico
                         ' Text before the first space goes to sNome and everything after it to
                         ' sCognome, each lowercased and then passed to InizialeMaiuscola. For
                         ' example "AAA BBB CCC" gives sNome from "aaa" and sCognome from "bbb
-                        ' ccc". A name with no space makes IndexOf return -1, Substring(0, -1)
-                        ' throws, and the Catch ends the whole import.
+                        ' ccc". A name with no space is treated as unmatched, and its rows are
+                        ' skipped.
                         nSpazio = sProfessione.IndexOf(" ")
 
-                        sNome = InizialeMaiuscola(sProfessione.Substring(0, nSpazio).ToLower)
-                        sCognome = InizialeMaiuscola(sProfessione.Substring(nSpazio + 1).ToLower)
+                        If nSpazio >= 0 Then
+                            sNome = InizialeMaiuscola(sProfessione.Substring(0, nSpazio).ToLower)
+                            sCognome = InizialeMaiuscola(sProfessione.Substring(nSpazio + 1).ToLower)
 
-                        nIDDipendente = DetNominativoToIDDipendente(dcDBOverTime, sNome, sCognome)
+                            nIDDipendente = DetNominativoToIDDipendente(dcDBOverTime, sNome, sCognome)
+                        Else
+                            nIDDipendente = -1
+                        End If
 
                         ' -1 means no match. The flags, sCategoria and sRX then keep the previous
                         ' person's values, but they are not used, because the insert below is also
@@ -637,8 +641,10 @@ Partial Public Class FrmImportStorico
             ' imported so far are kept.
             MessageBox.Show(Err.Message)
         Finally
-            ' Only dcDBOverTime is closed here. cn and rdrSel are closed only when the loop
+            ' dcDBOverTime, cn and rdrSel are all closed here, whether or not the loop
             ' finishes without an exception.
+            If rdrSel IsNot Nothing Then rdrSel.Close()
+            If cn IsNot Nothing Then cn.Close()
             dcDBOverTime.Close()
         End Try
 
