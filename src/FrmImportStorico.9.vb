@@ -54,7 +54,7 @@ Partial Public Class FrmImportStorico
                             Else
                                 retValue = 5
                             End If
-                        ElseIf IsNumeric(VB.Left(xMansione, 1)) AndAlso CType(xMansione, String).Substring(1, 1) = "G" AndAlso VB.Right(xMansione, 1) = "N" Then
+                        ElseIf IsNumeric(VB.Left(xMansione, 1)) AndAlso CType(xMansione, String).Substring(1, 2) = "TG" AndAlso VB.Right(xMansione, 1) = "N" Then
                             If xCodice1 IsNot DBNull.Value AndAlso CType(xCodice1, String).Trim = "REP" Then
                                 retValue = 8
                             Else
