@@ -96,13 +96,21 @@ Partial Public Class FrmImportaDati
 
                 ' The remap goes into dc2, the source, so linked records read from it afterwards
                 ' carry the new schedule ID.
-                cmdInsertGiornoTemp = New OleDbCommand("UPDATE D_FiltraggioOrario SET IDSchemaLavoro = " & intIDSchemaLavoro & " WHERE IDSchemaLavoro = " & iID, dc2)
+                cmdInsertGiornoTemp = New OleDbCommand("UPDATE D_FiltraggioOrario SET IDSchemaLavoro = " & (-intIDSchemaLavoro) & " WHERE IDSchemaLavoro = " & iID, dc2)
                 cmdInsertGiornoTemp.ExecuteNonQuery()
 
-                cmdInsertGiornoTemp = New OleDbCommand("UPDATE D_Cartellino SET IDSchemaLavoro = " & intIDSchemaLavoro & " WHERE IDSchemaLavoro = " & iID, dc2)
+                cmdInsertGiornoTemp = New OleDbCommand("UPDATE D_Cartellino SET IDSchemaLavoro = " & (-intIDSchemaLavoro) & " WHERE IDSchemaLavoro = " & iID, dc2)
                 cmdInsertGiornoTemp.ExecuteNonQuery()
 
             Next
+
+            ' Linked rows were marked with the negated new ID so that a new ID equal to a later
+            ' source ID is not matched again; the sign is restored here.
+            cmdInsertGiornoTemp = New OleDbCommand("UPDATE D_FiltraggioOrario SET IDSchemaLavoro = -IDSchemaLavoro WHERE IDSchemaLavoro < 0", dc2)
+            cmdInsertGiornoTemp.ExecuteNonQuery()
+
+            cmdInsertGiornoTemp = New OleDbCommand("UPDATE D_Cartellino SET IDSchemaLavoro = -IDSchemaLavoro WHERE IDSchemaLavoro < 0", dc2)
+            cmdInsertGiornoTemp.ExecuteNonQuery()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "D_SchemaLavoro")
