@@ -303,6 +303,9 @@ Partial Public Class FrmInserimentoDomande
             End If
         Catch ex As Exception
             ' bStatus is still False here, so any exception makes the method return False.
+            If oDataReader IsNot Nothing AndAlso Not oDataReader.IsClosed Then
+                oDataReader.Close()
+            End If
             MessageBox.Show(ex.Message)
         End Try
         Return bStatus
