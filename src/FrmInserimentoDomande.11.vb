@@ -284,10 +284,9 @@ Partial Public Class FrmInserimentoDomande
             'carico i dati relativi alla data dell'assenza
             daD_Cartellino.SelectCommand.Parameters("IDDipendente").Value = iIDDipendente
             daD_Cartellino.SelectCommand.Parameters("Data").Value = DateAdd(DateInterval.Day, -7, PrimoGiornoMese(dDataDal))
-            ' Only the start date's month is loaded, plus the 7 days before its first day. A range
-            ' day past that month's end is never found in D_Cartellino, so AggiornaCartellino adds
-            ' a new row for it.
-            daD_Cartellino.SelectCommand.Parameters("Data1").Value = UltimoGiornoMese(dDataDal)
+            ' Loaded from 7 days before the first of the start date's month to the last day of the
+            ' end date's month, so every day of the range is found in D_Cartellino.
+            daD_Cartellino.SelectCommand.Parameters("Data1").Value = UltimoGiornoMese(dDataAl)
             LoadDataSet(daD_Cartellino, dsD_Cartellino)
 
             'carico le timbrature dell'intervallo
@@ -411,7 +410,7 @@ Partial Public Class FrmInserimentoDomande
             'carico i dati relativi alla data dell'assenza
             daD_Cartellino.SelectCommand.Parameters("IDDipendente").Value = iIDDipendente
             daD_Cartellino.SelectCommand.Parameters("Data").Value = DateAdd(DateInterval.Day, -7, PrimoGiornoMese(dDataDal))
-            daD_Cartellino.SelectCommand.Parameters("Data1").Value = UltimoGiornoMese(dDataDal)
+            daD_Cartellino.SelectCommand.Parameters("Data1").Value = UltimoGiornoMese(dDataAl)
             LoadDataSet(daD_Cartellino, dsD_Cartellino)
 
             'carico le timbrature dell'intervallo
@@ -427,8 +426,10 @@ Partial Public Class FrmInserimentoDomande
             dtContatoreOreStraordinarie = DetValoreStraordinario(dcDBOverTime, iIDDipendente, dDataDal.Year, dDataDal.Month)
 
             ' The guard balance is the sum of the three _G counters for the start date's month.
-            ' Rows(0) throws if that month has no counter row.
-            iGuardiaGMDelGiorno = dtContatoreOreStraordinarie.Rows(0).Item("StrFer_G") + dtContatoreOreStraordinarie.Rows(0).Item("StrFoN_G") + dtContatoreOreStraordinarie.Rows(0).Item("StrFeN_G")
+            ' A month with no counter row gives a zero balance.
+            If dtContatoreOreStraordinarie.Rows.Count > 0 Then
+                iGuardiaGMDelGiorno = dtContatoreOreStraordinarie.Rows(0).Item("StrFer_G") + dtContatoreOreStraordinarie.Rows(0).Item("StrFoN_G") + dtContatoreOreStraordinarie.Rows(0).Item("StrFeN_G")
+            End If
 
             ' This returns False without calling UpdateDataSet, so nothing in dsD_Cartellino is
             ' written by this call.
