@@ -134,6 +134,7 @@ Partial Public Class FrmInserimentoDomande
 
         If DateDiff(DateInterval.Month, dtpDataDal.Value, dtpDataAl.Value) <> 0 Then
             Me.ErrorProvider1.SetError(dtpDataAl, "Periodo non all'interno dello stesso mese. Inserimento negato.")
+            Exit Sub
         End If
 
         If DateDiff(DateInterval.Day, dtpDataDal.Value, dtpDataAl.Value) >= 0 Then
