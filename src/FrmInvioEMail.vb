@@ -118,7 +118,7 @@ Public Class FrmInvioEMail
         ShowEditForm(messaggio)
 
         ' Libera memoria
-        messaggio.Close()
+        If Msg IsNot messaggio Then messaggio.Close()
 
     End Sub
 
@@ -128,7 +128,7 @@ Public Class FrmInvioEMail
     Private Sub btnModificaMsg_Click(sender As System.Object, e As System.EventArgs) Handles btnModificaMsg.Click
 
         ' Messaggio temporaneo
-        Dim MsgClone As New MessageStream
+        Dim MsgClone As MessageStream
 
         ' Duplica messaggio
         MsgClone = Msg.Clone()
@@ -137,7 +137,7 @@ Public Class FrmInvioEMail
         Call ShowEditForm(MsgClone)
 
         ' Rilascia memoria
-        MsgClone.Close()
+        If Msg IsNot MsgClone Then MsgClone.Close()
 
     End Sub
 
@@ -181,6 +181,8 @@ Public Class FrmInvioEMail
         ' Libera memoria
         Msg.Close()
         Smtp1.Close()
+        btnModificaMsg.Enabled = False
+        btnInviaMsg.Enabled = False
 
         MessageBox.Show("L'e-mail è stata inviata con successo.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -225,6 +227,7 @@ Public Class FrmInvioEMail
         If dialogUI.ShowDialog() = DialogResult.OK Then
 
             ' Sostituisce messaggio
+            If Msg IsNot Nothing Then Msg.Close()
             Msg = MsgEdit
 
             ' Inizializza form invia
@@ -240,6 +243,8 @@ Public Class FrmInvioEMail
             End If
 
         End If
+
+        dialogUI.Dispose()
 
     End Sub
 
