@@ -107,6 +107,7 @@ Partial Class FrmLogin_ChangePassword
         Me.editNewPassword1.Anchor = CType(resources.GetObject("editNewPassword1.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.editNewPassword1.AutoSize = CType(resources.GetObject("editNewPassword1.AutoSize"), Boolean)
         Me.editNewPassword1.BackgroundImage = CType(resources.GetObject("editNewPassword1.BackgroundImage"), System.Drawing.Image)
+        Me.editNewPassword1.CharacterCasing = System.Windows.Forms.CharacterCasing.Lower
         Me.editNewPassword1.Dock = CType(resources.GetObject("editNewPassword1.Dock"), System.Windows.Forms.DockStyle)
         Me.editNewPassword1.Enabled = CType(resources.GetObject("editNewPassword1.Enabled"), Boolean)
         Me.editNewPassword1.Font = CType(resources.GetObject("editNewPassword1.Font"), System.Drawing.Font)
