@@ -290,6 +290,7 @@ Partial Public Class FrmOrologio
             ' The connection is closed even when the update fails. Navigation below still runs,
             ' and an empty table switches to a blank new record.
             dcDBOverTime.Close()
+            RemoveHandler daP_Orologio.RowUpdated, AddressOf HandleRowUpdateOrologio
         End Try
         If dsP_Orologio.P_Orologio.Rows.Count > 0 Then
             Call Inizio()
