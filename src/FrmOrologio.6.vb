@@ -151,6 +151,9 @@ Partial Public Class FrmOrologio
                 If CtrlValiditaForm() = True Then   ' 15.09.2006 FUNZIONE DI CONTROLLO
 
                     Registra()
+                Else
+                    e.Cancel = True
+                    Exit Sub
                 End If
 
             End If
@@ -158,7 +161,7 @@ Partial Public Class FrmOrologio
         End If
 
         ' These run on every close, whether the mode was view-only, the save was declined, or the
-        ' check failed.
+        ' data was saved.
         oFrmStato.Dispose()
         dcDBOverTime.Dispose()
 
