@@ -74,15 +74,15 @@ Public Class FrmWebPubblicazioneFTP
             AddLog("Processo completato.")
         Catch ex As System.Exception
             AddLog("ERRORE: " & ex.Message)
-            Ftp1.Dispose()
+            Me.Text = APP_NAME
         End Try
-        ' Reached after success or failure. Closes any connection still open and disposes the
-        ' component if closing throws.
+        ' Reached after success or failure. Closes any connection still open and keeps the
+        ' component usable for the next start if closing throws.
         If Ftp1.Connected Then
             Try
                 Ftp1.Close()
             Catch
-                Ftp1.Dispose()
+                Me.Text = APP_NAME
             End Try
         Else
             Me.Text = APP_NAME
