@@ -94,13 +94,13 @@ Partial Module ModFunzioniUtili
                 ' fully inside, start inside and end after, or cover the whole window. A later
                 ' overlapping pair overwrites an earlier one. If no pair overlaps, the outputs
                 ' stay as the caller left them.
-                If iEntrataG < iEntrataRif AndAlso iUscitaG > iEntrataRif AndAlso iUscitaG < iUscitaRif Then
+                If iEntrataG <= iEntrataRif AndAlso iUscitaG > iEntrataRif AndAlso iUscitaG <= iUscitaRif Then
                     sEntrataTrovata = sEntrataRif
                     sUscitaTrovata = sUscitaG
-                ElseIf iEntrataG > iEntrataRif AndAlso iEntrataG < iUscitaRif AndAlso iUscitaG > iEntrataRif AndAlso iUscitaG < iUscitaRif Then
+                ElseIf iEntrataG > iEntrataRif AndAlso iEntrataG < iUscitaRif AndAlso iUscitaG > iEntrataRif AndAlso iUscitaG <= iUscitaRif Then
                     sEntrataTrovata = sEntrataG
                     sUscitaTrovata = sUscitaG
-                ElseIf iEntrataG > iEntrataRif AndAlso iEntrataG < iUscitaRif AndAlso iUscitaG > iUscitaRif Then
+                ElseIf iEntrataG >= iEntrataRif AndAlso iEntrataG < iUscitaRif AndAlso iUscitaG > iUscitaRif Then
                     sEntrataTrovata = sEntrataG
                     sUscitaTrovata = sUscitaRif
                 ElseIf iEntrataG < iEntrataRif AndAlso iUscitaG > iUscitaRif Then
@@ -125,15 +125,19 @@ Partial Module ModFunzioniUtili
                 If dvD_SchemaLavoro.Count > 0 Then dvD_FiltraggioOrario = FiltraDataTable(dsD_FiltraggioOrarioSet.Tables(0), "IDSchemaLavoro = " & dvD_SchemaLavoro(0).Item("ID"), "")
             Else
                 'A questo punto ho già caricato i dataview in precedenza e se ho già ciclato su un dipendente controllo che lo schema di lavoro sia ancora valido per quella data
-                If dvD_SchemaLavoro.Count > 0 Then
-                    ' The view is refiltered only when the date falls outside the validity range
-                    ' of the row it shows. Consecutive days under the same schema reuse the same
-                    ' filter.
-                    If dvD_SchemaLavoro(0).Item("Valido_Dal") > dDataCorrente OrElse dvD_SchemaLavoro(0).Item("Valido_Al") < dDataCorrente Then
-                        dvD_SchemaLavoro.RowFilter = "Valido_Dal <= #" & Format(dDataCorrente, "MM/dd/yyyy") & "# AND Valido_Al >= #" & Format(dDataCorrente, "MM/dd/yyyy") & "#"
-                        ' FiltraggioOrario follows the schema row found. When no schema covers the
-                        ' date, it keeps its previous filter.
-                        If dvD_SchemaLavoro.Count > 0 Then dvD_FiltraggioOrario.RowFilter = "IDSchemaLavoro = " & dvD_SchemaLavoro(0).Item("ID")
+                ' The view is refiltered when it shows no row or when the date falls outside the
+                ' validity range of the row it shows. Consecutive days under the same schema reuse
+                ' the same filter.
+                If dvD_SchemaLavoro.Count = 0 OrElse dvD_SchemaLavoro(0).Item("Valido_Dal") > dDataCorrente OrElse dvD_SchemaLavoro(0).Item("Valido_Al") < dDataCorrente Then
+                    dvD_SchemaLavoro.RowFilter = "Valido_Dal <= #" & Format(dDataCorrente, "MM/dd/yyyy") & "# AND Valido_Al >= #" & Format(dDataCorrente, "MM/dd/yyyy") & "#"
+                    ' FiltraggioOrario follows the schema row found. When no schema covers the
+                    ' date, it keeps its previous filter.
+                    If dvD_SchemaLavoro.Count > 0 Then
+                        If dvD_FiltraggioOrario Is Nothing Then
+                            dvD_FiltraggioOrario = FiltraDataTable(dsD_FiltraggioOrarioSet.Tables(0), "IDSchemaLavoro = " & dvD_SchemaLavoro(0).Item("ID"), "")
+                        Else
+                            dvD_FiltraggioOrario.RowFilter = "IDSchemaLavoro = " & dvD_SchemaLavoro(0).Item("ID")
+                        End If
                     End If
                 End If
             End If
@@ -198,9 +202,9 @@ Partial Module ModFunzioniUtili
         Dim dDataStop As Date = DateAdd(DateInterval.Month, -1, dDataInizio)
         Dim dtR_ContatoriAPP As DataTable = DetValoreContatore(dc, iIDDipendente, dDataStop)
         ' If the record valid a month earlier is a different counter record, the current one is
-        ' used instead. The opening values then come from the record that covers dDataInizio. Both
-        ' lookups must return at least one row, or Rows(0) throws.
-        If dtR_ContatoriAPP.Rows(0).Item("ID") <> dtR_Contatori.Rows(0).Item("ID") Then dtR_ContatoriAPP = dtR_Contatori
+        ' used instead. The opening values then come from the record that covers dDataInizio. The
+        ' lookup for dDataInizio must return at least one row, or Rows(0) throws.
+        If dtR_ContatoriAPP.Rows.Count > 0 AndAlso dtR_ContatoriAPP.Rows(0).Item("ID") <> dtR_Contatori.Rows(0).Item("ID") Then dtR_ContatoriAPP = dtR_Contatori
 
         Dim dDataCorrente As Date = dtR_Contatori.Rows(0).Item("Valido_Dal")
         Dim dtR_Straordinari As DataTable
