@@ -266,9 +266,9 @@ Partial Module ModFunzioniUtili
                             ' 420 available and 300 residual, 300 is paid.
                             If iTemp_StrOg_Pag_Disp_Res >= iTemp_Straord_Disp_Pagati_Prog Then
                                 iComp_Mese_Qta_Prg(10) = iTemp_Straord_Disp_Pagati_Prog
-                                ' This is overwritten rather than added to, so the next period
-                                ' subtracts only the amount paid in the latest period.
-                                iTemp_StrOg_Quadratura = iTemp_Straord_Disp_Pagati_Prog
+                                ' This is added to, so the next period subtracts everything
+                                ' paid in earlier periods of the month.
+                                iTemp_StrOg_Quadratura = iTemp_StrOg_Quadratura + iTemp_Straord_Disp_Pagati_Prog
                                 ScalaStraordinario(0, iTemp_Straord_Disp_Pagati_Prog, iComp_Mese_Qta_Str_Prg)
                             Else
                                 iComp_Mese_Qta_Prg(10) = iTemp_StrOg_Pag_Disp_Res
