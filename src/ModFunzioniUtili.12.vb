@@ -119,7 +119,7 @@ Partial Module ModFunzioniUtili
     Public Function CalcolaGettoni(ByVal dvD_SchemaLavoro As DataView, ByVal idvD_SchemaLavoro_Row As Integer, ByVal aRiepConteggi As Array, ByVal aStraordinario As Array) As Integer
 
         Dim iLimiteMax, iValoreGettone, iOreStraordinario As Integer
-        Dim sOreDovute As String
+        Dim sOreDovute, sOreStraordinario As String
 
         CalcolaGettoni = 0
         ' Character 6 of Ind_Altre must be "A". A shorter string or a non-string value throws
@@ -139,10 +139,11 @@ Partial Module ModFunzioniUtili
 
                 iLimiteMax = 1000
                 ' Sums the six overtime components in minutes before one conversion. Only the
-                ' first two characters of the converted text are used.
-                iOreStraordinario = CInt(ConvertiMinutiToOre(aStraordinario(StraordinarioMensile.I_Feriale) + aStraordinario(StraordinarioMensile.I_Festivo) + _
+                ' hour digits of the converted text are used.
+                sOreStraordinario = ConvertiMinutiToOre(aStraordinario(StraordinarioMensile.I_Feriale) + aStraordinario(StraordinarioMensile.I_Festivo) + _
                                            aStraordinario(StraordinarioMensile.I_FestivoNotturno) + aStraordinario(StraordinarioMensile.G_Feriale) + _
-                                           aStraordinario(StraordinarioMensile.G_Festivo) + aStraordinario(StraordinarioMensile.G_FestivoNotturno), False).Substring(0, 2))
+                                           aStraordinario(StraordinarioMensile.G_Festivo) + aStraordinario(StraordinarioMensile.G_FestivoNotturno), False).Trim
+                iOreStraordinario = CInt(sOreStraordinario.Substring(0, sOreStraordinario.Length - 3))
 
 
                 ' The result is capped at iLimiteMax. It stays 0 when the flag is not "A" or when
