@@ -33,6 +33,8 @@ Friend Module ModFunzioniUtili
         ' or empty text. Nothing here checks whether a row for the same employee, year and month
         ' already exists.
         Dim cm01 As OleDbCommand = Nothing
+        Dim dtr01 As OleDbDataReader = Nothing
+        Dim ConnessioneApertaQui As Boolean = False
 
         Try
 
@@ -42,9 +44,10 @@ Friend Module ModFunzioniUtili
 
             If ConnessioneInIngresso = System.Data.ConnectionState.Closed Then
                 dc.Open()
+                ConnessioneApertaQui = True
             End If
 
-            Dim T_Sql As String, dtr01 As OleDbDataReader
+            Dim T_Sql As String
 
             'Leggo dei dati che mi serviranno come valori di default...
 
@@ -249,7 +252,9 @@ Friend Module ModFunzioniUtili
             ' cannot tell whether the row was written.
             MessageBox.Show(ex.Message)
         Finally
+            If dtr01 IsNot Nothing AndAlso Not dtr01.IsClosed Then dtr01.Close()
             If cm01 IsNot Nothing Then cm01.Dispose()
+            If ConnessioneApertaQui Then dc.Close()
         End Try
 
     End Sub
@@ -264,6 +269,7 @@ Friend Module ModFunzioniUtili
         ' an empty reason. Unlike the routine above, it reads nothing first, so the employee does
         ' not need a D_Amministrazione row.
         Dim cm01 As OleDbCommand = Nothing
+        Dim ConnessioneApertaQui As Boolean = False
 
         Try
 
@@ -272,6 +278,7 @@ Friend Module ModFunzioniUtili
 
             If ConnessioneInIngresso = System.Data.ConnectionState.Closed Then
                 dc.Open()
+                ConnessioneApertaQui = True
             End If
 
             Dim T_Sql As String
@@ -395,6 +402,7 @@ Friend Module ModFunzioniUtili
             MessageBox.Show(ex.Message)
         Finally
             If cm01 IsNot Nothing Then cm01.Dispose()
+            If ConnessioneApertaQui Then dc.Close()
         End Try
 
     End Sub
