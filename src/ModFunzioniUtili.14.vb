@@ -418,8 +418,14 @@ Partial Module ModFunzioniUtili
             ' whether the row was updated.
             MessageBox.Show(ex.Message)
         Finally
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then
+                dr.Close()
+            End If
             If dcCmd IsNot Nothing Then
                 dcCmd.Dispose()
+            End If
+            If dc IsNot Nothing AndAlso iStato = ConnectionState.Closed AndAlso dc.State <> ConnectionState.Closed Then
+                dc.Close()
             End If
         End Try
     End Sub
