@@ -460,7 +460,7 @@ Module ModFunzioniUtili
         iTotOreServ = ConvertiOreToMinuti(sTotOreServizio)
 
         ' Positions 3 to 8 need worked time or role 1, and some also need a specific turn or role.
-        ' Positions 0 and 1 below follow the schedule alone.
+        ' Positions 0, 1 and 2 below follow the schedule alone.
         If iTotOreServ > 0 OrElse iIDMansione = 1 Then
             If sInd_SalAcc.Substring(3, 1) = "A" Then
                 aInd(3) = True
@@ -493,6 +493,9 @@ Module ModFunzioniUtili
         End If
         If sInd_SalAcc.Substring(1, 1) = "A" Then
             aInd(1) = True
+        End If
+        If sInd_SalAcc.Substring(2, 1) = "A" Then
+            aInd(2) = True
         End If
 
         Return aInd
