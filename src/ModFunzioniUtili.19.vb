@@ -521,15 +521,15 @@ Partial Friend Module ModFunzioniUtili
             If IsMansione(iIDMansione, "Reperibilità") Then
 
                 ' A note containing "REP" overrides the calendar rule. Only one flag is set, and
-                ' the codes are tested in the order REP1, REP15, REP2, so the first substring
+                ' the codes are tested in the order REP15, REP1, REP2, so the first substring
                 ' found wins.
                 If sNote.IndexOf("REP") >= 0 Then
                     ' verifica se è un codice puntuale
                     ' Puntuale
-                    If sNote.IndexOf("REP1") >= 0 Then
-                        bInd_Altre(1) = True
-                    ElseIf sNote.IndexOf("REP15") >= 0 Then
+                    If sNote.IndexOf("REP15") >= 0 Then
                         bInd_Altre(2) = True
+                    ElseIf sNote.IndexOf("REP1") >= 0 Then
+                        bInd_Altre(1) = True
                     ElseIf sNote.IndexOf("REP2") >= 0 Then
                         bInd_Altre(3) = True
                     End If
