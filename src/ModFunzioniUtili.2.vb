@@ -405,9 +405,9 @@ Partial Module ModFunzioniUtili
   End Function
 
   ''' <summary>
-  ''' The result is the day (2 digits), then hhmmss (6), then one random digit. For example, day 7
-  ''' with offset 1, at 09:05:03 with offset 2, plus digit 4, gives "080905054". The offsets are
-  ''' added to the numbers, not to a date.
+  ''' The result has the shape of the day (2 digits), then hhmmss (6), then one random digit, but
+  ''' each digit of day and time is shifted by its own random digit, so the 9 digits cannot be
+  ''' worked out from the time. The offsets are added to the numbers, not to a date.
   ''' </summary>
   Public Function GeneraPasswordWeb(ByVal iOffSetDay As Integer, _
                                     ByVal iOffSetSec As Integer) As String
@@ -429,6 +429,10 @@ Partial Module ModFunzioniUtili
 
     sTime = sTime.Substring(0, 2) + sTime.Substring(3, 2) + (CInt(sTime.Substring(6, 2)) + iOffSetSec).ToString.PadLeft(2, "0")
 
+    ' Each digit of day and time is shifted by its own random digit.
+    sDay = SpostaCifreCasuali(sDay, rngCrypto)
+    sTime = SpostaCifreCasuali(sTime, rngCrypto)
+
     ' Bytes 250 to 255 are drawn again so that the Mod 10 below is even: 0 to 249 holds exactly 25
     ' bytes for each digit.
     Do
@@ -440,6 +444,24 @@ Partial Module ModFunzioniUtili
 
     Return sDay + sTime + sRandom
 
+  End Function
+
+  Private Function SpostaCifreCasuali(ByVal sCifre As String, _
+                                      ByVal rngCrypto As System.Security.Cryptography.RNGCryptoServiceProvider) As String
+    Dim aByte(0) As Byte
+    Dim sRisultato As String = ""
+    Dim chCifra As Char
+    For Each chCifra In sCifre
+      If chCifra >= "0"c AndAlso chCifra <= "9"c Then
+        Do
+          rngCrypto.GetBytes(aByte)
+        Loop While aByte(0) >= 250
+        sRisultato = sRisultato + ((AscW(chCifra) - AscW("0"c) + aByte(0) Mod 10) Mod 10).ToString
+      Else
+        sRisultato = sRisultato + chCifra
+      End If
+    Next
+    Return sRisultato
   End Function
 
   ''' <summary>
