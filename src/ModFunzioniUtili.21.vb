@@ -292,7 +292,6 @@ Partial Module ModFunzioniUtili
             If iStatoConnessione = 0 Then dc.Open()
             cmCommand = New OleDbCommand(sComando, dc)
             cmCommand.ExecuteNonQuery()
-            If iStatoConnessione = 0 Then dc.Close()
         Catch Ex As Exception
             ' Errors are shown to the user and not rethrown, so the caller cannot tell whether the
             ' update happened.
@@ -300,6 +299,7 @@ Partial Module ModFunzioniUtili
         Finally
             '-- Rilascia risorse
             If Not cmCommand Is Nothing Then cmCommand.Dispose()
+            If iStatoConnessione = 0 AndAlso Not dc Is Nothing Then dc.Close()
         End Try
     End Sub
 
@@ -316,12 +316,12 @@ Partial Module ModFunzioniUtili
             If iStatoConnessione = 0 Then dc.Open()
             cmCommand = New OleDbCommand(sComando, dc)
             cmCommand.ExecuteNonQuery()
-            If iStatoConnessione = 0 Then dc.Close()
         Catch Ex As Exception
             MessageBox.Show(Ex.Message)
         Finally
             '-- Rilascia risorse
             If Not cmCommand Is Nothing Then cmCommand.Dispose()
+            If iStatoConnessione = 0 AndAlso Not dc Is Nothing Then dc.Close()
         End Try
     End Sub
 
