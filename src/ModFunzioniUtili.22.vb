@@ -71,6 +71,12 @@ Partial Module ModFunzioniUtili
                     iOreCorr = ConvertiOreToMinuti(svDt_Contatori.Rows(0)(sCampoContatore)) - ConvertiOreToMinuti(sPermesso_Totale_Old)
                     svCampoOrePermesso = svCampoOrePermesso & " ," & sCampoContatore & " = '" & ConvertiMinutiToOre(iOreCorr, True) & "' "
                 End If
+            ElseIf sPermesso_Totale_Old <> sPermesso_Totale_New Then
+                sCampoContatore = DetCampoContatore(sCodicePermesso_New, "Presi", "Permesso")
+                If sCampoContatore <> "" Then
+                    iOreCorr = ConvertiOreToMinuti(svDt_Contatori.Rows(0)(sCampoContatore)) - ConvertiOreToMinuti(sPermesso_Totale_Old) + ConvertiOreToMinuti(sPermesso_Totale_New)
+                    svCampoOrePermesso = " ," & sCampoContatore & " = '" & ConvertiMinutiToOre(iOreCorr, True) & "' "
+                End If
             End If
         End If
 
@@ -142,11 +148,12 @@ Partial Module ModFunzioniUtili
         End If
 
         ' The fixed SET list ends without a comma, because each optional absence or permission
-        ' fragment begins with its own " ,". Only D_Straordinario gets OreDaDare_Maturato here.
+        ' fragment begins with its own " ,". Both tables get OreDaDare_Maturato here.
         ssqlCommand_UpDate_Contatori = "UPDATE R_Contatori SET " _
                     & "Recupero_Maturato = '" & svRecupero_Maturato & "', " _
                     & "Recupero_Preso = '" & svRecupero_Preso & "', " _
-                    & "Recupero_PresoCNG = '" & svRecupero_PresoCNG & "' " _
+                    & "Recupero_PresoCNG = '" & svRecupero_PresoCNG & "', " _
+                    & "OreDaDare_Maturato = '" & sOreDaDare_Maturato & "' " _
                     & svOrePermesso & svCampoOrePermesso _
                     & "WHERE ID = " & svDt_Contatori.Rows(0)("ID")
 
@@ -171,13 +178,13 @@ Partial Module ModFunzioniUtili
             cmdDB.ExecuteNonQuery()
             cmdDB = New System.Data.OleDb.OleDbCommand(ssqlCommand_UpDate_Straordinario, dc)
             cmdDB.ExecuteNonQuery()
-            If connState = ConnectionState.Closed Then dc.Close()
         Catch ex As Exception
             ' Errors are shown to the user and not rethrown, so the caller carries on as if the
             ' update succeeded.
             MessageBox.Show(ex.Message)
         Finally
             If cmdDB IsNot Nothing Then cmdDB.Dispose()
+            If connState = ConnectionState.Closed Then dc.Close()
         End Try
     End Sub
 
@@ -242,11 +249,11 @@ Partial Module ModFunzioniUtili
             cmdDB.ExecuteNonQuery()
             cmdDB = New System.Data.OleDb.OleDbCommand(ssqlCommand_UpDate_Straordinario, dc)
             cmdDB.ExecuteNonQuery()
-            If connState = ConnectionState.Closed Then dc.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
             If cmdDB IsNot Nothing Then cmdDB.Dispose()
+            If connState = ConnectionState.Closed Then dc.Close()
         End Try
     End Sub
 
@@ -272,11 +279,11 @@ Partial Module ModFunzioniUtili
             ' runs, and a non-numeric value ends in the Catch.
             cmdDB.Parameters.Add("@ID", System.Data.OleDb.OleDbType.Integer).Value = iIDContatori
             cmdDB.ExecuteNonQuery()
-            If connState = ConnectionState.Closed Then dc.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
             If cmdDB IsNot Nothing Then cmdDB.Dispose()
+            If connState = ConnectionState.Closed Then dc.Close()
         End Try
     End Sub
     ''' <summary>
@@ -335,11 +342,11 @@ Partial Module ModFunzioniUtili
             ' first update skips it.
             cmdDB = New System.Data.OleDb.OleDbCommand(sqlCommand_Straordinario_ToNull, dc)
             cmdDB.ExecuteNonQuery()
-            If connState = ConnectionState.Closed Then dc.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
             If cmdDB IsNot Nothing Then cmdDB.Dispose()
+            If connState = ConnectionState.Closed Then dc.Close()
         End Try
     End Sub
     ''' <summary>
@@ -362,7 +369,7 @@ Partial Module ModFunzioniUtili
         Catch ex As Exception
             Throw ex
         Finally
-            cmdDB.Dispose()
+            If cmdDB IsNot Nothing Then cmdDB.Dispose()
             If connState = ConnectionState.Closed Then dc.Close()
         End Try
         Return svDt_Dati
