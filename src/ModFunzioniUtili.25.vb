@@ -347,7 +347,7 @@ Partial Module ModFunzioniUtili
             dr = cmd.ExecuteReader()
 
             ' Opening a StreamWriter on a path overwrites any existing Anagrafica.Txt.
-            Dim sw As New IO.StreamWriter(sDriveServer & sPathServer & "\" & "Anagrafica.Txt")
+            Using sw As New IO.StreamWriter(sDriveServer & sPathServer & "\" & "Anagrafica.Txt")
 
             ' Each record is fixed width, 1+3+11+30+20+17+8+8+30 = 128 characters, in the order
             ' listed above.
@@ -373,6 +373,7 @@ Partial Module ModFunzioniUtili
             Loop
 
             sw.Close()
+            End Using
 
             MessageBox.Show("Esportazione terminata con successo.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -381,6 +382,7 @@ Partial Module ModFunzioniUtili
         Finally
             ' The connection is closed only if it was closed on entry, so a connection the caller
             ' opened stays open.
+            If dr IsNot Nothing Then dr.Close()
             If iStatoDC = Data.ConnectionState.Closed Then dc.Close()
         End Try
 
@@ -465,6 +467,8 @@ Partial Module ModFunzioniUtili
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Comunicazione_DetAnomalieCartellino = ""
+        Finally
+            If rs IsNot Nothing Then rs.Close()
         End Try
 
     End Function
@@ -590,6 +594,7 @@ Partial Module ModFunzioniUtili
             frm.aParametriDiscreti = aParDiscreti
             frm.aSortFields = aSortFields
             frm.ShowDialog()
+            frm.Dispose()
         Else
             '.....GESTIONE DIRETTA STAMPA
             '.....True se si tratta di una STAMPA
