@@ -149,19 +149,21 @@ Partial Module ModFunzioniUtili
 
     Public Function DetNumAssenza(ByVal dc As OleDbConnection, ByVal iIDDipendente As Integer, _
                                   ByVal iIDAssenza As Integer, ByVal dDataDal As DateTime, ByVal dDataAl As DateTime) As Integer
+        Dim StatoIniziale As Integer = -1
+        Dim ocmdMyCommand As OleDbCommand = Nothing
         Try
 
             ' The connection is opened only if it was closed, and closed again only in that case,
             ' so a connection the caller left open stays open. On error the message is shown and
             ' the result stays 0.
-            Dim StatoIniziale As Integer = dc.State
+            StatoIniziale = dc.State
             If StatoIniziale = ConnectionState.Closed Then dc.Open()
 
             ' OleDb binds ? placeholders by position, not by name, so the four parameters must be
             ' added in the same order as their placeholders. Both dates are inclusive.
             Dim sSQL As String = "SELECT Count(*) FROM D_Cartellino " & _
                                  "WHERE IDDipendente = ? AND IDAssenza1 = ? AND Data >= ? AND Data <= ?"
-            Dim ocmdMyCommand As OleDbCommand = New OleDbCommand(sSQL, dc)
+            ocmdMyCommand = New OleDbCommand(sSQL, dc)
             ocmdMyCommand.Parameters.Add(New OleDbParameter("IDDipendente", OleDbType.Integer, 0, "IDDipendente"))
             ocmdMyCommand.Parameters.Add(New OleDbParameter("IDAssenza1", OleDbType.Integer, 0, "IDAssenza1"))
             ocmdMyCommand.Parameters.Add(New OleDbParameter("Data", OleDbType.Date, 0, "Data"))
@@ -173,12 +175,11 @@ Partial Module ModFunzioniUtili
             ocmdMyCommand.Parameters(3).Value = dDataAl
             DetNumAssenza = ocmdMyCommand.ExecuteScalar()
 
-            If StatoIniziale = ConnectionState.Closed Then dc.Close()
-
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-
+            If ocmdMyCommand IsNot Nothing Then ocmdMyCommand.Dispose()
+            If StatoIniziale = ConnectionState.Closed Then dc.Close()
         End Try
     End Function
 
@@ -489,7 +490,7 @@ Partial Module ModFunzioniUtili
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-            Return Now
+            Return ""
         Finally
             ocmdMyCommand.Dispose()
         End Try
@@ -506,7 +507,7 @@ Partial Module ModFunzioniUtili
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-            Return Now
+            Return ""
         Finally
             ocmdMyCommand.Dispose()
         End Try
