@@ -45,6 +45,7 @@ Partial Module ModFunzioniUtili
 
         Finally
 
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
             cmd.Dispose()
 
         End Try
