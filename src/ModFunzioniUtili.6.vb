@@ -266,14 +266,14 @@ Partial Module ModFunzioniUtili
 			If File.Exists(sDriveScaricoTimb & sPathScaricoTimb & "\Timbra.dat") Then
 
 				' copia file " TIMBRA.DAT " in " Timbrate.txt "
-				File.Copy(sDriveScaricoTimb & sPathScaricoTimb & "\Timbra.dat", sDriveServer & sPathServer & "\Timbrate.txt")
+				File.Copy(sDriveScaricoTimb & sPathScaricoTimb & "\Timbra.dat", sDriveServer & sPathServer & "\Timbrate.txt", True)
 
 				' cancella file File " TIMBRA.DAT "
 				File.Delete(sDriveScaricoTimb & sPathScaricoTimb & "\Timbra.dat")
 
-				Dim myFile As New StreamReader(File.OpenRead(sDriveServer & sPathServer & "\Timbrate.txt"))
+				Using myFile As New StreamReader(File.OpenRead(sDriveServer & sPathServer & "\Timbrate.txt"))
 				Dim strLine As String
-				Dim outFile As New StreamWriter(DirectCast(drP_Orologio.Item("NomeFileScarico"), String))
+				Using outFile As New StreamWriter(DirectCast(drP_Orologio.Item("NomeFileScarico"), String))
 
 				Do While myFile.Peek <> -1
 
@@ -290,6 +290,8 @@ Partial Module ModFunzioniUtili
 				' chiude file 
 				myFile.Close()
 				outFile.Close()
+				End Using
+				End Using
 
 				' cancella file File " TIMBRA" 
 				File.Delete(sDriveServer & sPathServer & "\Timbrate.txt")
