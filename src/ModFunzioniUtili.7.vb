@@ -26,11 +26,10 @@ Partial Module ModFunzioniUtili
 
         Try
             If File.Exists(sDriveScaricoTimb & sPathScaricoTimb & "\Sele000.dat") Then
-                ' File.Copy does not overwrite, so it throws if Timbrate.txt is still there from
-                ' an earlier run. The terminal file is deleted only after the copy succeeds, so in
-                ' that case it stays for the next attempt. The output named by NomeFileScarico is
-                ' overwritten, not appended.
-                File.Copy(sDriveScaricoTimb & sPathScaricoTimb & "\Sele000.dat", sDriveServer & sPathServer & "\Timbrate.txt")
+                ' File.Copy overwrites any Timbrate.txt still there from an earlier run. The
+                ' terminal file is deleted only after the copy succeeds. The output named by
+                ' NomeFileScarico is overwritten, not appended.
+                File.Copy(sDriveScaricoTimb & sPathScaricoTimb & "\Sele000.dat", sDriveServer & sPathServer & "\Timbrate.txt", True)
                 File.Delete(sDriveScaricoTimb & sPathScaricoTimb & "\Sele000.dat")
 
                 'APRO IN LETTURA IL FILE
@@ -89,6 +88,9 @@ Partial Module ModFunzioniUtili
 
         Catch Excp As Exception
             MessageBox.Show(Excp.Message)
+        Finally
+            If sr IsNot Nothing Then sr.Close()
+            If sw IsNot Nothing Then sw.Close()
         End Try
     End Sub
     Public Sub ConvertiFileScarico_Tempo(ByVal drP_Orologio As DataRow)
@@ -127,6 +129,9 @@ Partial Module ModFunzioniUtili
             End If
         Catch Excp As Exception
             MessageBox.Show(Excp.Message)
+        Finally
+            If sr IsNot Nothing Then sr.Close()
+            If sw IsNot Nothing Then sw.Close()
         End Try
     End Sub
     Public Sub ConvertiFileScarico_SolariTermTalkAsimmetrico(ByVal drP_Orologio As DataRow)
@@ -160,6 +165,9 @@ Partial Module ModFunzioniUtili
             End If
         Catch Excp As Exception
             MessageBox.Show(Excp.Message)
+        Finally
+            If sr IsNot Nothing Then sr.Close()
+            If sw IsNot Nothing Then sw.Close()
         End Try
     End Sub
     Public Sub ConvertiFileScarico_Benzing920(ByVal drP_Orologio As DataRow)
@@ -194,6 +202,9 @@ Partial Module ModFunzioniUtili
             End If
         Catch Excp As Exception
             MessageBox.Show(Excp.Message)
+        Finally
+            If sr IsNot Nothing Then sr.Close()
+            If sw IsNot Nothing Then sw.Close()
         End Try
     End Sub
     '*************************************************************************************
@@ -229,9 +240,10 @@ Partial Module ModFunzioniUtili
         ' Apertura DB
         '----------------------------------------------------------------
         If File.Exists(CStr(drP_Orologio("NomeFileScarico"))) = True Then
-            ' There is no Try here. An exception leaves this sub with earlier rows already
+            ' There is no Catch here. An exception leaves this sub with earlier rows already
             ' inserted, and the file is not deleted or backed up.
             Dim sr As New StreamReader(CStr(drP_Orologio("NomeFileScarico")))
+            Try
             nRecord = 0
             Dim sTimbFuoriStruct As New StringBuilder(1000)
 
@@ -331,10 +343,9 @@ Partial Module ModFunzioniUtili
             ' 1 Backup
             sr.BaseStream.Seek(0, SeekOrigin.Begin)
             ' The reader is rewound so the whole file, including skipped and unmatched lines, goes
-            ' to the backup. The name takes four characters from position 6 of the short date,
-            ' which is the year only with a dd/MM/yyyy format. The file is opened in append mode,
-            ' so each download adds a "->" header and its lines.
-            Dim sw As New StreamWriter(sDriveBackup & sPathBackup & "\" & "Timbra" & Now.ToShortDateString.Substring(6, 4) & ".dat", True)
+            ' to the backup. The name takes the four-digit current year. The file is opened in
+            ' append mode, so each download adds a "->" header and its lines.
+            Dim sw As New StreamWriter(sDriveBackup & sPathBackup & "\" & "Timbra" & Now.Year.ToString("0000") & ".dat", True)
             sw.WriteLine("-> Scarico del " & Now.ToShortDateString & " - " & Now.ToShortTimeString)
             sw.Write(sr.ReadToEnd)
             sr.Close()
@@ -354,6 +365,9 @@ Partial Module ModFunzioniUtili
                 sw.Write(sTimbFuoriStruct.ToString)
                 sw.Close()
             End If
+            Finally
+                sr.Close()
+            End Try
 
             ' Cancello il file degli scarichi
             '-------------------------------------------
