@@ -55,7 +55,7 @@ Partial Module ModFunzioniUtili
 
         ' The backup runs only when the count is exactly 0. The count can be negative when today's
         ' logouts outnumber logins, for example after a session begun yesterday, and then no
-        ' backup is made. If counting fails, UtentiConnessi returns its default value 0.
+        ' backup is made. If counting fails, UtentiConnessi returns -1, so no backup is made either.
         If UtentiConnessi(dcLog) = 0 Then
 
             'Elimino vecchi files
@@ -354,6 +354,7 @@ Partial Module ModFunzioniUtili
         Catch ex As Exception
 
             MessageBox.Show(ex.Message)
+            Return -1
 
         Finally
 
@@ -378,6 +379,7 @@ Partial Module ModFunzioniUtili
 
             Try
 
+                iStato = dcDBOverTimeLog.State
                 sbValori = New System.Text.StringBuilder(255)
 
                 ' dr takes precedence over drv, and sValori is logged only when both are Nothing.
@@ -394,11 +396,9 @@ Partial Module ModFunzioniUtili
 
                         sbValori.Append(dtTable.Columns(iColumn).ColumnName)
                         sbValori.Append("=")
-                        ' The null test reads the table's first row, not the row being logged. A
-                        ' column that is null in row 0 is logged empty whatever the logged row
-                        ' holds, and a table with no rows throws here, so only the message is
-                        ' shown and nothing is written.
-                        If dtTable.Rows(0).Item(dtTable.Columns(iColumn).ColumnName) Is DBNull.Value Then
+                        ' The null test reads the row being logged, so a null column is logged
+                        ' empty.
+                        If If(Not dr Is Nothing, dr(dtTable.Columns(iColumn).ColumnName), drv(dtTable.Columns(iColumn).ColumnName)) Is DBNull.Value Then
                             sbValori.Append("")
                         Else
                             If Not dr Is Nothing Then
