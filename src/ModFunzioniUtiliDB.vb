@@ -31,6 +31,7 @@ Friend Module ModFunzioniUtiliDB
         Catch ex As Exception
 
             MessageBox.Show(ex.Message)
+            Return True
 
         Finally
 
@@ -67,6 +68,7 @@ Friend Module ModFunzioniUtiliDB
         Catch ex As Exception
 
             MessageBox.Show(ex.Message)
+            Return True
 
         Finally
 
