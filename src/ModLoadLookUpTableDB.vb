@@ -111,13 +111,30 @@ Friend Module ModLoadLookUpTableDB
 
             ' Doubling single quotes keeps a value such as D'Amico inside the filter literal. The
             ' trailing % makes this a starts-with match.
-            FindDataTableID = FiltraDataTable(dtDataTable, "Descrizione LIKE '" & sDescrizione.Replace("'", "''") & "%'", "")
+            FindDataTableID = FiltraDataTable(dtDataTable, "Descrizione LIKE '" & EscapeLikeLT(sDescrizione.Replace("'", "''")) & "%'", "")
 
         Catch ex As Exception
 
             Throw ex
 
         End Try
+
+    End Function
+
+    Private Function EscapeLikeLT(ByVal s As String) As String
+
+        Dim sb As New StringBuilder()
+
+        For Each c As Char In s
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+
+        Return sb.ToString()
 
     End Function
 
