@@ -51,6 +51,7 @@ Friend Class Strut_ParametriClass
     Function Remove(ByVal p As Strut_ParametriInfo) As Boolean
         ' Removal matches only on iIdTipo, so any instance carrying the same type removes the
         ' stored entry.
+        Remove = Dictionary.Contains(p.iIdTipo)
         Dictionary.Remove(p.iIdTipo)
     End Function
 
