@@ -86,7 +86,8 @@ Public Class GestoreFinestre
         Next
         If AzioneSuFinestra IsNot Nothing Then
             For Each f As Form In New ArrayList(Application.OpenForms)
-                If f.Visible Then AzioneSuFinestra(f)
+                ' Only once its Load has ended and it is on screen (Mono raises Shown then).
+                If f.Visible AndAlso CBool(GetType(Form).GetField("shown_raised", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)) Then AzioneSuFinestra(f)
             Next
         End If
     End Sub
