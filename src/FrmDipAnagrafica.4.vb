@@ -452,12 +452,15 @@ Partial Public Class FrmDipAnagrafica
         Dim msgDlgResult As DialogResult
 
         If sModalitaForm <> "Visione" Then
-            ' If the user answers No, or validation fails, the changes are dropped and closing
-            ' continues.
+            ' If the user answers No, the changes are dropped and closing continues; failing
+            ' validation cancels the close so the edits can be corrected.
             msgDlgResult = MessageBox.Show("Scheda non registrata. Registro i dati modificati?", "Attenzione", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             If msgDlgResult = DialogResult.Yes Then
                 If CtrlValiditaForm() Then
                     Registra()
+                Else
+                    e.Cancel = True
+                    Exit Sub
                 End If
             End If
         End If

@@ -381,6 +381,9 @@ Public Class FrmDipAssegnazioneBase
             If MessageBox.Show("Scheda non registrata. Registro i dati modificati?", "Attenzione", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
                 If CtrlValiditaForm() Then
                     Me.Registra()
+                Else
+                    e.Cancel = True
+                    Exit Sub
                 End If
             End If
         End If

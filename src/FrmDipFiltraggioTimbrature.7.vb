@@ -366,7 +366,7 @@ Partial Public Class FrmDipFiltraggioTimbrature
             Dim drResult As DialogResult = MessageBox.Show("Scheda non registrata. Registro i dati modificati?", _
             "Attenzione", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             If drResult = DialogResult.Yes Then
-                If CtrlValiditaForm() Then Registra()
+                If CtrlValiditaForm() Then Registra() Else e.Cancel = True
             End If
         End If
     End Sub

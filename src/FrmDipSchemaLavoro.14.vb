@@ -500,18 +500,21 @@ Partial Public Class FrmDipSchemaLavoro
     End Function
     Private Sub FrmDipSchemaLavoro_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' Any mode other than "Visione" means there may be unsaved changes. If the user says yes
-        ' but validation fails, the form still closes and the changes are lost.
+        ' but validation fails, the close is cancelled so the edits can be corrected.
         If sModalitaForm <> "Visione" Then
             Dim iResult As Integer = MessageBox.Show("Scheda non registrata. Registro i dati modificati?", "Attenzione", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
             If iResult = vbYes Then
                 If CtrlValiditaForm() Then
                     Registra()
+                Else
+                    e.Cancel = True
+                    Exit Sub
                 End If
             End If
         End If
 
-        ' Runs on every close, because the close is never cancelled here.
+        ' Runs on every close that goes ahead.
         oFrmStato.Dispose()
         dcDBOverTime.Dispose()
 
