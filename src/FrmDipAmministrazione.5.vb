@@ -39,6 +39,7 @@ Partial Public Class FrmDipAmministrazione
 		'Inizializza la connessione e il comando per determinare l'ID del record inserito
 		dcConnection = daD_Amministrazione.SelectCommand.Connection
 		dcmdCommand = New OleDbCommand("SELECT @@IDENTITY", dcConnection)
+		RemoveHandler daD_Amministrazione.RowUpdated, AddressOf HandleRowUpdateAmministrazione
 		AddHandler daD_Amministrazione.RowUpdated, AddressOf HandleRowUpdateAmministrazione
 		Try
 			dcDBOverTime.Open()

@@ -167,6 +167,7 @@ Partial Public Class FrmDipAnagrafica
         ' @@IDENTITY is scoped to the connection, so this command must run on the same connection
         ' as the adapter's insert.
         dcmdCommand = New OleDbCommand("SELECT @@IDENTITY", dcConnection)
+        RemoveHandler daD_Anagrafica.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf HandleRowUpdateAnagrafica)
         AddHandler daD_Anagrafica.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf HandleRowUpdateAnagrafica)
 
         Try
