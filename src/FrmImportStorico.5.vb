@@ -226,15 +226,15 @@ Partial Public Class FrmImportStorico
                     ' Nominativo must contain a space. The split is at the first space: the text
                     ' before it becomes the surname and the rest the first name. For "A B C" that
                     ' gives surname "a" and name "b c" before InizialeMaiuscola. Without a space,
-                    ' IndexOf returns -1, Substring throws, and the Catch ends the whole import.
+                    ' the whole value is the surname and the first name is empty.
                     Dim Pos As Integer = DirectCast(drSchemi("Nominativo"), String).IndexOf(" ")
-                    Dim CognDipendente As String = DirectCast(drSchemi("Nominativo"), String).Substring(0, Pos).ToLower
+                    Dim CognDipendente As String = If(Pos >= 0, DirectCast(drSchemi("Nominativo"), String).Substring(0, Pos), DirectCast(drSchemi("Nominativo"), String)).ToLower
 
                     CognDipendente = InizialeMaiuscola(CognDipendente)
 
-                    Dim NomeDipendente As String = DirectCast(drSchemi("Nominativo"), String).Substring(Pos + 1).ToLower
+                    Dim NomeDipendente As String = If(Pos >= 0, DirectCast(drSchemi("Nominativo"), String).Substring(Pos + 1), "").ToLower
 
-                    NomeDipendente = InizialeMaiuscola(NomeDipendente)
+                    If NomeDipendente <> "" Then NomeDipendente = InizialeMaiuscola(NomeDipendente)
 
                     Dim IDDip As Integer = DetNominativoToIDDipendente(dcDBOverTime, CognDipendente, NomeDipendente)
 

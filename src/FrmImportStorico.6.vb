@@ -117,11 +117,10 @@ Partial Public Class FrmImportStorico
         If reOdbc("Nominativo") IsNot DBNull.Value Then
           ' The first space splits Nominativo: text before it becomes sNomignolo, the rest
           ' sCognome, both lowered before InizialeMaiuscola. For "ROSSI MARIO" that gives
-          ' "rossi" and "mario". A value with no space gives Posiz = -1, Substring throws, and
-          ' the Catch ends the whole import.
+          ' "rossi" and "mario". A value with no space is all sNomignolo, with sCognome empty.
           Posiz = (DirectCast(reOdbc("Nominativo"), String)).IndexOf(" ")
-          sNomignolo = InizialeMaiuscola(DirectCast(reOdbc("Nominativo"), String).Substring(0, Posiz).ToLower)
-          Dim sCognome As String = InizialeMaiuscola(DirectCast(reOdbc("Nominativo"), String).Substring(Posiz + 1).ToLower)
+          sNomignolo = InizialeMaiuscola(If(Posiz >= 0, DirectCast(reOdbc("Nominativo"), String).Substring(0, Posiz), DirectCast(reOdbc("Nominativo"), String)).ToLower)
+          Dim sCognome As String = If(Posiz >= 0, InizialeMaiuscola(DirectCast(reOdbc("Nominativo"), String).Substring(Posiz + 1).ToLower), "")
           '-------------------------------------------------------
           'Determino il codice del dipendente
           '-------------------------------------------------------

@@ -113,11 +113,11 @@ Partial Public Class FrmImportStorico
 
                     'Separo sul primo spazio il cognome e il nome e li inserisco in minuscolo
                     iIndexSpaziNome = DirectCast(drCartellini("Nominativo"), String).IndexOf(" ")
-                    ' Nominativo must contain a space: with none, IndexOf returns -1, Substring
-                    ' throws, and the import stops. Only the first space splits, so "AAA BBB CCC"
-                    ' gives surname "aaa" and name "bbb ccc" before InizialeMaiuscola.
-                    sCognome = InizialeMaiuscola(DirectCast(drCartellini("Nominativo"), String).Substring(0, iIndexSpaziNome).ToLower)
-                    sNome = InizialeMaiuscola(DirectCast(drCartellini("Nominativo"), String).Substring(iIndexSpaziNome + 1).ToLower)
+                    ' A Nominativo with no space is all surname, with an empty name. Only the first
+                    ' space splits, so "AAA BBB CCC" gives surname "aaa" and name "bbb ccc" before
+                    ' InizialeMaiuscola.
+                    sCognome = InizialeMaiuscola(If(iIndexSpaziNome >= 0, DirectCast(drCartellini("Nominativo"), String).Substring(0, iIndexSpaziNome), DirectCast(drCartellini("Nominativo"), String)).ToLower)
+                    sNome = If(iIndexSpaziNome >= 0, InizialeMaiuscola(DirectCast(drCartellini("Nominativo"), String).Substring(iIndexSpaziNome + 1).ToLower), "")
 
                     ' -1 means no matching employee, as the check below relies on.
                     iIDDipendente = DetNominativoToIDDipendente(dcDBOverTime, sCognome, sNome)
