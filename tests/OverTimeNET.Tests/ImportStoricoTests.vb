@@ -92,15 +92,17 @@ Public Class ImportStoricoTests
             Next
             ScriviDbf(Path.Combine(sPersonal, "MEDICO.DBF"), sPersonale, {"Nominativo", "ROSSI MARIO", "Qualifica", "P.A.", "NumPos", "1234", "Badge", 42,
                       "CodServ", "CARD", "DataAssunz", #3/1/2001#, "OrarioLavO", 6, "OrarioLavM", 0, "M_ERange1", "07:30", "COAP", 5, "OreSotto", 12, "RecOre1", "02:30"})
+            ' A one-word name is all surname, in every import that reads it.
             ScriviDbf(Path.Combine(sPersonal, "PARAME.DBF"), sPersonale, {"Nominativo", "BIANCHI ANNA", "NumPos", "5678", "CodServ", "CARD", "Ente", "REG",
-                      "Settore", "ATT", "OrarioLavO", 6, "OrarioLavM", 0, "COAC", 10})
+                      "Settore", "ATT", "OrarioLavO", 6, "OrarioLavM", 0, "COAC", 10},
+                      {"Nominativo", "VERDI", "NumPos", "9012", "CodServ", "CARD", "Ente", "REG", "Settore", "ATT", "OrarioLavO", 6, "OrarioLavM", 0})
             ScriviDbf(Path.Combine(sProgram, "TIMB0001.DBF"), "Matricola:C8 Ann:N4 Mes:N2 Gio:N2 Ore:C2 Minuti:C2 Entra_Esce:C1",
                       {"Matricola", "1234", "Ann", 2024, "Mes", 3, "Gio", 4, "Ore", "08", "Minuti", "30", "Entra_Esce", "1"},
                       {"Matricola", "9999", "Ann", 2024, "Mes", 3, "Gio", 4, "Ore", "09", "Minuti", "00", "Entra_Esce", "1"})
             Dim sCartellini = "Nominativo:C30 Data:D NTurno:N1 Mansione Codice Codice1 PermOre:N2 PermMin:N2 OreLavoro:N2 MinLavoro:N2 OreTolteFM " &
                 "StrFer:N2 StrFerMin:N2 StrFoN:N2 StrFoNMin:N2 StrFeN:N2 StrFeNMin:N2 StrFNF:N2 StrFNFMin:N2 StrFN:N2 StrFNMin:N2 InsManuale:L"
             ScriviDbf(Path.Combine(sPersonal, "LMEDICO.DBF"), sCartellini,
-                      {"Nominativo", "ROSSI MARIO", "Data", #3/4/2024#, "NTurno", 1, "PermOre", 1, "PermMin", 30, "OreLavoro", 7, "MinLavoro", 5, "InsManuale", False},
+                      {"Nominativo", "ROSSI MARIO", "Data", #3/4/2024#, "NTurno", 1, "Mansione", "2TGSN", "PermOre", 1, "PermMin", 30, "OreLavoro", 7, "MinLavoro", 5, "InsManuale", False},
                       {"Nominativo", "ROSSI MARIO", "Data", #2/1/2024#, "NTurno", 1, "OreLavoro", 6, "MinLavoro", 0, "InsManuale", False})
             ScriviDbf(Path.Combine(sPersonal, "LPARAME.DBF"), sCartellini,
                       {"Nominativo", "BIANCHI ANNA", "Data", #3/5/2024#, "StrFer", 1, "StrFerMin", 30, "InsManuale", True})
@@ -133,14 +135,16 @@ Public Class ImportStoricoTests
             Assert.Equal("5|0012.00|02:30", Valore(cartella, "SELECT COAP_Inizio || '|' || OreDaDare_Inizio || '|' || Recupero_Inizio FROM R_Contatori WHERE IDDipendente = ?", idRossi))
             ' A blank OreSotto counts as none.
             Assert.Equal("10|0000.00", Valore(cartella, "SELECT COAC_Inizio || '|' || OreDaDare_Inizio FROM R_Contatori WHERE IDDipendente = ?", idBianchi))
-            Assert.Equal("2", Valore(cartella, "SELECT COUNT(*) FROM D_Stampa WHERE IDStampa = (SELECT ID FROM LTStampa WHERE Descrizione = 'Cartellino standard')"))
+            Assert.Equal("3", Valore(cartella, "SELECT COUNT(*) FROM D_Stampa WHERE IDStampa = (SELECT ID FROM LTStampa WHERE Descrizione = 'Cartellino standard')"))
             Assert.Equal(idRossi, Valore(cartella, "SELECT IDDipendente FROM D_Export WHERE IDExport = (SELECT ID FROM LTExport WHERE Descrizione = 'Personale Strutturato - UNI')"))
             Assert.Equal("1|2024-03-04 00:00:00|08:30|E", Valore(cartella, "SELECT COUNT(*) || '|' || MAX(Data) || '|' || MAX(Orario) || '|' || MAX(Verso) FROM D_Timbratura WHERE IDDipendente = ?", idRossi))
-            Assert.Equal("1|07:05|Ver.DOS|08:00|09:30", Valore(cartella, "SELECT COUNT(*) || '|' || MAX(TotOreServizio) || '|' || MAX([Note]) || '|' || MAX(Permesso_Dalle) || '|' || MAX(Permesso_Alle) FROM D_Cartellino WHERE IDDipendente = ?", idRossi))
+            ' Mansione 2TGSN is a Saturday night shift (5).
+            Assert.Equal("1|07:05|Ver.DOS|08:00|09:30|5", Valore(cartella, "SELECT COUNT(*) || '|' || MAX(TotOreServizio) || '|' || MAX([Note]) || '|' || MAX(Permesso_Dalle) || '|' || MAX(Permesso_Alle) || '|' || MAX(IDMansione1) FROM D_Cartellino WHERE IDDipendente = ?", idRossi))
             Assert.Equal("01:30", Valore(cartella, "SELECT StrFer_R FROM D_Cartellino WHERE IDDipendente = ?", idBianchi))
             Assert.Equal("2024|3|120", Valore(cartella, "SELECT Anno || '|' || Mese || '|' || OreLavorate FROM D_Straordinario WHERE IDDipendente = ?", idRossi))
             Assert.Equal("3", Valore(cartella, "SELECT Turnetti FROM D_Straordinario WHERE IDDipendente = ?", idBianchi))
             Assert.Equal("2", Valore(cartella, "SELECT COUNT(*) FROM D_StraordinarioRMP"))
+            Assert.Equal("1|1", Valore(cartella, "SELECT (SELECT COUNT(*) FROM D_SchemaLavoro s WHERE s.IDDipendente = n.IDDipendente) || '|' || (SELECT COUNT(*) FROM R_Contatori r WHERE r.IDDipendente = n.IDDipendente) FROM D_Anagrafica n WHERE Cognome = 'Verdi' AND Nome = ''"))
         End Using
     End Sub
 
