@@ -43,8 +43,8 @@ Public Class ContatoriSchemaLavoroTests
         Using cartella As New CartellaDiProva
             Dim gf As New GestoreFinestre
             Dim sErrore = ""
+            Dim bAperto As Boolean
             gf.Risposte.Enqueue(DialogResult.OK)
-            gf.Risposte.Enqueue(DialogResult.No)
             ConContatori(gf, Sub(frm)
                           GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           ' The next period proposed is the year after the last one.
@@ -59,10 +59,16 @@ Public Class ContatoriSchemaLavoroTests
                           frm.nudPR_ConcEsame_Sto.Value = 9
                           GestoreFinestre.Clicca(frm.tbBtnRegistra)
                           sErrore = frm.ErrorProvider1.GetError(frm.editPR_ConcEsame_Residuo)
+                          ' Closing and saving the wrong record keeps the card open, to mend it.
+                          gf.Risposte.Enqueue(DialogResult.Yes)
+                          frm.Close()
+                          bAperto = Not frm.IsDisposed
+                          gf.Risposte.Enqueue(DialogResult.No)
                       End Sub)
             Assert.Equal(New String() {"Periodo sovrapposto al periodo 01/01/" & (iAnno + 1) & "-31/12/" & (iAnno + 1) & ".",
-                                       "Scheda non registrata. Registro i dati modificati?"}, gf.Messaggi.ToArray)
+                                       "Scheda non registrata. Registro i dati modificati?", "Scheda non registrata. Registro i dati modificati?"}, gf.Messaggi.ToArray)
             Assert.Equal("Non può essere negativo", sErrore)
+            Assert.True(bAperto)
             Assert.Equal((iAnno + 1) & "-01-01 00:00:00 " & (iAnno + 1) & "-12-31 00:00:00", cartella.Esegui(DB, "SELECT MAX(Valido_Dal) || ' ' || MAX(Valido_Al) FROM R_Contatori"))
             Assert.Equal(2L, cartella.Esegui(DB, "SELECT COUNT(*) FROM R_Contatori"))
         End Using

@@ -10,7 +10,7 @@ Public Class InserimentoDomandeTests
     Private Shared Sub Prepara(ByVal c As CartellaDiProva, ByVal ParamArray aContatori() As String)
         For Each s In {"@|Indeterminata|0|0|0", "COAP|Ferie anni precedenti|0|1|0", "FS|Festività soppresse|0|1|0", "CO|Ferie|0|1|0",
                        "R|Riposo|0|0|0", "LI|Festivo infrasettimanale|0|0|0", "REMP|Recupero|0|1|0", "M|Malattia|0|1|1",
-                       "C.ES|Concorsi esami|0|1|0", "PBREV|Permesso breve|1|0|0"}
+                       "C.ES|Concorsi esami|0|1|0", "PBREV|Permesso breve|1|0|0", "REGM|Recupero guardia|0|1|0"}
             Dim a = s.Split("|"c)
             c.Esegui(DB, "INSERT INTO LTCausale (Codice, Descrizione, Permesso, GiornoDovuto, InseriscoInGNL) VALUES (?, ?, ?, ?, ?)", a(0), a(1), -CInt(a(2)), -CInt(a(3)), -CInt(a(4)))
         Next
@@ -81,6 +81,21 @@ Public Class InserimentoDomandeTests
             Assert.Equal({"Procedo con l'inserimento per ROSSI MARIO?"}, gf.Messaggi)
             Assert.Equal({"COAP", "FS", "CO"}, {Causale(c, "2024-06-03"), Causale(c, "2024-06-04"), Causale(c, "2024-06-05")})
             Assert.Equal(1L, c.Esegui(DB, "SELECT COAP_Presi + FSAC_Presi * 10 + COAC_Presi * 100 = 111 FROM R_Contatori"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecuperoREGM_SuDueMesi_NegatoPrimaDiOgniCalcolo()
+        Using c As New CartellaDiProva
+            Prepara(c)
+            Dim gf As New GestoreFinestre
+            Dim sErrore = ""
+            Registra(gf, 0, Sub(f)
+                                Assenza(f, c.IDCausale("REGM"), #6/28/2024#, #7/2/2024#)
+                                AddHandler f.btnRegistra.Click, Sub() sErrore = f.ErrorProvider1.GetError(f.dtpAlGiorno1)
+                            End Sub)
+            Assert.Equal({"Procedo con l'inserimento per ROSSI MARIO?"}, gf.Messaggi)
+            Assert.Equal("Periodo non all'interno dello stesso mese. Inserimento negato.", sErrore)
         End Using
     End Sub
 
