@@ -50,13 +50,14 @@ Public Class ImportaDatiTests
             cartella.Esegui(DB, "INSERT INTO D_Timbratura (IDDipendente, Data, Orario, Verso) VALUES (1, '2024-01-10 00:00:00', '07:55', 'E')")
             cartella.Esegui(DB, "INSERT INTO D_Straordinario (IDDipendente, Anno, Mese) VALUES (1, 2024, 1)")
             ' Satellite: ROSSI (10) and NERI (11); "MAL" is missing from the main LTCausale, "FE" has another key.
+            ' ROSSI's second schedule has the key his first one gets in the main database.
             cartella.Esegui(SATELLITE, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "DBOverTime.sql")))
             cartella.Esegui(SATELLITE, "INSERT INTO LTCausale (ID, Codice, Descrizione) VALUES (4, 'MAL', 'Malattia'), (5, 'FE', 'Ferie')")
             cartella.Esegui(SATELLITE, "INSERT INTO D_Anagrafica (IDDipendente, Cognome, Nome) VALUES (10, 'ROSSI', 'MARIO'), (11, 'NERI', 'ANNA')")
             cartella.Esegui(SATELLITE, "INSERT INTO D_Amministrazione (IDDipendente, NumBadge, IDApicale) VALUES (10, '1001', 11), (11, '1002', NULL)")
-            cartella.Esegui(SATELLITE, "INSERT INTO D_SchemaLavoro (ID, IDDipendente, Valido_Dal) VALUES (20, 10, '2024-01-01 00:00:00'), (21, 11, '2024-01-01 00:00:00')")
-            cartella.Esegui(SATELLITE, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro) VALUES (10, 20), (11, 21)")
-            cartella.Esegui(SATELLITE, "INSERT INTO D_Cartellino (IDDipendente, Data, IDSchemaLavoro, IDAssenza1) VALUES (10, '2024-03-05 00:00:00', 20, 4), (10, '2024-03-06 00:00:00', 20, 5), (10, '2024-04-01 00:00:00', 20, NULL), (11, '2024-03-05 00:00:00', 21, NULL)")
+            cartella.Esegui(SATELLITE, "INSERT INTO D_SchemaLavoro (ID, IDDipendente, Valido_Dal) VALUES (2, 10, '2024-01-01 00:00:00'), (3, 10, '2024-06-01 00:00:00'), (21, 11, '2024-01-01 00:00:00')")
+            cartella.Esegui(SATELLITE, "INSERT INTO D_FiltraggioOrario (IDDipendente, IDSchemaLavoro) VALUES (10, 2), (11, 21)")
+            cartella.Esegui(SATELLITE, "INSERT INTO D_Cartellino (IDDipendente, Data, IDSchemaLavoro, IDAssenza1) VALUES (10, '2024-03-05 00:00:00', 2, 4), (10, '2024-03-06 00:00:00', 2, 5), (10, '2024-04-01 00:00:00', 2, NULL), (11, '2024-03-05 00:00:00', 21, NULL)")
             cartella.Esegui(SATELLITE, "INSERT INTO D_Timbratura (IDDipendente, Data, Orario, Verso) VALUES (10, '2024-03-04 00:00:00', '08:00', 'E'), (11, '2024-03-04 00:00:00', '09:00', 'E')")
             cartella.Esegui(SATELLITE, "INSERT INTO D_Straordinario (IDDipendente, Anno, Mese) VALUES (10, 2024, 3), (10, 2024, 6)")
             cartella.Esegui(SATELLITE, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al) VALUES (10, '2024-01-01 00:00:00', '2024-12-31 00:00:00')")
@@ -72,7 +73,7 @@ Public Class ImportaDatiTests
             ' NERI and ROSSI come in with new keys (by surname); ROSSI replaces the main entry 1.
             Assert.Equal("NERI 3,ROSSI 4,VERDI 2", cartella.Esegui(DB, "SELECT group_concat(Cognome || ' ' || IDDipendente) FROM (SELECT * FROM D_Anagrafica ORDER BY Cognome)"))
             Assert.Equal("FE 1,MAL 2", cartella.Esegui(DB, "SELECT group_concat(Codice || ' ' || ID) FROM (SELECT * FROM LTCausale ORDER BY ID)"))
-            Assert.Equal("3 4,2 3", cartella.Esegui(DB, "SELECT group_concat(ID || ' ' || IDDipendente) FROM (SELECT * FROM D_SchemaLavoro ORDER BY IDDipendente DESC)"))
+            Assert.Equal("3 4,4 4,2 3", cartella.Esegui(DB, "SELECT group_concat(ID || ' ' || IDDipendente) FROM (SELECT * FROM D_SchemaLavoro ORDER BY IDDipendente DESC, ID)"))
             Assert.Equal("4 3,3 2", cartella.Esegui(DB, "SELECT group_concat(IDDipendente || ' ' || IDSchemaLavoro) FROM (SELECT * FROM D_FiltraggioOrario ORDER BY IDDipendente DESC)"))
             ' The period's timecards are the satellite's (causes and schedules re-pointed); January's stays, moved to the new key.
             Assert.Equal("2024-01-10 gennaio||,2024-03-05 |2|3,2024-03-06 |1|3", cartella.Esegui(DB, "SELECT group_concat(substr(Data, 1, 10) || ' ' || ifnull([Note], '') || '|' || ifnull(IDAssenza1, '') || '|' || ifnull(IDSchemaLavoro, '')) FROM (SELECT * FROM D_Cartellino WHERE IDDipendente = 4 ORDER BY Data)"))
