@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' J21: the monthly acquisition from the terminals' files (FrmAcquisisciTimbrature).
-''' J22: the terminal layouts (FrmOrologio).
+''' The monthly acquisition from the terminals' files (FrmAcquisisciTimbrature).
+''' The terminal layouts (FrmOrologio).
 ''' </summary>
 Public Class AcquisizioneTimbratureTests
 

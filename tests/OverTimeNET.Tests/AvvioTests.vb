@@ -1,4 +1,4 @@
-''' <summary>J1: the start shows the log-in, the licence check refuses, the program shows its message and exits.</summary>
+''' <summary>The start shows the log-in, the licence check refuses, the program shows its message and exits.</summary>
 Public Class AvvioTests
     <Fact>
     Public Sub Avvio_LicenzaRifiutata_MostraMessaggioEdEsce()

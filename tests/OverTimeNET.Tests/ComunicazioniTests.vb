@@ -1,4 +1,4 @@
-''' <summary>J28, J30: staff notices from the main window, by e-mail (recorded in D_Comunicazione), of timecard anomalies, and by SMS.</summary>
+''' <summary>Staff notices from the main window, by e-mail (recorded in D_Comunicazione), of timecard anomalies, and by SMS.</summary>
 Public Class ComunicazioniTests
 
     ''' <summary>Selects every employee of the grid, opens the notice form from the menu and presses its send button.</summary>

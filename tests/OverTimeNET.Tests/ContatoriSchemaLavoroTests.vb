@@ -1,4 +1,4 @@
-''' <summary>J13: counters periods (FrmDipContatori). J14: work schedules (FrmDipSchemaLavoro).</summary>
+''' <summary>Counters periods (FrmDipContatori) and work schedules (FrmDipSchemaLavoro).</summary>
 Public Class ContatoriSchemaLavoroTests
     Private Shared ReadOnly iAnno As Integer = Now.Year
 

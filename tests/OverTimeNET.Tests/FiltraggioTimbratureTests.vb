@@ -1,6 +1,6 @@
 Imports System.Security.Principal
 
-''' <summary>J15: the punch filters of a work schedule (FrmDipFiltraggioTimbrature), opened as FrmDipSchemaLavoro opens it.</summary>
+''' <summary>The punch filters of a work schedule (FrmDipFiltraggioTimbrature), opened as FrmDipSchemaLavoro opens it.</summary>
 Public Class FiltraggioTimbratureTests
 
     ''' <summary>A schedule (ID 7 of employee 3) with one filter row: band 1 filled, bands 2-4 empty.</summary>

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>J6-J8: the main window's start work, staff grid and filter, database maintenance, the Tempo export.</summary>
+''' <summary>The main window's start work, staff grid and filter, database maintenance, the Tempo export.</summary>
 Public Class FinestraPrincipaleTests
     ''' <summary>Three employees, two of them with the qualification "MED - Medico".</summary>
     Friend Shared Sub CreaPersonale(ByVal cartella As CartellaDiProva)

@@ -4,7 +4,7 @@ Imports System.Linq
 Imports System.Text
 
 ''' <summary>
-''' J26, J27: the historical import of FrmImportStorico from the old DOS program's dBase files (read
+''' The historical import of FrmImportStorico from the old DOS program's dBase files (read
 ''' through the Microsoft.Data.Odbc stand-in) and from DBDea.mdb, with its tax-code step.
 ''' </summary>
 Public Class ImportStoricoTests
@@ -76,7 +76,7 @@ Public Class ImportStoricoTests
             cartella.Esegui(DB, "INSERT INTO LTExport (Descrizione) VALUES ('Personale Strutturato - UNI')")
 
             ScriviDbf(Path.Combine(sPersonal, "SERVIZI.DBF"), "CodServ DescrServ:C40", {"CodServ", "CARD", "DescrServ", "Cardiologia"})
-            ' Staff (J11), schedules (J12) and counters (J13) read the same two tables.
+            ' Staff, schedules and counters read the same two tables.
             Dim sPersonale = "Nominativo:C30 Qualifica:C12 QualOsped:C10 Settore:C3 Ente:C3 NumPos:C8 Badge:N6 CodServ DataAssunz:D DataPServ:D DataFServ:D " &
                 "CodFiscale:C16 Domicilio:C30 CAP Citta:C20 Telefono:C15 Email:C30 Usl Password:C10 Livello " &
                 "TipoCalcol:C3 OrarioLavO:N2 OrarioLavM:N2 Strautoriz:N3 PausaPranz Categoria RX IndMec:C1 RG:C1 Gettoni B CCo1b CCo1c CCo2 CCo4 CCoT5 CCoTA CCoTP " &

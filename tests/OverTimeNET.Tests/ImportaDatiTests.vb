@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.IO.Compression
 
-''' <summary>J24-J25: satellite databases fetched by FTP and unzipped, then merged into the main one (FrmImportaDati).</summary>
+''' <summary>Satellite databases fetched by FTP and unzipped, then merged into the main one (FrmImportaDati).</summary>
 Public Class ImportaDatiTests
     Private Const SATELLITE As String = "Server/Import/DBOverTimeT1.mdb"
 

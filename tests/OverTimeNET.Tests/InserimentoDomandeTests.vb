@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' J18: the requests form (FrmInserimentoDomande) for employee 1 with a Mon-Fri 08:00-14:00 schedule and
+''' The requests form (FrmInserimentoDomande) for employee 1 with a Mon-Fri 08:00-14:00 schedule and
 ''' 2024 counters, opened as the main window opens it for June 2024: each kind of request through Registra.
 ''' </summary>
 Public Class InserimentoDomandeTests

@@ -1,6 +1,6 @@
 Imports System.Threading
 
-''' <summary>J2-J5: log-in by name and password or as administrator, switch user, change password.</summary>
+''' <summary>Log-in by name and password or as administrator, switch user, change password.</summary>
 Public Class LoginTests
 
     Private Function CreaUtente(ByVal cartella As CartellaDiProva) As Integer

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Step 5: the look-up table editors and the pickers.</summary>
+''' <summary>The look-up table editors and the pickers.</summary>
 Public Class LookUpESelezioneTests
 
     Private Shared Function Voci(ByVal lv As ListView) As String()

@@ -134,7 +134,7 @@ Public Class ServerFtpDiProva
     End Sub
 End Class
 
-''' <summary>J12 (mail part), J24 (FTP part), J29, J31: e-mail, FTP, report preview and direct print.</summary>
+''' <summary>E-mail, FTP, report preview and direct print.</summary>
 Public Class PostaFtpStampaTests
     Private Const SUCCESSO_EMAIL As String = "L'e-mail è stata inviata con successo."
 

@@ -1,4 +1,4 @@
-''' <summary>J9-J12: the employee card (FrmDipAnagrafica) and its administrative data (FrmDipAmministrazione).</summary>
+''' <summary>The employee card (FrmDipAnagrafica) and its administrative data (FrmDipAmministrazione).</summary>
 Public Class SchedaDipendenteTests
 
     ''' <summary>An employee as the card saves one: every text field filled, empty when unknown.</summary>

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' J19, J20, J23: the timesheet board, an employee's prints (the exports run the same assignment
+''' The timesheet board, an employee's prints (the exports run the same assignment
 ''' form, FrmDipAssegnazioneBase), the present/absent list of a day and the web publication.
 ''' </summary>
 Public Class TabelloneStampePresenzeTests

@@ -1,6 +1,6 @@
 ''' <summary>
-''' J16: a month of punches and absence codes typed by hand (FrmDipTimbraturaManuale).
-''' J17: the month's overtime and allowances, with adjustments from earlier months (FrmDipStrIndMensili).
+''' A month of punches and absence codes typed by hand (FrmDipTimbraturaManuale).
+''' The month's overtime and allowances, with adjustments from earlier months (FrmDipStrIndMensili).
 ''' </summary>
 Public Class TimbraturaManualeECompetenzeTests
     Private Const ID_DIP As Integer = 7
