@@ -331,7 +331,7 @@ Partial Public Class FrmDipContatori
 
             ' This runs after the update so that for an insert editID already holds the key read
             ' by the RowUpdated handler, not the placeholder.
-            ModFunzioniUtili.LogInsert(dcDBOverTimeLog, IIf(sModalitaForm = "Nuovo", "I", "U"), "R_Contatori", CInt(editID.Text), dsR_Contatori.R_Contatori.Rows(CInt(IIf(sModalitaForm = "Nuovo", dsR_Contatori.R_Contatori.Rows.Count - 1, iPosizione))), Nothing, "")
+            ModFunzioniUtili.LogInsert(dcDBOverTimeLog, IIf(sModalitaForm = "Nuovo", "I", "U"), "R_Contatori", CInt(editID.Text), dsR_Contatori.R_Contatori.Rows(If(sModalitaForm = "Nuovo", dsR_Contatori.R_Contatori.Rows.Count - 1, iPosizione)), Nothing, "")
 
             RicalcolaContatoriAnnuali()
 

@@ -151,11 +151,11 @@ Partial Public Class FrmDipSchemaLavoro
                             dsD_SchemaLavoro.D_SchemaLavoro.Rows(iPosizione).Delete()
                             Call Registra()
 
-                            ' A state of 0 means closed. Registra always closes this connection in
-                            ' its Finally block, so it is normally reopened here, and it is closed
-                            ' again only if this method opened it.
+                            ' Registra always closes this connection in its Finally block, so it is
+                            ' normally reopened here, and it is closed again only if this method
+                            ' opened it.
                             iState = dcDBOverTime.State
-                            If iState = 0 Then
+                            If iState = ConnectionState.Closed Then
                                 dcDBOverTime.Open()
                             End If
 
@@ -166,7 +166,7 @@ Partial Public Class FrmDipSchemaLavoro
                         Catch ex As Exception
                             MessageBox.Show(ex.Message)
                         Finally
-                            If iState = 0 Then dcDBOverTime.Close()
+                            If iState = ConnectionState.Closed Then dcDBOverTime.Close()
                         End Try
 
                     End If

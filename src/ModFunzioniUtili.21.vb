@@ -289,7 +289,7 @@ Partial Module ModFunzioniUtili
             iStatoConnessione = dc.State
             ' The connection is opened only if it was closed, and closed again only in that case.
             ' This leaves a caller's open connection as it was.
-            If iStatoConnessione = 0 Then dc.Open()
+            If iStatoConnessione = ConnectionState.Closed Then dc.Open()
             cmCommand = New OleDbCommand(sComando, dc)
             cmCommand.ExecuteNonQuery()
         Catch Ex As Exception
@@ -299,7 +299,7 @@ Partial Module ModFunzioniUtili
         Finally
             '-- Rilascia risorse
             If Not cmCommand Is Nothing Then cmCommand.Dispose()
-            If iStatoConnessione = 0 AndAlso Not dc Is Nothing Then dc.Close()
+            If iStatoConnessione = ConnectionState.Closed AndAlso Not dc Is Nothing Then dc.Close()
         End Try
     End Sub
 
@@ -313,7 +313,7 @@ Partial Module ModFunzioniUtili
 
         Try
             iStatoConnessione = dc.State
-            If iStatoConnessione = 0 Then dc.Open()
+            If iStatoConnessione = ConnectionState.Closed Then dc.Open()
             cmCommand = New OleDbCommand(sComando, dc)
             cmCommand.ExecuteNonQuery()
         Catch Ex As Exception
@@ -321,7 +321,7 @@ Partial Module ModFunzioniUtili
         Finally
             '-- Rilascia risorse
             If Not cmCommand Is Nothing Then cmCommand.Dispose()
-            If iStatoConnessione = 0 AndAlso Not dc Is Nothing Then dc.Close()
+            If iStatoConnessione = ConnectionState.Closed AndAlso Not dc Is Nothing Then dc.Close()
         End Try
     End Sub
 
