@@ -30,7 +30,7 @@ Public Class FrmDipComunicazioneDettaglio
     ''' </summary>
     Private oFrmStato As FrmStato
 
-    Private Sub FrmSelezionaColonne_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmDipComunicazioneDettaglio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Se iIDComunicazione di partenza è maggiore di 0 la comunicazione esiste e non è modificabile
         editEMail_Subject.ReadOnly = (iIDComunicazione <> 0)
         editEMail_Body.ReadOnly = (iIDComunicazione <> 0)

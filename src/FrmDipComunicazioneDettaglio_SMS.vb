@@ -15,7 +15,7 @@ Public Class FrmDipComunicazioneDettaglio_SMS
 #Region " Codice generato da Progettazione Windows Form "
 
 
-    Private Sub FrmSelezionaColonne_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmDipComunicazioneDettaglio_SMS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim dDatConsegna As Date
         Dim iModConsegna As Integer

@@ -449,7 +449,7 @@ Partial Public Class FrmDipContatori
     End Function
 #End Region
 
-    Private Sub FrmDipRiepContatori_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub FrmDipContatori_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Dim msgRtn As DialogResult
         ' Answering No closes the form without saving; failing CtrlValiditaForm cancels the
         ' close so the edits can be corrected.

@@ -5,7 +5,7 @@ Partial Public Class FrmDipContatori
     ''' Opens the status window, the connection, and the employee's latest period or a new one. The
     ''' status window and connection are always closed in Finally, even when loading fails.
     ''' </summary>
-    Private Sub FrmDipAmministrazione_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmDipContatori_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         oFrmStato = New FrmStato
         oFrmStato.Show("Attendere prego", "Inizializzazione in corso ...", "")
 

@@ -8,7 +8,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Partial Public Class FrmDipFiltraggioTimbrature
 	Inherits System.Windows.Forms.Form
 
-    Private Sub FrmDisegno_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmDipFiltraggioTimbrature_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Mostro la form di stato
         oFrmStato = New FrmStato
         ' The status form is shown before the Try, so it is already visible during all the loading

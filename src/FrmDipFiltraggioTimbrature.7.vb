@@ -359,7 +359,7 @@ Partial Public Class FrmDipFiltraggioTimbrature
     ''' Any mode other than "Visione" counts as unsaved. Answering No closes the form without
     ''' saving, and e.Cancel is never set, so the close always goes ahead.
     ''' </summary>
-    Private Sub FrmFiltraggioTimbrature_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub FrmDipFiltraggioTimbrature_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If sModalitaForm = "Visione" Then
             'do nothing
         Else

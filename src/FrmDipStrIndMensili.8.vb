@@ -7,7 +7,7 @@ Imports OverTime.NET.ModFunzioniUtili
 Partial Public Class FrmDipStrIndMensili
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmDipAmministrazione_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmDipStrIndMensili_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The status form is shown before the Try and closed in Finally, so it stays up for the
         ' whole load and is removed even when a step fails.

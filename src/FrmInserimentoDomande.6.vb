@@ -10,7 +10,7 @@ Partial Public Class FrmInserimentoDomande
     ''' This loads one employee's lookup data for the month and fills the form from the module-level
     ''' pre-loaded values.
     ''' </summary>
-    Private Sub FrmDipAmministrazione_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmInserimentoDomande_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         oFrmStato = New FrmStato 'Istanze di FrmStato
         oFrmStato.Show("Attendere prego", "Inizializzazione in corso ...", "")
 

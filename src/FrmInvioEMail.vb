@@ -39,7 +39,7 @@ Public Class FrmInvioEMail
     ''' Msg must be assigned before the form loads, because InizializzaTabInvia reads Msg.To, From,
     ''' Subject and Attachments and fails with a NullReferenceException if Msg is Nothing.
     ''' </summary>
-    Private Sub FrmInviaEMail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmInvioEMail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Inizializza Barra degli strumenti
         InizializzaTabInvia()

@@ -7,7 +7,7 @@ Imports System.Data.OleDb
 Public Class FrmLogin_ChangePassword
     Private intLoginAttempts As Integer
 
-    Private Sub FrmLogin_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmLogin_ChangePassword_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

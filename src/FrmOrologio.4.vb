@@ -3,7 +3,7 @@ Partial Public Class FrmOrologio
 
 #Region "Funzioni Private"
 
-    Private Sub FrmDipAmministrazione_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmOrologio_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         oFrmStato = New FrmStato
         oFrmStato.Show("Attendere prego", "Inizializzazione in corso ...", "")
         sModalitaDettaglioTracciato = sModalitaForm

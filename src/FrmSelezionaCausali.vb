@@ -18,7 +18,7 @@ Public Class FrmSelezionaCausali
         ' Aggiungere il codice di inizializzazione dopo la chiamata a InitializeComponent
     End Sub
 
-    Private Sub FrmSelezionaColonne_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmSelezionaCausali_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dcSQL.Open()
         Try
             Dim lIt As ListViewItem

@@ -19,7 +19,7 @@ Public Class FrmWebPubblicazioneFTP
 #End Region
 
 #Region " Form_Load "
-    Private Sub FrmPubFTP_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmWebPubblicazioneFTP_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ClearLog()
         GetSettings()
@@ -31,7 +31,7 @@ Public Class FrmWebPubblicazioneFTP
 #End Region
 
 #Region " Form_Closing "
-    Private Sub FrmPubFTP_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub FrmWebPubblicazioneFTP_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Ftp1.Dispose()
     End Sub
 #End Region

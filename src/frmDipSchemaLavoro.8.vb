@@ -8,7 +8,7 @@ Partial Public Class FrmDipSchemaLavoro
     ''' before the dataset loads, and a record is positioned only after loading. The status window
     ''' and the connection are released in Finally on every path.
     ''' </summary>
-    Private Sub FrmDipAmministrazione_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmDipSchemaLavoro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim ExError As Exception
 
