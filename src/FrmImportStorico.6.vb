@@ -10,7 +10,7 @@ Partial Public Class FrmImportStorico
     Dim sSql As String
     Dim cmOdbc As OdbcCommand
     Dim reOdbc As OdbcDataReader = Nothing
-    Dim sNomignolo, sConnString As String
+    Dim sCognome, sConnString As String
     Dim Posiz, iCnt As Integer
     Dim CN As Integer
     Dim iDipendente As Integer
@@ -115,16 +115,16 @@ Partial Public Class FrmImportStorico
       While reOdbc.Read
         ' A null Nominativo skips the row entirely, with no insert and no progress update.
         If reOdbc("Nominativo") IsNot DBNull.Value Then
-          ' The first space splits Nominativo: text before it becomes sNomignolo, the rest
-          ' sCognome, both lowered before InizialeMaiuscola. For "ROSSI MARIO" that gives
-          ' "rossi" and "mario". A value with no space is all sNomignolo, with sCognome empty.
+          ' The first space splits Nominativo: text before it becomes sCognome, the rest
+          ' sNome, both lowered before InizialeMaiuscola. For "ROSSI MARIO" that gives
+          ' "rossi" and "mario". A value with no space is all sCognome, with sNome empty.
           Posiz = (DirectCast(reOdbc("Nominativo"), String)).IndexOf(" ")
-          sNomignolo = InizialeMaiuscola(If(Posiz >= 0, DirectCast(reOdbc("Nominativo"), String).Substring(0, Posiz), DirectCast(reOdbc("Nominativo"), String)).ToLower)
-          Dim sCognome As String = If(Posiz >= 0, InizialeMaiuscola(DirectCast(reOdbc("Nominativo"), String).Substring(Posiz + 1).ToLower), "")
+          sCognome = InizialeMaiuscola(If(Posiz >= 0, DirectCast(reOdbc("Nominativo"), String).Substring(0, Posiz), DirectCast(reOdbc("Nominativo"), String)).ToLower)
+          Dim sNome As String = If(Posiz >= 0, InizialeMaiuscola(DirectCast(reOdbc("Nominativo"), String).Substring(Posiz + 1).ToLower), "")
           '-------------------------------------------------------
           'Determino il codice del dipendente
           '-------------------------------------------------------
-          iDipendente = DetNominativoToIDDipendente(dcDBOverTime, sNomignolo, sCognome)
+          iDipendente = DetNominativoToIDDipendente(dcDBOverTime, sCognome, sNome)
 
           ' iProfessione stays 0 when D_Amministrazione has no row for the employee, so that
           ' employee gets the calendar-year validity and ResiduoPAS = True. The lookup also runs

@@ -31,8 +31,8 @@ Partial Public Class FrmImportStorico
         Dim i As Integer
         Dim nIDDipendente As Integer
         Dim nIDConteggio As Integer
-        Dim sNome As String
         Dim sCognome As String
+        Dim sNome As String
         Dim nSpazio As Integer
         Dim nIDServizio As Integer
         Dim nIDProfessione As Byte
@@ -49,7 +49,7 @@ Partial Public Class FrmImportStorico
         Dim bInd_TI As Boolean
         Dim bInd_Bp As Boolean
         Dim sCategoria As String
-        Dim sProfessione As String
+        Dim sNominativo As String
         Dim sRX As String
 
         Try
@@ -223,7 +223,7 @@ Partial Public Class FrmImportStorico
             i = 0
 
             ' An empty previous name forces a lookup on the first named row.
-            sProfessione = ""
+            sNominativo = ""
 
             Do While rdrSel.Read()
                 ' Rows with a null Nominativo are skipped entirely and are not counted in the
@@ -233,21 +233,21 @@ Partial Public Class FrmImportStorico
                     ' ----------------------------------------------------------------
                     '  Cerco eventualmente il dipendente nel piano
                     ' ----------------------------------------------------------------
-                    If rdrSel("Nominativo") <> sProfessione Then
+                    If rdrSel("Nominativo") <> sNominativo Then
 
-                        sProfessione = rdrSel("Nominativo")
-                        ' Text before the first space goes to sNome and everything after it to
-                        ' sCognome, each lowercased and then passed to InizialeMaiuscola. For
-                        ' example "AAA BBB CCC" gives sNome from "aaa" and sCognome from "bbb
+                        sNominativo = rdrSel("Nominativo")
+                        ' Text before the first space goes to sCognome and everything after it to
+                        ' sNome, each lowercased and then passed to InizialeMaiuscola. For
+                        ' example "AAA BBB CCC" gives sCognome from "aaa" and sNome from "bbb
                         ' ccc". A name with no space is treated as unmatched, and its rows are
                         ' skipped.
-                        nSpazio = sProfessione.IndexOf(" ")
+                        nSpazio = sNominativo.IndexOf(" ")
 
                         If nSpazio >= 0 Then
-                            sNome = InizialeMaiuscola(sProfessione.Substring(0, nSpazio).ToLower)
-                            sCognome = InizialeMaiuscola(sProfessione.Substring(nSpazio + 1).ToLower)
+                            sCognome = InizialeMaiuscola(sNominativo.Substring(0, nSpazio).ToLower)
+                            sNome = InizialeMaiuscola(sNominativo.Substring(nSpazio + 1).ToLower)
 
-                            nIDDipendente = DetNominativoToIDDipendente(dcDBOverTime, sNome, sCognome)
+                            nIDDipendente = DetNominativoToIDDipendente(dcDBOverTime, sCognome, sNome)
                         Else
                             nIDDipendente = -1
                         End If
