@@ -408,7 +408,7 @@ Partial Public Class FrmDipAnagrafica
         Dim dDataRiferimento As Date
         ' From day 11 on, the current month is the reference; up to day 10 it is the previous
         ' month. On 5 March the reference is 5 February; on 15 March it stays 15 March.
-        dDataRiferimento = CDate(IIf(Now.Day > CInt(10), Now, DateAdd(DateInterval.Month, -1, Now)))
+        dDataRiferimento = CDate(IIf(Now.Day > 10, Now, DateAdd(DateInterval.Month, -1, Now)))
 
         Dim FrmDipTabellone As New FrmDipTabellone()
         FrmDipTabellone.sModalitaForm = "Visione"
