@@ -1,5 +1,5 @@
 ' Stand-in for ComponentOne C1Zip (C1.C1Zip): real zip files, read and written with System.IO.Compression.
-' Written from the callers in src/ (ModFunzioniUtili.vb CreaBackupDataBase, FrmImportaDati.6.vb).
+' Written from the callers in src/ (ModFunzioniUtili.vb CreaBackupDataBase, FrmImportaDati.SchemaLavoroEDatabaseWeb.vb).
 ' Every call opens and closes the archive, so the file is never left open (the callers never close it).
 Imports System.Collections.Generic
 Imports System.IO
