@@ -32,6 +32,9 @@ Partial Public Class FrmImportStorico
         Dim iIDDipendente As Integer
         ' Holds only 1 or 2 here, written to the UnsignedTinyInt IDProfessione parameter.
         Dim strProfessione As Byte
+        ' Every write of the import runs in this one transaction, so a failure leaves nothing
+        ' behind and the import can be run again.
+        Dim oTrans As OleDbTransaction
 
         ' The target connection must be open before any command built on it runs. It stays open
         ' for the whole loop so that @@IDENTITY sees this connection's own inserts.
@@ -42,18 +45,19 @@ Partial Public Class FrmImportStorico
         ' The legacy file path is built by plain concatenation: provider, drive, server path, then
         ' the file name and password parts. Each piece must carry its own separators.
         cnDea.ConnectionString = sDBProvider & sDriveServer & sPathServer & "\DBDea.mdb; " & sDBPassword
-        cnDea.Open()
         '......................................................................
 
         ' ************************************************************************************************************************************
         ' ************************************************************************************************************************************
         Try
+            cnDea.Open()
+            oTrans = dcDBOverTime.BeginTransaction()
 
             ' Query Servizi
             sCodServizio = "SELECT ID FROM LTServizio WHERE Codice = ?"
             ' Built once and reused for every employee; only the parameter value changes per row.
             ' A size of 0 lets the provider size the parameter from the value.
-            cmdGetIDServizio = New OleDbCommand(sCodServizio, dcDBOverTime)
+            cmdGetIDServizio = New OleDbCommand(sCodServizio, dcDBOverTime, oTrans)
             ' Size 0 with VarWChar lets the value's own length decide the size.
             cmdGetIDServizio.Parameters.Add(New OleDbParameter("Codice", OleDbType.VarWChar, 0, "Codice"))
 
@@ -61,7 +65,7 @@ Partial Public Class FrmImportStorico
             sCodQualifica = "SELECT ID FROM LTQualifica WHERE Codice = ? AND Descrizione = ?"
             ' Reused per employee like the service lookup. Parameter 0 is the code and parameter 1
             ' the description, in the order of the ? marks.
-            cmdGetIDQualifica = New OleDbCommand(sCodQualifica, dcDBOverTime)
+            cmdGetIDQualifica = New OleDbCommand(sCodQualifica, dcDBOverTime, oTrans)
             cmdGetIDQualifica.Parameters.Add(New OleDbParameter("Codice", OleDbType.VarWChar, 0, "Codice"))
             cmdGetIDQualifica.Parameters.Add(New OleDbParameter("Descrizione", OleDbType.VarWChar, 0, "Descrizione"))
 
@@ -71,7 +75,7 @@ Partial Public Class FrmImportStorico
             ' must therefore follow the order of the column list in the INSERT text above it. The
             ' names only serve the Parameters("...") lookups in the loop, so a reordered column
             ' list needs the same reorder here.
-            cmdInsertDipendente = New OleDbCommand(sInsertDipendente, dcDBOverTime)
+            cmdInsertDipendente = New OleDbCommand(sInsertDipendente, dcDBOverTime, oTrans)
             cmdInsertDipendente.Parameters.Add(New OleDbParameter("ASL", OleDbType.VarWChar, 10, "ASL"))
             cmdInsertDipendente.Parameters.Add(New OleDbParameter("CAP", OleDbType.VarWChar, 5, "CAP"))
             cmdInsertDipendente.Parameters.Add(New OleDbParameter("Citta", OleDbType.VarWChar, 30, "Citta"))
@@ -101,7 +105,7 @@ Partial Public Class FrmImportStorico
             sInsertAmministrazione = "INSERT INTO D_Amministrazione(Apicale, BadgeTastiAbilitati, Coordinatore, DataAssunzione, DataFineServizio, DataNascitaFiglio1, DataNascitaFiglio2, DataNascitaFiglio3, DataPresaServizio, IDApicale, IDCoordinatore, IDDipendente, IDEnte, IDFineServizio, IDGestione, IDLivello, IDPesoQualifica, IDProfessione, IDQualifica1, IDQualifica2, IDServizio, IDStatoLavorativo, IDStruttura, [Note], NumBadge, NumPosizione, PasswordWeb, UserNameWeb) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             ' Binding is by position, as for the anagrafica insert. These 28 Add calls must stay
             ' in the order of the 28 columns and ? marks in sInsertAmministrazione.
-            cmdInsertAmministrazione = New OleDbCommand(sInsertAmministrazione, dcDBOverTime)
+            cmdInsertAmministrazione = New OleDbCommand(sInsertAmministrazione, dcDBOverTime, oTrans)
             cmdInsertAmministrazione.Parameters.Add(New OleDbParameter("Apicale", OleDbType.Boolean, 2, "Apicale"))
             cmdInsertAmministrazione.Parameters.Add(New OleDbParameter("BadgeTastiAbilitati", OleDbType.VarWChar, 9, "BadgeTastiAbilitati"))
             cmdInsertAmministrazione.Parameters.Add(New OleDbParameter("Coordinatore", OleDbType.Boolean, 2, "Coordinatore"))
@@ -135,7 +139,7 @@ Partial Public Class FrmImportStorico
             sInsertSchemaLavoro = "INSERT INTO D_SchemaLavoro(Categoria, F1_ApplicaGiorno, F1_ApplicaTurno, F1_Entrata, F1_OreDovute, F1_Uscita, F2_ApplicaGiorno, F2_ApplicaTurno, F2_Entrata, F2_OreDovute, F2_Uscita, F3_ApplicaGiorno, F3_ApplicaTurno, F3_Entrata, F3_OreDovute, F3_Uscita, F4_ApplicaGiorno, F4_ApplicaTurno, F4_Entrata, F4_OreDovute, F4_Uscita, Guardia_EntrataDF, Guardia_EntrataLS, Guardia_UscitaDF, Guardia_UscitaLS, IDConteggio, IDContratto, IDDipendente, Ind_Altre, Ind_Art44, Ind_SalAcc, OpzioneNS, PartTime, PP_Minima, PP_TogliDopo, PP_Totale, REMP_ApplicaGiorno, Reperibilita_EntrataDF, Reperibilita_EntrataLV, Reperibilita_EntrataS, Reperibilita_UscitaDF, Reperibilita_UscitaLV, Reperibilita_UscitaS, RX, StrInRecAutoM, StrInRecCompNegG, StrInRecCompNegM, StrMaxGiornaliero, StrMaxMensile_G, StrMaxMensile_I, StrMaxMensile_R, StrMaxRecuperabile_G, StrMaxRecuperabile_I, StrMaxRecuperabile_R, StrMinGiornaliero, StrMMaxRecAuto, StrMMinRecAuto, StrOffSetRecupero_G, StrOffSetRecupero_I, StrOffSetRecupero_R, Valido_Al, Valido_Dal) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             ' Binding is by position. The 62 parameters must match the 62 columns of
             ' sInsertSchemaLavoro one for one and in the same order.
-            cmdInsertSchemaLavoro = New OleDbCommand(sInsertSchemaLavoro, dcDBOverTime)
+            cmdInsertSchemaLavoro = New OleDbCommand(sInsertSchemaLavoro, dcDBOverTime, oTrans)
             cmdInsertSchemaLavoro.Parameters.Add(New OleDbParameter("Categoria", OleDbType.VarWChar, 5, "Categoria"))
             cmdInsertSchemaLavoro.Parameters.Add(New OleDbParameter("F1_ApplicaGiorno", OleDbType.VarWChar, 7, "F1_ApplicaGiorno"))
             cmdInsertSchemaLavoro.Parameters.Add(New OleDbParameter("F1_ApplicaTurno", OleDbType.UnsignedTinyInt, 0, "F1_ApplicaTurno"))
@@ -204,7 +208,7 @@ Partial Public Class FrmImportStorico
             ' Binding is by position. The 70 parameters must line up with the 70 columns of
             ' sInsertContatore in order, including Valido_Al before Valido_Dal as in the column
             ' list.
-            cmdInsertContatore = New OleDbCommand(sInsertContatore, dcDBOverTime)
+            cmdInsertContatore = New OleDbCommand(sInsertContatore, dcDBOverTime, oTrans)
             cmdInsertContatore.Parameters.Add(New OleDbParameter("CM_Presi", OleDbType.SmallInt, 0, "CM_Presi"))
             cmdInsertContatore.Parameters.Add(New OleDbParameter("CM_Sto", OleDbType.SmallInt, 0, "CM_Sto"))
             cmdInsertContatore.Parameters.Add(New OleDbParameter("COA_Inizio", OleDbType.UnsignedTinyInt, 0, "COA_Inizio"))
@@ -285,9 +289,8 @@ Partial Public Class FrmImportStorico
 
             Dim sSesso As String
             Dim cmdGetNewID As OleDbCommand
-            ' Declared outside the loop, so its value carries over between employees. The If chain
-            ' below assigns it only for the listed Note values. A non-medical row with any other
-            ' Note keeps the value from the previous employee, or 0 for the first.
+            ' Reset to 0 for every employee. The If chain below assigns it only for the listed
+            ' Note values, so a non-medical row with any other Note keeps 0.
             Dim iConteggio As Integer
             ' Refilled for every employee by DetDatiSchemaLavoro.
             Dim aDatiSchemaLavoro() As Object
@@ -341,7 +344,7 @@ Partial Public Class FrmImportStorico
                 cmdInsertDipendente.ExecuteNonQuery()
 
                 ' Carica l'ID appena inserito
-                cmdGetNewID = New OleDbCommand("SELECT @@IDENTITY", dcDBOverTime)
+                cmdGetNewID = New OleDbCommand("SELECT @@IDENTITY", dcDBOverTime, oTrans)
                 ' @@IDENTITY gives the last autonumber generated on this connection. It has to run
                 ' on dcDBOverTime right after the anagrafica insert and before any other insert,
                 ' or it would return a different row's ID. The administration, schedule and
@@ -381,8 +384,8 @@ Partial Public Class FrmImportStorico
 
                 cmdGetIDServizio.Parameters(0).Value = rdrDea("Codice_UOC")
                 ' Codice_UOC is looked up in LTServizio, and the first matching ID becomes
-                ' IDServizio. With no match, ExecuteScalar returns Nothing rather than a number.
-                cmdInsertAmministrazione.Parameters("IDServizio").Value = cmdGetIDServizio.ExecuteScalar
+                ' IDServizio. With no match, ExecuteScalar returns Nothing, stored as null.
+                cmdInsertAmministrazione.Parameters("IDServizio").Value = If(cmdGetIDServizio.ExecuteScalar, DBNull.Value)
                 ' Only the exact text "Azienda" gives Ente.Regionale. Any other value in Ente,
                 ' including different spelling or case, gives Ente.Universitario.
                 If rdrDea("Ente") = "Azienda" Then
@@ -412,9 +415,9 @@ Partial Public Class FrmImportStorico
                         cmdGetIDQualifica.Parameters(0).Value = "ATS"
                 End Select
                 cmdGetIDQualifica.Parameters(1).Value = rdrDea("Qualifica")
-                ' ExecuteScalar returns the ID of the first matching row, or Nothing if no row
-                ' matches the code and description.
-                cmdInsertAmministrazione.Parameters("IDQualifica1").Value = cmdGetIDQualifica.ExecuteScalar
+                ' ExecuteScalar returns the ID of the first matching row, or Nothing, stored as
+                ' null, if no row matches the code and description.
+                cmdInsertAmministrazione.Parameters("IDQualifica1").Value = If(cmdGetIDQualifica.ExecuteScalar, DBNull.Value)
                 cmdInsertAmministrazione.Parameters("IDQualifica2").Value = 0
                 cmdInsertAmministrazione.Parameters("IDPesoQualifica").Value = 0
                 cmdInsertAmministrazione.Parameters("IDLivello").Value = ""
@@ -434,6 +437,7 @@ Partial Public Class FrmImportStorico
                 ' than the parameter size of 7.
                 sOn = ""
                 sOd = ""
+                iConteggio = 0
                 ' The medical area always gets schedule 10. For the others the Note column picks
                 ' the schedule: null and "1 TURNO RF" give 1, "3 TURNI" 9, "2 TURNI RV" 8, "2
                 ' TURNI RF" 6, "1 TURNO RV" 12 and "1 TURNO RP" 4.
@@ -588,8 +592,7 @@ Partial Public Class FrmImportStorico
                 cmdInsertSchemaLavoro.Parameters("StrInRecCompNegG").Value = aDatiSchemaLavoro(53)
                 cmdInsertSchemaLavoro.Parameters("StrInRecCompNegM").Value = aDatiSchemaLavoro(54)
                 cmdInsertSchemaLavoro.Parameters("StrInRecAutoM").Value = aDatiSchemaLavoro(55)
-                ' The schedule row uses the iConteggio chosen above, so a carried-over value from
-                ' a previous row ends up here too.
+                ' The schedule row uses the iConteggio chosen above for this employee.
                 cmdInsertSchemaLavoro.ExecuteNonQuery()
 
                 'CONTATORI
@@ -731,8 +734,7 @@ Partial Public Class FrmImportStorico
                 ' Conta le schede fatte
                 iNum += 1
                 ' The label shows the number of employees whose four rows are all written. After
-                ' an error it tells how far the import got, though the failing employee may
-                ' already have some of its rows.
+                ' an error it tells how far the import got, though nothing of it is kept.
                 lblAvanzamento.Text = "Elaborati: " & iNum
                 ' The loop runs on the UI thread. DoEvents lets the form repaint the label between
                 ' employees.
@@ -740,11 +742,12 @@ Partial Public Class FrmImportStorico
             Loop
             ' Reached only when every row has been read without error.
             rdrDea.Close()
+            oTrans.Commit()
         Catch ex As Exception
-            ' Any exception ends the whole import and shows only its message. Rows already written
-            ' for earlier employees, and for the current one up to the failing insert, remain in
-            ' the database.
+            ' Any exception ends the whole import and shows only its message. The rows already
+            ' written, for earlier employees and for the current one, are rolled back.
             MessageBox.Show(ex.Message)
+            If Not oTrans Is Nothing Then oTrans.Rollback()
         Finally
             ' Finally closes both connections whether the loop ends normally or through the Catch.
             cnDea.Close()

@@ -155,7 +155,8 @@ Public Class ImportStoricoTests
             cartella.Esegui(DB, "INSERT INTO LTQualifica (Codice, Descrizione) VALUES ('ASS', 'Infermiere')")
             cartella.Esegui("Server/DBDea.mdb", "INSERT INTO Dea (Cognome, Nome, IL, Area, Matricola, Codice_UOC, Ente, Qualifica, [Note], Codice_Fiscale) VALUES " &
                             "('VERDI', 'LUCIA', '1970-05-02 00:00:00', 'Socio sanitaria', '77', 'U01', 'Azienda', 'Infermiere', '3 TURNI', 'VRDLCU70E42H501X'), " &
-                            "('NERI', 'PAOLO', '1965-01-10 00:00:00', 'Socio sanitaria', '78', 'U01', 'Universita', 'Infermiere', NULL, NULL)")
+                            "('NERI', 'PAOLO', '1965-01-10 00:00:00', 'Socio sanitaria', '78', 'U01', 'Universita', 'Infermiere', NULL, NULL), " &
+                            "('ZANCHI', 'MARIO', '1966-03-04 00:00:00', 'Socio sanitaria', '79', 'U99', 'Azienda', 'Infermiere', 'PART TIME', NULL)")
 
             Dim messaggi = Clicca(Nothing, Function(f) f.btnImportDEA, Function(f) f.btnImportDEA_CF, Function(f) f.btnAttivaUserNameWeb)
 
@@ -164,6 +165,27 @@ Public Class ImportStoricoTests
             Assert.Equal("0000000077|2|9", Valore(cartella, "SELECT a.NumPosizione || '|' || a.IDEnte || '|' || s.IDConteggio FROM D_Amministrazione a, D_SchemaLavoro s WHERE a.IDDipendente = s.IDDipendente AND a.IDDipendente = ?", idVerdi))
             Assert.Equal("VRDLCU70E42H501X|VRDLCU70E42H501X", Valore(cartella, "SELECT n.CodiceFiscale || '|' || a.UserNameWeb FROM D_Anagrafica n, D_Amministrazione a WHERE n.IDDipendente = a.IDDipendente AND n.IDDipendente = ?", idVerdi))
             Assert.Equal("", Valore(cartella, "SELECT CodiceFiscale FROM D_Anagrafica WHERE Cognome = 'Neri'"))
+            ' A Note outside the list and a service code without a service: no schedule type, no service.
+            Assert.Equal("0|", Valore(cartella, "SELECT s.IDConteggio || '|' || IFNULL(a.IDServizio, '') FROM D_Amministrazione a, D_SchemaLavoro s, D_Anagrafica n " &
+                                                 "WHERE a.IDDipendente = s.IDDipendente AND a.IDDipendente = n.IDDipendente AND n.Cognome = 'Zanchi'"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Dea_RigaSenzaMatricola_NienteImportato_ArchivioMancanteAvvisatoAOgniClic()
+        Using cartella As New CartellaDiProva
+            cartella.Esegui("Server/DBDea.mdb", "INSERT INTO Dea (Cognome, Nome, Area, Matricola, Codice_UOC, Ente, Qualifica) VALUES " &
+                            "('BIANCHI', 'ADA', 'Amministrativa', '76', 'U01', 'Azienda', 'Collaboratore'), ('ROSSI', 'MARIO', 'Amministrativa', NULL, 'U01', 'Azienda', 'Collaboratore')")
+
+            Dim messaggi = Clicca(Nothing, Function(f) f.btnImportDEA)
+            Assert.Equal(1, messaggi.Count)
+            Assert.Equal("0", Valore(cartella, "SELECT COUNT(*) FROM D_Anagrafica"))
+
+            File.Delete(Path.Combine(cartella.Radice, "Server", "DBDea.mdb"))
+            messaggi = Clicca(Nothing, Function(f) f.btnImportDEA, Function(f) f.btnImportDEA)
+            Assert.Equal(2, messaggi.Count)
+            Assert.Contains("DBDea.mdb", messaggi(0))
+            Assert.Equal(messaggi(0), messaggi(1))
         End Using
     End Sub
 
