@@ -55,8 +55,8 @@ Partial Module ModFunzioniUtili
         Dim sSort As String
         Dim iComp_Mese_Miss_Giorni As Byte
         Dim iRicercaGeneral As Byte
-        Dim sCategoria As String
-        Dim sRx As String
+        Dim sCategoria As String = ""
+        Dim sRx As String = ""
 
         ReDim iComp_Mese_Qta_Totali(10)
         iComp_Mese_Qta_Totali(0) = 0
@@ -382,13 +382,16 @@ Partial Module ModFunzioniUtili
             i = i + 1
         Loop
 
-        ' Category, RX and turn type come from the last period in the month, by start date.
-        sCategoria = dvSchemaLavoro(i - 1)("Categoria")
-        sRx = dvSchemaLavoro(i - 1)("RX")
-        iComp_Mese_Miss_Giorni = CByte(iComp_Mese_Qta_Miss_Totali(2))
+        ' Category, RX and turn type come from the last period in the month, by start date. With
+        ' no period in the month they stay empty and 0, as do the mission days.
+        If i > 0 Then
+            sCategoria = dvSchemaLavoro(i - 1)("Categoria")
+            sRx = dvSchemaLavoro(i - 1)("RX")
+            iComp_Mese_Miss_Giorni = CByte(iComp_Mese_Qta_Miss_Totali(2))
 
-        'Determinazione tipologia turno con debordo
-        iRicercaGeneral = DetTipologiaTurno(dvSchemaLavoro(i - 1)("IDConteggio"))
+            'Determinazione tipologia turno con debordo
+            iRicercaGeneral = DetTipologiaTurno(dvSchemaLavoro(i - 1)("IDConteggio"))
+        End If
 
         ' After summing across periods, these planning and mission elements become 1/0 flags.
         iComp_Mese_Qta_Plg_Totali(2) = IIf(iComp_Mese_Qta_Plg_Totali(2) > 0, 1, 0)

@@ -573,7 +573,7 @@ Partial Module ModFunzioniUtili
         End Try
     End Function
 
-    Public Function DetNumBadgeToIDDipendente(ByVal dc As OleDbConnection, ByVal sNumBadge As String) As Integer
+    Public Function DetNumBadgeToIDDipendente(ByVal dc As OleDbConnection, ByVal sNumBadge As String, ByVal oTrans As OleDbTransaction) As Integer
         Dim ocmdMyCommand As OleDbCommand
         Dim drMyDR As OleDbDataReader
         Dim sSQL As String
@@ -581,7 +581,7 @@ Partial Module ModFunzioniUtili
         Try
             sSQL = "SELECT IDDipendente FROM D_Amministrazione " & _
                    "WHERE NumBadge = ?"
-            ocmdMyCommand = New OleDbCommand(sSQL, dc)
+            ocmdMyCommand = New OleDbCommand(sSQL, dc, oTrans)
             ' As for NumPosizione, the badge is padded to 10 characters with leading zeros before
             ' the lookup.
             ocmdMyCommand.Parameters.AddWithValue("NumBadge", sNumBadge.PadLeft(10, "0"))

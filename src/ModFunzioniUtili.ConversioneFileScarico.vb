@@ -240,10 +240,13 @@ Partial Module ModFunzioniUtili
         ' Apertura DB
         '----------------------------------------------------------------
         If File.Exists(CStr(drP_Orologio("NomeFileScarico"))) = True Then
-            ' There is no Catch here. An exception leaves this sub with earlier rows already
-            ' inserted, and the file is not deleted or backed up.
+            ' There is no Catch here. The punches are inserted in one transaction, committed once
+            ' the whole file is read: an exception leaves this sub with it pending, and the
+            ' caller's close of the connection rolls it back. The file is then not deleted or
+            ' backed up, so the next run reads it again.
             Dim sr As New StreamReader(CStr(drP_Orologio("NomeFileScarico")))
             Try
+            cm.Transaction = dc.BeginTransaction()
             nRecord = 0
             Dim sTimbFuoriStruct As New StringBuilder(1000)
 
@@ -267,8 +270,8 @@ Partial Module ModFunzioniUtili
                     End If
                     sNumBadge = sLinea.Substring(drP_Orologio("NumBadge_Inizio"), drP_Orologio("NumBadge_OffSet") - nLunghezzaLinea)
                     ' Che dipendente corrisponde al badge
-                    IDDipendente = DetNumBadgeToIDDipendente(dc, sNumBadge)
-                    sTastiAbilitatiBadge = DetTastiAbilitatiBadge(dc, IDDipendente)
+                    IDDipendente = DetNumBadgeToIDDipendente(dc, sNumBadge, cm.Transaction)
+                    sTastiAbilitatiBadge = DetTastiAbilitatiBadge(dc, IDDipendente, cm.Transaction)
 
                     ' Numero badge acquisito correttamente dal database ?
                     If IDDipendente <> -1 Then
@@ -337,6 +340,7 @@ Partial Module ModFunzioniUtili
                     End If
                 End If
             End While
+            cm.Transaction.Commit()
 
             ' Carico le timbrature su file di backup
             '-------------------------------------------

@@ -5,7 +5,7 @@ Partial Module ModFunzioniUtili
     ''' no D_Amministrazione row. If the query throws, the error is shown in a message box and the
     ''' function returns Nothing, so callers must handle a Nothing result as well as a string.
     ''' </summary>
-    Public Function DetTastiAbilitatiBadge(ByVal dc As OleDb.OleDbConnection, ByVal iIDDipendente As Integer) As String
+    Public Function DetTastiAbilitatiBadge(ByVal dc As OleDb.OleDbConnection, ByVal iIDDipendente As Integer, ByVal oTrans As OleDb.OleDbTransaction) As String
 
         'Legge i Tasti Abilitati per la timbratura da badge dei vari dipendenti
 
@@ -19,7 +19,7 @@ Partial Module ModFunzioniUtili
             ' single numeric IDDipendente.
             sSQL = "SELECT BadgeTastiAbilitati FROM D_Amministrazione WHERE IDDipendente = " & iIDDipendente
 
-            cmd = New OleDb.OleDbCommand(sSQL, dc)
+            cmd = New OleDb.OleDbCommand(sSQL, dc, oTrans)
 
             dr = cmd.ExecuteReader
 

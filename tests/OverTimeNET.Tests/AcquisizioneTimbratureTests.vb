@@ -158,14 +158,35 @@ Public Class AcquisizioneTimbratureTests
             CreaTerminale(cartella)
             cartella.Esegui(DB, "INSERT INTO P_Orologio (Descrizione, Attivo, NomePrgScarico, NomeFileScarico, LunghezzaTracciato) VALUES ('Selesta', 0, '', '..\Server\Selesta.txt', 30)")
             CreaPersonale(cartella)
-            File.WriteAllLines(Path.Combine(cartella.Radice, "Scarico", "Timbra.dat"), {Riga("1001", 4, "08:00", "1"), Riga("9999", 4, "08:00", "1")})
+            ' A third employee, with badge and counters, whose schedule is not yet set.
+            cartella.Esegui(DB, "INSERT INTO D_Anagrafica (IDDipendente, Titolo, Cognome, Nome) VALUES (3, 'Sig.', 'VERDI', 'LUCA')")
+            cartella.Esegui(DB, "INSERT INTO D_Amministrazione (IDDipendente, NumPosizione, NumBadge, IDStatoLavorativo, IDProfessione, IDServizio, IDPesoQualifica, BadgeTastiAbilitati) " &
+                                "VALUES (3, '103', '0000001003', 1, 2, 1, 1, 'DDDDDDDDD')")
+            cartella.Esegui(DB, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al) VALUES (3, '2024-01-01 00:00:00', '2024-12-31 00:00:00')")
+            cartella.Azzera("R_Contatori", "0000.00")
+            File.WriteAllLines(Path.Combine(cartella.Radice, "Scarico", "Timbra.dat"), {Riga("1003", 4, "08:00", "1"), Riga("1001", 4, "08:00", "1"), Riga("9999", 4, "08:00", "1")})
             Dim gf As New GestoreFinestre
             Acquisisci(gf)
             Assert.Equal({"File di scarico non presente per il terminale Selesta.", "Acquisizione terminata."}, gf.Messaggi.ToArray)
-            Assert.Equal(1L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_Timbratura"))
+            Assert.Equal(2L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_Timbratura"))
             For Each sResidui In {"TimbraPR1.dat", "TimbraPR2.dat"}
                 Assert.Contains(Riga("9999", 4, "08:00", "1"), File.ReadAllText(Path.Combine(cartella.Radice, "Backup", sResidui)))
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Acquisizione_RigaConGiornoIlleggibile_NessunaTimbraturaEFileTenuto()
+        Using cartella As New CartellaDiProva
+            CreaTerminale(cartella)
+            CreaPersonale(cartella)
+            Dim sRiga = Riga("1001", 5, "08:00", "1")
+            File.WriteAllLines(Path.Combine(cartella.Radice, "Scarico", "Timbra.dat"), {Riga("1001", 4, "08:00", "1"), sRiga.Substring(0, 4) & "xx" & sRiga.Substring(6), Riga("1002", 4, "08:00", "1")})
+            Dim gf As New GestoreFinestre
+            Acquisisci(gf)
+            Assert.Equal(1, gf.Messaggi.Count)
+            Assert.Equal(0L, cartella.Esegui(DB, "SELECT COUNT(*) FROM D_Timbratura"))
+            Assert.True(File.Exists(Path.Combine(cartella.Radice, "Server", "Timbrature.txt")))
         End Using
     End Sub
 
