@@ -211,10 +211,10 @@ Partial Public Class FrmImportaDati
                     '------------------------------------------------------------------------------------------------------------
                     'Aggiorna IDApicale ed IDCoordinatore
                     '------------------------------------------------------------------------------------------------------------
-                    cmdInsert = New OleDbCommand("UPDATE D_Amministrazione SET IDApicale = " & iIDDipendenteNew & " WHERE IDApicale = " & iIDDipendenteOld, dcDBImport)
+                    cmdInsert = New OleDbCommand("UPDATE D_Amministrazione SET IDApicale = " & (-iIDDipendenteNew) & " WHERE IDApicale = " & iIDDipendenteOld, dcDBImport)
                     cmdInsert.ExecuteNonQuery()
 
-                    cmdInsert = New OleDbCommand("UPDATE D_Amministrazione SET IDCoordinatore = " & iIDDipendenteNew & " WHERE IDCoordinatore = " & iIDDipendenteOld, dcDBImport)
+                    cmdInsert = New OleDbCommand("UPDATE D_Amministrazione SET IDCoordinatore = " & (-iIDDipendenteNew) & " WHERE IDCoordinatore = " & iIDDipendenteOld, dcDBImport)
                     cmdInsert.ExecuteNonQuery()
                     '------------------------------------------------------------------------------------------------------------
                     'Importazione delle tabelle che hanno come chiave IDDipendente
@@ -233,6 +233,14 @@ Partial Public Class FrmImportaDati
 
 
                 Next
+
+                ' Supervisors were marked with the negated new ID so that a new ID equal to a later
+                ' source ID is not matched again; the sign is restored here, in the main database.
+                cmdInsert = New OleDbCommand("UPDATE D_Amministrazione SET IDApicale = -IDApicale WHERE IDApicale < 0", dcDBOverTime)
+                cmdInsert.ExecuteNonQuery()
+
+                cmdInsert = New OleDbCommand("UPDATE D_Amministrazione SET IDCoordinatore = -IDCoordinatore WHERE IDCoordinatore < 0", dcDBOverTime)
+                cmdInsert.ExecuteNonQuery()
 
                 MessageBox.Show("Importazione terminata.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -291,7 +299,7 @@ Partial Public Class FrmImportaDati
     ''' Matches each source lookup row against the main table using the filter template and inserts
     ''' it if there is no match. It records a {source ID, main ID} pair and then rewrites the
     ''' referencing columns in the copy (dc2). The main database's referencing rows are not touched.
-    ''' Errors are shown and swallowed, so the caller goes on with the next table.
+    ''' Errors go on to the caller, which stops the import.
     ''' </summary>
     Private Sub ImportLookUpTable(ByVal dc As OleDbConnection, ByVal dc2 As OleDbConnection, ByVal sLTTabella As String, ByVal sLTRowFilter As String, ByVal daLT As OleDbDataAdapter)
 
@@ -389,9 +397,11 @@ Partial Public Class FrmImportaDati
                 End If
 
                 iIDLT2 = dSetSorgente.Tables(0).Rows(iRow).Item("ID")
-                ' Example: source ID 7 matched to main ID 12 gives {7, 12}, and the UPDATEs below
-                ' turn every 7 in the copy into 12.
-                aIDLT.Add(New Integer() {iIDLT2, iIDLTNew})
+                ' Example: source ID 7 matched to main ID 12 gives {7, -12} and {-12, 12}. The
+                ' UPDATEs below first turn every 7 in the copy into -12, so a main ID equal to
+                ' another source ID is not matched again, then every -12 into 12.
+                aIDLT.Add(New Integer() {iIDLT2, -iIDLTNew})
+                aIDLT.Insert(0, New Integer() {-iIDLTNew, iIDLTNew})
 
             Next
 
@@ -448,8 +458,9 @@ Partial Public Class FrmImportaDati
 
         Catch exp As Exception
 
-            ' If an error occurs here, the remaining ID pairs are not applied to the copy.
-            MessageBox.Show(exp.Message)
+            ' If an error occurs here, the remaining ID pairs are not applied to the copy, so the
+            ' error goes on to the caller, which stops the import.
+            Throw
 
         End Try
 
@@ -522,9 +533,9 @@ Partial Public Class FrmImportaDati
 
         Catch exp As Exception
 
-            ' The table name is the caption; after the error the caller continues with the next
-            ' table.
-            MessageBox.Show(exp.Message, sTabella)
+            ' The rows may already be deleted, so the error goes on to the caller, which stops
+            ' the import.
+            Throw
 
         End Try
 

@@ -34,8 +34,8 @@ Partial Public Class FrmImportaDati
 
     ''' <summary>
     ''' Copies the employee's schedules from dc2 into dc under the new employee ID, then points
-    ''' dc2's linked rows at the new IDs. Errors only show a message, so rows handled before a
-    ''' failure stay written.
+    ''' dc2's linked rows at the new IDs. Errors go on to the caller, which stops the import; rows
+    ''' handled before a failure stay written.
     ''' </summary>
     Private Sub ImportDatiSchemaLavoro(ByVal dc As System.Data.OleDb.OleDbConnection, ByVal dc2 As System.Data.OleDb.OleDbConnection, ByVal iIDDipendenteOld As Integer, ByVal iIDDipendente2 As Integer, ByVal iIDDipendenteNew As Integer)
 
@@ -113,7 +113,7 @@ Partial Public Class FrmImportaDati
             cmdInsertGiornoTemp.ExecuteNonQuery()
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "D_SchemaLavoro")
+            Throw
         End Try
 
     End Sub
