@@ -39,6 +39,17 @@ Public Class ImportaDatiTests
         End Using
     End Sub
 
+    ''' <summary>Opens the form as the main window does and imports the satellite for March 2024.</summary>
+    Private Shared Function AvviaImportDiMarzo() As GestoreFinestre
+        Dim gf As New GestoreFinestre
+        gf.ConFinestra(Function() New FrmImportaDati, Sub(frm)
+                               frm.dtpPeriodoDal.Value = New Date(2024, 3, 1)
+                               frm.dtpPeriodoAl.Value = New Date(2024, 3, 31)
+                               GestoreFinestre.Clicca(frm.btnAvviaImport)
+                           End Sub)
+        Return gf
+    End Function
+
     <Fact>
     Public Sub AvviaImport_UnisceIDipendentiDelSatelliteConLeChiaviRipuntate()
         Using cartella As New CartellaDiProva
@@ -63,12 +74,7 @@ Public Class ImportaDatiTests
             cartella.Esegui(SATELLITE, "INSERT INTO D_Straordinario (IDDipendente, Anno, Mese) VALUES (10, 2024, 3), (10, 2024, 6)")
             cartella.Esegui(SATELLITE, "INSERT INTO R_Contatori (IDDipendente, Valido_Dal, Valido_Al) VALUES (10, '2024-01-01 00:00:00', '2024-12-31 00:00:00')")
 
-            Dim gf As New GestoreFinestre
-            gf.ConFinestra(Function() New FrmImportaDati, Sub(frm)
-                                   frm.dtpPeriodoDal.Value = New Date(2024, 3, 1)
-                                   frm.dtpPeriodoAl.Value = New Date(2024, 3, 31)
-                                   GestoreFinestre.Clicca(frm.btnAvviaImport)
-                               End Sub)
+            Dim gf = AvviaImportDiMarzo()
 
             Assert.Equal({"Importazione terminata."}, gf.Messaggi.ToArray)
             ' NERI and ROSSI come in with new keys (by surname); ROSSI replaces the main entry 1.
@@ -110,12 +116,7 @@ Public Class ImportaDatiTests
             cartella.Esegui(SATELLITE, "INSERT INTO D_Timbratura (IDDipendente, Data, Orario, Verso) VALUES (10, '2024-03-04 00:00:00', '08:00', 'E')")
             cartella.Esegui(SATELLITE, sGuasto)
 
-            Dim gf As New GestoreFinestre
-            gf.ConFinestra(Function() New FrmImportaDati, Sub(frm)
-                                   frm.dtpPeriodoDal.Value = New Date(2024, 3, 1)
-                                   frm.dtpPeriodoAl.Value = New Date(2024, 3, 31)
-                                   GestoreFinestre.Clicca(frm.btnAvviaImport)
-                               End Sub)
+            Dim gf = AvviaImportDiMarzo()
             Assert.Equal(1, gf.Messaggi.Count)
             Assert.NotEqual("Importazione terminata.", gf.Messaggi(0))
             Assert.Equal(0L, cartella.Esegui(DB, "SELECT Count(*) FROM D_Anagrafica WHERE Cognome = 'ZANI'"))
